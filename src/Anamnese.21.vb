@@ -1,0 +1,472 @@
+Partial Public Class Anamnese
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This is the single preview for every tongue checkbox. It shows the picture of whichever
+    ''' finding changed last, not the set of ticked findings.
+    ''' </summary>
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+
+#Region "PONTOS"
+
+
+    ''' <summary>
+    ''' Each point handler sets the same six fields: point title, meridian title, dermatome, nerve,
+    ''' surface picture, needling picture and the RTF notes. The order of the assignments does not
+    ''' matter, as long as ShowDialog comes last.
+    ''' </summary>
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        Pontos.qualponto.Text = "PONTO: B21 - Weishu"
+        ' My.Resources images are compiled into the assembly, so only the file-based pictures and
+        ' notes in this handler can fail at run time.
+        Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
+        Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
+        Pontos.FIGURANERVO.Image = My.Resources.B30aB11
+        ' Image.FromFile throws FileNotFoundException when the file is missing, and
+        ' OutOfMemoryException when it is not a readable image. Either one stops the handler
+        ' before the window opens. The file stays locked while the returned image is alive.
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
+        ' LoadFile replaces the whole content of rtbdoc. It throws if the file is missing or is
+        ' not valid RTF.
+        Pontos.rtbdoc.LoadFile(dir & "\config\b21.rtf", RichTextBoxStreamType.RichText)
+        ' ShowDialog blocks until the detail window closes, so every field must be set before this
+        ' call. The same Pontos instance is reused on each click. Any field a handler skips keeps
+        ' the previous point's content.
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        ' B21, B19 and B28 share the same dermatome, nerve and surface pictures. They differ only
+        ' in the needling page and the RTF notes file.
+        Pontos.qualponto.Text = "PONTO: B19 - Danshu"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
+        Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
+        Pontos.FIGURANERVO.Image = My.Resources.B30aB11
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\b19.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+    Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        Pontos.qualponto.Text = "PONTO: B28 - Pangguangshu"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
+        Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
+        Pontos.FIGURANERVO.Image = My.Resources.B30aB11
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\b28.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+    Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
+        ' For P1 the surface picture is an atlas page, not a meridian image. It is assigned here
+        ' before the point title, which is harmless because nothing shows before ShowDialog.
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.qualponto.Text = "PONTO: P1 - Zongfu"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP1P2
+        Pontos.FIGURANERVO.Image = My.Resources.P1P2
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\P1.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        ' VC17, VC14, VC12, VC5, VC4 and VC3 all use the same dermatome, nerve and surface images.
+        ' Only the needling page and notes file change between them.
+        Pontos.qualponto.Text = "PONTO: VC17 - Shanzhong"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
+        Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
+        Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vc17.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+    Private Sub LinkLabel24_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel24.LinkClicked
+        Pontos.qualponto.Text = "PONTO: VC14 - Juque"
+        Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vc14.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel46_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel46.LinkClicked
+        ' F13 and F14 share dermatome, nerve and surface images. Their needling pictures come from
+        ' the same atlas page, entries 4 and 2.
+        Pontos.qualponto.Text = "PONTO: F13 - Zhangmen"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
+        Pontos.FIGURANERVO.Image = My.Resources.F13F14
+        Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\f13.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+    Private Sub LinkLabel47_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel47.LinkClicked
+        Pontos.qualponto.Text = "PONTO: F14 - Qimen"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
+        Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
+        Pontos.FIGURANERVO.Image = My.Resources.F13F14
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\f14.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel48_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel48.LinkClicked
+        ' VB25 and VB24 share the dermatome, nerve and surface images. Only the needling page and
+        ' notes differ.
+        Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
+        Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
+        Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vb25.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel49_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel49.LinkClicked
+        Pontos.qualponto.Text = "PONTO: E25 - Tianshu"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
+        Pontos.FIGURANERVO.Image = My.Resources.E13ateE30
+        Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\e25.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel50_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel50.LinkClicked
+        Pontos.qualponto.Text = "PONTO: VC5 - Shimen"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
+        Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
+        Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
+        ' The file system is case-insensitive, so "vC5.rtf" opens a file stored as "vc5.rtf".
+        ' Setting FIGURASUPERFICIAL after LoadFile has no effect on the result, because nothing is
+        ' shown until ShowDialog.
+        Pontos.rtbdoc.LoadFile(dir & "\config\vC5.rtf", RichTextBoxStreamType.RichText)
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel51_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel51.LinkClicked
+        Pontos.qualponto.Text = "PONTO: VC4 - Guanyuan"
+        Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
+        Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vC4.rtf", RichTextBoxStreamType.RichText)
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel52_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel52.LinkClicked
+        Pontos.qualponto.Text = "PONTO: VC12 - Zhongwan"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
+        Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
+        Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vC12.rtf", RichTextBoxStreamType.RichText)
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.ShowDialog()
+    End Sub
+    Private Sub LinkLabel53_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel53.LinkClicked
+        Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
+        Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
+        Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vb24.rtf", RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+    Private Sub LinkLabel54_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel54.LinkClicked
+        Pontos.qualponto.Text = "PONTO: VC3 - Zhongji"
+        Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
+        Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
+        Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
+        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
+        Pontos.rtbdoc.LoadFile(dir & "\config\vC3.rtf", RichTextBoxStreamType.RichText)
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.ShowDialog()
+    End Sub
+
+#End Region
+
+
+    Private Sub Button53_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub CheckBox4_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.GotFocus
+    End Sub
+
+    Private Sub CheckBox4_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CheckBox4.MouseUp
+    End Sub
+
+    ''' <summary>
+    ''' Every tongue checkbox handler reacts to CheckedChanged. Unticking a finding therefore shows
+    ''' that finding's picture again, rather than clearing the preview.
+    ''' </summary>
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        PictureBox8.Image = My.Resources.PALIDA_E_SECA
+    End Sub
+
+    ''' <summary>
+    ''' This fires on both tick and untick. For a click it is always followed by the Click handler
+    ''' below.
+    ''' </summary>
+    Private Sub CheckBox36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox36.CheckedChanged
+
+        PictureBox8.Image = My.Resources.l37
+    End Sub
+
+    ''' <summary>
+    ''' A user click raises CheckedChanged first and Click after it, so image017 replaces the l37
+    ''' picture set just before. l37 stays visible only when Checked is changed from code.
+    ''' </summary>
+    Private Sub CheckBox36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox36.Click
+        PictureBox8.Image = My.Resources.image017
+    End Sub
+
+    Private Sub RichTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
+        ' Keys.Return is 13, so Convert.ToChar gives the carriage return that Enter and
+        ' Shift+Enter produce in KeyPress. Ctrl+Enter produces character 10, which this test does
+        ' not match. Text pasted with line breaks never passes through KeyPress.
+        If e.KeyChar = Convert.ToChar(System.Windows.Forms.Keys.Return) Then
+            ' Handled = True stops the RichTextBox from inserting the line break for this
+            ' keystroke.
+            e.Handled = True
+            ' SendKeys.Send only queues the Backspace. It is processed after this handler returns,
+            ' by whichever control then has focus.
+            SendKeys.Send("{BACKSPACE}")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This CheckedChanged handler is the only handler for CheckBox4 that changes the preview.
+    ''' </summary>
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
+        PictureBox8.Image = My.Resources.palidaumida5
+    End Sub
+
+    Private Sub CheckBox21_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox21.CheckedChanged
+        PictureBox8.Image = My.Resources.a98
+    End Sub
+
+    ''' <summary>
+    ''' The branco resource is shared by CheckBox23, 30, 31, 39, 46, 48, 55 and 62. Ticking any of
+    ''' them shows the same image.
+    ''' </summary>
+    Private Sub CheckBox23_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox23.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox30.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox20_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox20.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_149
+    End Sub
+
+    Private Sub CheckBox24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox24.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_094
+    End Sub
+
+    Private Sub CheckBox32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox32.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_149
+    End Sub
+
+    ''' <summary>
+    ''' PDVD_138 is shared by CheckBox35 and CheckBox50.
+    ''' </summary>
+    Private Sub CheckBox35_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox35.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_138
+    End Sub
+
+    Private Sub CheckBox22_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox22.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_221
+    End Sub
+
+    Private Sub CheckBox25_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox25.CheckedChanged
+        PictureBox8.Image = My.Resources.CENTRO_DA_LINGUA_VERMELHO
+    End Sub
+
+    Private Sub CheckBox62_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox62.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox31_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox31.CheckedChanged
+
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox34_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox34.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_169
+
+    End Sub
+
+    Private Sub CheckBox33_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox33.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_231
+    End Sub
+
+    Private Sub CheckBox29_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox29.CheckedChanged
+        PictureBox8.Image = My.Resources.image006
+    End Sub
+
+    Private Sub CheckBox28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox28.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_032
+    End Sub
+
+    Private Sub CheckBox27_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox27.CheckedChanged
+        PictureBox8.Image = My.Resources.a134
+    End Sub
+
+    Private Sub CheckBox26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox26.CheckedChanged
+        PictureBox8.Image = My.Resources.a103
+    End Sub
+
+    Private Sub CheckBox49_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox49.CheckedChanged
+        PictureBox8.Image = My.Resources.SABURRA_CINZA
+    End Sub
+
+    Private Sub CheckBox50_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox50.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_138
+    End Sub
+
+    Private Sub CheckBox51_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox51.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_081
+    End Sub
+
+    Private Sub CheckBox52_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox52.CheckedChanged
+        PictureBox8.Image = My.Resources.Image228
+    End Sub
+
+    Private Sub CheckBox41_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox41.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_147
+    End Sub
+
+    Private Sub CheckBox37_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox37.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_139
+    End Sub
+
+    Private Sub CheckBox53_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox53.CheckedChanged
+        PictureBox8.Image = My.Resources.l26
+    End Sub
+
+    Private Sub CheckBox40_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox40.CheckedChanged
+        PictureBox8.Image = My.Resources.l27
+    End Sub
+
+    Private Sub CheckBox48_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox48.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox39_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox39.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox47_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox47.CheckedChanged
+        PictureBox8.Image = My.Resources.a197
+    End Sub
+
+    Private Sub CheckBox46_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox46.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox61_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox61.CheckedChanged
+        PictureBox8.Image = My.Resources.Image219
+    End Sub
+
+    Private Sub CheckBox60_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox60.CheckedChanged
+        PictureBox8.Image = My.Resources.a144
+    End Sub
+
+    Private Sub CheckBox55_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox55.CheckedChanged
+        PictureBox8.Image = My.Resources.branco
+    End Sub
+
+    Private Sub CheckBox58_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox58.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_095
+    End Sub
+
+    Private Sub CheckBox44_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox44.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_050
+    End Sub
+
+    Private Sub CheckBox38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox38.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_040
+    End Sub
+
+    Private Sub CheckBox42_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox42.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_213
+    End Sub
+
+    Private Sub CheckBox59_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox59.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_024
+    End Sub
+
+    Private Sub CheckBox57_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox57.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_061
+    End Sub
+
+    Private Sub CheckBox56_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox56.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_018
+    End Sub
+
+    Private Sub CheckBox43_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox43.CheckedChanged
+        PictureBox8.Image = My.Resources.l7
+    End Sub
+
+    Private Sub CheckBox45_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox45.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_038
+
+    End Sub
+
+    Private Sub CheckBox54_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox54.CheckedChanged
+        PictureBox8.Image = My.Resources.PDVD_223
+    End Sub
+
+    Private Sub CheckBox64_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox64.CheckedChanged
+        PictureBox8.Image = My.Resources.Image201
+    End Sub
+
+    Private Sub CheckBox63_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox63.CheckedChanged
+        PictureBox8.Image = My.Resources.Image245
+    End Sub
+
+    ''' <summary>
+    ''' This follows the same Enter rules as RichTextBox1_KeyPress. A change to one should be made
+    ''' to both.
+    ''' </summary>
+    Private Sub RichTextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox3.KeyPress
+        If e.KeyChar = Convert.ToChar(System.Windows.Forms.Keys.Return) Then
+            e.Handled = True
+            SendKeys.Send("{BACKSPACE}")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This is raised only for clicks on the form's own surface, not on child controls that cover
+    ''' it. Clipboard.Clear empties the system clipboard for every application, not just this form.
+    ''' It throws ExternalException if another process holds the clipboard open.
+    ''' </summary>
+    Private Sub Anamnese_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+        Clipboard.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' The second click of a double-click raises MouseDoubleClick instead of MouseClick, so this
+    ''' handler keeps clearing on every click of a fast pair.
+    ''' </summary>
+    Private Sub Anamnese_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
+        Clipboard.Clear()
+    End Sub
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class MENU
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem124 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem125 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem126 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem127 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem128 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem129 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem130 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem131 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem132 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem133 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem134 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem135 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem136 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem137 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem138 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem139 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem140 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem141 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem142 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem143 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem144 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem145 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem146 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem147 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem148 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem149 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem150 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem151 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem152 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem153 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem154 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem155 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem156 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem157 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem158 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem159 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem160 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem161 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem162 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem163 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem164 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem165 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem166 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem167 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem168 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem169 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem170 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PacienteEAnamneseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

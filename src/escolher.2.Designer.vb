@@ -1,0 +1,50 @@
+Partial Class escolher
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tsbNovo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbAlterar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbEscluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbSalvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbSair As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Balao As System.Windows.Forms.ToolTip
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents SOBREToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents YinYangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem51 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem46 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IntroduçãoAoEstudoDaAnatomiaDescritivaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IntroduçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SistemaLocomotorCranioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SistemaLocomotorColunaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem44 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FisiologiaDeMembranasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FisiologiaCirculatóriaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FisiologiaCardíacaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem45 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FisiologiaRespiratóriaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FisiologiaDoTratoGastrintestinalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OsRinsEOsLíquidosCorporaisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MetabolismoERegulaçãoDaTemperaturaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CélulasDoSangueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EndocrinologiaEReproduçãoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FisiologiaDoExercícioETreinamentoResistivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem49 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MedulaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GeneralidadesFormaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConecçãoComOsNervosEspinhaisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnestesiasNosEspaçosMeníngeosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EstruturaDoSistemaNervosoCentralToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IdentificaçãoDeTractosEFascículosEViasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TroncoEncefálicoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubstânciaCinzentaDoBulboToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubastânciaBrancaDoBulboToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormaçãoReticularDoBulboEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TálamoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RelaçõesTálamoCorticaisEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CórtexCerebralToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

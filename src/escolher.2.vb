@@ -1,0 +1,4 @@
+Partial Public Class escolher
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,195 @@
+''' <summary>
+''' Shows one acupuncture point across five tabs. Many form events clear the Clipboard, so anything
+''' copied is erased as the user interacts with this window. Clipboard.Clear can throw
+''' ExternalException if another process holds the clipboard, and none of these handlers catch it.
+''' </summary>
+Public Class Pontos
+
+
+    ''' <summary>
+    ''' Runs each time the window gains focus, so anything copied in another application is gone
+    ''' when the user comes back here.
+    ''' </summary>
+    Private Sub pontos_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+        Clipboard.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Runs when focus moves to another window.
+    ''' </summary>
+    Private Sub pontos_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+        Clipboard.Clear()
+    End Sub
+
+
+    Private Sub pontos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Clipboard.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Invalidated fires on every repaint request, so this runs very often.
+    ''' </summary>
+    Private Sub pontos_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
+        Clipboard.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' KeyPreview is True in the designer, so this also runs for keys typed while a child control
+    ''' such as rtbdoc has focus.
+    ''' </summary>
+    Private Sub pontos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        Clipboard.Clear()
+    End Sub
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Balao.SetToolTip(saida, "Retornar")
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Close raises FormClosing and then FormClosed, and both of those clear the Clipboard.
+    ''' </summary>
+    Private Sub saida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saida.Click
+        Close()
+    End Sub
+
+
+    Private Sub pontos_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
+        Clipboard.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' The form's mouse events fire only over its own surface, not over the tab control or the
+    ''' buttons on top of it.
+    ''' </summary>
+    Private Sub pontos_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub pontos_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        Clipboard.Clear()
+    End Sub
+
+    Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Alterarform As New zoom
+        Dim imagemcaminho As String
+        imagemcaminho = FIGURADERMATOMO.Image.ToString
+        Alterarform.figurazoom.Image = FIGURADERMATOMO.Image
+        Alterarform.ShowDialog()
+    End Sub
+
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Alterarform As New zoom
+        Dim imagemcaminho As String
+        imagemcaminho = FIGURADERMATOMO.Image.ToString
+        Alterarform.figurazoom.Image = FIGURANERVO.Image
+        Alterarform.ShowDialog()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Alterarform As New zoom
+        Dim imagemcaminho As String
+        imagemcaminho = FIGURADERMATOMO.Image.ToString
+        Alterarform.figurazoom.Image = agulha.Image
+        Alterarform.ShowDialog()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim alterarform As New textoPonto
+        alterarform.textor.ZoomFactor = 1.0F
+        alterarform.textor.ZoomFactor += 1.0F
+        alterarform.textor.Text = rtbdoc.Text.ToString
+        alterarform.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The zoom window shows the same Image object as FIGURADERMATOMO. ShowDialog blocks until that
+    ''' window is closed.
+    ''' </summary>
+    Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim Alterarform As New zoom
+        Dim imagemcaminho As String
+        imagemcaminho = FIGURADERMATOMO.Image.ToString
+        Alterarform.figurazoom.Image = FIGURADERMATOMO.Image
+        Alterarform.ShowDialog()
+    End Sub
+
+    Private Sub KryptonButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim Alterarform As New zoom
+        Dim imagemcaminho As String
+        imagemcaminho = FIGURADERMATOMO.Image.ToString
+        Alterarform.figurazoom.Image = FIGURANERVO.Image
+        Alterarform.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' ZoomFactor is set to 1 and then increased by 1, giving 2.0, which is double size. Only the
+    ''' plain Text is passed, so rtbdoc's formatting is not carried over.
+    ''' </summary>
+    Private Sub KryptonButton1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim alterarform As New textoPonto
+        alterarform.textor.ZoomFactor = 1.0F
+        alterarform.textor.ZoomFactor += 1.0F
+        alterarform.textor.Text = rtbdoc.Text.ToString
+        alterarform.ShowDialog()
+    End Sub
+
+    Private Sub KryptonButton1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim Alterarform As New zoom
+        Dim imagemcaminho As String
+        imagemcaminho = FIGURADERMATOMO.Image.ToString
+        Alterarform.figurazoom.Image = agulha.Image
+        Alterarform.ShowDialog()
+    End Sub
+
+   
+End Class

@@ -1,0 +1,240 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class textoConsulta
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(textoConsulta))
+        Me.Balao = New System.Windows.Forms.ToolTip(Me.components)
+        Me.Status = New System.Windows.Forms.StatusStrip()
+        Me.faixa = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.MTCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SairToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.textor = New RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl()
+        Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog()
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
+        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.QMainMenu2 = New Qios.DevSuite.Components.QMainMenu()
+        Me.sair1 = New Qios.DevSuite.Components.QMenuItem(Me.components)
+        Me.Status.SuspendLayout()
+        Me.ContextMenuStrip1.SuspendLayout()
+        CType(Me.QMainMenu2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Balao
+        '
+        Me.Balao.AutomaticDelay = 1000
+        Me.Balao.AutoPopDelay = 10000
+        Me.Balao.ForeColor = System.Drawing.Color.Black
+        Me.Balao.InitialDelay = 1000
+        Me.Balao.IsBalloon = True
+        Me.Balao.ReshowDelay = 300
+        '
+        'Status
+        '
+        Me.Status.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Status.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.faixa})
+        Me.Status.Location = New System.Drawing.Point(0, 694)
+        Me.Status.Name = "Status"
+        Me.Status.Size = New System.Drawing.Size(1012, 22)
+        Me.Status.TabIndex = 17
+        Me.Status.Text = "StatusStrip1"
+        Me.Balao.SetToolTip(Me.Status, "Titulo do Texto")
+        '
+        'faixa
+        '
+        Me.faixa.BackColor = System.Drawing.Color.DodgerBlue
+        Me.faixa.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.faixa.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.faixa.Name = "faixa"
+        Me.faixa.Size = New System.Drawing.Size(0, 17)
+        Me.faixa.ToolTipText = "Nome do Texto"
+        '
+        'MTCToolStripMenuItem
+        '
+        Me.MTCToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ToolStripSeparator1, Me.ToolStripMenuItem4, Me.SairToolStripMenuItem})
+        Me.MTCToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MTCToolStripMenuItem.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.MTCToolStripMenuItem.Name = "MTCToolStripMenuItem"
+        Me.MTCToolStripMenuItem.Size = New System.Drawing.Size(68, 20)
+        Me.MTCToolStripMenuItem.Text = "OPÇÕES"
+        '
+        'ToolStripMenuItem3
+        '
+        Me.ToolStripMenuItem3.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
+        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(133, 22)
+        Me.ToolStripMenuItem3.Text = "&"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(130, 6)
+        '
+        'ToolStripMenuItem4
+        '
+        Me.ToolStripMenuItem4.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
+        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(133, 22)
+        Me.ToolStripMenuItem4.Text = "&Animação"
+        '
+        'SairToolStripMenuItem
+        '
+        Me.SairToolStripMenuItem.BackColor = System.Drawing.SystemColors.Control
+        Me.SairToolStripMenuItem.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.SairToolStripMenuItem.Name = "SairToolStripMenuItem"
+        Me.SairToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.SairToolStripMenuItem.Text = "Sair"
+        '
+        'textor
+        '
+        Me.textor.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.textor.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.textor.Location = New System.Drawing.Point(2, 43)
+        Me.textor.Name = "textor"
+        Me.textor.Size = New System.Drawing.Size(1010, 652)
+        Me.textor.TabIndex = 16
+        Me.textor.Text = ""
+        '
+        'ContextMenuStrip1
+        '
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem5})
+        Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
+        Me.ContextMenuStrip1.Size = New System.Drawing.Size(166, 26)
+        '
+        'ToolStripMenuItem5
+        '
+        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
+        Me.ToolStripMenuItem5.ShortcutKeyDisplayString = ""
+        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(165, 22)
+        Me.ToolStripMenuItem5.Text = "Copiar       Ctlr+C"
+        '
+        'PrintPreviewDialog1
+        '
+        Me.PrintPreviewDialog1.AutoScrollMargin = New System.Drawing.Size(0, 0)
+        Me.PrintPreviewDialog1.AutoScrollMinSize = New System.Drawing.Size(0, 0)
+        Me.PrintPreviewDialog1.ClientSize = New System.Drawing.Size(400, 300)
+        Me.PrintPreviewDialog1.Document = Me.PrintDocument1
+        Me.PrintPreviewDialog1.Enabled = True
+        Me.PrintPreviewDialog1.Icon = CType(resources.GetObject("PrintPreviewDialog1.Icon"), System.Drawing.Icon)
+        Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"
+        Me.PrintPreviewDialog1.Visible = False
+        '
+        'PrintDocument1
+        '
+        '
+        'PrintDialog1
+        '
+        Me.PrintDialog1.Document = Me.PrintDocument1
+        Me.PrintDialog1.UseEXDialog = True
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        '
+        'QMainMenu2
+        '
+        Me.QMainMenu2.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.QMainMenu2.BackgroundImageAlign = Qios.DevSuite.Components.QImageAlign.Center
+        Me.QMainMenu2.ChildMenuConfiguration.IconSize = New System.Drawing.Size(32, 32)
+        Me.QMainMenu2.ColorScheme.CurrentTheme = "LunaBlue"
+        Me.QMainMenu2.ColorScheme.InheritCurrentThemeFromGlobal = False
+        Me.QMainMenu2.ColorScheme.MainMenuBackground1.SetColor("LunaBlue", System.Drawing.Color.Empty, False)
+        Me.QMainMenu2.ColorScheme.MainMenuBackground2.SetColor("LunaBlue", System.Drawing.Color.Empty, False)
+        Me.QMainMenu2.ColorScheme.MainMenuBevel1.SetColor("LunaBlue", System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer)), False)
+        Me.QMainMenu2.ColorScheme.MainMenuBevel2.SetColor("LunaBlue", System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer)), False)
+        Me.QMainMenu2.ColorScheme.MainMenuMoreItemsArea1.SetColor("LunaBlue", System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer)), False)
+        Me.QMainMenu2.ColorScheme.MainMenuMoreItemsArea2.SetColor("LunaBlue", System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer)), False)
+        Me.QMainMenu2.Configuration.CanCustomize = False
+        Me.QMainMenu2.Configuration.IconSize = New System.Drawing.Size(32, 32)
+        Me.QMainMenu2.Configuration.IconsVisible = True
+        Me.QMainMenu2.Dock = System.Windows.Forms.DockStyle.None
+        Me.QMainMenu2.FontScope = Qios.DevSuite.Components.QFontScope.LocalOnly
+        Me.QMainMenu2.LocalFont = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.QMainMenu2.Location = New System.Drawing.Point(0, 0)
+        Me.QMainMenu2.MenuItems.AddRange(New Qios.DevSuite.Components.QMenuItem() {Me.sair1})
+        Me.QMainMenu2.Name = "QMainMenu2"
+        Me.QMainMenu2.PersistGuid = New System.Guid("55a4e1ea-0710-4f32-881a-772e58a99eed")
+        Me.QMainMenu2.Size = New System.Drawing.Size(1012, 44)
+        Me.QMainMenu2.TabIndex = 453
+        Me.QMainMenu2.Text = "QMainMenu2"
+        '
+        'sair1
+        '
+        Me.sair1.Icon = CType(resources.GetObject("sair1.Icon"), System.Drawing.Icon)
+        Me.sair1.Title = "Sair"
+        '
+        'textoConsulta
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoValidate = System.Windows.Forms.AutoValidate.EnablePreventFocusChange
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(1012, 716)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.Status)
+        Me.Controls.Add(Me.QMainMenu2)
+        Me.Controls.Add(Me.textor)
+        Me.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.MinimumSize = New System.Drawing.Size(1022, 726)
+        Me.Name = "textoConsulta"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Status.ResumeLayout(False)
+        Me.Status.PerformLayout()
+        Me.ContextMenuStrip1.ResumeLayout(False)
+        CType(Me.QMainMenu2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Balao As System.Windows.Forms.ToolTip
+    Friend WithEvents MTCToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents textor As RichTextBoxPrintCtrl.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents Status As System.Windows.Forms.StatusStrip
+    Friend WithEvents faixa As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents QMainMenu2 As Qios.DevSuite.Components.QMainMenu
+    Friend WithEvents sair1 As Qios.DevSuite.Components.QMenuItem
+    Friend WithEvents Form1 As System.Windows.Forms.Form
+End Class
