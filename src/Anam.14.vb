@@ -34,7 +34,7 @@ Partial Public Class Anam
         Dim total As Double
         Dim j, k, zero, acho, ordem As Integer
         Dim oi As String
-        Dim x, soma, c, z As Double
+        Dim soma As Double, x, c, z As Integer
         Dim w As Integer
         Dim pai As String
         Dim numero As String

@@ -59,14 +59,14 @@ Partial Public Class Anam
         ' for a file that is not a readable image. Either one leaves this handler before
         ' ShowDialog, so the window never opens, but the meridian text above has already changed.
         ' The file stays locked while the loaded Image is alive.
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P6 - Kongzui"
         ' The dermatome and nerve figures are embedded resources, so they do not depend on
         ' Module1.dir. Only the surface figure, the needling figure and the RTF are read from that
         ' folder at run time.
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOP5P6
         Pontos.FIGURANERVO.Image = My.Resources.Resources.p5p6
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p24-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p24-4.JPG")
         ' LoadFile with RichText needs valid RTF. A plain-text file raises ArgumentException and a
         ' missing file raises an IO exception, and by then the images have already been replaced.
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\P6.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
@@ -78,10 +78,10 @@ Partial Public Class Anam
     Private Sub LinkLabel33_LinkClicked(ByVal sender As Object, _
                                        ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Pontos.qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
         Pontos.qualponto.Text = "PONTO: PC4 - Ximen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOPC3PC4PC5PC6
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p190-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p190-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.Resources.PC4PC5PC6
         ' The RTF names mix upper and lower case, such as Pc4.rtf, bp8.rtf and f6.rtf. They
         ' resolve because the default Windows file system ignores case in file names.
@@ -92,11 +92,11 @@ Partial Public Class Anam
     Private Sub LinkLabel34_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\C6.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -109,7 +109,7 @@ Partial Public Class Anam
         ' This handler takes its surface figure from the embedded bpmeridiano resource, so only
         ' its needling image and RTF depend on files.
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.Resources.bpmeridiano
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\bp8.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -119,8 +119,8 @@ Partial Public Class Anam
         Pontos.qualponto.Text = "PONTO: F6 - Zhongdu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoF5F6F7
         Pontos.FIGURANERVO.Image = My.Resources.Resources.F5F6F7
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p248-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p248-2.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\f6.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -134,19 +134,19 @@ Partial Public Class Anam
         Pontos.qualponto.Text = "PONTO: R5 - Shuiquan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.Resources.R2AOR8
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\r5.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel30_LinkClicked(ByVal sender As Object, _
                                      ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG7 - Wenliu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOIG6IG7IG8IG9IG10IG11IG12
         Pontos.FIGURANERVO.Image = My.Resources.Resources.IG6IG7IG8IG9IG10IG11IG12
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p36-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p36-6.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\ig7.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -155,9 +155,9 @@ Partial Public Class Anam
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA7 - Huizong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOTA5TA6TA7TA8TA9
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.Resources.TA5TA6TA7TA8TA9
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\ta7.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -167,8 +167,8 @@ Partial Public Class Anam
         Pontos.qualponto.Text = "PONTO: ID6 - Yanglao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\id6.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -178,8 +178,8 @@ Partial Public Class Anam
         Pontos.qualponto.Text = "PONTO: E34 - Liangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOE34E33E32E31
         Pontos.FIGURANERVO.Image = My.Resources.Resources.E34E33E32E31
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\e34.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -188,10 +188,10 @@ Partial Public Class Anam
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOVB34ateVB39
         Pontos.FIGURANERVO.Image = My.Resources.Resources.VB34ateVB39
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p236-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p236-2.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\vb36.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -203,8 +203,8 @@ Partial Public Class Anam
         Pontos.FIGURANERVO.Image = My.Resources.Resources.b66B65B64B63B62B61B60
         ' The bladder points take their surface figure from meridiano files in the imagem folder
         ' rather than from atlas pages. B63 uses the B60aoB67 image.
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b63.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -217,8 +217,8 @@ Partial Public Class Anam
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p128-8.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p128-8.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b13.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -228,8 +228,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p128-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p128-6.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b14.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -239,8 +239,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b15.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -250,8 +250,8 @@ Partial Public Class Anam
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b20.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -262,8 +262,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p130-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p130-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b18.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -273,8 +273,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b23.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -284,8 +284,8 @@ Partial Public Class Anam
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p136-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p136-6.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b25.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -295,8 +295,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b22.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -307,8 +307,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir & "\config\b27.rtf", System.Windows.Forms.RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

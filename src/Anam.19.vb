@@ -27,8 +27,8 @@ Partial Public Class Anam
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
         ' Image.FromFile throws if the file is absent or is not a valid image. The exception
         ' escapes before ShowDialog, so the window does not open.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
         ' LoadFile with RichText throws when the file is missing or is not RTF. Notes files are
         ' named after the point code; for example, B21 reads config\b21.rtf.
         Pontos.rtbdoc.LoadFile(dir & "\config\b21.rtf", RichTextBoxStreamType.RichText)
@@ -45,8 +45,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b19.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -57,8 +57,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b28.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -69,11 +69,11 @@ Partial Public Class Anam
         ' The assignments before ShowDialog do not depend on each other's order. Here the meridian
         ' and surface image come first, with the same result.
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P1 - Zongfu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP1P2
         Pontos.FIGURANERVO.Image = My.Resources.P1P2
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\P1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -88,8 +88,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vc17.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -98,9 +98,9 @@ Partial Public Class Anam
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vc14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -113,8 +113,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f13.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -126,8 +126,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -142,9 +142,9 @@ Partial Public Class Anam
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -156,8 +156,8 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
         Pontos.FIGURANERVO.Image = My.Resources.E13ateE30
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -170,11 +170,11 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
         ' Windows matches paths without regard to case, so vC5.rtf finds the file whether it is
         ' stored as vc5.rtf or VC5.rtf.
         Pontos.rtbdoc.LoadFile(dir & "\config\vC5.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel51_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
@@ -184,9 +184,9 @@ Partial Public Class Anam
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC4.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel52_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
@@ -194,9 +194,9 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC12.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel53_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
@@ -205,8 +205,8 @@ Partial Public Class Anam
         Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb24.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -216,9 +216,9 @@ Partial Public Class Anam
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC3.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 

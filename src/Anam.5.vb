@@ -10,7 +10,7 @@ Partial Public Class Anam
     ''' check has passed. pri(n) = "foi" marks a section already drawn, so a later run of this
     ''' handler skips it.
     ''' </summary>
-    Private Sub pdd5_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pdd5.PrintPage
+    Private Sub pdd5_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
         ' One-unit black pen used only for the rule above the footer.
         Dim boxPen As New Pen(Color.Black, 1)
 

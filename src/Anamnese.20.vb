@@ -48,14 +48,14 @@ Partial Public Class Anamnese
         ' Every handler fills all seven parts of Pontos: meridian, point, dermatome, nerve,
         ' surface picture, needling picture and text. The same Pontos window is reused on each
         ' click, so any part left unset would still show the previous point.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P6 - Kongzui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP5P6
         Pontos.FIGURANERVO.Image = My.Resources.p5p6
         ' Image.FromFile keeps the JPG open for as long as the Image object lives. It throws if
         ' the file is missing or cannot be read as an image. Pictures from My.Resources are
         ' compiled in and cannot be missing at run time.
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p24-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p24-4.JPG")
 
         ' LoadFile with RichText throws if the file is absent or is not valid RTF, and it does so
         ' before the window opens.
@@ -70,10 +70,10 @@ Partial Public Class Anamnese
         Pontos.qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
 
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
         Pontos.qualponto.Text = "PONTO: PC4 - Ximen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOPC3PC4PC5PC6
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p190-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p190-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.PC4PC5PC6
 
         ' The case of the file names varies (Pc4.rtf, f6.rtf, r5.rtf). These paths resolve only
@@ -84,13 +84,13 @@ Partial Public Class Anamnese
 
     Private Sub LinkLabel34_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel34.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
 
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\C6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -107,7 +107,7 @@ Partial Public Class Anamnese
         ' Module1.dir.
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\bp8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -123,8 +123,8 @@ Partial Public Class Anamnese
 
         ' Both pictures for F6 are read from disk, so both files must exist under imagem or the
         ' window never opens.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p248-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p248-2.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\f6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -139,9 +139,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\r5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -151,7 +151,7 @@ Partial Public Class Anamnese
     Private Sub LinkLabel30_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel30.LinkClicked
 
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
 
         Pontos.qualponto.Text = "PONTO: IG7 - Wenliu"
 
@@ -159,7 +159,7 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOIG6IG7IG8IG9IG10IG11IG12
         Pontos.FIGURANERVO.Image = My.Resources.IG6IG7IG8IG9IG10IG11IG12
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p36-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p36-6.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\ig7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -173,10 +173,10 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
         ' Here agulha is set before FIGURASUPERFICIAL, unlike the other handlers. This has no
         ' effect because the window is shown only after all fields are set.
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA5TA6TA7TA8TA9
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
 
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\ta7.rtf", RichTextBoxStreamType.RichText)
@@ -191,9 +191,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\id6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -209,9 +209,9 @@ Partial Public Class Anamnese
 
         Pontos.FIGURANERVO.Image = My.Resources.E34E33E32E31
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\e34.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -220,11 +220,11 @@ Partial Public Class Anamnese
 
         Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB34ateVB39
         Pontos.FIGURANERVO.Image = My.Resources.VB34ateVB39
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p236-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p236-2.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\vb36.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -238,8 +238,8 @@ Partial Public Class Anamnese
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
         ' Bladder points take their surface picture from a meridianoB... file covering a span of
         ' points instead of an atlas page.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b63.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -256,8 +256,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p128-8.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p128-8.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b13.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -272,8 +272,8 @@ Partial Public Class Anamnese
 
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p128-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p128-6.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -287,8 +287,8 @@ Partial Public Class Anamnese
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
 
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b15.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -301,8 +301,8 @@ Partial Public Class Anamnese
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b20.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -315,9 +315,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p130-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p130-4.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b18.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -330,9 +330,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b23.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -344,8 +344,8 @@ Partial Public Class Anamnese
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p136-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p136-6.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -358,9 +358,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b22.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -373,9 +373,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "\imagem\meridianoB11aoB49.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/meridianoB11aoB49.JPG")
 
-        Pontos.agulha.Image = Image.FromFile(Module1.dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
 
         Pontos.rtbdoc.LoadFile(Module1.dir + "\config\b27.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()

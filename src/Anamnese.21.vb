@@ -25,8 +25,8 @@ Partial Public Class Anamnese
         ' Image.FromFile throws FileNotFoundException when the file is missing, and
         ' OutOfMemoryException when it is not a readable image. Either one stops the handler
         ' before the window opens. The file stays locked while the returned image is alive.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
         ' LoadFile replaces the whole content of rtbdoc. It throws if the file is missing or is
         ' not valid RTF.
         Pontos.rtbdoc.LoadFile(dir & "\config\b21.rtf", RichTextBoxStreamType.RichText)
@@ -43,8 +43,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b19.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -53,8 +53,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b28.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -62,11 +62,11 @@ Partial Public Class Anamnese
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         ' For P1 the surface picture is an atlas page, not a meridian image. It is assigned here
         ' before the point title, which is harmless because nothing shows before ShowDialog.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P1 - Zongfu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP1P2
         Pontos.FIGURANERVO.Image = My.Resources.P1P2
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\P1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -78,8 +78,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vc17.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -87,9 +87,9 @@ Partial Public Class Anamnese
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vc14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -101,8 +101,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f13.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -111,8 +111,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -123,9 +123,9 @@ Partial Public Class Anamnese
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -135,8 +135,8 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
         Pontos.FIGURANERVO.Image = My.Resources.E13ateE30
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -146,12 +146,12 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
         ' The file system is case-insensitive, so "vC5.rtf" opens a file stored as "vc5.rtf".
         ' Setting FIGURASUPERFICIAL after LoadFile has no effect on the result, because nothing is
         ' shown until ShowDialog.
         Pontos.rtbdoc.LoadFile(dir & "\config\vC5.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -160,9 +160,9 @@ Partial Public Class Anamnese
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC4.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -171,9 +171,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC12.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel53_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel53.LinkClicked
@@ -181,8 +181,8 @@ Partial Public Class Anamnese
         Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb24.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -191,9 +191,9 @@ Partial Public Class Anamnese
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC3.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 

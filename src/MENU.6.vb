@@ -37,7 +37,7 @@ Partial Public Class MENU
     End Sub
 
     Private Sub thetaSparkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thetaSparkle.Click
-        FENLALOR_KryptonFormExamples_form1.ShowDialog()
+        My.Forms.FENLALOR_KryptonFormExamples_form1.ShowDialog()
     End Sub
 
     Private Sub KryptonCheckButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonCheckButton1.Click
@@ -45,7 +45,7 @@ Partial Public Class MENU
     End Sub
 
     Private Sub KryptonCheckButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonCheckButton2.Click
-        FENLALOR_anamneseNew_form1.ShowDialog()
+        My.Forms.FENLALOR_anamneseNew_form1.ShowDialog()
     End Sub
 
 

@@ -31,10 +31,10 @@ Partial Public Class Meridiano
         ' SelectedItems is empty and the loop does nothing. iDSelect then keeps the value from the
         ' earlier click, so the fields just cleared are filled again for that same meridian.
         For Each li In janela.SelectedItems
-            iDSelect = li.Text
+            iDSelect = li.Text.Trim("-"c, "."c)
         Next
-        ' Each label has to equal the item text in janela character for character, accents
-        ' included. A label that differs leaves the screen in the reset state.
+        ' Each label has to equal the item text in janela, less its leading "-" and closing ".",
+        ' accents included. A label that differs leaves the screen in the reset state.
         Select Case iDSelect
 
             Case "BAÇO - PÂNCREAS"
@@ -45,7 +45,7 @@ Partial Public Class Meridiano
                 FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
                 FIGURANERVO.Image = My.Resources.bp1atebp6
                 ' Only this branch takes the surface picture from resources. The others read it
-                ' from Dir & "\imagem" with Image.FromFile, which throws when the file is absent
+                ' from Dir & "/imagem" with Image.FromFile, which throws when the file is absent
                 ' and holds the file open until the image is disposed.
                 FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
                 ' Both RTF paths hang off Dir. LoadFile throws when a file is missing or is not
@@ -101,7 +101,7 @@ Partial Public Class Meridiano
                 ' The surface picture is read before either text. A missing image file therefore
                 ' leaves both rich text boxes as the reset left them, with no treatment form and
                 ' no point list.
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
                 ' Here sobremeridiano loads before rtbdoc, the reverse of the BP branch. A missing
                 ' P1.rtf still leaves the meridian text in place but stops the treatment form and
                 ' the point list.
@@ -130,7 +130,7 @@ Partial Public Class Meridiano
                 qualponto.Text = "PONTO: C1 - Jiquan"
                 FIGURADERMATOMO.Image = My.Resources.dermatomoC1
                 FIGURANERVO.Image = My.Resources.C1
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
                 ' The title is set after the surface picture in this branch. A missing picture
                 ' file leaves the placeholder "Meridiano" showing.
                 qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
@@ -157,7 +157,7 @@ Partial Public Class Meridiano
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOPC1
                 FIGURANERVO.Image = My.Resources.PC1
                 qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano do pericárdio.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\Pc1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratPC
@@ -184,7 +184,7 @@ Partial Public Class Meridiano
                 qualponto.Text = "PONTO: B1 - Jingmingg"
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOB1B2B3B4B5B6
                 FIGURANERVO.Image = My.Resources.B1B2B3B4B5B6
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\meridianoB1aob10.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/meridianoB1aob10.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano da bexiga.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\b1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratB
@@ -268,7 +268,7 @@ Partial Public Class Meridiano
                 qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
                 FIGURADERMATOMO.Image = My.Resources.dermatomoE1ateE8
                 FIGURANERVO.Image = My.Resources.E1ateE8
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
 
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano do estômago.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\e1.rtf", RichTextBoxStreamType.RichText)
@@ -331,7 +331,7 @@ Partial Public Class Meridiano
                 ' The surface picture loads before the nerve picture in this branch. If the file
                 ' is missing, FIGURANERVO keeps the previous meridian's picture, because the reset
                 ' does not clear images.
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
                 FIGURANERVO.Image = My.Resources.F1F2F3F4
                 sobremeridiano.LoadFile(Dir & "\textos\O meridiano do Fígado.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\f1.rtf", RichTextBoxStreamType.RichText)
@@ -361,7 +361,7 @@ Partial Public Class Meridiano
                 qualmeridiano.Text = "Meridiano do Intestino Delgado - Xiaochang - Tai Yang da mão"
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
                 FIGURANERVO.Image = My.Resources.ID1ateID6
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano do Intestino Delgado.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\id1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratID
@@ -395,7 +395,7 @@ Partial Public Class Meridiano
                 FIGURADERMATOMO.Image = My.Resources.dermatomoIG1IG2IG3IG4IG5
                 FIGURANERVO.Image = My.Resources.IG1IG2IG3IG4IG5
                 qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano do intestino grosso.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\ig1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratIG
@@ -431,7 +431,7 @@ Partial Public Class Meridiano
                 qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
                 FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
                 FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano do Triplo Aquecedor.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\ta1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratTA
@@ -472,7 +472,7 @@ Partial Public Class Meridiano
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC1
                 FIGURANERVO.Image = My.Resources.VC1
                 qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\Ren Mai.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\vC1.rtf", RichTextBoxStreamType.RichText)
                 COMBO1.Items.Clear()
@@ -509,7 +509,7 @@ Partial Public Class Meridiano
                 qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOR1
                 FIGURANERVO.Image = My.Resources.R1
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano dos Rins.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\r1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratR
@@ -552,7 +552,7 @@ Partial Public Class Meridiano
                 qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB1ateVB7
                 FIGURANERVO.Image = My.Resources.VB1ateVB7
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p212-3.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-3.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano da Vesícula Biliar.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\vb1.rtf", RichTextBoxStreamType.RichText)
                 Dim novobp As New tratVB
@@ -613,7 +613,7 @@ Partial Public Class Meridiano
                 FIGURADERMATOMO.Image = My.Resources.DERMATOMOVG1ateVG16
                 FIGURANERVO.Image = My.Resources.VG1ateVG16
                 qualmeridiano.Text = "Meridiano do Vaso Governador"
-                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "\imagem\MERIDIANOVG1AOVG15.JPG")
+                FIGURASUPERFICIAL.Image = Image.FromFile(Dir & "/imagem/MERIDIANOVG1AOVG15.JPG")
                 sobremeridiano.LoadFile(Dir & "\textos\O Meridiano do Vaso Governador.rtf", RichTextBoxStreamType.RichText)
                 rtbdoc.LoadFile(Dir & "\config\vg1.rtf", RichTextBoxStreamType.RichText)
 

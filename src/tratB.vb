@@ -20,11 +20,11 @@ Public Class tratB
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
         Pontos.FIGURANERVO.Image = My.Resources.B67
         ' Paths are built by plain concatenation of dir with a fragment that starts with a
-        ' backslash. FromFile throws if the file is missing or is not an image. When that happens
+        ' separator. FromFile throws if the file is missing or is not an image. When that happens
         ' the fields set above already hold the new point, the rest keep the previous one, and
         ' Show is never reached.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
         ' LoadFile with RichText requires a real RTF file. A plain text or missing file makes it
         ' throw, and the window then is not shown.
         Pontos.rtbdoc.LoadFile(dir + "\config\b67.rtf", RichTextBoxStreamType.RichText)
@@ -42,8 +42,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
         Pontos.FIGURANERVO.Image = My.Resources.B67
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b67.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -57,8 +57,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
         Pontos.FIGURANERVO.Image = My.Resources.B67
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b67.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -70,11 +70,11 @@ Public Class tratB
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG1 - Shangyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoIG1IG2IG3IG4IG5
         Pontos.FIGURANERVO.Image = My.Resources.IG1IG2IG3IG4IG5
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p32-8.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p32-8.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\ig1.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -88,8 +88,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B54 - Zhibian"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB54B53B52B51B50
         Pontos.FIGURANERVO.Image = My.Resources.B54B53B52B51B50
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB51ateB59.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p146-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB51ateB59.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p146-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b54.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -103,8 +103,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B54 - Zhibian"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB54B53B52B51B50
         Pontos.FIGURANERVO.Image = My.Resources.B54B53B52B51B50
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB51ateB59.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p146-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB51ateB59.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p146-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b54.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
     End Sub
@@ -117,8 +117,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B54 - Zhibian"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB54B53B52B51B50
         Pontos.FIGURANERVO.Image = My.Resources.B54B53B52B51B50
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB51ateB59.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p146-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB51ateB59.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p146-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b54.rtf", RichTextBoxStreamType.RichText)
 
         Pontos.Show()
@@ -133,8 +133,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
         Pontos.FIGURANERVO.Image = My.Resources.E40E39E38E37E36E35
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\e36.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -148,8 +148,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
         Pontos.FIGURANERVO.Image = My.Resources.E40E39E38E37E36E35
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\e36.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -163,8 +163,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B28 - Pangguangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b28.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -175,8 +175,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B63 - Jinmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b63.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -191,9 +191,9 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: VC3 - Zhongji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\vC3.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         ' ShowDialog blocks this screen until Pontos closes. It throws if Pontos is already
         ' visible from a non-modal Show in another handler.
         Pontos.ShowDialog()
@@ -208,8 +208,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B1 - Jingmingg"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB1B2B3B4B5B6
         Pontos.FIGURANERVO.Image = My.Resources.B1B2B3B4B5B6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB1aob10.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p120-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB1aob10.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p120-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b1.rtf", RichTextBoxStreamType.RichText)
         ' Modal like the VC3 handler, with the same restriction when Pontos is already open.
         Pontos.ShowDialog()
@@ -224,8 +224,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
         Pontos.FIGURANERVO.Image = My.Resources.B67
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p164-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b67.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -239,8 +239,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B64 - Jinggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p162-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p162-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b64.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -254,8 +254,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B58 - Feiyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB57B58B59
         Pontos.FIGURANERVO.Image = My.Resources.B57B58B59
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB51ateB59.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p158-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB51ateB59.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p158-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b58.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 
@@ -269,8 +269,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B65 - Shugu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p162-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p162-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b65.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
     End Sub
@@ -283,8 +283,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B65 - Shugu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p162-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p162-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b65.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
     End Sub
@@ -297,8 +297,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B60 - Kunlun"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p158-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p158-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b60.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
     End Sub
@@ -311,8 +311,8 @@ Public Class tratB
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b66.rtf", RichTextBoxStreamType.RichText)
         Pontos.Show()
 

@@ -16,13 +16,13 @@ Public Class tratC
         ' Image.FromFile throws if the file under dir is missing or is not a readable image.
         ' ShowDialog is then never reached, and Pontos is left with a mix of this point's values
         ' and the previous point's.
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
         ' The dermatome and nerve pictures come from embedded resources. Only the atlas pictures
         ' and the RTF document depend on the imagem and config folders under dir.
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC9
         Pontos.FIGURANERVO.Image = My.Resources.C9
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
 
         ' LoadFile with RichText expects a real RTF file. A missing file, or one that is not RTF,
         ' throws here, again before the window is shown.
@@ -39,11 +39,11 @@ Public Class tratC
     ''' </summary>
     Private Sub LinkLabel14_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC9
         Pontos.FIGURANERVO.Image = My.Resources.C9
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
 
         Pontos.rtbdoc.LoadFile(dir + "\config\C9.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -54,11 +54,11 @@ Public Class tratC
     ''' </summary>
     Private Sub LinkLabel21_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC9
         Pontos.FIGURANERVO.Image = My.Resources.C9
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
 
         Pontos.rtbdoc.LoadFile(dir + "\config\C9.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -66,11 +66,11 @@ Public Class tratC
 
     Private Sub LinkLabel13_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC9
         Pontos.FIGURANERVO.Image = My.Resources.C9
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C9.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -80,11 +80,11 @@ Public Class tratC
     ''' </summary>
     Private Sub LinkLabel12_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C8 - Shaofu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC8
         Pontos.FIGURANERVO.Image = My.Resources.C8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -95,55 +95,55 @@ Public Class tratC
     ''' </summary>
     Private Sub LinkLabel11_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel23_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel20_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p100-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C4 - Lingdao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p98-8.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p98-8.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C4.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -154,33 +154,33 @@ Public Class tratC
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C3 - Shaohai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC2C3
         Pontos.FIGURANERVO.Image = My.Resources.C2C3
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p96-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p96-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C3 - Shaohai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC2C3
         Pontos.FIGURANERVO.Image = My.Resources.C2C3
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p96-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p96-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C3 - Shaohai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC2C3
         Pontos.FIGURANERVO.Image = My.Resources.C2C3
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p96-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p96-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -190,8 +190,8 @@ Public Class tratC
         Pontos.qualponto.Text = "PONTO: F1 - Dadun"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
         Pontos.FIGURANERVO.Image = My.Resources.F1F2F3F4
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
         ' Some documents are named in lower case (f1, r10, bp3, b15, vc14) and the heart ones in
         ' upper case. Windows file names are not case-sensitive by default, so both forms open.
         Pontos.rtbdoc.LoadFile(dir + "\config\f1.rtf", RichTextBoxStreamType.RichText)
@@ -208,9 +208,9 @@ Public Class tratC
         Pontos.qualponto.Text = "PONTO: R10 - Yingu"
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMAROMOR9R10
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p174-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p174-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.R9R10
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\r10.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -223,7 +223,7 @@ Public Class tratC
         ' For this point the surface figure comes from the embedded resources rather than from
         ' dir\imagem, so it does not need that folder.
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\bp3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -235,9 +235,9 @@ Public Class tratC
         Pontos.qualponto.Text = "PONTO: R10 - Yingu"
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMAROMOR9R10
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p174-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p174-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.R9R10
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\r10.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -249,8 +249,8 @@ Public Class tratC
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
         ' The surface figure here is a meridian range image rather than an atlas page. It still
         ' loads from dir\imagem and fails the same way if that file is missing.
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b15.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -259,9 +259,9 @@ Public Class tratC
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
 
         Pontos.rtbdoc.LoadFile(dir + "\config\vc14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -276,31 +276,31 @@ Public Class tratC
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C1 - Jiquan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoC1
         Pontos.FIGURANERVO.Image = My.Resources.C1
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p96-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p96-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel22_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C5 - Tongli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p98-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p98-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

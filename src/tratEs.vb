@@ -27,8 +27,8 @@ Public Class tratEs
         ' handler before the dialog opens, and the fields after it keep their earlier values. The
         ' paths are built by appending to dir, so the imagem and config folders must sit directly
         ' under it.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p74-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p74-4.JPG")
         ' LoadFile with RichText throws if the file is missing or is not valid RTF. It runs after
         ' the images are assigned, so a failure leaves the dialog holding this point's images with
         ' the previous point's text, and ShowDialog is not reached. No handler here catches the
@@ -44,8 +44,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E43 - Xiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e43.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e43.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e43.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -58,8 +58,8 @@ Public Class tratEs
         ' The needling image is set before the surface chart here, unlike most handlers. The order
         ' among the image assignments has no effect, since all of them finish before the dialog
         ' opens.
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e45.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e45.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e45.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -69,8 +69,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E43 - Xiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e43.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e43.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e43.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -80,8 +80,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E43 - Xiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e43.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e43.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e43.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -91,8 +91,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E41 - Jiexi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p74-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p74-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e41.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -102,8 +102,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E41 - Jiexi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p74-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p74-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e41.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -113,8 +113,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E45 - Lidui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e45.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e45.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e45.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -124,8 +124,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E45 - Lidui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e45.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e45.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e45.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -136,8 +136,8 @@ Public Class tratEs
         ' E34 uses the resource pair for the E31 to E34 range.
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE34E33E32E31
         Pontos.FIGURANERVO.Image = My.Resources.E34E33E32E31
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e34.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -150,8 +150,8 @@ Public Class tratEs
         Pontos.FIGURANERVO.Image = My.Resources.E1ateE8
         ' E1 uses the do1ate31 chart variant instead of the p46-2 chart used by the other stomach
         ' points on this screen.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p48-7.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p48-7.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -161,8 +161,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E42 - Chongyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p74-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p74-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e42.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -172,8 +172,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E42 - Chongyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p74-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p74-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e42.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -184,8 +184,8 @@ Public Class tratEs
         ' E40 uses the E35 to E40 resource pair, which the E36 handler shares.
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
         Pontos.FIGURANERVO.Image = My.Resources.E40E39E38E37E36E35
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p74-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p74-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e40.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -195,8 +195,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
         Pontos.FIGURANERVO.Image = My.Resources.E40E39E38E37E36E35
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e36.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -206,8 +206,8 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: E44 - Neiting"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
         Pontos.FIGURANERVO.Image = My.Resources.E45E44E43E42E41
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\e44.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/e44.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e44.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -218,9 +218,9 @@ Public Class tratEs
         ' Gallbladder points use their own chart and the VB44 to VB40 resource pair rather than
         ' the stomach ones.
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB44ateVB40
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VB44ateVB40
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb41.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -229,11 +229,11 @@ Public Class tratEs
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
         ' For IG1, the surface chart is set before the point label. The order of these assignments
         ' does not matter, because the dialog is shown only after all of them.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG1 - Shangyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoIG1IG2IG3IG4IG5
         Pontos.FIGURANERVO.Image = My.Resources.IG1IG2IG3IG4IG5
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p32-8.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p32-8.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ig1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -242,9 +242,9 @@ Public Class tratEs
         Pontos.qualponto.Text = "PONTO: VB41 - Zulinqi"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB44ateVB40
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VB44ateVB40
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb41.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -257,19 +257,19 @@ Public Class tratEs
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
         ' The B21 surface chart is the meridianoB11aoB49 image, not a page of the atlas series the
         ' other points use.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b21.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.qualponto.Text = "PONTO: VC12 - Zhongwan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
         ' The file name is mixed case. The path is still found because Windows file names are
         ' case-insensitive by default.
         Pontos.rtbdoc.LoadFile(dir & "\config\vC12.rtf", RichTextBoxStreamType.RichText)
@@ -281,8 +281,8 @@ Public Class tratEs
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Delgado - Xiaochang - Tai Yang da mão"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p106-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p106-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\id5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

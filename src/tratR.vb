@@ -21,9 +21,9 @@ Public Class tratR
         ' Image.FromFile throws if the file under dir is missing or not a valid image. The fields
         ' set before it stay changed and ShowDialog is never reached, so the exception leaves this
         ' handler.
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p172-7.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p172-7.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
 
         ' With RichTextBoxStreamType.RichText, LoadFile throws if the file is not valid RTF. Like
         ' the images, this file must exist under dir at run time.
@@ -41,9 +41,9 @@ Public Class tratR
         Pontos.qualponto.Text = "PONTO: R7 - Fuliu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p172-7.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p172-7.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
 
         Pontos.rtbdoc.LoadFile(dir & "\config\r7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -57,9 +57,9 @@ Public Class tratR
         Pontos.qualponto.Text = "PONTO: R7 - Fuliu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p172-7.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p172-7.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
 
         Pontos.rtbdoc.LoadFile(dir & "\config\r7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -74,8 +74,8 @@ Public Class tratR
         Pontos.qualponto.Text = "PONTO: P8 - Jingqu - METAL"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP7P8P9
         Pontos.FIGURANERVO.Image = My.Resources.P6P7P8P9
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p26-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p26-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\P8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -89,8 +89,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -100,8 +100,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -111,8 +111,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -122,8 +122,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -138,7 +138,7 @@ Public Class tratR
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\bp3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -150,7 +150,7 @@ Public Class tratR
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\bp3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -164,8 +164,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR1
         Pontos.FIGURANERVO.Image = My.Resources.R1
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -176,8 +176,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR1
         Pontos.FIGURANERVO.Image = My.Resources.R1
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -187,8 +187,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR1
         Pontos.FIGURANERVO.Image = My.Resources.R1
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -198,8 +198,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR1
         Pontos.FIGURANERVO.Image = My.Resources.R1
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-1.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -212,8 +212,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
         Pontos.FIGURANERVO.Image = My.Resources.F1F2F3F4
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -230,8 +230,8 @@ Public Class tratR
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
         ' Unlike the other handlers, this superficial picture is loaded from a file whose name
         ' does not follow the atlas page pattern.
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b23.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -241,9 +241,9 @@ Public Class tratR
         Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -258,8 +258,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -275,8 +275,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoR11ateR27
         Pontos.FIGURANERVO.Image = My.Resources.R11ateR27
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p182-6.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-5.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p182-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-5.JPG")
 
 
         Pontos.rtbdoc.LoadFile(dir & "\config\r22.rtf", RichTextBoxStreamType.RichText)
@@ -290,8 +290,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p170-6.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p170-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r4.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -302,8 +302,8 @@ Public Class tratR
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p168-4.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p168-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -317,9 +317,9 @@ Public Class tratR
         Pontos.qualponto.Text = "PONTO: R10 - Yingu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMAROMOR9R10
-        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p174-6.JPG")
+        Pontos.agulha.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p174-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.R9R10
-        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\r10.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

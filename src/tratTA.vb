@@ -22,11 +22,11 @@ Public Class tratTA
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         ' Image.FromFile throws if the file is missing or is not a readable image. When it throws,
         ' ShowDialog is never reached and the window does not open for this point. It also keeps
-        ' the file open while the Image is alive. The path is dir followed by a backslash and a
+        ' the file open while the Image is alive. The path is dir followed by a separator and a
         ' relative part, so dir must name the folder that holds imagem and config.
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         ' With RichText, LoadFile throws unless the file exists and is RTF. It replaces the box's
         ' whole contents, so notes from an earlier point do not carry over.
         Pontos.rtbdoc.LoadFile(dir & "\config\ta3.rtf", RichTextBoxStreamType.RichText)
@@ -44,9 +44,9 @@ Public Class tratTA
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA3 - Zhongzhu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -58,9 +58,9 @@ Public Class tratTA
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA3 - Zhongzhu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -74,8 +74,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA2 - Yemen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-4.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -89,8 +89,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA2 - Yemen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-4.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -103,8 +103,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA2 - Yemen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-4.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -116,11 +116,11 @@ Public Class tratTA
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
         Pontos.qualponto.Text = "PONTO: VB41 - Zulinqi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB44ateVB40
         Pontos.FIGURANERVO.Image = My.Resources.VB44ateVB40
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb41.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -135,8 +135,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b66.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -149,8 +149,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b66.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -164,9 +164,9 @@ Public Class tratTA
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA10 - Tianjing"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA10ateTA14
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p202-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p202-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA10ateTA14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta10.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -178,9 +178,9 @@ Public Class tratTA
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA10 - Tianjing"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA10ateTA14
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p202-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p202-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA10ateTA14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta10.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -193,8 +193,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
         Pontos.FIGURANERVO.Image = My.Resources.E40E39E38E37E36E35
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e36.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -209,8 +209,8 @@ Public Class tratTA
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b22.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -223,9 +223,9 @@ Public Class tratTA
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC5.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -236,9 +236,9 @@ Public Class tratTA
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA7 - Huizong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA5TA6TA7TA8TA9
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -253,8 +253,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA1 - Guanchong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-6.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -267,8 +267,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA1 - Guanchong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p196-6.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p196-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -282,8 +282,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA23 - Sizhukong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA17aoTA23
         Pontos.FIGURANERVO.Image = My.Resources.TA17aoTA23
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p210-2.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p210-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta23.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -294,10 +294,10 @@ Public Class tratTA
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA5 - Waiguan"
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p198-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p198-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
         Pontos.FIGURANERVO.Image = My.Resources.TA5TA6TA7TA8TA9
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -311,8 +311,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA4 - Yangchi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
         Pontos.FIGURANERVO.Image = My.Resources.TA1TA2TA3TA4
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p198-6.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p198-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta4.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -324,9 +324,9 @@ Public Class tratTA
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA10 - Tianjing"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA10ateTA14
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p202-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p202-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA10ateTA14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta10.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
 
@@ -340,8 +340,8 @@ Public Class tratTA
         Pontos.qualponto.Text = "PONTO: TA6 - Zhigou"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
         Pontos.FIGURANERVO.Image = My.Resources.TA5TA6TA7TA8TA9
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p198-2.JPG")
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p198-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\ta6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

@@ -21,7 +21,7 @@ Public Class tratbp
         ' Image.FromFile throws if the file under dir is missing or is not an image. The exception
         ' escapes before ShowDialog, so the window does not open, and the members assigned above
         ' keep their new values.
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-4.JPG")
         ' LoadFile with RichText expects a real RTF file and throws on a missing or non-RTF file,
         ' with the same effect as a failed image load.
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp2.rtf", RichTextBoxStreamType.RichText)
@@ -36,11 +36,11 @@ Public Class tratbp
     ''' </summary>
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P8 - Jingqu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP7P8P9
         Pontos.FIGURANERVO.Image = My.Resources.P6P7P8P9
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p26-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p26-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "P8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -50,11 +50,11 @@ Public Class tratbp
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C8 - Shaofu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC8
         Pontos.FIGURANERVO.Image = My.Resources.C8
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p100-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p100-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "C8.rtf", RichTextBoxStreamType.RichText)
 
         Pontos.ShowDialog()
@@ -69,7 +69,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -83,7 +83,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -98,7 +98,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp1.rtf", RichTextBoxStreamType.RichText)
 
         Pontos.ShowDialog()
@@ -113,7 +113,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p82-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p82-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -127,7 +127,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -141,7 +141,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -155,7 +155,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -169,7 +169,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p80-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p80-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -184,7 +184,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p82-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p82-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -198,7 +198,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p82-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p82-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -213,7 +213,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoBP14ateBP21
         Pontos.FIGURANERVO.Image = My.Resources.BP14ateBP21
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p92-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p92-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp21.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -227,7 +227,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
         Pontos.FIGURANERVO.Image = My.Resources.bp1atebp6
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p82-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p82-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp4.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -241,7 +241,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.Dermatomobp6atebp9
         Pontos.FIGURANERVO.Image = My.Resources.bp6atebp9
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p84-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p84-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp9.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -255,8 +255,8 @@ Public Class tratbp
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
         Pontos.FIGURANERVO.Image = My.Resources.F1F2F3F4
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "f1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -269,8 +269,8 @@ Public Class tratbp
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
         Pontos.FIGURANERVO.Image = My.Resources.F1F2F3F4
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p244-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p246-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "f1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -283,8 +283,8 @@ Public Class tratbp
         Pontos.qualponto.Text = "PONTO: F13 - Zhangmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "f13.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -298,8 +298,8 @@ Public Class tratbp
         Pontos.qualponto.Text = "PONTO: B20 - Pishu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\" & "meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "b20.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -313,7 +313,7 @@ Public Class tratbp
         Pontos.FIGURADERMATOMO.Image = My.Resources.Dermatomobp6atebp9
         Pontos.FIGURANERVO.Image = My.Resources.bp6atebp9
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\" & "atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\" & "bp8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

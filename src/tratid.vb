@@ -22,9 +22,9 @@ Public Class tratID
         ' Image.FromFile throws if the file is missing or not a readable image. Nothing here
         ' catches it, so the dialog does not open. Assignments made earlier in the handler stay on
         ' Pontos. GDI+ keeps the file open while the image is in use. Each path starts with its
-        ' own backslash, so dir is joined without adding a separator.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-2.JPG")
+        ' own separator, so dir is joined without adding a separator.
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-2.JPG")
         ' Loading as RichText throws if the file is missing or is not RTF; as with the images, the
         ' dialog is then not shown.
         Pontos.rtbdoc.LoadFile(dir + "\config\id3.rtf", RichTextBoxStreamType.RichText)
@@ -42,8 +42,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID3 - Houxi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -56,8 +56,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID3 - Houxi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id3.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -68,11 +68,11 @@ Public Class tratID
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
         Pontos.qualponto.Text = "PONTO: VB41 - Zulinqi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB44ateVB40
         Pontos.FIGURANERVO.Image = My.Resources.VB44ateVB40
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p240-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\vb41.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -87,8 +87,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID2 - Qiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -101,8 +101,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID2 - Qiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -115,8 +115,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID2 - Qiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id2.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -130,8 +130,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b66.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -144,8 +144,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p162-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b66.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -159,8 +159,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID8 - Xiaohai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID8
         Pontos.FIGURANERVO.Image = My.Resources.ID8
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p108-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p108-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -173,8 +173,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID8 - Xiaohai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID8
         Pontos.FIGURANERVO.Image = My.Resources.ID8
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p108-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p108-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -187,8 +187,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID8 - Xiaohai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID8
         Pontos.FIGURANERVO.Image = My.Resources.ID8
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p108-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p108-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -198,8 +198,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
         Pontos.FIGURANERVO.Image = My.Resources.E40E39E38E37E36E35
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p70-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\e36.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -213,8 +213,8 @@ Public Class tratID
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b27.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -229,9 +229,9 @@ Public Class tratID
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\vC4.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -240,8 +240,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID6 - Yanglao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -254,8 +254,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID1 - Shaoze"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -269,8 +269,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID18 - Quanliao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID17ID18ID19
         Pontos.FIGURANERVO.Image = My.Resources.ID17ID18ID19
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p114-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p114-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id18.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -280,8 +280,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID4 - Wangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p106-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p106-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id4.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -294,8 +294,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID7 - Zhizheng"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoID7
         Pontos.FIGURANERVO.Image = My.Resources.ID7
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p108-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p108-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -305,8 +305,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID5 - Yanggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p106-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p106-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -319,8 +319,8 @@ Public Class tratID
         Pontos.qualponto.Text = "PONTO: ID1 - Shaoze"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p104-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p104-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

@@ -276,7 +276,7 @@ Public Class usuario
                     End If
                     Me.Hide()
 
-                    Dim principal As New KryptonFormExamples.form1
+                    Dim principal As New MENU
                     principal.ShowDialog()
                     Me.Close()
                 End If

@@ -46,13 +46,13 @@ Partial Public Class form1
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         ' Image.FromFile throws if the file is missing or is not a readable image. The handler
         ' then stops here and the detail window does not open.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P6 - Kongzui"
         ' My.Resources images are embedded in the assembly and do not depend on the imagem folder,
         ' unlike the Image.FromFile pictures.
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP5P6
         Pontos.FIGURANERVO.Image = My.Resources.p5p6
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p24-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p24-4.JPG")
         ' LoadFile with RichText throws if the file is missing or is not in RTF format. As with
         ' the pictures, the error comes before ShowDialog, so no window opens.
         Pontos.rtbdoc.LoadFile(dir + "\config\P6.rtf", RichTextBoxStreamType.RichText)
@@ -63,10 +63,10 @@ Partial Public Class form1
 
     Private Sub LinkLabel33_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel33.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
         Pontos.qualponto.Text = "PONTO: PC4 - Ximen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOPC3PC4PC5PC6
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p190-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p190-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.PC4PC5PC6
         Pontos.rtbdoc.LoadFile(dir + "\config\Pc4.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
@@ -74,11 +74,11 @@ Partial Public Class form1
 
     Private Sub LinkLabel34_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel34.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
         Pontos.FIGURANERVO.Image = My.Resources.C4C5C6C7
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p98-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\C6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -92,7 +92,7 @@ Partial Public Class form1
         ' folder, so only the needling picture and the rtf file must exist on disk.
         Pontos.FIGURASUPERFICIAL.Image = My.Resources.bpmeridiano
 
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p84-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\bp8.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -102,8 +102,8 @@ Partial Public Class form1
         Pontos.qualponto.Text = "PONTO: F6 - Zhongdu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoF5F6F7
         Pontos.FIGURANERVO.Image = My.Resources.F5F6F7
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p248-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p248-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\f6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -113,19 +113,19 @@ Partial Public Class form1
         Pontos.qualponto.Text = "PONTO: R5 - Shuiquan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
         Pontos.FIGURANERVO.Image = My.Resources.R2AOR8
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p166-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p170-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\r5.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 
     Private Sub LinkLabel30_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel30.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG7 - Wenliu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOIG6IG7IG8IG9IG10IG11IG12
         Pontos.FIGURANERVO.Image = My.Resources.IG6IG7IG8IG9IG10IG11IG12
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p36-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p36-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\ig7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -136,9 +136,9 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
         ' The order of the assignments differs between handlers. It has no visible effect, because
         ' the window is shown only after all of them run.
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p200-6.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.TA5TA6TA7TA8TA9
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p194-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\ta7.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -149,8 +149,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
         Pontos.FIGURANERVO.Image = My.Resources.ID1ateID6
 
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p102-3.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p106-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\id6.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -160,8 +160,8 @@ Partial Public Class form1
         Pontos.qualponto.Text = "PONTO: E34 - Liangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE34E33E32E31
         Pontos.FIGURANERVO.Image = My.Resources.E34E33E32E31
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p70-8.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\e34.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -169,10 +169,10 @@ Partial Public Class form1
     Private Sub LinkLabel26_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
         Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB34ateVB39
         Pontos.FIGURANERVO.Image = My.Resources.VB34ateVB39
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p236-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p236-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\vb36.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -184,8 +184,8 @@ Partial Public Class form1
         Pontos.FIGURANERVO.Image = My.Resources.b66B65B64B63B62B61B60
         ' B63 uses its own surface file, meridianoB60aoB67.JPG, and a different resource pair from
         ' the B13 to B27 links.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB60aoB67.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB60aoB67.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p160-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b63.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -200,8 +200,8 @@ Partial Public Class form1
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p128-8.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p128-8.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b13.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -211,8 +211,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p128-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p128-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -222,8 +222,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p128-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b15.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -233,8 +233,8 @@ Partial Public Class form1
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p132-5.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b20.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -244,8 +244,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p130-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p130-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b18.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -255,8 +255,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p134-4.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b23.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -266,8 +266,8 @@ Partial Public Class form1
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p136-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p136-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -277,8 +277,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p134-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b22.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -288,8 +288,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir + "\imagem\atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p136-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b27.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub

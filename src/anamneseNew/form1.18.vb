@@ -25,8 +25,8 @@ Partial Public Class form1
         ' Image.FromFile throws if the file is missing or is not a readable image. Because this
         ' runs before ShowDialog, the window does not open and the fields set above are left half
         ' updated. The file also stays open for as long as the returned Image exists.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-3.JPG")
         ' LoadFile throws if the file is missing or is not valid RTF. The file names use mixed
         ' case ("vC5", "P1", "b21"), which works only because Windows paths are not case
         ' sensitive.
@@ -43,8 +43,8 @@ Partial Public Class form1
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
         ' B21, B19 and B28 share the same dermatome, nerve and surface pictures. Only the needling
         ' picture and the rtf text differ between them.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p132-7.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b19.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -54,18 +54,18 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURANERVO.Image = My.Resources.B30aB11
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\meridianoB11aoB49.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/meridianoB11aoB49.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p138-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\b28.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P1 - Zongfu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP1P2
         Pontos.FIGURANERVO.Image = My.Resources.P1P2
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p22-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\P1.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -77,8 +77,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p290-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vc17.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -87,9 +87,9 @@ Partial Public Class form1
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p288-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vc14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -103,8 +103,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p254-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f13.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -114,8 +114,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURANERVO.Image = My.Resources.F13F14
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p244-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p254-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\f14.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -125,9 +125,9 @@ Partial Public Class form1
         Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
         ' VB24 and VB25 share the surface, dermatome and nerve pictures.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p230-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -137,8 +137,8 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
         Pontos.FIGURANERVO.Image = My.Resources.E13ateE30
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p46-2do1ate31.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p64-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\e25.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -148,11 +148,11 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-4.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC5.rtf", RichTextBoxStreamType.RichText)
         ' The assignment order has no effect when everything loads. If LoadFile above throws,
         ' though, this line never runs, and the surface picture keeps whatever was shown before.
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -161,9 +161,9 @@ Partial Public Class form1
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p282-6.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC4.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -172,9 +172,9 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p286-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC12.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 
@@ -183,8 +183,8 @@ Partial Public Class form1
         Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
         Pontos.FIGURANERVO.Image = My.Resources.VB22ateVB29
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\MERIDIAONOVB21AOVB30.JPG")
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/MERIDIAONOVB21AOVB30.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p228-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vb24.rtf", RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
@@ -194,9 +194,9 @@ Partial Public Class form1
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURANERVO.Image = My.Resources.VC2ateVC22
-        Pontos.agulha.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
+        Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
         Pontos.rtbdoc.LoadFile(dir & "\config\vC3.rtf", RichTextBoxStreamType.RichText)
-        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "\imagem\atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
+        Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.ShowDialog()
     End Sub
 

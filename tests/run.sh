@@ -1,0 +1,16 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, and runs the tests under Mono in a virtual X display.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/FENLALOR.Tests/FENLALOR.Tests.vbproj -nologo -v q
+cd tests/FENLALOR.Tests/bin/Debug/net48
+rm -f abcd1.mdb results.xml
+export MONO_IOMAP=all LANG=pt_BR.UTF-8
+status=0
+xvfb-run -a mono xunit.console.exe FENLALOR.Tests.dll -noshadow -noappdomain -parallel none -xml results.xml || status=$?
+python3 - <<'PY'
+import xml.etree.ElementTree as E
+a = E.parse('results.xml').getroot().find('assembly')
+print(f"{a.get('passed')} passed, {a.get('failed')} failed, {a.get('skipped')} skipped")
+PY
+exit $status
