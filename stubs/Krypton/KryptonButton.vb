@@ -81,8 +81,6 @@ Namespace Global.ComponentFactory.Krypton.Toolkit
             If Not fore.IsEmpty Then ForeColor = fore
             Dim f As Font = If(st.Content.ShortText.Font, If(StateNormal.Content.ShortText.Font, StateCommon.Content.ShortText.Font))
             If f IsNot Nothing AndAlso Not f.Equals(Font) Then Font = f
-            Dim borders As PaletteDrawBorders = StateCommon.Border.DrawBorders Or StateNormal.Border.DrawBorders
-            FlatAppearance.BorderSize = If(borders = 0, 0, 1)
             Dim border As Color = FirstColor(StateNormal.Border.Color1, StateCommon.Border.Color1)
             If Not border.IsEmpty Then FlatAppearance.BorderColor = border
             Dim near As Boolean = (StateCommon.Content.Image.ImageH = PaletteRelativeAlign.Near)

@@ -37,6 +37,15 @@ Namespace Global.ComponentFactory.Krypton.Toolkit
             MyBase.Text = If(extra = "", formText, formText & " - " & extra)
         End Sub
 
+        ' The window is made with the caption too, not with Text alone.
+        Protected Overrides ReadOnly Property CreateParams As CreateParams
+            Get
+                Dim cp As CreateParams = MyBase.CreateParams
+                cp.Caption = MyBase.Text
+                Return cp
+            End Get
+        End Property
+
         ' Redraws the form after a change of its border or palette.
         Public Sub RecalcNonClient()
             Invalidate(True)

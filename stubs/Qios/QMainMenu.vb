@@ -165,6 +165,13 @@ Namespace Global.Qios.DevSuite.Components
             End Get
         End Property
 
+        ' A separator opens no submenu.
+        Public Overrides ReadOnly Property HasDropDownItems As Boolean
+            Get
+                Return Not _isSeparator AndAlso MyBase.HasDropDownItems
+            End Get
+        End Property
+
         Public Overrides Function GetPreferredSize(constrainingSize As Size) As Size
             If _isSeparator Then Return New Size(7, 7)
             Return MyBase.GetPreferredSize(constrainingSize)

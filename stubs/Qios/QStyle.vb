@@ -116,9 +116,9 @@ Namespace Global.Qios.DevSuite.Components
         Private ReadOnly _style As QFontStyle
         Private ReadOnly _size As Single
 
-        Public Sub New(family As String, bold As Boolean, italic As Boolean, underline As Boolean, strikeout As Boolean, size As Single)
+        Public Sub New(family As String, bold As Boolean, italic As Boolean, strikeout As Boolean, underline As Boolean, size As Single)
             _family = family
-            _style = New QFontStyle(bold, italic, underline, strikeout)
+            _style = New QFontStyle(bold, italic, strikeout, underline)
             _size = size
         End Sub
 
@@ -130,7 +130,7 @@ Namespace Global.Qios.DevSuite.Components
     Public Class QFontStyle
         Friend ReadOnly Style As FontStyle
 
-        Public Sub New(bold As Boolean, italic As Boolean, underline As Boolean, strikeout As Boolean)
+        Public Sub New(bold As Boolean, italic As Boolean, strikeout As Boolean, underline As Boolean)
             If bold Then Style = Style Or FontStyle.Bold
             If italic Then Style = Style Or FontStyle.Italic
             If underline Then Style = Style Or FontStyle.Underline

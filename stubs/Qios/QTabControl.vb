@@ -180,7 +180,8 @@ Namespace Global.Qios.DevSuite.Components
                         textSize.Width = Math.Max(textSize.Width, TextRenderer.MeasureText(page.Text, hot).Width)
                     End Using
                 End If
-                Dim button As New Rectangle(x, y, textSize.Width + 16, textSize.Height + 8)
+                ' With a negative spacing the buttons overlap by their padding, not by their text.
+                Dim button As New Rectangle(x, y, textSize.Width + 16 + Math.Max(0, -config.ButtonSpacing), textSize.Height + 8)
                 If button.Right > Width - margin.Right AndAlso x > margin.Left Then
                     x = margin.Left
                     y += rowHeight
@@ -205,7 +206,7 @@ Namespace Global.Qios.DevSuite.Components
             MyBase.OnPaint(e)
             Dim g = e.Graphics
             Dim config = TabStripTopConfiguration
-            For Each button In _buttons
+            For Each button In PaintOrder()
                 Dim page = button.Key, r = button.Value
                 Dim font = ButtonFont(page), style As QFontStyle = Nothing
                 Dim border = Color.Empty
@@ -235,8 +236,15 @@ Namespace Global.Qios.DevSuite.Components
             End If
         End Sub
 
+        ' Buttons may overlap (negative ButtonSpacing): later ones are drawn over earlier ones, the active one last.
+        Private Function PaintOrder() As List(Of KeyValuePair(Of QTabPage, Rectangle))
+            Return _buttons.OrderBy(Function(b) b.Key Is _activeTabPage).ToList()
+        End Function
+
         Private Function PageAt(location As Point) As QTabPage
-            For Each button In _buttons
+            Dim order = PaintOrder()
+            order.Reverse()
+            For Each button In order
                 If button.Value.Contains(location) Then Return button.Key
             Next
             Return Nothing

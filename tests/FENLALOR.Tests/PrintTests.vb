@@ -1,0 +1,55 @@
+Imports System.Diagnostics
+Imports System.Text
+
+''' <summary>Jobs that print straight to the default printer (tests/printer.sh: CUPS printer PDF).</summary>
+Public Class PrintTests
+    Private Const Saida As String = "/var/spool/cups-pdf/out"
+
+    ''' <summary>The text of the PDFs that cups-pdf writes after the given moment, once one holds the expected text (or after a minute).</summary>
+    Private Shared Function Printed(since As Date, expected As String) As String
+        Dim text As String = ""
+        For i As Integer = 1 To 120
+            text = ""
+            For Each pdf In New DirectoryInfo(Saida).GetFiles("*.pdf").Where(Function(f) f.LastWriteTime >= since)
+                Dim p = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                text &= p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+            Next
+            ' Mono's printing sets "fi" as one glyph; pdftotext gives it back as the ligature.
+            text = text.Normalize(NormalizationForm.FormKC)
+            If text.Contains(expected) Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Return text
+    End Function
+
+    <Fact>
+    Public Sub BlankFormIsPrintedOnTheDefaultPrinter()
+        Dim ficha As New RichTextBox()
+        ficha.LoadFile(Path.Combine(Module1.dir, "FICHA.rtf"))
+        Dim since As Date = Date.Now.AddSeconds(-1)
+        Dim form As New Paciente()
+        Using d As New Dialogs()
+            Ui.Raise(form.Button2, "Click")
+            Assert.Equal({"Imprimir ficha em branco?"}, d.Messages())
+        End Using
+        Assert.Contains(ficha.Text.Trim(), Printed(since, ficha.Text.Trim()))
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub IntakeRecordIsPrintedOnTheDefaultPrinter()
+        Dim since As Date = Date.Now.AddSeconds(-1)
+        Dim form As New anamneseNew.form1()
+        form.Show()
+        form.TextBox6.Text = "Deita as 23h, impresso"
+        Using d As New Dialogs()
+            Ui.Raise(form.CloudStartMenuButton5, "Click")
+            Assert.Equal({"Imprimir ficha?"}, d.Messages())
+        End Using
+        Dim text As String = Printed(since, "Deita as 23h, impresso")
+        Assert.Contains("Ficha do cliente", text)
+        Assert.Contains("A que horas costuma se deitar? Deita as 23h, impresso", text)
+        form.Close()
+    End Sub
+End Class
