@@ -33,7 +33,7 @@ Public Class CadastroAula
             If TypeOf ctl Is TextBox Then
                 ctl.Text = ""
             End If
-            criada.Text = Date.Now
+            criada.Value = Date.Now
             TextBox1.Focus()
         Next ctl
 
@@ -1296,16 +1296,17 @@ Public Class CadastroAula
                     Dim sqldev2 As OleDbCommand
                     Dim oDataReader2 As OleDbDataReader
 
-                    ' The lookup uses the name alone, so the first row in materia order supplies
-                    ' arquivo.
+                    ' The lookup uses the name alone, and another class may hold the same subject;
+                    ' the row just inserted has the highest arquivo of them.
                     sqldev2 = New OleDb.OleDbCommand("select * from aulas WHERE materia = ?  ORDER BY materia", oDB)
                     sqldev2.Parameters.AddWithValue("@materia", num_aula)
                     oDataReader2 = sqldev2.ExecuteReader()
 
-                    oDataReader2.Read()
                     ' arquivo is read back after the insert because it links the subject to its
                     ' lesson files and to editar.numeromateria. The loop below depends on it.
-                    numbromateria = oDataReader2("arquivo")
+                    While oDataReader2.Read()
+                        numbromateria = Math.Max(numbromateria, CDbl(oDataReader2("arquivo")))
+                    End While
 
                 Catch ex As Exception
                 End Try

@@ -45,7 +45,7 @@ Public Class CadastroMateria
 
             ' These two lines sit inside the loop and run once per control. The result is the same
             ' as running them once.
-            criada.Text = Date.Now
+            criada.Value = Date.Now
             TextBox1.Focus()
 
         Next

@@ -16,7 +16,7 @@ Public Class EscolherMateria
         Dim c As Control
         For Each c In Me.Controls
             If TypeOf c Is TextBox Then c.Text = ""
-            Me.criada.Text = DateTime.Now
+            Me.criada.Value = DateTime.Now
             Me.TextBox1.Focus()
         Next c
     End Sub

@@ -243,11 +243,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' This handler has no Handles clause, so it runs only when a menu item is attached to it with
-    ''' AddHandler. The same holds for every handler from here to the end of the class.
-    ''' </summary>
-    Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem74.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\INTRODUÇÃO AO ESTUDO DA ANATOMIA DESCRITIVA 2 sistema locomotor crânio.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -255,7 +251,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem75.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\INTRODUÇÃO AO ESTUDO DA ANATOMIA DESCRITIVA 3 sistema locomotor coluna.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -263,7 +259,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem77.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\BIOFÍSICA E FISIOLOGIA DO EDEMA.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -271,7 +267,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem78.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia de Membranas.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -279,7 +275,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem79.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia Circulatória.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -287,7 +283,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem80.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\FISIOLOGIA CARDIOVASCULAR.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -295,7 +291,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem81.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\FISIOLOGIA RENAL.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -303,7 +299,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem82.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia Respiratória.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -311,7 +307,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem83.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia do Trato Gastrintestinal.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -319,7 +315,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem84.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia Os Rins e os Líquidos Corporais.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -327,7 +323,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem85.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia Metabolismo e Regulação da Temperatura.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -335,7 +331,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem86.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia Células do Sangue.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -343,7 +339,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem87.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Fisiologia Endocrinologia e Reprodução.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -351,7 +347,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem88.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\FISIOLOGIA DO EXERCÍCIO E TREINAMENTO RESISTIDO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -359,7 +355,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem89.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\FUNGOS.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -367,7 +363,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem91.Click
         Dim vtexto As New textoRtf
         ' Each chapter of this series is a separate file; the heading shows only the chapter
         ' title, without the series number carried in the file name.
@@ -377,7 +373,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem92.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 2 CONEXÕES COM OS NERVOS ESPINHAIS topografia envoltorios.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -385,7 +381,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem93.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 3 ANESTESIAS NOS ESPAÇOS MENÍNGEOS.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -393,7 +389,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem94.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 4 ESTRUTURA DO SISTEMA NERVOSO CENTRAL.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -401,7 +397,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem95.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 5 IDENTIFICAÇÃO DE TRACTOS E FASCÍCULOS VIAS.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -409,7 +405,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem96.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.1 TRONCO ENCEFÁLICO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -417,7 +413,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem97.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.2 SUBSTÂNCIA CINZENTA DO BULBO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -425,7 +421,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem98.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.3 SUBSTÂNCIA BRANCA DO BULBO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -433,7 +429,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem99.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.4 FORMAÇÃO RETICULAR DO BULBO e CORRELAÇÕES ANATOMOCLÍNICAS.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -441,7 +437,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem100.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.5 TÁLAMO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -449,7 +445,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem101.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.6 RELAÇÕES TÁLAMO CORTICAIS e CONSIDERAÇÕES FUNCIONAIS SOBRE O TÁLAMO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -457,7 +453,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem102.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.7 CÓRTEX CEREBRAL.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -465,7 +461,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem103.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.8 CLASSIFICAÇÃO FUNCIONAL DO CÓRTEX.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -473,7 +469,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem104.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.9 ÁREAS SENSITIVAS DO CÓRTEX.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -481,7 +477,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem105.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.10 FORMAÇÃO RETICULAR.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -489,7 +485,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem106.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.11 CONEXÕES DA FORMAÇÃO RETICULAR e CONTROLES.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -497,7 +493,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem107.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.13 NEURONIOS.rtf", RichTextBoxStreamType.RichText)
         ' Heading adds the accent that the file name does not have; the file name must still match
@@ -507,7 +503,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem108.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\MEDULA ESPINHAL 6.14 HIPOTÁLAMO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -515,7 +511,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem109.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Miologia - texto prática.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -526,7 +522,7 @@ Partial Public Class MENU
     ''' <summary>
     ''' Same file and heading as ToolStripMenuItem50_Click; change both together.
     ''' </summary>
-    Private Sub ToolStripMenuItem110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem110.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\salmonelas.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -534,7 +530,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem111.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Aparelho digestivo ou sistema digestório.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -543,7 +539,7 @@ Partial Public Class MENU
 
     End Sub
 
-    Private Sub ToolStripMenuItem112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem112.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\Sistema imunológico.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -551,7 +547,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem113.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\sistema muscular.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato
@@ -559,7 +555,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem114.Click
         ' Not the same file as ToolStripMenuItem115_Click. This one loads Sistema_Nervoso.rtf,
         ' with an underscore, under the physiology heading.
         Dim vtexto As New textoRtf
@@ -570,7 +566,7 @@ Partial Public Class MENU
 
     End Sub
 
-    Private Sub ToolStripMenuItem115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem115.Click
         Dim vtexto As New textoRtf
         ' Loads SISTEMA NERVOSO.rtf, with a space, which is a different file from the one
         ' ToolStripMenuItem114_Click opens.
@@ -580,7 +576,7 @@ Partial Public Class MENU
         vtexto.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem117.Click
         Dim vtexto As New textoRtf
         vtexto.textor.LoadFile(dir + "\materias\AUTONOMO 1 ORGANIZAÇÃO MORFOFUNCIONAL DO SISTEMA NERVOSO AUTÔNOMO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.BackColor = Color.Tomato

@@ -8,7 +8,7 @@ Partial Public Class MENU
     ''' dir, and sets the banner text and colour before showing it. LoadFile with RichText throws
     ''' when the file is missing or is not valid RTF, and then no window opens.
     ''' </summary>
-    Private Sub ToolStripMenuItem118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem118.Click
         Dim rt As New textoRtf
         rt.textor.LoadFile(dir & "\materias\" & "AUTONOMO 2 ORGANIZAÇÃO MORFOLÓGICA E DIFERENÇAS ANATÔMICAS.rtf", RichTextBoxStreamType.RichText)
         rt.faixa.BackColor = Color.Tomato
@@ -16,7 +16,7 @@ Partial Public Class MENU
         rt.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem119.Click
         Dim rt As New textoRtf
         rt.textor.LoadFile(dir & "\materias\" & "AUTONOMO 3 ASPECTOS FUNCIONAIS DO SISTEMA NERVOSO AUTÔNOMO.rtf", RichTextBoxStreamType.RichText)
         rt.faixa.BackColor = Color.Tomato
@@ -24,7 +24,7 @@ Partial Public Class MENU
         rt.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem120.Click
         Dim rt As New textoRtf
         rt.textor.LoadFile(dir & "\materias\" & "Vermes e Bactérias - Doenças Infecciosas.rtf", RichTextBoxStreamType.RichText)
         rt.faixa.BackColor = Color.Tomato
@@ -32,7 +32,7 @@ Partial Public Class MENU
         rt.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem121.Click
         Dim rt As New textoRtf
         rt.textor.LoadFile(dir & "\materias\" & "VÍRUS Características Gerais e Classificação.rtf", RichTextBoxStreamType.RichText)
         rt.faixa.BackColor = Color.Tomato
@@ -40,7 +40,7 @@ Partial Public Class MENU
         rt.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem122.Click
         Dim rt As New textoRtf
         rt.textor.LoadFile(dir & "\materias\" & "vitaminas.rtf", RichTextBoxStreamType.RichText)
         rt.faixa.BackColor = Color.Tomato

@@ -69,4 +69,16 @@ Partial Public Class Meridiano
         AutoComplete2(1, e, False)
     End Sub
 
+    Private Sub COMBO1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles COMBO1.SelectedIndexChanged
+        ' Shows the point chosen in the list: its name and, where the point has one, its text
+        ' from config (the file is named after the point's code, as in janela_Click).
+        Dim arquivo As String = Dir & "\config\" & Split(COMBO1.Text, " - ")(0) & ".rtf"
+        qualponto.Text = "PONTO: " & COMBO1.Text
+        If IO.File.Exists(arquivo) Then
+            rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
+        Else
+            rtbdoc.Text = ""
+        End If
+    End Sub
+
 End Class

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Public Class auricular
     Inherits System.Windows.Forms.Form
 
-    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         '10-02-14
         oDB.Close()
         AbrirBanco()

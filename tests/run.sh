@@ -4,7 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/FENLALOR.Tests/FENLALOR.Tests.vbproj -nologo -v q
 cd tests/FENLALOR.Tests/bin/Debug/net48
-rm -f abcd1.mdb results.xml
+rm -rf abcd1.mdb results.xml estudo/*_*.RTF materiacriada/*
 export MONO_IOMAP=all LANG=pt_BR.UTF-8
 status=0
 xvfb-run -a mono xunit.console.exe FENLALOR.Tests.dll -noshadow -noappdomain -parallel none -xml results.xml || status=$?

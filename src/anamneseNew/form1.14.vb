@@ -588,5 +588,233 @@ Partial Public Class form1
         RadioButton16.Checked = False
 
     End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        RadioButton34.Checked = False
+        RadioButton35.Checked = False
+        RadioButton32.Checked = False
+        RadioButton33.Checked = False
+        RadioButton31.Checked = False
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        RadioButton36.Checked = False
+        RadioButton37.Checked = False
+        RadioButton41.Checked = False
+        RadioButton42.Checked = False
+        RadioButton40.Checked = False
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        RadioButton38.Checked = False
+        RadioButton39.Checked = False
+        RadioButton44.Checked = False
+        RadioButton45.Checked = False
+        RadioButton43.Checked = False
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        RadioButton49.Checked = False
+        RadioButton50.Checked = False
+        RadioButton47.Checked = False
+        RadioButton48.Checked = False
+        RadioButton46.Checked = False
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        RadioButton51.Checked = False
+        RadioButton52.Checked = False
+        RadioButton56.Checked = False
+        RadioButton57.Checked = False
+        RadioButton55.Checked = False
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        RadioButton53.Checked = False
+        RadioButton54.Checked = False
+        RadioButton59.Checked = False
+        RadioButton60.Checked = False
+        RadioButton58.Checked = False
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        RadioButton61.Checked = False
+        RadioButton63.Checked = False
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        RadioButton62.Checked = False
+        RadioButton64.Checked = False
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        RadioButton65.Checked = False
+        RadioButton66.Checked = False
+    End Sub
+
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        RadioButton68.Checked = False
+        RadioButton69.Checked = False
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        RadioButton76.Checked = False
+        RadioButton77.Checked = False
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        RadioButton74.Checked = False
+        RadioButton75.Checked = False
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        RadioButton72.Checked = False
+        RadioButton73.Checked = False
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        RadioButton70.Checked = False
+        RadioButton71.Checked = False
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        RadioButton84.Checked = False
+        RadioButton85.Checked = False
+    End Sub
+
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        RadioButton82.Checked = False
+        RadioButton83.Checked = False
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        RadioButton80.Checked = False
+        RadioButton81.Checked = False
+    End Sub
+
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        RadioButton78.Checked = False
+        RadioButton79.Checked = False
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+        RadioButton108.Checked = False
+        RadioButton109.Checked = False
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+        RadioButton106.Checked = False
+        RadioButton107.Checked = False
+    End Sub
+
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
+        RadioButton104.Checked = False
+        RadioButton105.Checked = False
+    End Sub
+
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
+        RadioButton102.Checked = False
+        RadioButton103.Checked = False
+    End Sub
+
+    Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
+        RadioButton100.Checked = False
+        RadioButton101.Checked = False
+    End Sub
+
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        RadioButton98.Checked = False
+        RadioButton99.Checked = False
+    End Sub
+
+    Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
+        RadioButton96.Checked = False
+        RadioButton97.Checked = False
+    End Sub
+
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+        RadioButton94.Checked = False
+        RadioButton95.Checked = False
+    End Sub
+
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        RadioButton92.Checked = False
+        RadioButton93.Checked = False
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+        RadioButton90.Checked = False
+        RadioButton91.Checked = False
+    End Sub
+
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
+        RadioButton88.Checked = False
+        RadioButton89.Checked = False
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
+        RadioButton86.Checked = False
+        RadioButton87.Checked = False
+    End Sub
+
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
+        RadioButton168.Checked = False
+        RadioButton169.Checked = False
+    End Sub
+
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
+        RadioButton166.Checked = False
+        RadioButton167.Checked = False
+    End Sub
+
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
+        RadioButton164.Checked = False
+        RadioButton165.Checked = False
+    End Sub
+
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
+        RadioButton162.Checked = False
+        RadioButton163.Checked = False
+    End Sub
+
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
+        RadioButton160.Checked = False
+        RadioButton161.Checked = False
+    End Sub
+
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
+        RadioButton158.Checked = False
+        RadioButton159.Checked = False
+    End Sub
+
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        RadioButton156.Checked = False
+        RadioButton157.Checked = False
+    End Sub
+
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        RadioButton154.Checked = False
+        RadioButton155.Checked = False
+    End Sub
+
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        RadioButton152.Checked = False
+        RadioButton153.Checked = False
+    End Sub
+
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        RadioButton132.Checked = False
+        RadioButton133.Checked = False
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        RadioButton130.Checked = False
+        RadioButton131.Checked = False
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        RadioButton128.Checked = False
+        RadioButton129.Checked = False
+    End Sub
 End Class
 End Namespace

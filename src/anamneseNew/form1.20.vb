@@ -504,6 +504,8 @@ Partial Public Class form1
     End Sub
 
     Private Sub KryptonButton10_Click(sender As Object, e As EventArgs) Handles CloudStartMenuButton3.Click
+        gravar()
+        Timer1.Stop()
         Me.Close()
     End Sub
 

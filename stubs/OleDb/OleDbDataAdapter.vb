@@ -10,7 +10,15 @@ Namespace Global.System.Data.OleDb
         Public ReadOnly Property TableMappings As New DataTableMappingCollection()
 
         Public Function Fill(ByVal dataSet As DataSet) As Integer
-            Dim leitor As OleDbDataReader = SelectCommand.ExecuteReader()
+            ' Like the real adapter, a closed connection is opened for the read and closed again.
+            Dim fechada As Boolean = SelectCommand.Connection IsNot Nothing AndAlso SelectCommand.Connection.State = ConnectionState.Closed
+            If fechada Then SelectCommand.Connection.Open()
+            Dim leitor As OleDbDataReader
+            Try
+                leitor = SelectCommand.ExecuteReader()
+            Finally
+                If fechada Then SelectCommand.Connection.Close()
+            End Try
             Dim nome As String = "Table"
             If TableMappings.Contains("Table") Then nome = TableMappings("Table").DataSetTable
             Dim tabela As New DataTable(nome)

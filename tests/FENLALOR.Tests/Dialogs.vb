@@ -13,6 +13,7 @@ Public Class Dialogs
     Public OnShown As Action(Of Form)
     Private ReadOnly timer As New Timer With {.Interval = 50}
     Private ReadOnly known As New HashSet(Of Form)
+    Private failure As Exception
 
     Public Sub New()
         For Each f As Form In Application.OpenForms
@@ -23,6 +24,7 @@ Public Class Dialogs
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
+        known.RemoveWhere(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If known.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
             known.Add(f)
@@ -31,8 +33,12 @@ Public Class Dialogs
             Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If field IsNot Nothing Then message = CStr(field.GetValue(f))
             Seen.Add(f.GetType().Name & "|" & f.Text & "|" & message)
-            If field Is Nothing AndAlso OnShown IsNot Nothing Then OnShown(f)
-            If f.Visible Then f.DialogResult = If(field Is Nothing, DialogResult.Cancel, Answer)
+            Try
+                If field Is Nothing AndAlso OnShown IsNot Nothing Then OnShown(f)
+            Catch ex As Exception
+                failure = If(failure, ex)
+            End Try
+            If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = If(field Is Nothing, DialogResult.Cancel, Answer)
         Next
     End Sub
 
@@ -44,5 +50,6 @@ Public Class Dialogs
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()
         timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("OnShown failed", failure)
     End Sub
 End Class

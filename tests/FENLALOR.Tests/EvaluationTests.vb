@@ -1,0 +1,277 @@
+''' <summary>
+''' J07, J08, J14, J15, J17: start, score, review and delete a patient's evaluation (Paciente, anamneseNew.form1),
+''' and the patient's data shown inside it (dadosP).
+''' </summary>
+Public Class EvaluationTests
+
+    ''' <summary>The busca key of a date: day, month and year joined without padding.</summary>
+    Private Shared Function Chave(d As Date) As String
+        Return d.Day & d.Month & d.Year
+    End Function
+
+    ''' <summary>
+    ''' Runs one SQL statement with its values (? by position) on a connection of its own to the program's database,
+    ''' of the program's OleDb types (late bound: System.Data has the same names); a query gives its rows as "a|b".
+    ''' </summary>
+    Private Shared Function Sql(comando As String, colunas As String(), ParamArray valores() As Object) As List(Of String)
+        Dim con As Object = Activator.CreateInstance(Module1.oDB.GetType())
+        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & Module1.dirr & "\abcd1.mdb"
+        con.Open()
+        Try
+            Dim cmd As Object = con.CreateCommand()
+            cmd.CommandText = comando
+            For Each v In valores
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            Dim linhas As New List(Of String)
+            If colunas Is Nothing Then
+                cmd.ExecuteNonQuery()
+            Else
+                Dim r As Object = cmd.ExecuteReader()
+                While r.Read()
+                    Dim linha As New List(Of String)
+                    For Each c In colunas
+                        linha.Add(CStr(r(c)))
+                    Next
+                    linhas.Add(String.Join("|", linha))
+                End While
+                r.Close()
+            End If
+            Return linhas
+        Finally
+            con.Close()
+        End Try
+    End Function
+
+    ''' <summary>A Paciente window, shown, with a patient saved through "Salvar".</summary>
+    Private Shared Function ComPaciente(nome As String) As Paciente
+        Dim p As New Paciente
+        p.Show()
+        p.TextBox1.Text = nome
+        p.TextBox2.Text = "Rua do Ouvidor"
+        p.TextBox3.Text = "15"
+        p.TextBox8.Text = "Ouro Preto"
+        p.MaskedTextBox2.Value = #3/14/1972#
+        p.ComboBox1.Text = "Masculino"
+        Using d As New Dialogs()
+            Ui.Raise(p.QMenuItem5, "Click")
+            Assert.Empty(d.Messages())
+        End Using
+        Assert.NotEqual("", p.codigu.Text)
+        Return p
+    End Function
+
+    ''' <summary>Writes an earlier visit of the patient (ficha, fichaa, tratamento) as the intake would have left it.</summary>
+    Private Shared Sub Visita(p As Paciente, dia As Date, queixa As String, ponto As String)
+        Dim nome = p.TextBox1.Text.ToUpper
+        Sql("INSERT INTO ficha(nome, codpac, data, busca, queixaprincipal, historico, medicamentos) VALUES (?, ?, ?, ?, ?, ?, ?)", Nothing,
+            nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), queixa, "historico " & queixa, "nenhum")
+        Sql("INSERT INTO fichaa(nome, codpac, data, busca) VALUES (?, ?, ?, ?)", Nothing, nome, CLng(p.codigu.Text), CStr(dia), Chave(dia))
+        Sql("INSERT INTO tratamento(nome, codpac, data, busca, ponto, acao, tecnica) VALUES (?, ?, ?, ?, ?, ?, ?)", Nothing,
+            nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), ponto, "Sedar", "Acupuntura")
+    End Sub
+
+    ''' <summary>"Fazer avaliação": starts today's evaluation; the intake that opens is closed again.</summary>
+    Private Shared Function Iniciar(p As Paciente, Optional noForm As Action(Of anamneseNew.form1) = Nothing) As List(Of String)
+        Using d As New Dialogs()
+            d.OnShown = Sub(f)
+                            If noForm IsNot Nothing AndAlso TypeOf f Is anamneseNew.form1 Then noForm(DirectCast(f, anamneseNew.form1))
+                        End Sub
+            Ui.Raise(p.Button6, "Click")
+            Return d.Messages()
+        End Using
+    End Function
+
+    Private Shared Function Buscas(p As Paciente) As List(Of String)
+        Return p.descricao.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToList()
+    End Function
+
+    Private Shared Sub Escolher(p As Paciente, busca As String)
+        For Each i As ListViewItem In p.descricao.Items
+            i.Selected = (i.SubItems(1).Text = busca)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StartingAnEvaluationWritesTodaysRecordsOpensTheIntakeAndRefusesASecondOnTheSameDay()
+        Dim p = ComPaciente("TESTE AVALIACAO INICIO")
+        Try
+            Dim hoje = Chave(Date.Now)
+            Dim aberto As String = Nothing
+            Assert.Empty(Iniciar(p, Sub(f) aberto = f.TextBox1.Text & "|" & f.tud.Text & "|" & CDate(f.dt.Text).ToShortDateString))
+            Assert.Equal("TESTE AVALIACAO INICIO|" & hoje & "|" & Date.Today.ToShortDateString, aberto)
+            For Each tabela In {"ficha", "fichaa", "ficha1", "ficha3", "fichab", "pulso"}
+                Assert.Equal({"TESTE AVALIACAO INICIO|" & hoje}, Sql("SELECT * FROM " & tabela & " WHERE codpac = ?", {"nome", "busca"}, CLng(p.codigu.Text)))
+            Next
+            Assert.Equal({hoje}, Buscas(p))
+            Assert.Equal({p.codigu.Text, hoje, "TESTE AVALIACAO INICIO"}, {Module1.codigu1, Module1.tudu1, Module1.coisona})
+
+            aberto = Nothing
+            Assert.Equal({"Já existe ficha nesta data para esse cliente "}, Iniciar(p, Sub(f) aberto = "aberto"))
+            Assert.Null(aberto)
+            Assert.Single(Sql("SELECT * FROM ficha WHERE codpac = ?", {"busca"}, CLng(p.codigu.Text)))
+        Finally
+            p.Close()
+        End Try
+    End Sub
+
+    ''' <summary>The intake, as "Fazer avaliação" creates it, shown.</summary>
+    Private Shared Function Ficha() As anamneseNew.form1
+        Dim f As New anamneseNew.form1
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Function Resultado(f As anamneseNew.form1) As List(Of String)
+        Using d As New Dialogs()
+            Ui.Raise(f.QTabPage7, "Enter")
+            Assert.Empty(d.Messages())
+        End Using
+        Return f.tratamento.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text).ToList()
+    End Function
+
+    <Fact>
+    Public Sub EnteringTheResultTabScoresTheAnswersAndProposesTheDiagnosisAndPoints()
+        Dim f = Ficha()
+        Try
+            ' Fígado excess three times, Baço pâncreas deficiency twice, Coração excess once, cold once
+            f.emoco.Text = "Raiva"
+            f.CheckBox65.Checked = True
+            f.CheckBox1.Checked = True
+            f.ComboBox2.Text = "Ausência de paladar"
+            f.CheckBox14.Checked = True
+            f.CheckBox2.Checked = True
+            f.ComboBox12.Text = "Frio"
+            Dim pontos = Resultado(f)
+
+            Assert.Equal({"94|QI|Fígado", "98|QI|Coração"}, Sql("SELECT * FROM diagyang ORDER BY total", {"total", "ma", "orgao"}))
+            Assert.Equal({"96|QI|Baço pâncreas"}, Sql("SELECT * FROM diagyin ORDER BY total", {"total", "ma", "orgao"}))
+            Assert.Equal({"94|yang|Fígado", "96|yin|Baço pâncreas", "98|yang|Coração"}, Sql("SELECT * FROM todos ORDER BY total", {"total", "ma", "orgao"}))
+            Assert.Equal({"+ + + ", "- - ", "+ ", "- "}, {f.MaskedTextBox15.Text, f.MaskedTextBox6.Text, f.MaskedTextBox3.Text, f.Myin.Text})
+            Assert.Equal({"Excesso de Yang Qi do Fígado e Coração", "Sedar o Yang Qi do Fígado e Coração"}, {f.DIAG.Text, f.obje1.Text})
+            Assert.Equal({"Excesso de Yin Qi do Baço pâncreas", "Sedar o Yin Qi do Baço pâncreas"}, {f.DIAG2.Text, f.obje2.Text})
+            Assert.Equal({"Excesso de Yin geral", "Sedar o Yin geral"}, {f.DIAGYINYANG.Text, f.objeyinyang.Text})
+            ' main points of the three organs in the order of their totals, then the Shu point of the first
+            Assert.Equal({"F2 Sedar", "BP2 Tonificar", "C7 Sedar", "B18 Sedar"}, pontos.Take(4))
+            Assert.Equal({"T2", "T5", "T7", "T8"}, f.quiropra1.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(v) v))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheResultIsRecomputedOnEachEntry_ABalancedOrganDropsOutAndALoneOrganGetsItsFourPointSet()
+        Dim f = Ficha()
+        Try
+            f.CheckBox65.Checked = True
+            Dim pontos = Resultado(f)
+            Assert.Equal("Excesso de Yang Qi do Fígado", f.DIAG.Text)
+            Assert.Equal({"98|yang|Fígado"}, Sql("SELECT * FROM todos ORDER BY total", {"total", "ma", "orgao"}))
+            ' with no second organ the first one's point comes with its element set (the repeated F2 is removed)
+            Assert.Equal({"F2 Sedar", "C8 Sedar", "F4 Tonificar", "P8 Tonificar", "B18 Sedar"}, pontos.Take(5))
+
+            ' a deficiency sign of the same organ balances it: nothing is left of the first entry
+            f.CheckBox70.Checked = True
+            pontos = Resultado(f)
+            Assert.Equal({"", "", "", "", "+ ", "- "}, {f.DIAG.Text, f.obje1.Text, f.DIAG2.Text, f.DIAGYINYANG.Text, f.MaskedTextBox15.Text, f.MaskedTextBox16.Text})
+            Assert.Empty(Sql("SELECT * FROM todos", {"orgao"}))
+            Assert.Empty(Sql("SELECT * FROM diagyang", {"orgao"}))
+            Assert.Empty(pontos)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReviewOpensTheIntakeFilledFromTheSelectedVisitAmongVisitsOnOtherDays()
+        Dim p = ComPaciente("TESTE AVALIACAO REVER")
+        Try
+            Visita(p, #5/3/2024#, "dor lombar", "B23")
+            Visita(p, #6/20/2024#, "enxaqueca", "VB20")
+            Assert.Empty(Iniciar(p))
+            Assert.Equal(3, Buscas(p).Count)
+            Escolher(p, "352024")
+            Dim visto As String = Nothing
+            Using d As New Dialogs()
+                d.OnShown = Sub(f)
+                                Dim a = DirectCast(f, anamneseNew.form1)
+                                visto = String.Join("|", a.TextBox1.Text, a.RichTextBox1.Text, a.RichTextBox2.Text, a.tud.Text, CDate(a.dt.Text).ToShortDateString,
+                                                    String.Join(",", a.pontostratado.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text)))
+                            End Sub
+                Ui.Raise(p.Button4, "Click")
+                Assert.Empty(d.Messages())
+            End Using
+            Assert.Equal("TESTE AVALIACAO REVER|dor lombar|historico dor lombar|352024|" & #5/3/2024#.ToShortDateString & "|B23 Sedar", visto)
+        Finally
+            p.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesOnlyTheSelectedVisitFromEveryTableAndRefreshesTheList()
+        Dim p = ComPaciente("TESTE AVALIACAO EXCLUIR")
+        Try
+            Visita(p, #5/3/2024#, "dor lombar", "B23")
+            Visita(p, #6/20/2024#, "enxaqueca", "VB20")
+            Assert.Empty(Iniciar(p))
+            Escolher(p, "352024")
+            Using d As New Dialogs()
+                Ui.Raise(p.Button5, "Click")
+                Assert.Equal({"    Deseja excluir a avaliação?    "}, d.Messages())
+            End Using
+            For Each tabela In {"ficha", "fichaa", "tratamento"}
+                Assert.Empty(Sql("SELECT * FROM " & tabela & " WHERE codpac = ? AND busca = ?", {"busca"}, CLng(p.codigu.Text), "352024"))
+            Next
+            Assert.Single(Sql("SELECT * FROM tratamento WHERE codpac = ? AND busca = ?", {"ponto"}, CLng(p.codigu.Text), "2062024"))
+            Assert.Equal(2, Sql("SELECT * FROM ficha WHERE codpac = ?", {"busca"}, CLng(p.codigu.Text)).Count)
+            Assert.Equal({"2062024", Chave(Date.Now)}.OrderBy(Function(b) b), Buscas(p).OrderBy(Function(b) b))
+        Finally
+            p.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WithNoVisitSelectedReviewOpensNothingAndDeleteAnsweredNoKeepsTheVisit()
+        Dim p = ComPaciente("TESTE AVALIACAO SEM ESCOLHA")
+        Try
+            Visita(p, #5/3/2024#, "dor lombar", "B23")
+            Assert.Empty(Iniciar(p))
+            Escolher(p, "")
+            Using d As New Dialogs()
+                Ui.Raise(p.Button4, "Click")
+                Assert.Empty(d.Seen)
+            End Using
+            Assert.False(p.Button4.Enabled)
+
+            Escolher(p, "352024")
+            Using d As New Dialogs() With {.Answer = DialogResult.No}
+                Ui.Raise(p.Button5, "Click")
+                Assert.Single(d.Messages())
+            End Using
+            Assert.Equal(2, Sql("SELECT * FROM ficha WHERE codpac = ?", {"busca"}, CLng(p.codigu.Text)).Count)
+            Assert.Equal(2, Buscas(p).Count)
+        Finally
+            p.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DadosDoClienteShowsThePatientTheIntakeWasStartedFor()
+        Dim p = ComPaciente("TESTE AVALIACAO DADOS")
+        Try
+            Dim dados As String = Nothing
+            Assert.Empty(Iniciar(p, Sub(f)
+                                        Using d As New Dialogs()
+                                            d.OnShown = Sub(c)
+                                                            Dim dp = DirectCast(c, dadosP)
+                                                            dados = String.Join("|", dp.TextBox1.Text, dp.TextBox2.Text, dp.TextBox3.Text, dp.TextBox8.Text, dp.MaskedTextBox2.Value.ToShortDateString, dp.ComboBox1.Text)
+                                                        End Sub
+                                            Ui.Raise(f.CloudStartMenuButton4, "Click")
+                                        End Using
+                                    End Sub))
+            Assert.Equal("TESTE AVALIACAO DADOS|Rua do Ouvidor|15|Ouro Preto|" & #3/14/1972#.ToShortDateString & "|Masculino", dados)
+        Finally
+            p.Close()
+        End Try
+    End Sub
+End Class

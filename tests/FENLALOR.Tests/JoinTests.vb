@@ -1,0 +1,130 @@
+Imports System.IO
+
+''' <summary>
+''' Issue 10, parts joined to the start: MENU's study texts, the intake saved on "Sair" and read back,
+''' the auricular points saved on "Sair", a meridian's points, and the intake's "Limpar" and text boxes.
+''' </summary>
+Public Class JoinTests
+
+    ''' <summary>
+    ''' Saves a patient in Paciente (default instance, as the menu opens it) and presses "Fazer avaliação";
+    ''' naTela gets the intake form that opens (Nothing: it is closed as it comes).
+    ''' </summary>
+    Private Shared Function Avaliacao(nome As String, naTela As Action(Of Form)) As Paciente
+        Dim p = FENLALOR.My.MyProject.Forms.Paciente
+        p.Show()
+        Using d As New Dialogs()
+            p.TextBox1.Text = nome
+            p.MaskedTextBox2.Value = #5/6/1980#
+            Ui.Raise(p.QMenuItem5, "Click")
+            d.OnShown = naTela
+            Ui.Raise(p.Button6, "Click")
+            Assert.DoesNotContain("Já existe ficha nesta data para esse cliente ", d.Messages())
+        End Using
+        Return p
+    End Function
+
+    <Fact>
+    Public Sub MenuStudyTextItemOpensItsTextAndTheTestButtonOpensTheDemoWindow()
+        Using menu As New MENU()
+            menu.Show()
+            Dim faixa As String = "", texto As String = ""
+            Using d As New Dialogs()
+                d.OnShown = Sub(f)
+                                faixa = CType(f, textoRtf).faixa.Text
+                                texto = CType(f, textoRtf).textor.Text
+                            End Sub
+                Ui.Raise(menu.ToolStripMenuItem80, "Click")
+                Assert.Equal({"textoRtf"}, d.Forms.Select(Function(f) f.GetType().Name))
+                d.OnShown = Nothing
+                Ui.Raise(menu.Controls.Find("thetaSparkle", True)(0), "Click")
+                Assert.IsType(Of KryptonFormExamples.form1)(d.Forms(1))
+            End Using
+            Assert.Equal("Fisiologia Cardiovascular", faixa)
+            Assert.Contains("FISIOLOGIA CARDIOVASCULAR", texto.ToUpper())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IntakeIsSavedOnSairAndVerAvaliacaoReadsItBack()
+        Dim p = Avaliacao("TESTE JUNCAO FICHA", Sub(f)
+                                                       CType(f, anamneseNew.form1).RichTextBox1.Text = "dor de cabeça"
+                                                       Ui.Raise(CType(f, anamneseNew.form1).CloudStartMenuButton3, "Click")
+                                                   End Sub)
+        Try
+            Dim hoje = Date.Now.Day & Date.Now.Month & Date.Now.Year
+            Assert.Equal("DOR DE CABEÇA", Banco("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO FICHA", hoje)(0)(0))
+            Dim lida As String = ""
+            Using d As New Dialogs()
+                d.OnShown = Sub(f) lida = CType(f, anamneseNew.form1).RichTextBox1.Text
+                p.descricao.Items(0).Selected = True
+                Ui.Raise(p.Button4, "Click")
+            End Using
+            Assert.Equal("DOR DE CABEÇA", lida)
+        Finally
+            p.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AuricularSairSavesThePointsThatTheIntakeShowsAgain()
+        Avaliacao("TESTE JUNCAO AURICULAR", Nothing).Close()
+        Dim hoje = Date.Now.Day & Date.Now.Month & Date.Now.Year
+        Dim relidos As New List(Of String)
+        ' the intake form as "Fazer avaliação" fills it; its "Acupuntura aurícular" opens the ear chart
+        Using f As New anamneseNew.form1()
+            f.TextBox1.Text = "TESTE JUNCAO AURICULAR"
+            f.tud.Text = hoje
+            f.Show()
+            Using d As New Dialogs()
+                d.OnShown = Sub(a)
+                                CType(a, auricular).RadioButton12.Checked = True
+                                Ui.Raise(CType(a, auricular).CloudStartMenuButton3, "Click")
+                            End Sub
+                Ui.Raise(f.KryptonButton5, "Click")
+                d.OnShown = Sub(a) relidos.AddRange(CType(a, auricular).pontoauricular.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & "|" & i.SubItems(1).Text))
+                Ui.Raise(f.KryptonButton5, "Click")
+                Assert.Empty(d.Messages())
+            End Using
+        End Using
+        Dim linhas = Banco("SELECT ponto, radio FROM auricula WHERE nome = ? AND busca = ?", "TESTE JUNCAO AURICULAR", hoje)
+        Assert.Equal({"Alergia|12"}, linhas.Cast(Of DataRow).Select(Function(r) r("ponto") & "|" & r("radio")))
+        Assert.Equal({"Alergia|12"}, relidos)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAMeridianListsItsPointsAndChoosingAPointShowsItsText()
+        Using m As New Meridiano()
+            m.Show()
+            m.janela.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "-PULMÃO.").Selected = True
+            Ui.Raise(m.janela, "Click")
+            Assert.Equal("Meridiano do Pulmão - Fei - Tai Yin da mão", m.qualmeridiano.Text)
+            Assert.Equal(11, m.COMBO1.Items.Count)
+            m.COMBO1.SelectedItem = "P5 - Chize"
+            Assert.Equal("PONTO: P5 - Chize", m.qualponto.Text)
+            Dim esperado As New RichTextBox()
+            esperado.LoadFile(Path.Combine(dir, "config", "P5.rtf"), RichTextBoxStreamType.RichText)
+            Assert.Equal(esperado.Text, m.rtbdoc.Text)
+            ' a point with no text of its own shows its name and an empty text
+            m.COMBO1.SelectedItem = "P2 - Yunmen"
+            Assert.Equal({"PONTO: P2 - Yunmen", ""}, {m.qualponto.Text, m.rtbdoc.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IntakeLimparClearsOnlyItsOwnRowAndTheHistoryBoxRefusesEnter()
+        Using f As New anamneseNew.form1()
+            f.Show()
+            f.RadioButton32.Checked = True
+            f.RadioButton34.Checked = True
+            f.RadioButton36.Checked = True
+            f.RadioButton128.Checked = True
+            Ui.Raise(f.Button7, "Click")
+            Ui.Raise(f.Button51, "Click")
+            Assert.Equal({False, False, True, False}, {f.RadioButton32.Checked, f.RadioButton34.Checked, f.RadioButton36.Checked, f.RadioButton128.Checked})
+            Dim tecla As New KeyPressEventArgs(ChrW(13))
+            Ui.Raise(f.RichTextBox2, "KeyPress", tecla)
+            Assert.True(tecla.Handled)
+        End Using
+    End Sub
+End Class
