@@ -19,7 +19,7 @@ Public Class JoinTests
             Ui.Raise(p.QMenuItem5, "Click")
             d.OnShown = naTela
             Ui.Raise(p.Button6, "Click")
-            Assert.DoesNotContain("Já existe ficha nesta data para esse cliente ", d.Messages())
+            Assert.Empty(d.Messages())
         End Using
         Return p
     End Function

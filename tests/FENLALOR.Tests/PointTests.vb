@@ -1,0 +1,294 @@
+''' <summary>
+''' Jobs J09-J12 and J20-J24 (issue 12): point details, measures, main point categories, syndromes,
+''' tongue texts, constitutional type, auricular points and the treatment point list.
+''' </summary>
+Public Class PointTests
+
+    ' ---- helpers: the program's own connection, queried with parameters ----
+
+    Private Shared Function Query(sql As String, columns As String(), ParamArray values As Object()) As List(Of String)
+        If oDB.State <> ConnectionState.Open Then AbrirBanco()
+        Dim cmd = oDB.CreateCommand()
+        cmd.CommandText = sql
+        For Each v In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim r = cmd.ExecuteReader()
+        Dim found As New List(Of String)
+        While r.Read()
+            found.Add(String.Join("|", columns.Select(Function(c) CStr(r(c)))))
+        End While
+        r.Close()
+        Return found
+    End Function
+
+    Private Shared Sub Run(sql As String, ParamArray values As Object())
+        If oDB.State <> ConnectionState.Open Then AbrirBanco()
+        Dim cmd = oDB.CreateCommand()
+        cmd.CommandText = sql
+        For Each v In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    Private Shared Function Rows(list As ListView) As List(Of String)
+        Return list.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    End Function
+
+    Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(Descendants(x)))
+    End Function
+
+    Private Shared Sub ClickItem(list As ListView, text As String)
+        For Each i As ListViewItem In list.Items
+            i.Selected = (i.Text = text)
+        Next
+        Ui.Raise(list, "Click")
+    End Sub
+
+    Private Shared Sub ClickLink(link As LinkLabel)
+        Ui.Raise(link, "LinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+    End Sub
+
+    ' ---- jobs ----
+
+    ''' <summary>Clicks a point link with a fresh default Pontos (Dialogs answers a window once) and returns it if shown.</summary>
+    Private Shared Function OpenPoint(link As LinkLabel) As Pontos
+        Global.FENLALOR.My.MyProject.Forms.Pontos = Nothing
+        Using d As New Dialogs()
+            ClickLink(link)
+            Return d.Forms.OfType(Of Pontos)().SingleOrDefault()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub J12_PointLinkOpensPontosWithTitlePictureAndText()
+        Dim p = OpenPoint(New tratp().LinkLabel3)
+        Assert.Same(Global.FENLALOR.My.MyProject.Forms.Pontos, p)
+        Assert.Equal("PONTO: P9 - Taiyuan", p.qualponto.Text)
+        Assert.NotNull(p.FIGURASUPERFICIAL.Image)
+        Assert.Equal("P9", p.rtbdoc.Text.Trim())
+    End Sub
+
+    <Fact>
+    Public Sub J21_MeasuresButtonOpensMeasuresAndItsZoomShowsTheChart()
+        Dim chart As Medidas
+        Using d As New Dialogs()
+            Ui.Raise(New Meridiano().KryptonButton2, "Click")
+            chart = Assert.IsType(Of Medidas)(d.Forms.Single())
+        End Using
+        Using d As New Dialogs()
+            Ui.Raise(chart.KryptonButton1, "Click")
+            Assert.Same(chart.FIGURADERMATOMO.Image, Assert.IsType(Of zoom)(d.Forms.Single()).figurazoom.Image)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J22_ChoosingACategoryEmbedsItsPointTableInVer()
+        Dim s As New selecao
+        s.Show()
+        Try
+            ClickItem(s.janela, "CINCO ELEMENTOS")
+            Assert.IsType(Of CINCO)(s.ver.Controls.Cast(Of Control)().Single())
+            ClickItem(s.janela, "FONTES (YUAN)")
+            Dim table = Assert.IsType(Of YUAN)(s.ver.Controls.Cast(Of Control)().Single())
+            Assert.True(table.Visible)
+            Dim points = Descendants(table).OfType(Of LinkLabel)().Select(Function(l) l.Text).ToList()
+            Assert.Contains("P9", points)
+            Assert.Contains("F3", points)
+        Finally
+            s.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J23_ClickingASyndromeCreatesSobresindButShowsNothing()
+        Dim s As New sindromeS
+        s.Show()
+        Try
+            Using d As New Dialogs()
+                ClickItem(s.janela, "Deficiência do Yang do Rim")
+                Application.DoEvents()
+                Assert.Empty(d.Seen)
+            End Using
+            Assert.Empty(Application.OpenForms.OfType(Of sobresind)())
+        Finally
+            s.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J24_TongueMenuItemOpensLinguaWithBothTexts()
+        Dim m As New MENU
+        Dim texts As String() = Nothing
+        Using d As New Dialogs()
+            d.OnShown = Sub(f)
+                            Dim l = DirectCast(f, lingua)
+                            texts = {l.introducao.Text.Trim(), l.hipoglossoR.Text.Trim()}
+                        End Sub
+            Ui.Raise(m.ToolStripMenuItem12, "Click")
+            Assert.IsType(Of lingua)(d.Forms.Single())
+        End Using
+        Assert.Equal({"Língua Introdução", "A Região do Hipoglosso"}, texts)
+    End Sub
+
+    <Fact>
+    Public Sub J09_ConstitutionalTypeReplacesItsPointsAndSavesBiotipo()
+        Run("DELETE FROM ficha WHERE nome = ?", "PointTests Constitucional")
+        Run("INSERT INTO ficha (nome, busca, biotipo) VALUES (?, ?, ?)", "PointTests Constitucional", "pt-09", "I")
+        coisona = "PointTests Constitucional"
+        Dim form As New Global.FENLALOR.anamneseNew.form1
+        form.tud.Text = "pt-09"
+        form.pontostratado.Items.Add("F8").SubItems.AddRange({"Tonificar", "Constitucional - Tipo I"})
+        form.pontostratado.Items.Add("IG4").SubItems.AddRange({"Sedar", "Dor"})
+        Dim preset As Boolean
+        Using d As New Dialogs()
+            d.OnShown = Sub(f)
+                            Dim a = DirectCast(f, AConstitucional)
+                            preset = a.RadioButton1.Checked
+                            Ui.Raise(a.RadioButton2, "Click")
+                            Ui.Raise(a.saida, "Click")
+                        End Sub
+            Ui.Raise(form.KryptonButton3, "Click")
+            Assert.Empty(d.Messages())
+        End Using
+        Assert.True(preset)
+        Assert.Equal({"P8|Tonificar|Constitucional - Tipo II", "R7|Tonificar|Constitucional - Tipo II",
+                      "BP3|Tonificar|Constitucional - Tipo II", "R3|Tonificar|Constitucional - Tipo II",
+                      "VB41|Sedar|Constitucional - Tipo II", "E43|Sedar|Constitucional - Tipo II",
+                      "IG1|Sedar|Constitucional - Tipo II", "E45|Sedar|Constitucional - Tipo II", "IG4|Sedar|Dor"},
+                     Rows(form.pontostratado))
+        Assert.Equal({"II"}, Query("SELECT biotipo FROM ficha WHERE nome = ? AND busca = ?", {"biotipo"}, "PointTests Constitucional", "pt-09"))
+    End Sub
+
+    <Fact>
+    Public Sub J10_AuricularSairSavesThePickedPoints()
+        coisona = "PointTests Auricular"
+        tudu1 = "pt-10"
+        codigu1 = "10"
+        Dim a As New auricular
+        Ui.Raise(a.RadioButton8, "Click")
+        Ui.Raise(a.RadioButton3, "Click")
+        Using d As New Dialogs()
+            Ui.Raise(a.CloudStartMenuButton3, "Click")
+            Assert.Empty(d.Seen)
+        End Using
+        Assert.Equal({"Pelve|3", "Shen men|8"},
+                     Query("SELECT ponto, radio FROM auricula WHERE nome = ? AND busca = ? ORDER BY ponto", {"ponto", "radio"}, "PointTests Auricular", "pt-10"))
+    End Sub
+
+    <Fact>
+    Public Sub J11_AddedPointEndsInTheTreatmentListWithoutDuplicates()
+        Dim form As New Global.FENLALOR.anamneseNew.form1
+        form.pontostratado.Items.Add("P9").SubItems.AddRange({"Tonificar", "Yuan"})
+        Using d As New Dialogs()
+            d.OnShown = Sub(f)
+                            Dim a = DirectCast(f, acrescentarponto)
+                            a.TextBox1.Text = "ig4"
+                            a.ComboBox1.Text = "Sedar"
+                            a.TextBox2.Text = "Agulha"
+                            Ui.Raise(a.Button1, "Click")
+                            a.TextBox1.Text = "p9"
+                            Ui.Raise(a.Button1, "Click")
+                            Ui.Raise(a.Button3, "Click")
+                        End Sub
+            Ui.Raise(form.KryptonButton4, "Click")
+            Assert.IsType(Of acrescentarponto)(d.Forms.Single())
+        End Using
+        Assert.Equal({"P9|Tonificar|Yuan", "IG4|Sedar|Agulha"}, Rows(form.pontostratado))
+        Assert.Equal("Quantidade de pontos: 2", form.quantdef.Text)
+    End Sub
+
+    ' ---- rules and branches the jobs rest on ----
+
+    ''' <summary>Every point link of the meridian tables (J20 -> J12) that opens Pontos shows its own point,
+    ''' and its picture and text files exist (a missing one throws before the window opens).</summary>
+    <Fact>
+    Public Sub EveryPointLinkOfTheMeridianTablesShowsItsOwnPoint()
+        Dim wrong As New List(Of String)
+        Dim opened As Integer = 0
+        Dim tables As Form() = {New tratB, New tratC, New tratEs, New tratF, New tratIG, New tratPC, New tratR,
+                                New tratTA, New tratVB, New tratbp, New tratid, New tratp}
+        For Each t In tables
+            For Each link In Descendants(t).OfType(Of LinkLabel)()
+                Dim name = link.Text.Trim().ToUpper()
+                Try
+                    Dim p = OpenPoint(link)
+                    If p IsNot Nothing Then opened += 1
+                    If p IsNot Nothing AndAlso (p.rtbdoc.Text.Trim().ToUpper() <> name OrElse
+                                                Not p.qualponto.Text.ToUpper().Contains(" " & name & " ")) Then
+                        wrong.Add(t.Name & "." & link.Name & " " & name & ": " & p.qualponto.Text & " / " & p.rtbdoc.Text.Trim())
+                    End If
+                Catch ex As Exception
+                    wrong.Add(t.Name & "." & link.Name & " " & name & ": " & ex.GetBaseException().Message)
+                End Try
+            Next
+        Next
+        Assert.Empty(wrong)
+        Assert.True(opened > 200, opened & " links opened Pontos")
+    End Sub
+
+    ''' <summary>Each category listed in selecao has its own case (an unmatched text leaves ver empty).</summary>
+    <Fact>
+    Public Sub EveryCategoryListedInSelecaoEmbedsOneTable()
+        Dim s As New selecao
+        s.Show()
+        Try
+            Dim empty As New List(Of String)
+            For Each category In s.janela.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
+                ClickItem(s.janela, category)
+                If s.ver.Controls.Count <> 1 OrElse Not TypeOf s.ver.Controls(0) Is Form Then empty.Add(category)
+            Next
+            Assert.Empty(empty)
+        Finally
+            s.Close()
+        End Try
+    End Sub
+
+    ''' <summary>J10 reopened: saved auricula rows come back into the list and mark their points on the chart.</summary>
+    <Fact>
+    Public Sub AuricularReopensWithSavedPointsMarked()
+        Run("DELETE FROM auricula WHERE nome = ?", "PointTests Reabrir")
+        Run("INSERT INTO auricula (nome, busca, ponto, radio) VALUES (?, ?, ?, ?)", "PointTests Reabrir", "pt-10b", "Shen men", "8")
+        Dim form As New Global.FENLALOR.anamneseNew.form1
+        form.TextBox1.Text = "PointTests Reabrir"
+        form.tud.Text = "pt-10b"
+        Dim marked As Boolean
+        Dim listed As List(Of String) = Nothing
+        Using d As New Dialogs()
+            d.OnShown = Sub(f)
+                            Dim a = DirectCast(f, auricular)
+                            marked = a.RadioButton8.Checked
+                            listed = Rows(a.pontoauricular)
+                        End Sub
+            Ui.Raise(form.KryptonButton5, "Click")
+        End Using
+        Assert.True(marked)
+        Assert.Equal({"Shen men|8"}, listed)
+    End Sub
+
+    ''' <summary>acrescentarponto: a blank point is not added, "Apagar ponto" keeps the treatment's own
+    ''' points, "Sair sem alterar" hands nothing back.</summary>
+    <Fact>
+    Public Sub AddPointDialogSkipsBlankKeepsOwnPointsAndSairAddsNothing()
+        Dim f As New acrescentarponto
+        f.Show()
+        f.poshu.Items.Add("P9").SubItems.AddRange({"Tonificar", "Yuan", "FENLALOR"})
+        f.TextBox1.Text = "  "
+        Ui.Raise(f.Button1, "Click")
+        Assert.Equal(1, f.poshu.Items.Count)
+        f.TextBox1.Text = "c7"
+        Ui.Raise(f.Button1, "Click")
+        For Each i As ListViewItem In f.poshu.Items
+            i.Selected = True
+        Next
+        Ui.Raise(f.Button2, "Click")
+        Assert.Equal({"P9|Tonificar|Yuan|FENLALOR"}, Rows(f.poshu))
+        acres(0) = ""
+        f.TextBox1.Text = "c7"
+        Ui.Raise(f.Button1, "Click")
+        Ui.Raise(f.Button4, "Click")
+        Assert.Equal("", acres(0))
+    End Sub
+End Class
