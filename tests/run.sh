@@ -6,8 +6,13 @@ dotnet build tests/FENLALOR.Tests/FENLALOR.Tests.vbproj -nologo -v q
 cd tests/FENLALOR.Tests/bin/Debug/net48
 rm -rf abcd1.mdb results.xml estudo/*_*.RTF materiacriada/*
 export MONO_IOMAP=all LANG=pt_BR.UTF-8
-status=0
-xvfb-run -a mono xunit.console.exe FENLALOR.Tests.dll -noshadow -noappdomain -parallel none -xml results.xml || status=$?
+# Mono's GDI+ can abort the whole process now and then (a font freed twice): then the run is made again, once.
+for try in 1 2; do
+  status=0
+  timeout 900 xvfb-run -a mono xunit.console.exe FENLALOR.Tests.dll -noshadow -noappdomain -parallel none -xml results.xml || status=$?
+  [ -f results.xml ] && break
+  rm -rf abcd1.mdb estudo/*_*.RTF materiacriada/*
+done
 python3 - <<'PY'
 import xml.etree.ElementTree as E
 a = E.parse('results.xml').getroot().find('assembly')

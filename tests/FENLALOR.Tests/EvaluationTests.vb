@@ -9,38 +9,9 @@ Public Class EvaluationTests
         Return d.Day & d.Month & d.Year
     End Function
 
-    ''' <summary>
-    ''' Runs one SQL statement with its values (? by position) on a connection of its own to the program's database,
-    ''' of the program's OleDb types (late bound: System.Data has the same names); a query gives its rows as "a|b".
-    ''' </summary>
+    ''' <summary>The rows of a query as "a|b", from the given columns.</summary>
     Private Shared Function Sql(comando As String, colunas As String(), ParamArray valores() As Object) As List(Of String)
-        Dim con As Object = Activator.CreateInstance(Module1.oDB.GetType())
-        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & Module1.dirr & "\abcd1.mdb"
-        con.Open()
-        Try
-            Dim cmd As Object = con.CreateCommand()
-            cmd.CommandText = comando
-            For Each v In valores
-                cmd.Parameters.AddWithValue("?", v)
-            Next
-            Dim linhas As New List(Of String)
-            If colunas Is Nothing Then
-                cmd.ExecuteNonQuery()
-            Else
-                Dim r As Object = cmd.ExecuteReader()
-                While r.Read()
-                    Dim linha As New List(Of String)
-                    For Each c In colunas
-                        linha.Add(CStr(r(c)))
-                    Next
-                    linhas.Add(String.Join("|", linha))
-                End While
-                r.Close()
-            End If
-            Return linhas
-        Finally
-            con.Close()
-        End Try
+        Return Rows(comando, valores).Cast(Of DataRow).Select(Function(r) String.Join("|", colunas.Select(Function(c) CStr(r(c))))).ToList()
     End Function
 
     ''' <summary>A Paciente window, shown, with a patient saved through "Salvar".</summary>
@@ -64,10 +35,10 @@ Public Class EvaluationTests
     ''' <summary>Writes an earlier visit of the patient (ficha, fichaa, tratamento) as the intake would have left it.</summary>
     Private Shared Sub Visita(p As Paciente, dia As Date, queixa As String, ponto As String)
         Dim nome = p.TextBox1.Text.ToUpper
-        Sql("INSERT INTO ficha(nome, codpac, data, busca, queixaprincipal, historico, medicamentos) VALUES (?, ?, ?, ?, ?, ?, ?)", Nothing,
+        Run("INSERT INTO ficha(nome, codpac, data, busca, queixaprincipal, historico, medicamentos) VALUES (?, ?, ?, ?, ?, ?, ?)",
             nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), queixa, "historico " & queixa, "nenhum")
-        Sql("INSERT INTO fichaa(nome, codpac, data, busca) VALUES (?, ?, ?, ?)", Nothing, nome, CLng(p.codigu.Text), CStr(dia), Chave(dia))
-        Sql("INSERT INTO tratamento(nome, codpac, data, busca, ponto, acao, tecnica) VALUES (?, ?, ?, ?, ?, ?, ?)", Nothing,
+        Run("INSERT INTO fichaa(nome, codpac, data, busca) VALUES (?, ?, ?, ?)", nome, CLng(p.codigu.Text), CStr(dia), Chave(dia))
+        Run("INSERT INTO tratamento(nome, codpac, data, busca, ponto, acao, tecnica) VALUES (?, ?, ?, ?, ?, ?, ?)",
             nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), ponto, "Sedar", "Acupuntura")
     End Sub
 

@@ -53,7 +53,7 @@ Public Class JoinTests
                                                    End Sub)
         Try
             Dim hoje = Date.Now.Day & Date.Now.Month & Date.Now.Year
-            Assert.Equal("DOR DE CABEÇA", Banco("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO FICHA", hoje)(0)(0))
+            Assert.Equal("DOR DE CABEÇA", Rows("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO FICHA", hoje)(0)(0))
             Dim lida As String = ""
             Using d As New Dialogs()
                 d.OnShown = Sub(f) lida = CType(f, anamneseNew.form1).RichTextBox1.Text
@@ -87,7 +87,7 @@ Public Class JoinTests
                 Assert.Empty(d.Messages())
             End Using
         End Using
-        Dim linhas = Banco("SELECT ponto, radio FROM auricula WHERE nome = ? AND busca = ?", "TESTE JUNCAO AURICULAR", hoje)
+        Dim linhas = Rows("SELECT ponto, radio FROM auricula WHERE nome = ? AND busca = ?", "TESTE JUNCAO AURICULAR", hoje)
         Assert.Equal({"Alergia|12"}, linhas.Cast(Of DataRow).Select(Function(r) r("ponto") & "|" & r("radio")))
         Assert.Equal({"Alergia|12"}, relidos)
     End Sub

@@ -3,8 +3,8 @@ Public Class LoginTests
 
     <Fact>
     Public Sub AWrongCodeOpensRegistroWithTheMachineNumbersAndTheUserRowAndNeverMenu()
-        Banco("UPDATE usuario SET nome = ?, nascimento = ?, profissao = ?", "TESTE PACIENTE LOGIN USUARIO", CStr(#3/4/1970#), "acupunturista")
-        Dim senhaAntes = Banco("SELECT sen FROM senha")(0)("sen")
+        Run("UPDATE usuario SET nome = ?, nascimento = ?, profissao = ?", "TESTE PACIENTE LOGIN USUARIO", CStr(#3/4/1970#), "acupunturista")
+        Dim senhaAntes = Rows("SELECT sen FROM senha")(0)("sen")
         Dim visto As String() = Nothing
         Dim login As New usuario
         Using d As New Dialogs()
@@ -23,7 +23,7 @@ Public Class LoginTests
         Assert.Equal({nomeu1, nomeu2, nomeu3, nomeu4, "TESTE PACIENTE LOGIN USUARIO", "acupunturista"}, visto)
         Assert.All(visto.Take(4), Sub(n) Assert.True(IsNumeric(n), n))
         Assert.True(login.IsDisposed)
-        Assert.Equal(senhaAntes, Banco("SELECT sen FROM senha")(0)("sen"))
+        Assert.Equal(senhaAntes, Rows("SELECT sen FROM senha")(0)("sen"))
     End Sub
 
     <Fact>
@@ -45,6 +45,6 @@ Public Class LoginTests
         End Using
         If Not havia Then IO.File.Delete(pedido)
         Assert.Equal({"TESTE PACIENTE LOGIN REGISTRO", "registro@teste.example", "SP", "111", "222", "333", "444"},
-                     Banco("SELECT nome, email, estado, um, dois, tres, quatro FROM usuario")(0).ItemArray.Select(Function(v) CStr(v)))
+                     Rows("SELECT nome, email, estado, um, dois, tres, quatro FROM usuario")(0).ItemArray.Select(Function(v) CStr(v)))
     End Sub
 End Class

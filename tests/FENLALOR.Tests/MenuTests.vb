@@ -8,32 +8,11 @@ Imports System.Reflection
 ''' </summary>
 Public Class MenuTests
 
-    ' The rows of a query, read through the program's own CarregarDataSet.
-    Private Shared Function Rows(sql As String) As DataRowCollection
-        oDB.Close()
-        AbrirBanco()
-        CarregarDataSet(sql)
-        oDB.Close()
-        Return oDataTable.Rows
-    End Function
-
-    Private Shared Sub Execute(sql As String, ParamArray values() As Object)
-        oDB.Close()
-        AbrirBanco()
-        Dim cmd = oDB.CreateCommand()
-        cmd.CommandText = sql
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-        oDB.Close()
-    End Sub
-
     ' Puts the practitioner's row back as it was, so that the other tests of the run see it unchanged.
     Private Shared Sub RestoreUsuario(saved As DataRow)
         For Each col In {"nome", "nascimento", "estadocivil", "sexo", "cpf", "email", "endereco", "numero", "bairro",
                          "complemento", "cidade", "estado", "cep", "profissao", "ca1", "ca2", "ca3", "rodap", "telefone", "logo"}
-            Execute("UPDATE usuario SET " & col & " = ?", saved(col))
+            Run("UPDATE usuario SET " & col & " = ?", saved(col))
         Next
     End Sub
 
@@ -158,7 +137,7 @@ Public Class MenuTests
     Public Sub LetterheadPreviewSavesThenDrawsTheHeaderFromUsuario()
         Dim saved = Rows("SELECT * FROM usuario")(0)
         Dim logo = Path.Combine(Module1.dir, "lian", "branco.jpg")
-        Execute("UPDATE usuario SET logo = ?", logo)
+        Run("UPDATE usuario SET logo = ?", logo)
         desenhu = "" : cabeca1 = "" : cabeca2 = "" : cabeca3 = "" : rodinha = ""
         Dim c As New Ca()
         c.Show()

@@ -53,7 +53,7 @@ Public Class PatientTests
     End Function
 
     Private Shared Function Quantos(tabela As String, coluna As String, valor As Object) As Long
-        Return CLng(Banco("SELECT COUNT(*) AS n FROM " & tabela & " WHERE " & coluna & " = ?", valor)(0)("n"))
+        Return CLng(Rows("SELECT COUNT(*) AS n FROM " & tabela & " WHERE " & coluna & " = ?", valor)(0)("n"))
     End Function
 
     <Fact>
@@ -64,7 +64,7 @@ Public Class PatientTests
                 Salvar(p, "Teste Paciente Login Salvar")
                 Assert.Empty(d.Messages())
             End Using
-            Dim linha = Banco("SELECT * FROM paciente WHERE nome = ?", "TESTE PACIENTE LOGIN SALVAR")
+            Dim linha = Rows("SELECT * FROM paciente WHERE nome = ?", "TESTE PACIENTE LOGIN SALVAR")
             Assert.Equal(1, linha.Count)
             Assert.Equal({"Rua das Flores", "Campinas", "Feminino", CStr(#5/6/1980#)}, {linha(0)("endereco"), linha(0)("cidade"), linha(0)("sexo"), linha(0)("nascimento")})
             Assert.Equal(CStr(linha(0)("cod")), p.codigu.Text)
@@ -114,7 +114,7 @@ Public Class PatientTests
                 Ui.Raise(p.QMenuItem4, "Click")
                 Assert.Empty(d.Messages())
             End Using
-            Dim linha = Banco("SELECT * FROM paciente WHERE cod = ?", CLng(p.codigu.Text))(0)
+            Dim linha = Rows("SELECT * FROM paciente WHERE cod = ?", CLng(p.codigu.Text))(0)
             Assert.Equal({"TESTE PACIENTE LOGIN ALTERADO", "Santos", "Rua das Flores"}, {linha("nome"), linha("cidade"), linha("endereco")})
             Assert.Equal(0L, Quantos("paciente", "nome", "TESTE PACIENTE LOGIN ALTERAR"))
         Finally
@@ -159,33 +159,3 @@ Public Class PatientTests
         End Try
     End Sub
 End Class
-
-''' <summary>
-''' Reads or changes the program's database on a connection of the test's own, of the program's OleDb types
-''' (late bound: the names are also those of System.Data's); ? is bound by position.
-''' </summary>
-Friend Module PatientDb
-    Function Banco(sql As String, ParamArray valores As Object()) As DataRowCollection
-        Dim conexao As Object = Activator.CreateInstance(oDB.GetType())
-        conexao.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data source=" & dirr & "\abcd1.mdb"
-        conexao.Open()
-        Try
-            Dim comando As Object = conexao.CreateCommand()
-            comando.CommandText = sql
-            For Each v In valores
-                comando.Parameters.AddWithValue("?", v)
-            Next
-            If Not sql.StartsWith("SELECT") Then
-                comando.ExecuteNonQuery()
-                Return Nothing
-            End If
-            Dim dados As New DataSet()
-            Dim adaptador As Object = Activator.CreateInstance(oDB.GetType().Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"))
-            adaptador.SelectCommand = comando
-            adaptador.Fill(dados)
-            Return dados.Tables(0).Rows
-        Finally
-            conexao.Close()
-        End Try
-    End Function
-End Module

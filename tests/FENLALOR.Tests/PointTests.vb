@@ -4,34 +4,6 @@
 ''' </summary>
 Public Class PointTests
 
-    ' ---- helpers: the program's own connection, queried with parameters ----
-
-    Private Shared Function Query(sql As String, columns As String(), ParamArray values As Object()) As List(Of String)
-        If oDB.State <> ConnectionState.Open Then AbrirBanco()
-        Dim cmd = oDB.CreateCommand()
-        cmd.CommandText = sql
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim r = cmd.ExecuteReader()
-        Dim found As New List(Of String)
-        While r.Read()
-            found.Add(String.Join("|", columns.Select(Function(c) CStr(r(c)))))
-        End While
-        r.Close()
-        Return found
-    End Function
-
-    Private Shared Sub Run(sql As String, ParamArray values As Object())
-        If oDB.State <> ConnectionState.Open Then AbrirBanco()
-        Dim cmd = oDB.CreateCommand()
-        cmd.CommandText = sql
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        cmd.ExecuteNonQuery()
-    End Sub
-
     Private Shared Function Rows(list As ListView) As List(Of String)
         Return list.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
     End Function
@@ -159,7 +131,7 @@ Public Class PointTests
                       "VB41|Sedar|Constitucional - Tipo II", "E43|Sedar|Constitucional - Tipo II",
                       "IG1|Sedar|Constitucional - Tipo II", "E45|Sedar|Constitucional - Tipo II", "IG4|Sedar|Dor"},
                      Rows(form.pontostratado))
-        Assert.Equal({"II"}, Query("SELECT biotipo FROM ficha WHERE nome = ? AND busca = ?", {"biotipo"}, "PointTests Constitucional", "pt-09"))
+        Assert.Equal("II", Db.Rows("SELECT biotipo FROM ficha WHERE nome = ? AND busca = ?", "PointTests Constitucional", "pt-09").Cast(Of DataRow).Single()("biotipo"))
     End Sub
 
     <Fact>
@@ -175,7 +147,7 @@ Public Class PointTests
             Assert.Empty(d.Seen)
         End Using
         Assert.Equal({"Pelve|3", "Shen men|8"},
-                     Query("SELECT ponto, radio FROM auricula WHERE nome = ? AND busca = ? ORDER BY ponto", {"ponto", "radio"}, "PointTests Auricular", "pt-10"))
+                     Db.Rows("SELECT ponto, radio FROM auricula WHERE nome = ? AND busca = ? ORDER BY ponto", "PointTests Auricular", "pt-10").Cast(Of DataRow).Select(Function(r) r("ponto") & "|" & r("radio")))
     End Sub
 
     <Fact>

@@ -1,6 +1,13 @@
+Imports System.Reflection
+Imports Microsoft.VisualBasic.ApplicationServices
+
 Public Class StartTests
     <Fact>
-    Public Sub DataFolderIsTheExeFolder()
-        Assert.Equal(Application.StartupPath, Module1.dir)
+    Public Sub TheProgramStartsAtTheLoginsDefaultInstance()
+        Dim app = FENLALOR.My.MyProject.Application
+        Dim base = GetType(WindowsFormsApplicationBase)
+        base.GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
+        Dim main = base.GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app)
+        Assert.Same(FENLALOR.My.MyProject.Forms.usuario, main)
     End Sub
 End Class

@@ -2,12 +2,6 @@
 Public Class StudyTests
     Implements IDisposable
 
-    Private Shared Function Query(sql As String) As DataTable
-        If oDB.State <> ConnectionState.Open Then AbrirBanco()
-        CarregarDataSet(sql)
-        Return oDataTable
-    End Function
-
     Private Shared Function Lesson(arquivo As Object, n As Integer) As String
         Return dir & "\estudo\" & arquivo & "_" & n & ".RTF"
     End Function
@@ -24,11 +18,11 @@ Public Class StudyTests
         form.TextBox3.Text = "obs"
         form.TextBox4.Text = CStr(count)
         Ui.Raise(form.salvar1, "Click")
-        Return CInt(Query("SELECT arquivo FROM aulas WHERE materia = '" & materia & "' AND turma = '" & turma & "'").Rows(0)(0))
+        Return CInt(Rows("SELECT arquivo FROM aulas WHERE materia = ? AND turma = ?", materia, turma)(0)(0))
     End Function
 
     Private Shared Function LessonNumbers(arquivo As Integer) As List(Of Integer)
-        Return Query("SELECT numeroaula FROM editar WHERE numeromateria = '" & arquivo & "'").Rows.Cast(Of DataRow)().
+        Return Rows("SELECT numeroaula FROM editar WHERE numeromateria = ?", CStr(arquivo)).Cast(Of DataRow)().
             Select(Function(r) CInt(r(0))).OrderBy(Function(n) n).ToList()
     End Function
 
@@ -57,15 +51,15 @@ Public Class StudyTests
 
     ''' <summary>Removes what the tests made: the rows, and the lesson and text files (these outlive the database).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each r As DataRow In Query("SELECT arquivo FROM aulas WHERE materia LIKE 'STUDYTEST%'").Rows
+        For Each r As DataRow In Rows("SELECT arquivo FROM aulas WHERE materia LIKE 'STUDYTEST%'")
             For Each f In IO.Directory.GetFiles(dir & "/estudo", r(0) & "_*.RTF") : IO.File.Delete(f) : Next
         Next
-        For Each r As DataRow In Query("SELECT arquivo FROM aulacriada WHERE materia LIKE 'STUDYTEST%'").Rows
+        For Each r As DataRow In Rows("SELECT arquivo FROM aulacriada WHERE materia LIKE 'STUDYTEST%'")
             IO.File.Delete(dir & "/materiacriada/" & r(0) & ".RTF")
         Next
-        ExecutarComando("DELETE * FROM aulas WHERE materia LIKE 'STUDYTEST%'")
-        ExecutarComando("DELETE * FROM aulacriada WHERE materia LIKE 'STUDYTEST%'")
-        ExecutarComando("DELETE * FROM editar WHERE materia LIKE 'STUDYTEST%'")
+        Run("DELETE * FROM aulas WHERE materia LIKE 'STUDYTEST%'")
+        Run("DELETE * FROM aulacriada WHERE materia LIKE 'STUDYTEST%'")
+        Run("DELETE * FROM editar WHERE materia LIKE 'STUDYTEST%'")
     End Sub
 
     <Fact>
@@ -100,9 +94,9 @@ Public Class StudyTests
                 messages = d.Messages()
             End Using
             Assert.Equal({"Preencha todos os campos", "  Texto já existe  "}, messages)
-            Dim rows = Query("SELECT arquivo FROM aulacriada WHERE materia = 'STUDYTEST TEXTO J29'")
-            Assert.Equal(1, rows.Rows.Count)
-            Dim file = dir & "\materiacriada\" & rows.Rows(0)(0) & ".RTF"
+            Dim made = Rows("SELECT arquivo FROM aulacriada WHERE materia = ?", "STUDYTEST TEXTO J29")
+            Assert.Equal(1, made.Count)
+            Dim file = dir & "\materiacriada\" & made(0)(0) & ".RTF"
             Assert.Equal(IO.File.ReadAllText(Path.Combine(dir, "estudo", "modelo.rtf")), IO.File.ReadAllText(file))
 
             PickRow(form.viwPrincipal, "STUDYTEST TEXTO J29")
@@ -184,17 +178,17 @@ Public Class StudyTests
                 messages = d.Messages()
             End Using
             Assert.Equal({"  Matéria já existe para essa Turma  "}, messages)
-            Assert.Equal(1, Query("SELECT * FROM aulas WHERE materia = 'STUDYTEST MATERIA J30'").Rows.Count)
+            Assert.Equal(1, Rows("SELECT * FROM aulas WHERE materia = ?", "STUDYTEST MATERIA J30").Count)
 
             Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA J30", 4, True))
             Assert.Equal({1, 2, 3, 4}, LessonNumbers(arquivo))
             Assert.True(IO.File.Exists(Lesson(arquivo, 4)))
-            Assert.Equal(4, CInt(Query("SELECT numerodeaula FROM aulas WHERE arquivo = " & arquivo).Rows(0)(0)))
+            Assert.Equal(4, CInt(Rows("SELECT numerodeaula FROM aulas WHERE arquivo = ?", arquivo)(0)(0)))
 
             Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA J30", 1, False))
             Assert.Equal({1}, LessonNumbers(arquivo))
             Assert.False(IO.File.Exists(Lesson(arquivo, 2)) OrElse IO.File.Exists(Lesson(arquivo, 4)))
-            Assert.Equal(1, CInt(Query("SELECT numerodeaula FROM aulas WHERE arquivo = " & arquivo).Rows(0)(0)))
+            Assert.Equal(1, CInt(Rows("SELECT numerodeaula FROM aulas WHERE arquivo = ?", arquivo)(0)(0)))
         End Using
     End Sub
 
@@ -221,7 +215,7 @@ Public Class StudyTests
                 Ui.Raise(find.Button1, "Click")
             End Using
             Assert.Equal("STUDYTEST MATERIA J31|T1|2|AULA", shown)
-            Assert.Equal("PULSOS", Query("SELECT nomeaula FROM editar WHERE arquivoaula = '" & arquivo & "_2.RTF'").Rows(0)(0))
+            Assert.Equal("PULSOS", Rows("SELECT nomeaula FROM editar WHERE arquivoaula = ?", arquivo & "_2.RTF")(0)(0))
             Assert.Equal("PULSOS", find.aulanumero.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "2").SubItems(1).Text)
         End Using
     End Sub
