@@ -72,26 +72,26 @@ Partial Public Class Anam
     Private Sub tabe2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
 
         ' Removes only the selected rows from the patient's pain list. The catalogue in dortodas
         ' is untouched.
         RemoveSelectedListViewItems(Me.dorpaciente)
 
     End Sub
-    Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
 
         RemoveSelectedListViewItems(Me.sintomaspaciente)
 
     End Sub
-    Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         ' Saving runs before the form closes. If gravar throws, the handler stops there and the
         ' form stays open. The timer is stopped so it does not tick against a closing form.
         gravar()
         Timer1.Stop()
         Me.Close()
     End Sub
-    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         ' Opens the patient-data dialog, filled from the stored values t1 to t10, m1 to m4 and c1.
         Dim DADOSPaciente As New dadosP
         DADOSPaciente.TextBox1.Text = t1
@@ -114,7 +114,7 @@ Partial Public Class Anam
         DADOSPaciente.combobox1.Text = c1
         DADOSPaciente.ShowDialog()
     End Sub
-    Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
         ' Printing runs the same three refresh steps as entering QTabPage7, so the printed record
         ' matches what that tab shows.
         If MsgBox("Imprimir ficha?", MsgBoxStyle.YesNo, "FENLALOR") = MsgBoxResult.Yes Then

@@ -64,21 +64,21 @@ Partial Public Class Anam
         Dim numeroCodigoAnt As Int32
         numeroCodigoAnt = 0
 
-        tt2 = "Endereço : "
-        tt1 = "Cliente : "
-        tt3 = "Número  "
-        tt8 = "Cidade: "
-        tt7 = "Estado: "
-        tt10 = "Bairro: "
-        mm3 = "CEP: "
-        tt9 = "Complemento: "
-        mm1 = "Telefone: "
-        mm2 = "Data de nascimento: "
-        tt4 = "Estado civil: "
-        tt5 = "Profissão: "
-        tt6 = "Religião: "
-        mm4 = "CPF: "
-        cc1 = "Sexo: "
+        tt2 = "Endereço : " & t2
+        tt1 = "Cliente : " & t1
+        tt3 = "Número  " & t3
+        tt8 = "Cidade: " & t8
+        tt7 = "Estado: " & t7
+        tt10 = "Bairro: " & t10
+        mm3 = "CEP: " & m3
+        tt9 = "Complemento: " & t9
+        mm1 = "Telefone: " & m1
+        mm2 = "Data de nascimento: " & m2
+        tt4 = "Estado civil: " & t4
+        tt5 = "Profissão: " & t5
+        tt6 = "Religião: " & t6
+        mm4 = "CPF: " & m4
+        cc1 = "Sexo: " & c1
 
         oDB.Close()
         AbrirBanco()

@@ -69,9 +69,8 @@ Partial Public Class Anamnese
         Pontos.FIGURANERVO.Image = Nothing
         Pontos.agulha.Image = Nothing
         Pontos.rtbdoc.Clear()
-        If System.IO.File.Exists(Module1.dir + "\config\" & mostraponto & ".rtf") Then
-            Pontos.rtbdoc.LoadFile(Module1.dir + "\config\" & mostraponto & ".rtf", RichTextBoxStreamType.RichText)
-        End If
+        Dim arquivo As String = textoDoPonto(mostraponto)
+        If arquivo <> "" Then Pontos.rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
 

@@ -141,7 +141,7 @@ Public Class EscolherMateria
         For Each oDataRow In oDataTable.Rows
             TextBox1.Text = oDataRow("materia")
             TextBox3.Text = oDataRow("observacao")
-            Me.criada.Text = (oDataRow("data"))
+            Me.criada.Value = oDataRow("data")
             TextBox5.Text = oDataRow("arquivo")
 
 

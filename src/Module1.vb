@@ -200,4 +200,15 @@ Module Module1
         oDB.Open()
     End Sub
 
+    ''' <summary>
+    ''' The text of a point in config, named after its code, found whatever the case of its name
+    ''' (the lists write BP1, the file may be bp1.rtf); "" when the point has none.
+    ''' </summary>
+    Public Function textoDoPonto(ByVal codigo As String) As String
+        For Each arquivo As String In IO.Directory.GetFiles(dir & "\config")
+            If String.Compare(IO.Path.GetFileName(arquivo), codigo & ".rtf", True) = 0 Then Return arquivo
+        Next
+        Return ""
+    End Function
+
 End Module

@@ -404,7 +404,7 @@ Partial Public Class Paciente
         ' h starts as the text of Date.Now and only takes the busca value when the query finds a
         ' row. When no row exists, reading the column throws, the empty Catch swallows it, h never
         ' equals gerador, and the insert goes ahead.
-        If fulanu = Me.TextBox1.Text And h = gerador Then
+        If fulanu = NOMAO And h = gerador Then
             MsgBox("Já existe ficha nesta data para esse cliente ", MsgBoxStyle.Information, "FENLALOR")
             Exit Sub
         Else

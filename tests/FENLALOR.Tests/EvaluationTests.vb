@@ -15,7 +15,7 @@ Public Class EvaluationTests
     End Function
 
     ''' <summary>A Paciente window, shown, with a patient saved through "Salvar".</summary>
-    Private Shared Function ComPaciente(nome As String) As Paciente
+    Friend Shared Function ComPaciente(nome As String) As Paciente
         Dim p As New Paciente
         p.Show()
         p.TextBox1.Text = nome
@@ -65,12 +65,13 @@ Public Class EvaluationTests
 
     <Fact>
     Public Sub StartingAnEvaluationWritesTodaysRecordsOpensTheIntakeAndRefusesASecondOnTheSameDay()
-        Dim p = ComPaciente("TESTE AVALIACAO INICIO")
+        ' typed in mixed case, without Enter (which would put it in capitals)
+        Dim p = ComPaciente("Teste Avaliacao Inicio")
         Try
             Dim hoje = Chave(Date.Now)
             Dim aberto As String = Nothing
             Assert.Empty(Iniciar(p, Sub(f) aberto = f.TextBox1.Text & "|" & f.tud.Text & "|" & CDate(f.dt.Text).ToShortDateString))
-            Assert.Equal("TESTE AVALIACAO INICIO|" & hoje & "|" & Date.Today.ToShortDateString, aberto)
+            Assert.Equal("Teste Avaliacao Inicio|" & hoje & "|" & Date.Today.ToShortDateString, aberto)
             For Each tabela In {"ficha", "fichaa", "ficha1", "ficha3", "fichab", "pulso"}
                 Assert.Equal({"TESTE AVALIACAO INICIO|" & hoje}, Sql("SELECT * FROM " & tabela & " WHERE codpac = ?", {"nome", "busca"}, CLng(p.codigu.Text)))
             Next

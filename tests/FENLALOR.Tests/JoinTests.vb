@@ -25,7 +25,7 @@ Public Class JoinTests
     End Function
 
     <Fact>
-    Public Sub MenuStudyTextItemOpensItsTextAndTheTestButtonOpensTheDemoWindow()
+    Public Sub MenuStudyTextItemOpensItsTextAndTheTestButtonsOpenTheirWindows()
         Using menu As New MENU()
             menu.Show()
             Dim faixa As String = "", texto As String = ""
@@ -39,7 +39,22 @@ Public Class JoinTests
                 d.OnShown = Nothing
                 Ui.Raise(menu.Controls.Find("thetaSparkle", True)(0), "Click")
                 Assert.IsType(Of KryptonFormExamples.form1)(d.Forms(1))
+                ' "anamnese" opens Anam; its Sair saves the record, then closes the window
+                Run("INSERT INTO ficha(nome, busca) VALUES (?, ?)", "TESTE JUNCAO ANAM", "jt-anam")
+                Dim fechou As Boolean
+                d.OnShown = Sub(f)
+                                Dim a = CType(f, Anam)
+                                AddHandler a.FormClosing, Sub() fechou = True
+                                a.TextBox1.Text = "teste juncao anam"
+                                a.tud.Text = "jt-anam"
+                                a.RichTextBox1.Text = "tosse seca"
+                                Ui.Raise(a.CloudStartMenuButton3, "Click")
+                                Assert.True(fechou)
+                            End Sub
+                Ui.Raise(menu.Controls.Find("KryptonCheckButton1", True)(0), "Click")
+                Assert.IsType(Of Anam)(d.Forms(2))
             End Using
+            Assert.Equal("TOSSE SECA", Rows("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO ANAM", "jt-anam")(0)(0))
             Assert.Equal("Fisiologia Cardiovascular", faixa)
             Assert.Contains("FISIOLOGIA CARDIOVASCULAR", texto.ToUpper())
         End Using
@@ -108,6 +123,11 @@ Public Class JoinTests
             ' a point with no text of its own shows its name and an empty text
             m.COMBO1.SelectedItem = "P2 - Yunmen"
             Assert.Equal({"PONTO: P2 - Yunmen", ""}, {m.qualponto.Text, m.rtbdoc.Text})
+            ' the list writes the code in capitals (BP1), the file keeps its own case (bp1.rtf)
+            m.janela.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "-BAÇO - PÂNCREAS.").Selected = True
+            Ui.Raise(m.janela, "Click")
+            esperado.LoadFile(Path.Combine(dir, "config", "bp1.rtf"), RichTextBoxStreamType.RichText)
+            Assert.Equal(esperado.Text, m.rtbdoc.Text)
         End Using
     End Sub
 

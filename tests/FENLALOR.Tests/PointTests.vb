@@ -170,6 +170,19 @@ Public Class PointTests
         End Using
         Assert.Equal({"P9|Tonificar|Yuan", "IG4|Sedar|Agulha"}, Rows(form.pontostratado))
         Assert.Equal("Quantidade de pontos: 2", form.quantdef.Text)
+        ' a double-click on a row shows its point, with the text that the file of its own case holds (ig4.rtf)
+        form.Show()
+        form.tabe1.ActiveTabPage = form.QTabPage7
+        form.tratei.ActiveTabPage = form.QTabPage13
+        form.pontostratado.Items(1).Selected = True
+        Dim texto As String = Nothing
+        Using d As New Dialogs()
+            d.OnShown = Sub(f) texto = DirectCast(f, Pontos).rtbdoc.Text
+            Ui.Raise(form.pontostratado, "DoubleClick")
+        End Using
+        Dim esperado As New RichTextBox()
+        esperado.LoadFile(Path.Combine(dir, "config", "ig4.rtf"), RichTextBoxStreamType.RichText)
+        Assert.Equal(esperado.Text, texto)
     End Sub
 
     ' ---- rules and branches the jobs rest on ----

@@ -40,16 +40,25 @@ Public Class PrintTests
     <Fact>
     Public Sub IntakeRecordIsPrintedOnTheDefaultPrinter()
         Dim since As Date = Date.Now.AddSeconds(-1)
-        Dim form As New anamneseNew.form1()
-        form.Show()
-        form.TextBox6.Text = "Deita as 23h, impresso"
+        ' the intake that "Fazer avaliação" opens for a saved patient, printed from there
+        Dim p = EvaluationTests.ComPaciente("TESTE IMPRESSAO FICHA")
         Using d As New Dialogs()
-            Ui.Raise(form.CloudStartMenuButton5, "Click")
-            Assert.Equal({"Imprimir ficha?"}, d.Messages())
+            d.OnShown = Sub(f)
+                            Dim form = DirectCast(f, anamneseNew.form1)
+                            form.TextBox6.Text = "Deita as 23h, impresso"
+                            Using inner As New Dialogs()
+                                Ui.Raise(form.CloudStartMenuButton5, "Click")
+                                Assert.Equal({"Imprimir ficha?"}, inner.Messages())
+                            End Using
+                        End Sub
+            Ui.Raise(p.Button6, "Click")
+            Assert.IsType(Of anamneseNew.form1)(d.Forms.Single())
         End Using
+        p.Close()
         Dim text As String = Printed(since, "Deita as 23h, impresso")
         Assert.Contains("Ficha do cliente", text)
+        Assert.Contains("Cliente : TESTE IMPRESSAO FICHA", text)
+        Assert.Contains("Endereço : Rua do Ouvidor", text)
         Assert.Contains("A que horas costuma se deitar? Deita as 23h, impresso", text)
-        form.Close()
     End Sub
 End Class

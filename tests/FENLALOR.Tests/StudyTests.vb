@@ -75,6 +75,19 @@ Public Class StudyTests
             End Using
             Assert.Equal("ANATOMIA Resumo", viewer.textor.Text.Trim())
             Assert.Equal("", viewer.faixa.Text)
+            ' "Matérias/Textos cadastrados": a click on a registered text fills the form, "Editar" loads its file
+            Run("INSERT INTO aulacriada(materia, observacao, data) VALUES (?, ?, ?)", "STUDYTEST TEXTO J26", "obs", CStr(Date.Now))
+            Dim arquivo = Rows("SELECT arquivo FROM aulacriada WHERE materia = ?", "STUDYTEST TEXTO J26")(0)(0)
+            IO.File.WriteAllText(dir & "/materiacriada/" & arquivo & ".RTF", "{\rtf1 STUDYTEST TEXTO J26\par}")
+            Using d As New Dialogs()
+                d.OnShown = Sub(f)
+                                PickRow(CType(f, EscolherMateria).viwPrincipal, "STUDYTEST TEXTO J26")
+                                Ui.Raise(CType(f, EscolherMateria).KryptonButton3, "Click")
+                            End Sub
+                Ui.Raise(viewer.textoCadastrado, "Click")
+                Assert.IsType(Of EscolherMateria)(d.Forms.Single())
+            End Using
+            Assert.Equal("STUDYTEST TEXTO J26", viewer.textor.Text.Trim())
         End Using
     End Sub
 
