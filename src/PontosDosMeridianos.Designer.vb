@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class LO
+Partial Class PontosDosMeridianos
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -237,7 +237,6 @@ Partial Class LO
         Me.LinkLabel1.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel1.TabIndex = 21
         Me.LinkLabel1.TabStop = True
-        Me.LinkLabel1.Text = "P7"
         Me.LinkLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel2
@@ -247,7 +246,6 @@ Partial Class LO
         Me.LinkLabel2.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel2.TabIndex = 22
         Me.LinkLabel2.TabStop = True
-        Me.LinkLabel2.Text = "IG6"
         Me.LinkLabel2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel3
@@ -257,7 +255,6 @@ Partial Class LO
         Me.LinkLabel3.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel3.TabIndex = 23
         Me.LinkLabel3.TabStop = True
-        Me.LinkLabel3.Text = "E40"
         Me.LinkLabel3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel4
@@ -267,7 +264,6 @@ Partial Class LO
         Me.LinkLabel4.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel4.TabIndex = 24
         Me.LinkLabel4.TabStop = True
-        Me.LinkLabel4.Text = "BP4"
         Me.LinkLabel4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel5
@@ -277,7 +273,6 @@ Partial Class LO
         Me.LinkLabel5.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel5.TabIndex = 25
         Me.LinkLabel5.TabStop = True
-        Me.LinkLabel5.Text = "C5"
         Me.LinkLabel5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel6
@@ -287,7 +282,6 @@ Partial Class LO
         Me.LinkLabel6.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel6.TabIndex = 26
         Me.LinkLabel6.TabStop = True
-        Me.LinkLabel6.Text = "ID7"
         Me.LinkLabel6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel7
@@ -297,7 +291,6 @@ Partial Class LO
         Me.LinkLabel7.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel7.TabIndex = 27
         Me.LinkLabel7.TabStop = True
-        Me.LinkLabel7.Text = "B58"
         Me.LinkLabel7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel8
@@ -307,7 +300,6 @@ Partial Class LO
         Me.LinkLabel8.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel8.TabIndex = 28
         Me.LinkLabel8.TabStop = True
-        Me.LinkLabel8.Text = "R4"
         Me.LinkLabel8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel9
@@ -317,7 +309,6 @@ Partial Class LO
         Me.LinkLabel9.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel9.TabIndex = 29
         Me.LinkLabel9.TabStop = True
-        Me.LinkLabel9.Text = "PC6"
         Me.LinkLabel9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel10
@@ -327,7 +318,6 @@ Partial Class LO
         Me.LinkLabel10.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel10.TabIndex = 30
         Me.LinkLabel10.TabStop = True
-        Me.LinkLabel10.Text = "TA5"
         Me.LinkLabel10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel11
@@ -337,7 +327,6 @@ Partial Class LO
         Me.LinkLabel11.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel11.TabIndex = 31
         Me.LinkLabel11.TabStop = True
-        Me.LinkLabel11.Text = "VB37"
         Me.LinkLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LinkLabel12
@@ -347,7 +336,6 @@ Partial Class LO
         Me.LinkLabel12.Size = New System.Drawing.Size(79, 20)
         Me.LinkLabel12.TabIndex = 32
         Me.LinkLabel12.TabStop = True
-        Me.LinkLabel12.Text = "F5"
         Me.LinkLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label17
@@ -358,7 +346,6 @@ Partial Class LO
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(673, 80)
         Me.Label17.TabIndex = 14
-        Me.Label17.Text = "Os Pontos Lo (Conexão) ligam cada meridiano ao seu meridiano acoplado (Yin - Yang) do mesmo elemento, sendo usados para equilibrar a energia entre os dois"
         Me.Label17.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
         'qualmeridiano
@@ -369,10 +356,9 @@ Partial Class LO
         Me.qualmeridiano.Name = "qualmeridiano"
         Me.qualmeridiano.Size = New System.Drawing.Size(673, 22)
         Me.qualmeridiano.TabIndex = 11
-        Me.qualmeridiano.Text = "PONTOS LO (CONEXÃO)"
         Me.qualmeridiano.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'LO
+        'PontosDosMeridianos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -384,7 +370,7 @@ Partial Class LO
         Me.ForeColor = System.Drawing.SystemColors.ControlText
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.KeyPreview = True
-        Me.Name = "LO"
+        Me.Name = "PontosDosMeridianos"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.PINEL.ResumeLayout(False)
