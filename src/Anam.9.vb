@@ -51,7 +51,7 @@ Partial Public Class Anam
         Dim SetupThePrinting As System.Windows.Forms.PrintDialog = New System.Windows.Forms.PrintDialog()
         Dim theprint As System.Windows.Forms.PrintDialog = New System.Windows.Forms.PrintDialog()
         Dim PrintDocument1 As New System.Drawing.Printing.PrintDocument()
-        AddHandler PrintDocument1.PrintPage, AddressOf Me.pdRelatorios_PrintPage
+        AddHandler PrintDocument1.PrintPage, AddressOf pdRelatorios_PrintPage
         AddHandler PrintDocument1.BeginPrint, AddressOf Me.Begin_Print
         AddHandler PrintDocument1.EndPrint, AddressOf Me.End_Print
         Dim MostrarPrevia As New System.Windows.Forms.PrintPreviewDialog
