@@ -56,22 +56,4 @@ Partial Public Class Anamnese
     Dim tamanhoString As SizeF
     Dim x As Integer
 
-    ''' <summary>
-    ''' Shows the point in mostraponto (a code such as "P6", taken from the first column of the
-    ''' double-clicked row) in the Pontos window, with the text of config\<code>.rtf when there is one.
-    ''' </summary>
-    Private Sub mostra()
-        If mostraponto = "" Then Exit Sub
-        Pontos.qualmeridiano.Text = ""
-        Pontos.qualponto.Text = "PONTO: " & mostraponto
-        Pontos.FIGURASUPERFICIAL.Image = Nothing
-        Pontos.FIGURADERMATOMO.Image = Nothing
-        Pontos.FIGURANERVO.Image = Nothing
-        Pontos.agulha.Image = Nothing
-        Pontos.rtbdoc.Clear()
-        Dim arquivo As String = textoDoPonto(mostraponto)
-        If arquivo <> "" Then Pontos.rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
-        Pontos.ShowDialog()
-    End Sub
-
 End Class

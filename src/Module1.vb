@@ -212,6 +212,24 @@ Module Module1
     End Function
 
     ''' <summary>
+    ''' Shows the point in mostraponto (a code such as "P6", taken from the first column of the
+    ''' double-clicked row) in the Pontos window, with the text of config\<code>.rtf when there is one.
+    ''' </summary>
+    Public Sub mostra()
+        If mostraponto = "" Then Exit Sub
+        Pontos.qualmeridiano.Text = ""
+        Pontos.qualponto.Text = "PONTO: " & mostraponto
+        Pontos.FIGURASUPERFICIAL.Image = Nothing
+        Pontos.FIGURADERMATOMO.Image = Nothing
+        Pontos.FIGURANERVO.Image = Nothing
+        Pontos.agulha.Image = Nothing
+        Pontos.rtbdoc.Clear()
+        Dim arquivo As String = textoDoPonto(mostraponto)
+        If arquivo <> "" Then Pontos.rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
+        Pontos.ShowDialog()
+    End Sub
+
+    ''' <summary>
     ''' Builds the one-page anamnesis form. Header lines, footer and logo path come from the first
     ''' row of usuario. If the read fails, the empty Catch leaves desenhu, cabeca1..3 and rodinha
     ''' with whatever they held before.

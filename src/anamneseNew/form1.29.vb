@@ -52,24 +52,6 @@ Partial Public Class form1
     Dim xi12 As String
 
     ''' <summary>
-    ''' Shows the point in mostraponto (a code such as "P6", taken from the first column of the
-    ''' double-clicked row) in the Pontos window, with the text of config\<code>.rtf when there is one.
-    ''' </summary>
-    Private Sub mostra()
-        If mostraponto = "" Then Exit Sub
-        Pontos.qualmeridiano.Text = ""
-        Pontos.qualponto.Text = "PONTO: " & mostraponto
-        Pontos.FIGURASUPERFICIAL.Image = Nothing
-        Pontos.FIGURADERMATOMO.Image = Nothing
-        Pontos.FIGURANERVO.Image = Nothing
-        Pontos.agulha.Image = Nothing
-        Pontos.rtbdoc.Clear()
-        Dim arquivo As String = textoDoPonto(mostraponto)
-        If arquivo <> "" Then Pontos.rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
-        Pontos.ShowDialog()
-    End Sub
-
-    ''' <summary>
     ''' Copies each pair of radio buttons into a flag: "1" when the first button is checked, "2"
     ''' when the second is. If neither is checked, the flag keeps its previous value. Checked is
     ''' converted to text and back to Boolean, which yields the same True or False.
