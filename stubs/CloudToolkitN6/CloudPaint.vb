@@ -1,5 +1,5 @@
 ' Stand-in for CloudToolkitN6 (a library of gradient-painted controls that no registry here
-' serves): the drawing that CloudStartMenuButton, W7Button and CloudHeader share.
+' serves): the drawing that CloudStartMenuButton, W7Button and CloudHeader share, and the two buttons' base.
 Imports System.Drawing.Drawing2D
 
 Namespace Global.CloudToolkitN6
@@ -50,5 +50,39 @@ Namespace Global.CloudToolkitN6
         End Sub
 
     End Module
+
+    ' The Button under the mouse (hovering) or held down by its left button (pressed) that
+    ' CloudStartMenuButton and W7Button paint from; each change repaints it.
+    Public MustInherit Class CloudButton
+        Inherits Button
+
+        Protected hovering As Boolean
+        Protected pressed As Boolean
+
+        Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
+            hovering = True
+            Invalidate()
+            MyBase.OnMouseEnter(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseLeave(ByVal e As EventArgs)
+            hovering = False
+            pressed = False
+            Invalidate()
+            MyBase.OnMouseLeave(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseDown(ByVal mevent As MouseEventArgs)
+            pressed = (mevent.Button = MouseButtons.Left)
+            Invalidate()
+            MyBase.OnMouseDown(mevent)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(ByVal mevent As MouseEventArgs)
+            pressed = False
+            Invalidate()
+            MyBase.OnMouseUp(mevent)
+        End Sub
+    End Class
 
 End Namespace

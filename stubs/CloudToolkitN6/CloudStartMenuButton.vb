@@ -5,7 +5,7 @@
 Namespace Global.CloudToolkitN6.Windows.Vista
 
     Public Class CloudStartMenuButton
-        Inherits Button
+        Inherits CloudButton
 
         Public Enum TextIconRelation_Enum
             TextNextToIcon
@@ -16,8 +16,6 @@ Namespace Global.CloudToolkitN6.Windows.Vista
             AutoSize_TextOnly
         End Enum
 
-        Private hovering As Boolean
-        Private pressed As Boolean
         Private iconImage As Image
 
         Public Property NormalColors_1 As Color = SystemColors.ControlLight
@@ -107,31 +105,6 @@ Namespace Global.CloudToolkitN6.Windows.Vista
                 Case Else
                     CloudPaint.DrawContent(g, content, img, True, Text, Font, fore, TextCentered)
             End Select
-        End Sub
-
-        Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
-            hovering = True
-            Invalidate()
-            MyBase.OnMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(ByVal e As EventArgs)
-            hovering = False
-            pressed = False
-            Invalidate()
-            MyBase.OnMouseLeave(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseDown(ByVal mevent As MouseEventArgs)
-            pressed = (mevent.Button = MouseButtons.Left)
-            Invalidate()
-            MyBase.OnMouseDown(mevent)
-        End Sub
-
-        Protected Overrides Sub OnMouseUp(ByVal mevent As MouseEventArgs)
-            pressed = False
-            Invalidate()
-            MyBase.OnMouseUp(mevent)
         End Sub
     End Class
 

@@ -4,10 +4,8 @@
 Namespace Global.CloudToolkitN6
 
     Public Class W7Button
-        Inherits Button
+        Inherits CloudButton
 
-        Private hovering As Boolean
-        Private pressed As Boolean
         Private iconImage As Image
 
         Public Property Normal_FillColor1 As Color = SystemColors.ControlLightLight
@@ -65,31 +63,6 @@ Namespace Global.CloudToolkitN6
                 content = New Rectangle(content.X + iconImage.Width + 4, content.Y, Math.Max(0, content.Width - iconImage.Width - 4), content.Height)
             End If
             CloudPaint.DrawContent(g, content, Nothing, True, Text, Font, If(Enabled, ForeColor, SystemColors.GrayText), True)
-        End Sub
-
-        Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
-            hovering = True
-            Invalidate()
-            MyBase.OnMouseEnter(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseLeave(ByVal e As EventArgs)
-            hovering = False
-            pressed = False
-            Invalidate()
-            MyBase.OnMouseLeave(e)
-        End Sub
-
-        Protected Overrides Sub OnMouseDown(ByVal mevent As MouseEventArgs)
-            pressed = (mevent.Button = MouseButtons.Left)
-            Invalidate()
-            MyBase.OnMouseDown(mevent)
-        End Sub
-
-        Protected Overrides Sub OnMouseUp(ByVal mevent As MouseEventArgs)
-            pressed = False
-            Invalidate()
-            MyBase.OnMouseUp(mevent)
         End Sub
     End Class
 
