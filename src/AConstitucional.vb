@@ -303,13 +303,11 @@ Public Class AConstitucional
         Dim intCt As Integer = 0
 
 
-        For intI = 0 To (LB.Items.Count - 2)
-            For intJ = (LB.Items.Count - 1) To (intI + 1) Step -1
-                If LB.Items(intI).SubItems(3).ToString() = "C" Then
-                    LB.Items.RemoveAt(intJ)
-                    intCt += 1
-                End If
-            Next
+        For intI = (LB.Items.Count - 1) To 0 Step -1
+            If LB.Items(intI).SubItems.Count > 3 AndAlso LB.Items(intI).SubItems(3).Text = "C" Then
+                LB.Items.RemoveAt(intI)
+                intCt += 1
+            End If
         Next
         Return intCt
 
@@ -713,8 +711,12 @@ Public Class AConstitucional
         End If
 
 
-        ' With no button checked, nothing is added to the arrays and constitu keeps whatever value
-        ' it held before. The UPDATE below still writes that value.
+        ' With no button checked, nothing is added to the arrays and the form closes without
+        ' writing biotipo.
+        If Not (RadioButton1.Checked OrElse RadioButton2.Checked OrElse RadioButton3.Checked OrElse RadioButton4.Checked) Then
+            Close()
+            Return
+        End If
         If RadioButton1.Checked = True Then
             constitu = "I"
         End If
