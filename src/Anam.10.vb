@@ -316,8 +316,9 @@ Partial Public Class Anam
         'dor
         oDB.Close()
         AbrirBanco()
-        ' Any exception from this delete is caught and discarded, and the method carries on to the
-        ' next section.
+        ' If this delete fails, the dor inserts at the end are skipped, so the old rows are not
+        ' doubled.
+        Dim dorLimpo As Boolean = True
         Try
             ' dor rows for this visit are removed here but put back only by the last loop of the
             ' method. Between these two points the visit has no dor rows. DELETE * FROM is the
@@ -326,10 +327,12 @@ Partial Public Class Anam
             Dim cmdetf = New OleDbCommand(sqletf, oDB)
             cmdetf.ExecuteNonQuery()
         Catch ex As Exception
+            dorLimpo = False
         End Try
         'pontos
         oDB.Close()
         AbrirBanco()
+        Dim tratLimpo As Boolean = True
         Try
             ' Clears this visit's treatment points so the loop below can write the current list in
             ' full. Without it, every save would add a second copy of each row.
@@ -337,6 +340,7 @@ Partial Public Class Anam
             Dim cmdetf = New OleDbCommand(sqletf, oDB)
             cmdetf.ExecuteNonQuery()
         Catch ex As Exception
+            tratLimpo = False
         End Try
         oDB.Close()
         ' After the delete the connection is reopened once, and every insert in the loop below
@@ -346,7 +350,7 @@ Partial Public Class Anam
         pontos = New String(3) {}
         ' When the list is empty the loop does not run, so the visit keeps no tratamento rows
         ' after the delete above.
-        For i = 0 To pontostratado.Items.Count - 1
+        For i = 0 To If(tratLimpo, pontostratado.Items.Count - 1, -1)
             ' Each row needs at least three subitems, or SubItems(2) throws
             ' ArgumentOutOfRangeException and the save stops partway. The subitem order must match
             ' the columns ponto, acao and tecnica.
@@ -455,8 +459,6 @@ Partial Public Class Anam
         ExecutarComando(pulsa)
 
 
-        Close()
-
         'atualizar ficha4
         oDB.Close()
         AbrirBanco()
@@ -552,6 +554,7 @@ Partial Public Class Anam
         ExecutarComando(a5)
 
         'sintomas paciente
+        Dim outroLimpo As Boolean = True
         Try
             ' Clears this visit's symptom rows so the loop below can rewrite the list in full. An
             ' empty list leaves none.
@@ -559,6 +562,7 @@ Partial Public Class Anam
             Dim cmdetf = New OleDbCommand(sqletf, oDB)
             cmdetf.ExecuteNonQuery()
         Catch ex As Exception
+            outroLimpo = False
         End Try
         oDB.Close()
         ' One fresh connection is shared by the symptom inserts and the pain inserts that follow.
@@ -568,7 +572,7 @@ Partial Public Class Anam
         sinpac = New String(20) {}
         ' Each row of sintomaspaciente must have at least ten subitems, or SubItems(9) throws
         ' ArgumentOutOfRangeException. Rows written before that point remain in the table.
-        For W = 0 To sintomaspaciente.Items.Count - 1
+        For W = 0 To If(outroLimpo, sintomaspaciente.Items.Count - 1, -1)
             sinpac(0) = sintomaspaciente.Items.Item(W).SubItems(0).Text.Replace("'", "''")
             sinpac(1) = sintomaspaciente.Items.Item(W).SubItems(1).Text.Replace("'", "''")
             sinpac(2) = sintomaspaciente.Items.Item(W).SubItems(2).Text.Replace("'", "''")
@@ -610,7 +614,7 @@ Partial Public Class Anam
         ' This is the only place dor rows are written back after the delete near the start of the
         ' method. An empty dorpaciente list leaves the visit with no dor rows. Each row needs at
         ' least nine subitems, or SubItems(8) throws.
-        For a = 0 To dorpaciente.Items.Count - 1
+        For a = 0 To If(dorLimpo, dorpaciente.Items.Count - 1, -1)
             dorpac(0) = dorpaciente.Items.Item(a).SubItems(0).Text.Replace("'", "''")
             dorpac(1) = dorpaciente.Items.Item(a).SubItems(1).Text.Replace("'", "''")
             dorpac(2) = dorpaciente.Items.Item(a).SubItems(2).Text.Replace("'", "''")
@@ -647,6 +651,7 @@ Partial Public Class Anam
 
         ' The method returns with oDB closed.
         oDB.Close()
+        Close()
     End Sub
 
 End Class
