@@ -14,12 +14,12 @@ Partial Class Anam
 		Try
 			' OLE DB binds ? placeholders by position, not by name. The two AddWithValue calls
 			' must stay in the same order as nome and busca in the SQL.
-			Dim Comando As New OleDbCommand("select * from ficha WHERE nome = ? AND busca = ? ORDER BY nome", oDB)
+			Using Comando As New OleDbCommand("select * from ficha WHERE nome = ? AND busca = ? ORDER BY nome", oDB)
 			Comando.Parameters.AddWithValue("@nome", strNome)
 			Comando.Parameters.AddWithValue("@busca", tud.Text)
-			Dim Achei As OleDbDataReader = Comando.ExecuteReader
+			Using Achei As OleDbDataReader = Comando.ExecuteReader
 			' The result of Read is not checked. If no row matches, the first Item access throws
-			' and the catch leaves the form unchanged.
+			' and the catch shows a message, leaving the form unchanged.
 			Achei.Read()
 			' Fields are filled one at a time in this order. If a column holds DBNull or cannot be
 			' converted, the exception stops the load at that field and the later controls keep
@@ -69,8 +69,11 @@ Partial Class Anam
 			CheckBox102.Checked = Achei.Item("fala9")
 			CheckBox101.Checked = Achei.Item("fala10")
 
+			End Using
+			End Using
 
 		Catch exErro As Exception
+			MessageBox.Show("Não foi possível carregar a ficha completa: " & exErro.Message)
 			Exit Sub
 		Finally
 		End Try
@@ -662,15 +665,15 @@ Partial Class Anam
 			Try
 				With lvwView
 					For Each itmCurentItem In .SelectedItems
-						' Column 0 is read from the item Text. Higher columns come from SubItems,
-						' which throws when an item has fewer subitems, and the catch then returns
-						' Nothing.
+						' Column 0 is read from the item Text. Higher columns come from SubItems; an
+						' item with fewer subitems gives an empty line.
 						If Column = 0 Then
 							strText = itmCurentItem.Text
 							'Get value from 1st column (Text property)
 							strValue = strValue & strText & vbCrLf
 						Else
-							strText = itmCurentItem.SubItems(Column).Text
+							strText = ""
+							If itmCurentItem.SubItems.Count > Column Then strText = itmCurentItem.SubItems(Column).Text
 							'Get value from datasubitem
 							strValue = strValue & strText & vbCrLf
 						End If

@@ -1,6 +1,6 @@
 ' Stand-in for System.Data.OleDb.OleDbCommand. The SQL goes to SQLite as written, except for
 ' Jet's "DELETE * FROM", and the ? markers are bound by position whatever the parameter names.
-' Readers are read to the end at once (the code never closes them).
+' Readers are read to the end at once.
 Imports System.Text
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
@@ -8,6 +8,7 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
+        Implements IDisposable
 
         Public Property CommandText As String = ""
         Public Property CommandType As CommandType = CommandType.Text
@@ -35,6 +36,10 @@ Namespace Global.System.Data.OleDb
                 End Using
             End Using
         End Function
+
+        ' Each SQLite command is released as soon as it has run, so there is nothing left to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Private Function ParaSqlite() As SqliteCommand
             If Connection Is Nothing OrElse Connection.Sqlite Is Nothing Then

@@ -5,6 +5,7 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataReader
+        Implements IDisposable
 
         Friend Nomes As New List(Of String)
         Friend Tipos As New List(Of Type)
@@ -30,6 +31,10 @@ Namespace Global.System.Data.OleDb
 
         ' The result is already read in full, so there is nothing to release.
         Public Sub Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
         End Sub
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
