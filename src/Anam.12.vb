@@ -768,7 +768,7 @@ Partial Public Class Anam
             If Matrizceu(1) = "P" And Matrizceu(2) = "-" Then : pmenos = (pmenos + 1)
 
             End If
-            If Matrizceu(1) = "Bp" And Matrizceu(2) = "+" Then : bpmais = (bpmais + 1)
+            If Matrizceu(1) = "BP" And Matrizceu(2) = "+" Then : bpmais = (bpmais + 1)
 
             End If
             If Matrizceu(1) = "BP" And Matrizceu(2) = "-" Then : bpmenos = (bpmenos + 1)
@@ -842,7 +842,7 @@ Partial Public Class Anam
             If Matrizceu(3) = "P" And Matrizceu(4) = "-" Then : pmenos = (pmenos + 1)
 
             End If
-            If Matrizceu(3) = "Bp" And Matrizceu(4) = "+" Then : bpmais = (bpmais + 1)
+            If Matrizceu(3) = "BP" And Matrizceu(4) = "+" Then : bpmais = (bpmais + 1)
 
             End If
             If Matrizceu(3) = "BP" And Matrizceu(4) = "-" Then : bpmenos = (bpmenos + 1)
@@ -917,7 +917,7 @@ Partial Public Class Anam
             If Matrizceu(5) = "P" And Matrizceu(6) = "-" Then : pmenos = (pmenos + 1)
 
             End If
-            If Matrizceu(5) = "Bp" And Matrizceu(6) = "+" Then : bpmais = (bpmais + 1)
+            If Matrizceu(5) = "BP" And Matrizceu(6) = "+" Then : bpmais = (bpmais + 1)
 
             End If
             If Matrizceu(5) = "BP" And Matrizceu(6) = "-" Then : bpmenos = (bpmenos + 1)
@@ -992,7 +992,7 @@ Partial Public Class Anam
             If Matrizceu(7) = "P" And Matrizceu(8) = "-" Then : pmenos = (pmenos + 1)
 
             End If
-            If Matrizceu(7) = "Bp" And Matrizceu(8) = "+" Then : bpmais = (bpmais + 1)
+            If Matrizceu(7) = "BP" And Matrizceu(8) = "+" Then : bpmais = (bpmais + 1)
 
             End If
             If Matrizceu(7) = "BP" And Matrizceu(8) = "-" Then : bpmenos = (bpmenos + 1)
@@ -1577,7 +1577,7 @@ Partial Public Class Anam
         End If
         If CheckBox146.Checked = True Then
             rmais = rmais + 1
-            pmenos = pmenos
+            pmenos = pmenos + 1
 
         End If
         If CheckBox92.Checked = True Then
@@ -2831,6 +2831,8 @@ Partial Public Class Anam
         pcme = ""
         ofmais.Text = ""
         ofmenos.Text = ""
+        oigmais.Text = ""
+        oigmenos.Text = ""
         ovbmais.Text = ""
         ovbmenos.Text = ""
         ormais.Text = ""
