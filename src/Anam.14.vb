@@ -227,15 +227,15 @@ Partial Public Class Anam
                 DIAG.Text = "Excesso de Yin Qi ou Deficiência de Yang Qi do " & mamada2
 
                 obje1.Text = "Sedar o Yin Qi ou tonificar o Yang Qi do " & mamada2
-                diagnostico1 = dididi
+                diagnostico1 = DIAG.Text
                 objetivo1 = obje1.Text
 
             Else
 
                 DIAG2.Text = "Excesso de Yin Qi ou Deficiência de Yang Qi do " & mamada2
                 obje2.Text = "Sedar o Yin Qi ou tonificar o Yang Qi do " & mamada2
-                diagnostico2 = dididi
-                objetivo2 = obje1.Text
+                diagnostico2 = DIAG2.Text
+                objetivo2 = obje2.Text
             End If
 
         End If
@@ -249,7 +249,7 @@ Partial Public Class Anam
                 DIAG.Text = mostrayin
                 obje1.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
 
                 skip = "S"
             End If
@@ -257,7 +257,7 @@ Partial Public Class Anam
                 DIAG.Text = mostrayin
                 obje1.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
 
                 skip = "S"
             End If
@@ -281,14 +281,14 @@ Partial Public Class Anam
                 DIAGYINYANG.Text = mostrayin
                 objeyinyang.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 skip = "S"
             End If
             If yyang < yyin Then
                 DIAGYINYANG.Text = mostrayin
                 objeyinyang.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
 
                 skip = "S"
             End If
@@ -358,7 +358,7 @@ Partial Public Class Anam
             End If
             If Trim(orgaotodos(k)) = "Intestino delgado" Then
                 be4 = be4 & " T12 "
-                lis(cont) = "T2"
+                lis(cont) = "T12"
                 lis2(cont) = 2
                 cont += 1
             End If
@@ -1034,7 +1034,6 @@ Partial Public Class Anam
                     pontus = "VB38"
                     qual = "Filho"
                     modo = "Sedar"
-                    qual = "Mãe"
                     vlista = tratamento.Items.Add(pontus)
                     vlista.SubItems.Add(modo)
                     vlista.SubItems.Add(qual)
@@ -1268,13 +1267,13 @@ Partial Public Class Anam
                     vlista.SubItems.Add(modo)
                     vlista.SubItems.Add(qual)
                     pontus = "BP1"
-                    modo = "Tonifica"
+                    modo = "Tonificar"
                     qual = "Madeira"
                     vlista = tratamento.Items.Add(pontus)
                     vlista.SubItems.Add(modo)
                     vlista.SubItems.Add(qual)
                     pontus = "F1"
-                    modo = "Tonifica"
+                    modo = "Tonificar"
                     qual = "Madeira"
                     vlista = tratamento.Items.Add(pontus)
                     vlista.SubItems.Add(modo)
@@ -1580,13 +1579,14 @@ Partial Public Class Anam
         'Yuans para todos ------------------------------------------------------------------------------------------------------
 
         k = 1
-        ' Yuan uses only the second organ (index 1). Any state other than exactly "Yang",
+        ' Yuan uses only the second organ (index 1). Any state other than exactly "yang",
         ' including an empty one, selects Tonificar.
         modo = ""
+        pontus = ""
         If Trim(orgaotodos(k)) = "Coração" Then
             pontus = "C7"
             qual = "Yuan do C"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1595,7 +1595,7 @@ Partial Public Class Anam
         If Trim(orgaotodos(k)) = "Intestino delgado" Then
             pontus = "ID4"
             qual = "Yuan do ID"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1606,7 +1606,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Intestino grosso" Then
             pontus = "IG4"
             qual = "Yuan do IG"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1616,7 +1616,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Pulmão" Then
             pontus = "P9"
             qual = "Yuan do P"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1626,7 +1626,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Rim" Then
             pontus = "R3"
             qual = "Yuan do R"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1636,7 +1636,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Bexiga" Then
             pontus = "B64"
             qual = "Yuan da B"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1646,7 +1646,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Fígado" Then
             pontus = "F3"
             qual = "Yuan da F"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1656,7 +1656,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Vesícula biliar" Then
             pontus = "VB40"
             qual = "Yuan da VB"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1666,7 +1666,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Triplo aquecedor" Then
             pontus = "TA4"
             qual = "Yuan do TA"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1676,7 +1676,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Pericárdio" Then
             pontus = "PC7"
             qual = "Yuan do PC"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1687,7 +1687,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Estômago" Then
             pontus = "E42"
             qual = "Yuan do E"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1698,7 +1698,7 @@ Partial Public Class Anam
         If orgaotodos(k) = "Baço pâncreas" Then
             pontus = "BP3"
             qual = "Yuan do BP"
-            If orgaotodosnumero(k) = "Yang" Then
+            If orgaotodosnumero(k) = "yang" Then
                 modo = "Sedar"
             Else
                 modo = "Tonificar"
@@ -1728,7 +1728,7 @@ Partial Public Class Anam
                 pontus = "E39"
                 qual = "Ho do ID"
                 respeito = "S"
-                If orgaotodosnumero(x0) = "Yang" Then
+                If orgaotodosnumero(x0) = "yang" Then
                     modo = "Sedar"
                 Else
                     modo = "Tonificar"
@@ -1739,7 +1739,7 @@ Partial Public Class Anam
 
             If orgaotodos(x0) = "Intestino grosso" Then
                 pontus = "E37"
-                If orgaotodosnumero(x0) = "Yang" Then
+                If orgaotodosnumero(x0) = "yang" Then
                     modo = "Sedar"
                 Else
                     modo = "Tonificar"
@@ -1750,7 +1750,7 @@ Partial Public Class Anam
             End If
             If orgaotodos(x0) = "Bexiga" Then
                 pontus = "B40"
-                If orgaotodosnumero(x0) = "Yang" Then
+                If orgaotodosnumero(x0) = "yang" Then
                     modo = "Sedar"
                 Else
                     modo = "Tonificar"
@@ -1764,7 +1764,7 @@ Partial Public Class Anam
                 pontus = "VB34"
                 bi = x0
                 qual = "Ho da VB"
-                If orgaotodosnumero(x0) = "Yang" Then
+                If orgaotodosnumero(x0) = "yang" Then
                     modo = "Sedar"
                 Else
                     modo = "Tonificar"
@@ -1776,7 +1776,7 @@ Partial Public Class Anam
                 pontus = "B39"
                 bi = x0
                 qual = "Ho do TA"
-                If orgaotodosnumero(x0) = "Yang" Then
+                If orgaotodosnumero(x0) = "yang" Then
                     modo = "Sedar"
                 Else
                     modo = "Tonificar"
@@ -1786,7 +1786,7 @@ Partial Public Class Anam
 
             If orgaotodos(x0) = "Estômago" Then
                 pontus = "E36"
-                If orgaotodosnumero(x0) = "Yang" Then
+                If orgaotodosnumero(x0) = "yang" Then
                     modo = "Sedar"
                 Else
                     modo = "Tonificar"
@@ -2140,7 +2140,7 @@ Partial Public Class Anam
         ' count before each stage: first "Influência e ho" rows, then one Ho point, then one
         ' cosmic-clock point.
         If tratamento.Items.Count - 1 > 12 Then
-            For c = 0 To tratamento.Items.Count - 1
+            For c = tratamento.Items.Count - 1 To 0 Step -1
 
                 shen = tratamento.Items(c).SubItems(2).Text
                 If tratamento.Items(c).SubItems(2).Text = "Influência e ho" Then
