@@ -9,6 +9,14 @@ Partial Public Class Anam
         Dim del As Integer
         i = 0
         del = 0
+        ' Blank items (a single space) are removed first, from the end down, so none is kept
+        ' wherever it stands.
+        For j = LB.Items.Count - 1 To 0 Step -1
+            If LB.Items.Item(j).Text = " " Then
+                LB.Items.RemoveAt(j)
+                del = del + 1
+            End If
+        Next j
         ' Each item i is compared with every later item. The outer bound is read once, when the
         ' loop starts.
         For i = 0 To LB.Items.Count - 2 Step 1
@@ -18,10 +26,6 @@ Partial Public Class Anam
                 ' ListViewItem.ToString includes the item's text, so two items with the same text
                 ' count as duplicates.
                 If LB.Items.Item(i).ToString = LB.Items.Item(j).ToString Then
-                    LB.Items.RemoveAt(j)
-                    del = del + 1
-                End If
-                If LB.Items.Item(i).ToString = " " Then
                     LB.Items.RemoveAt(j)
                     del = del + 1
                 End If
