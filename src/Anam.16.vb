@@ -1545,12 +1545,12 @@ Partial Public Class Anam
             lvi.SubItems.Add("+")
 
             lvi = Me.sintoma.Items.Add("Tendões fracos")
-            lvi.SubItems.Add("VB34")
-            lvi.SubItems.Add("Tonificar")
-            lvi.SubItems.Add("Influência e Ho da VB")
             lvi.SubItems.Add("F")
             lvi.SubItems.Add("-")
             lvi.SubItems.Add(" ")
+            lvi.SubItems.Add("VB34")
+            lvi.SubItems.Add("Tonificar")
+            lvi.SubItems.Add("Influência e Ho da VB")
 
             ' One pair, the separator, then one triplet: "VB34" in column 4, "Tonificar" in 5 and
             ' "Influência e Ho da VB" in 6, which makes seven subitems in all.
@@ -2163,7 +2163,6 @@ Partial Public Class Anam
             lvi = Me.sintoma.Items.Add("Pânico")
             lvi.SubItems.Add("R")
             lvi.SubItems.Add("+")
-            lvi.SubItems.Add("-")
         End If
         ' The first two rows list several organs, all with deficiency signs.
         If ComboBox6.Text = "Transpiração" Then
