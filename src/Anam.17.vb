@@ -20,10 +20,10 @@ Partial Public Class Anam
         Dim itman As String
 
         ' The first column is the item text, so only the remaining columns are read as subitems.
-        ' The value is never below 1, so subitem 1 is always read.
+        ' The value is never below 0, so no subitem is read when there is only one column.
         columnCount = (lvwView.Columns.Count - 1)
         If columnCount < 1 Then
-            columnCount = 1
+            columnCount = 0
         End If
         Try
             'Copy checked rows
@@ -31,6 +31,9 @@ Partial Public Class Anam
                 itemLine = item.Text
                 Dim lista As ListViewItem
                 lista = Me.pontostratado.Items.Add(itemLine)
+                If columnCount >= 1 Then
+                    itemLine &= sSeparator
+                End If
 
                 'Get subitems (columns) text for checked rows
                 For i = 1 To columnCount
