@@ -52,8 +52,9 @@ Partial Public Class Anam
     ''' </summary>
     Private Sub LinkLabel32_LinkClicked(ByVal sender As Object, _
                                        ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         ' Every handler assigns all seven display fields of Pontos before opening it. A handler
-        ' that skipped one would show whatever Pontos held before.
+        ' that skipped a picture would leave it blank, as LiberarImagensPontos clears all four.
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         ' Image.FromFile throws FileNotFoundException for a missing file and OutOfMemoryException
         ' for a file that is not a readable image. Either one leaves this handler before
@@ -77,6 +78,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel33_LinkClicked(ByVal sender As Object, _
                                        ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
         Pontos.qualponto.Text = "PONTO: PC4 - Ximen"
@@ -91,6 +93,7 @@ Partial Public Class Anam
 
     Private Sub LinkLabel34_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
@@ -102,6 +105,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel35_LinkClicked(ByVal sender As Object, _
                                      ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP8 - Diji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.Dermatomobp6atebp9
@@ -115,6 +119,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel36_LinkClicked(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.qualponto.Text = "PONTO: F6 - Zhongdu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoF5F6F7
@@ -130,6 +135,7 @@ Partial Public Class Anam
     ''' </summary>
     Private Sub LinkLabel31_LinkClicked(ByVal sender As Object, _
                                   ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.qualponto.Text = "PONTO: R5 - Shuiquan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOR2AOR8
@@ -141,6 +147,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel30_LinkClicked(ByVal sender As Object, _
                                      ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG7 - Wenliu"
@@ -152,6 +159,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel29_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA7 - Huizong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOTA5TA6TA7TA8TA9
@@ -163,6 +171,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel28_LinkClicked(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Delgado - Xiaochang - Tai Yang da mão"
         Pontos.qualponto.Text = "PONTO: ID6 - Yanglao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOID1ateID6
@@ -174,6 +183,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel27_LinkClicked(ByVal sender As Object, _
                                   ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E34 - Liangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOE34E33E32E31
@@ -186,6 +196,7 @@ Partial Public Class Anam
 
     Private Sub LinkLabel26_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
@@ -197,6 +208,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel25_LinkClicked(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B63 - Jinmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomob66B65B64B63B62B61B60
@@ -210,6 +222,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel15_LinkClicked(ByVal sender As Object, _
                                         ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         ' The nine handlers for B13, B14, B15, B18, B20, B22, B23, B25 and B27 share the same
         ' dermatome, nerve and surface images. Only the needling page and the RTF file differ, so
         ' replacing a shared image changes all nine views.
@@ -224,6 +237,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, _
                                      ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B14 - Jueyingshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -235,6 +249,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, _
                                   ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B15 - Xinshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -246,6 +261,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel3_LinkClicked(ByVal sender As Object, _
                                        ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B20 - Pishu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
@@ -258,6 +274,7 @@ Partial Public Class Anam
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B18 - Ganshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -269,6 +286,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, _
                                         ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B23 - Shenhu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -280,6 +298,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B25 - Dachangshu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
@@ -291,6 +310,7 @@ Partial Public Class Anam
     End Sub
     Private Sub LinkLabel7_LinkClicked(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B22 - Sanjiaoshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -303,6 +323,7 @@ Partial Public Class Anam
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B27 - Xiaochangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"

@@ -230,6 +230,21 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' Takes the four pictures off the Pontos window and disposes them (each came from its own
+    ''' Image.FromFile or My.Resources call), before a point link puts the next point's pictures there.
+    ''' </summary>
+    Public Sub LiberarImagensPontos()
+        Dim antigas() As System.Drawing.Image = {Pontos.FIGURASUPERFICIAL.Image, Pontos.FIGURADERMATOMO.Image, Pontos.FIGURANERVO.Image, Pontos.agulha.Image}
+        Pontos.FIGURASUPERFICIAL.Image = Nothing
+        Pontos.FIGURADERMATOMO.Image = Nothing
+        Pontos.FIGURANERVO.Image = Nothing
+        Pontos.agulha.Image = Nothing
+        For Each antiga As System.Drawing.Image In antigas
+            If antiga IsNot Nothing Then antiga.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Builds the one-page anamnesis form. Header lines, footer and logo path come from the first
     ''' row of usuario. If the read fails, the empty Catch leaves desenhu, cabeca1..3 and rodinha
     ''' with whatever they held before.
