@@ -1005,6 +1005,16 @@ Partial Public Class Anam
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, f, Brushes.Black, 360, ylinha, New StringFormat())
                     linha = linha + 20
                 End If
+
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+
+                    ylinha = CabecY + cont * f.GetHeight(e.Graphics)
+                    e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, f, Brushes.Black, CabecX, ylinha, New StringFormat())
+                    linha = linha + 20
+                    cont = cont + 1
+                End If
             End If
         End If
         ' Speech limit: 42 plus one per unchecked box of ten. That gives 52 with none checked and
@@ -2072,7 +2082,9 @@ Partial Public Class Anam
 
                 ' The picture is drawn at its own size, with its top on the heading row, 300 units
                 ' right of the left margin, beside the findings list.
-                e.Graphics.DrawImage(My.Resources.face, CabecX + 300, ylinha)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, CabecX + 300, ylinha)
+                End Using
 
                 e.Graphics.DrawString("Fisiognomonia:", f2, Brushes.Black, CabecX, ylinha, New StringFormat())
                 ylinha = CabecY + cont * f.GetHeight(e.Graphics)
@@ -2233,11 +2245,11 @@ Partial Public Class Anam
             End If
             ' This is still inside the face block's room check, which closes after the eye
             ' section. The tongue and eye sections are only considered on a call where cont was
-            ' under the face limit. The tongue limit is 5 plus one per unchecked box of the 45
+            ' under the face limit. The tongue limit is 3 plus one per unchecked box of the 47
             ' counted here: 50 with none checked, 40 with ten checked.
-            paradiminuir = 5
+            paradiminuir = 3
             If CheckBox4.Checked = False Then paradiminuir = paradiminuir + 1
-            If CheckBox6.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox3.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox21.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox20.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox32.Checked = False Then paradiminuir = paradiminuir + 1
@@ -2281,6 +2293,8 @@ Partial Public Class Anam
             If CheckBox54.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox64.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox63.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox40.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox44.Checked = False Then paradiminuir = paradiminuir + 1
             If cont < paradiminuir Then
                 acabou(36) = "sim"
                 If (CheckBox4.Checked = True Or _
@@ -2314,7 +2328,9 @@ Partial Public Class Anam
                     ' The tongue picture is drawn at its own size, 240 units right of the margin,
                     ' with its top on the heading row. The 22 reserved rows keep later sections
                     ' below it.
-                    e.Graphics.DrawImage(My.Resources.lingua2, CabecX + 240, ylinha)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, CabecX + 240, ylinha)
+                    End Using
                     e.Graphics.DrawString("Língua:", f2, Brushes.Black, CabecX, ylinha, New StringFormat())
 
                     ylinha = CabecY + cont * f.GetHeight(e.Graphics)
@@ -2652,7 +2668,9 @@ Partial Public Class Anam
 
                     ' The iris picture goes 150 units right of the margin, with its top on the
                     ' heading row.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, CabecX + 150, ylinha)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, CabecX + 150, ylinha)
+                    End Using
                     ' The heading stays on the row where the iris picture starts. The 14 rows
                     ' skipped here put the "Sinais dos olhos" line and the findings below the
                     ' picture: a heading on row 20 puts that line on row 34.
@@ -3323,7 +3341,7 @@ Partial Public Class Anam
                 End If
                 If RadioButton154.Checked = True Or _
                 RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", f, Brushes.Black, CabecX, ylinha, New StringFormat())
 
                         ylinha = CabecY + cont * f.GetHeight(e.Graphics)
@@ -3902,7 +3920,7 @@ Partial Public Class Anam
         ' when pri(40) is still not "foi" after the section above. Whichever of the two prints
         ' first marks pri(40), which stops the other.
         If cont <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or _
                 RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or _
                 RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or _
@@ -3983,7 +4001,7 @@ Partial Public Class Anam
                 End If
                 If RadioButton154.Checked = True Or _
                 RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", f, Brushes.Black, CabecX, ylinha, New StringFormat())
 
                         ylinha = CabecY + cont * f.GetHeight(e.Graphics)
@@ -4255,7 +4273,7 @@ Partial Public Class Anam
                     If oDataRow IsNot DBNull.Value Then
                         If ker = 1 Then unun = oDataRow("ponto")
                         If ker <> 1 Then unun = unun + ", " + oDataRow("ponto")
-                        ker = ker + ker
+                        ker = ker + 1
 
                     End If
                 Next
@@ -4397,6 +4415,18 @@ Partial Public Class Anam
         e.Graphics.DrawString(rodinha & " -- Data da impressão " & dataimpressao, fRod, Brushes.Black, CabecX, DimpossYint, New StringFormat())
         e.Graphics.DrawString("Página : 2", fRod, Brushes.Black, DimPosYDir - 50, DimpossYint, New StringFormat())
         PaginaAtual = PaginaAtual + 1
+
+        f.Dispose()
+        f1.Dispose()
+        f2.Dispose()
+        fRod.Dispose()
+        f15bu.Dispose()
+        f12bu.Dispose()
+        f13.Dispose()
+        pn.Dispose()
+        Strline.Dispose()
+        strFormat.Dispose()
+        g.Dispose()
 
     End Sub
 End Class
