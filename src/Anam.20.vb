@@ -199,7 +199,6 @@ Partial Public Class Anam
                 For Each lvi As ListViewItem In .Items
                     lvi.Checked = True
                 Next lvi
-                .EndUpdate()
             End With
         Catch ex As Exception
             MessageBox.Show("Error while checking items", "Check Error", MessageBoxButtons.OK)
@@ -383,9 +382,6 @@ Partial Public Class Anam
             lvi.SubItems.Add("-")
             lvi.SubItems.Add("ID")
             lvi.SubItems.Add("-")
-            lvi = dortodas.Items.Add("Dor e distensão epigástrica")
-            lvi.SubItems.Add("IG")
-            lvi.SubItems.Add("+")
             lvi = dortodas.Items.Add("Dor abdominal repentina")
             lvi.SubItems.Add("IG")
             lvi.SubItems.Add("-")
