@@ -97,7 +97,7 @@ Partial Class Anam
                     ' Joins the pain list into one comma-separated string. The first item starts
                     ' it and later items are appended after ", ". Example: items "lombar" and
                     ' "joelho" give "lombar, joelho".
-                    If dorpaciente.Items(0).SubItems(0).Text <> "" Then
+                    If dorpaciente.Items.Count <> 0 AndAlso dorpaciente.Items(0).SubItems(0).Text <> "" Then
                         unun = dorpaciente.Items(0).SubItems(0).Text
                     End If
                     For it = 1 To dorpaciente.Items.Count - 1
@@ -168,7 +168,7 @@ Partial Class Anam
             ' being drawn a second time. The same grouping applies to every section below that
             ' chains Or terms and ends with "And pri(n) <> "foi"" without parentheses. Those
             ' sections all rely on their inner pri test in the same way.
-            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox115.Checked = True And pri(8) <> "foi" Then
+            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox114.Checked = True And pri(8) <> "foi" Then
                 If pri(8) <> "foi" Then
                     ' Common draw pattern used by every list section. Before a row is drawn,
                     ' filled holds the y of the current line and the counter moves one ahead.
@@ -890,6 +890,14 @@ Partial Class Anam
                     ' does not advance the counter.
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, h1, Brushes.Black, 360, filled, New StringFormat())
                     linha += 20
+                End If
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+                    filled = v + (linesFilled * h1.GetHeight(e.Graphics))
+                    e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, h1, Brushes.Black, leftMargin, filled, New StringFormat())
+                    linha += 20
+                    linesFilled += 1
                 End If
             End If
         End If
@@ -1801,7 +1809,7 @@ Partial Class Anam
                 linha += 20
                 linesFilled += 1
 
-                If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                If TextBox20.Text <> "" Then
                     parouno = "33"
                     pri(33) = "foi"
                     filled = v + (linesFilled * h1.GetHeight(e.Graphics))
@@ -1970,7 +1978,9 @@ Partial Class Anam
                     pri(35) = "foi"
                     ' The face picture is drawn at the heading's y, 300 units right of the margin,
                     ' so the list of regions runs down its left side.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, filled)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin + 300, filled)
+                    End Using
                     e.Graphics.DrawString("Fisiognomonia:", h2, Brushes.Black, leftMargin, filled, New StringFormat())
                     filled = v + (linesFilled * h1.GetHeight(e.Graphics))
                     linesFilled += 1
@@ -2115,14 +2125,20 @@ Partial Class Anam
             End If
             ' The tongue and eye sections are nested inside the physiognomy fit check opened
             ' above. They are tried only when section 35 had room. When it did not, acabou(36) and
-            ' acabou(37) keep whatever they held before. The tongue limit starts at 5 and gains
-            ' one per unchecked box among the 45 listed, a range of 5 to 50. Example: with 4 of
-            ' the 45 ticked, 41 are unchecked and the limit is 46.
-            paradiminuir = 5
+            ' acabou(37) keep whatever they held before. The tongue limit starts at 3 and gains
+            ' one per unchecked box among the 47 listed, a range of 3 to 50. Example: with 4 of
+            ' the 47 ticked, 43 are unchecked and the limit is 46.
+            paradiminuir = 3
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2270,7 +2286,9 @@ Partial Class Anam
                     ' reserved for the face picture.
                     par = linesFilled + 20
                     ' The tongue picture sits 240 units right of the margin, beside the list.
-                    e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, filled)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, leftMargin + 240, filled)
+                    End Using
 
                     e.Graphics.DrawString("Língua:", h2, Brushes.Black, leftMargin, filled, New StringFormat())
                     filled = v + (linesFilled * h1.GetHeight(e.Graphics))
@@ -2590,7 +2608,9 @@ Partial Class Anam
                     pri(37) = "foi"
                     par = linesFilled + 11
                     ' The iris picture is drawn 150 units right of the margin at the heading's y.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, filled)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, leftMargin + 150, filled)
+                    End Using
 
                     ' Reserves 14 lines for the iris picture. The heading is drawn on the same row
                     ' as the top of the picture, and the list of signs starts 14 lines further
@@ -3166,7 +3186,7 @@ Partial Class Anam
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", h1, Brushes.Black, leftMargin, filled, New StringFormat())
                         filled = v + (linesFilled * h1.GetHeight(e.Graphics))
                         linesFilled += 1
@@ -3694,9 +3714,9 @@ Partial Class Anam
         End If
         ' Second Mo palpation block. It shares pri(40) with section 40, so it draws only when
         ' section 40 has not already drawn. It has a fixed limit of 55 instead of the per-pair
-        ' count, and it marks acabou(35), not acabou(40).
+        ' count.
         If linesFilled <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
                 pri(40) = "foi"
                 filled = v + (linesFilled * h1.GetHeight(e.Graphics))
@@ -3751,7 +3771,7 @@ Partial Class Anam
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", h1, Brushes.Black, leftMargin, filled, New StringFormat())
                         filled = v + (linesFilled * h1.GetHeight(e.Graphics))
                         linesFilled += 1
@@ -3999,7 +4019,7 @@ Partial Class Anam
                         If i <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        i = i + i
+                        i = i + 1
                     End If
                 Next
                 unir.Text = unun
@@ -4031,7 +4051,7 @@ Partial Class Anam
 
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
-                If (Listquiro.Items.Count - 1) > 0 Then
+                If (Listquiro.Items.Count - 1) >= 0 Then
                     unun = Listquiro.Items(0).SubItems(0).Text
                     For i = 1 To Listquiro.Items.Count - 1
                         If Listquiro.Items(i).SubItems(0).Text <> "" Then
@@ -4134,6 +4154,18 @@ Partial Class Anam
         e.Graphics.DrawString("Página : 3", smallfont, Brushes.Black, rightMargin - 50, bottomMargin, New StringFormat())
         ' The page counter is set to 3 for this page and moved on to 4 once the footer is drawn.
         PaginaAtual = PaginaAtual + 1
+
+        h1.Dispose()
+        h2.Dispose()
+        bld15r.Dispose()
+        bld15rsub.Dispose()
+        bld12r.Dispose()
+        smallfont.Dispose()
+        myFont.Dispose()
+        tPen.Dispose()
+        d.Dispose()
+        spa.Dispose()
+        strFormat.Dispose()
 
     End Sub
 
