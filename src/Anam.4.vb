@@ -963,6 +963,14 @@ Partial Public Class Anam
                         linha = linha + 20
 
                     End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, fnt9n, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
+                        linha = linha + 20
+                        count1 += 1
+                    End If
 
                 End If
             End If
@@ -1774,7 +1782,7 @@ Partial Public Class Anam
                 e.Graphics.DrawString("Está grávida? " & ComboBox31.Text, fnt9n, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
                 linha = linha + 20
                 count1 += 1
-                If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                If TextBox20.Text <> "" Then
                     parouno = "33"
 
 
@@ -1901,7 +1909,9 @@ Partial Public Class Anam
                     ' The picture is drawn at its own size, 300 units right of the margin, with
                     ' its top on the heading row. The heading uses fnt10us, but rows are still
                     ' measured with fnt9n.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, spaceDiff)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin + 300, spaceDiff)
+                    End Using
                     e.Graphics.DrawString("Fisiognomonia:", fnt10us, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
                     spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
                     count1 += 1
@@ -2048,13 +2058,13 @@ Partial Public Class Anam
 
             '*****************************************************
 
-            paradiminuir = 5
+            paradiminuir = 3
             ' The tongue and eye-sign sections sit inside the face section's row check. When that
             ' check fails they are not considered on this call, and acabou(36) and acabou(37) keep
-            ' their earlier values. The tongue limit is 5 plus the number of unchecked boxes among
-            ' the 45 listed, so with none checked it is 50.
+            ' their earlier values. The tongue limit is 3 plus the number of unchecked boxes among
+            ' the 47 listed, so with none checked it is 50.
             If CheckBox4.Checked = False Then paradiminuir = paradiminuir + 1
-            If CheckBox6.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox3.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox21.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox20.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox32.Checked = False Then paradiminuir = paradiminuir + 1
@@ -2098,6 +2108,8 @@ Partial Public Class Anam
             If CheckBox54.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox64.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox63.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox40.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox44.Checked = False Then paradiminuir = paradiminuir + 1
 
             If count1 < paradiminuir Then
                 acabou(36) = "sim"
@@ -2125,7 +2137,9 @@ Partial Public Class Anam
                         linhasshow = count1 + 20
                         ' The tongue picture is drawn 240 units right of the margin with its top
                         ' on the heading row.
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, spaceDiff)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftMargin + 240, spaceDiff)
+                        End Using
                         e.Graphics.DrawString("Língua:", fnt10us, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
                         spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
                         count1 += 1
@@ -2426,7 +2440,9 @@ Partial Public Class Anam
                         ' count1 then jumps 14 rows, so "Sinais dos olhos" and the list start
                         ' below the picture.
                         linhasshow = count1 + 11
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, spaceDiff)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftMargin + 150, spaceDiff)
+                        End Using
                         count1 += 14
                         e.Graphics.DrawString("Olho segundo a MTC:", fnt10us, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
                         spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
@@ -2954,7 +2970,7 @@ Partial Public Class Anam
                         End If
                     End If
                     If RadioButton154.Checked Or RadioButton155.Checked Then
-                        If RadioButton155.Checked Then
+                        If RadioButton154.Checked Then
                             e.Graphics.DrawString("F14 superficial", fnt9n, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
                             spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
                             count1 += 1
@@ -3514,7 +3530,7 @@ Partial Public Class Anam
 
         '*******************************
         If count1 <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
 
             If RadioButton128.Checked Or RadioButton129.Checked Or RadioButton130.Checked Or RadioButton131.Checked Or _
          RadioButton132.Checked Or RadioButton133.Checked Or RadioButton152.Checked Or RadioButton153.Checked Or _
@@ -3578,7 +3594,7 @@ Partial Public Class Anam
                         End If
                     End If
                     If RadioButton154.Checked Or RadioButton155.Checked Then
-                        If RadioButton155.Checked Then
+                        If RadioButton154.Checked Then
                             e.Graphics.DrawString("F14 superficial", fnt9n, Brushes.Black, leftMargin, spaceDiff, New StringFormat)
                             spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
                             count1 += 1
@@ -3821,9 +3837,9 @@ Partial Public Class Anam
                         If firston <> 1 Then
                             unun = unun + ", " + oDataRow.Item("ponto")
                         End If
-                        ' firston doubles on each row (1, 2, 4 and so on). Only the first row
-                        ' takes the ponto value alone, and every later row is appended after ", ".
-                        firston += firston
+                        ' Only the first row takes the ponto value alone, and every later row is
+                        ' appended after ", ".
+                        firston += 1
                     End If
                 Next
                 unir.Text = unun
@@ -3968,6 +3984,17 @@ Partial Public Class Anam
         e.Graphics.DrawString("Página : " & "4", fnt8, Brushes.Black, rightMargin - 50, bottomMargin, New StringFormat)
         ' This leaves PaginaAtual at 5 when the page is done.
         PaginaAtual = PaginaAtual + 1
+        Pen.Dispose()
+        fnt9n.Dispose()
+        fnt10us.Dispose()
+        fntm.Dispose()
+        fntum.Dispose()
+        fnt12b.Dispose()
+        fnt8.Dispose()
+        fntm9.Dispose()
+        st.Dispose()
+        centerFormat.Dispose()
+        g1.Dispose()
     End Sub
 
 End Class
