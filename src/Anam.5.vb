@@ -939,6 +939,14 @@ Partial Public Class Anam
                         e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, fonte, Brushes.Black, 360.0F, vPos, New StringFormat)
                         linha = linha + 20
                     End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " + sentenosolhos.Text, fonte, Brushes.Black, marginLeft, vPos, New StringFormat)
+                        linha = linha + 20
+                        numeroPagina = numeroPagina + 1
+                    End If
                 End If
             End If
         End If
@@ -1880,7 +1888,7 @@ Partial Public Class Anam
                     linha = linha + 20
                     numeroPagina = numeroPagina + 1
 
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
                         pri(33) = "foi"
 
@@ -2073,7 +2081,9 @@ Partial Public Class Anam
                     pri(35) = "foi"
                     ' The picture is drawn at its own physical size, 300 units right of the
                     ' margin, with its top level with the heading.
-                    e.Graphics.DrawImage(My.Resources.face, marginLeft + 300.0F, vPos)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, marginLeft + 300.0F, vPos)
+                    End Using
 
                     ' The heading is drawn after the picture, so it sits on top wherever the two
                     ' overlap.
@@ -2223,14 +2233,14 @@ Partial Public Class Anam
             '********************************
             ''***********************************************************
 
-            paradiminuir = 5
+            paradiminuir = 3
             ' This check is nested inside the face section's room check, so the tongue is only
-            ' considered on a run where the face check passed. The base of 5 plus one per
-            ' unchecked box gives 50 when none of the 45 boxes below is checked.
+            ' considered on a run where the face check passed. The base of 3 plus one per
+            ' unchecked box gives 50 when none of the 47 boxes below is checked.
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2362,6 +2372,12 @@ Partial Public Class Anam
             If CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
 
             If numeroPagina < paradiminuir Then
                 acabou(36) = "sim"
@@ -2386,7 +2402,9 @@ Partial Public Class Anam
                         palauto2 = numeroPagina + 20
                         ' The tongue picture is placed 240 units right of the margin, top-aligned
                         ' with the heading.
-                        e.Graphics.DrawImage(My.Resources.lingua2, marginLeft + 240.0F, vPos)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, marginLeft + 240.0F, vPos)
+                        End Using
 
 
 
@@ -2722,7 +2740,9 @@ Partial Public Class Anam
 
                         ' The iris picture sits 150 units right of the margin, level with the
                         ' heading.
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, marginLeft + 150.0F, vPos)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, marginLeft + 150.0F, vPos)
+                        End Using
 
                         ' Fourteen rows are skipped below the heading row, so the signs list
                         ' starts under the picture while the heading sits beside it.
@@ -3349,7 +3369,7 @@ Partial Public Class Anam
 
                     End If
                     If RadioButton154.Checked Or RadioButton155.Checked Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", fonte, Brushes.Black, marginLeft, vPos, New StringFormat)
                             vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
                             numeroPagina = numeroPagina + 1
@@ -3947,9 +3967,9 @@ Partial Public Class Anam
 
         ' This block repeats the Mo palpation list with a tighter limit of 55 rows and shares
         ' pri(40) with the earlier Mo block. Whichever block reaches the list first prints it, and
-        ' the other is skipped. This block sets acabou(35), not acabou(40).
+        ' the other is skipped.
         If numeroPagina <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If RadioButton128.Checked Or RadioButton129.Checked Or _
                RadioButton130.Checked Or RadioButton131.Checked Or _
                RadioButton132.Checked Or RadioButton133.Checked Or RadioButton152.Checked Or RadioButton153.Checked Or RadioButton154.Checked Or RadioButton155.Checked Or RadioButton156.Checked Or _
@@ -4016,7 +4036,7 @@ Partial Public Class Anam
 
                     End If
                     If RadioButton154.Checked Or RadioButton155.Checked Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", fonte, Brushes.Black, marginLeft, vPos, New StringFormat)
                             vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
                             numeroPagina = numeroPagina + 1
@@ -4340,7 +4360,7 @@ Partial Public Class Anam
             ' pri(45) is marked before the check on the list, so this block runs once.
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
                     unun = Listquiro.Items.Item(0).SubItems(0).Text
                     For i As Integer = 1 To Listquiro.Items.Count - 1
                         ' Empty entries after the first are left out of the joined vertebra list.
@@ -4440,5 +4460,16 @@ Partial Public Class Anam
         ' The page label is fixed at "5" and placed 50 units left of the right margin.
         e.Graphics.DrawString("Página : 5", fonteRodape, Brushes.Black, marginRight - 50, marginBottom, New StringFormat)
         PaginaAtual = PaginaAtual + 1
+        boxPen.Dispose()
+        fonte.Dispose()
+        fonte1.Dispose()
+        fonteTitulo.Dispose()
+        fonteTitulo1.Dispose()
+        fonteSubTitulo.Dispose()
+        fonteRodape.Dispose()
+        fontCorpo.Dispose()
+        drawFormat.Dispose()
+        strFormat.Dispose()
+        bottomFormat.Dispose()
     End Sub
 End Class
