@@ -863,6 +863,14 @@ Partial Public Class Anam
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fontToUse6, Brushes.Black, 360, yPos6, New StringFormat)
                         linha = linha + 20
                     End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, fontToUse6, Brushes.Black, leftMargin6, yPos6, New StringFormat)
+                        linha = linha + 20
+                        count6 += 1
+                    End If
 
                 End If
             End If
@@ -1649,7 +1657,7 @@ Partial Public Class Anam
                     count6 += 1
 
 
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
                         pri(33) = "foi"
                         yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
@@ -1767,7 +1775,9 @@ Partial Public Class Anam
                     pri(35) = "foi"
                     ' The face image is drawn 300 to the right of the margin, starting on the
                     ' heading's row. The findings run down the left beside it.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin6 + 300, yPos6)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin6 + 300, yPos6)
+                    End Using
                     e.Graphics.DrawString("Fisiognomonia:", fontToUse1, Brushes.Black, leftMargin6, yPos6, New StringFormat)
                     yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
                     count6 += 1
@@ -1920,12 +1930,14 @@ Partial Public Class Anam
             End If
 
             ' The tongue and eye checks sit inside the face block's room test, so they are
-            ' tried only on a call where that test passed. Base 5 plus one for each of the 45
+            ' tried only on a call where that test passed. Base 3 plus one for each of the 47
             ' unchecked boxes gives a limit of 50 minus the number checked, for example 40
             ' with 10 checked.
-            paradiminuir = 5
+            paradiminuir = 3
             If CheckBox4.Checked = False Then paradiminuir = paradiminuir + 1
-            If CheckBox6.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox3.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox40.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox44.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox21.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox20.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox32.Checked = False Then paradiminuir = paradiminuir + 1
@@ -1998,7 +2010,9 @@ Partial Public Class Anam
                         ' Reserves 20 rows after the heading for the tongue image. count6 is
                         ' raised to this after the findings.
                         Dim lingua As Integer = count6 + 20
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftMargin6 + 240, yPos6)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftMargin6 + 240, yPos6)
+                        End Using
                         e.Graphics.DrawString("Língua:", fontToUse1, Brushes.Black, leftMargin6, yPos6, New StringFormat)
                         yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
                         count6 += 1
@@ -2297,7 +2311,9 @@ Partial Public Class Anam
                         yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
                         pri(37) = "foi"
                         Dim olho As Integer = count6 + 11
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin6 + 150, yPos6)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftMargin6 + 150, yPos6)
+                        End Using
                         ' The findings start 14 rows below the top of the eye image. The
                         ' heading shares the image's top row.
                         count6 += 14
@@ -2892,7 +2908,7 @@ Partial Public Class Anam
 
                     'F14
                     If RadioButton154.Checked Or RadioButton155.Checked Then
-                        If RadioButton155.Checked Then
+                        If RadioButton154.Checked Then
                             e.Graphics.DrawString("F14 superficial", fontToUse6, Brushes.Black, leftMargin6, yPos6, New StringFormat)
                             yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
                             count6 += 1
@@ -3468,7 +3484,7 @@ Partial Public Class Anam
 
             ' A second chance to print the Mo palpation, under a fixed limit of 55. pri(40)
             ' keeps it from printing if the room-based block above already did.
-            acabou(35) = "sim"
+            acabou(40) = "sim"
 
             If RadioButton128.Checked Or RadioButton129.Checked Or RadioButton130.Checked Or RadioButton131.Checked _
                             Or RadioButton132.Checked Or RadioButton133.Checked Or RadioButton152.Checked Or RadioButton153.Checked _
@@ -3540,7 +3556,7 @@ Partial Public Class Anam
 
                     'F14
                     If RadioButton154.Checked Or RadioButton155.Checked Then
-                        If RadioButton155.Checked Then
+                        If RadioButton154.Checked Then
                             e.Graphics.DrawString("F14 superficial", fontToUse6, Brushes.Black, leftMargin6, yPos6, New StringFormat)
                             yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
                             count6 += 1
@@ -3944,6 +3960,17 @@ Partial Public Class Anam
         e.Graphics.DrawString("Página : 6", fontToUse66, Brushes.Black, rightMargin6 - 50, bottomMargin6, New StringFormat)
         PaginaAtual += 1
 
+        pen6.Dispose()
+        strFormat6.Dispose()
+        strFormatCenter6.Dispose()
+        stringt.Dispose()
+        fontToUse6.Dispose()
+        fontToUse1.Dispose()
+        fontToUse11.Dispose()
+        fontToUse112.Dispose()
+        ft6.Dispose()
+        fontToUse66.Dispose()
+        fontToUse7.Dispose()
 
     End Sub
 
