@@ -821,6 +821,14 @@ Partial Class Anam
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fonteTexto, Brushes.Black, 360, yPos, New StringFormat())
                     linha = linha + 20
                 End If
+                If sentenosolhos.Text <> "" Then
+                    Module1.parouno = "23"
+                    Module1.pri(23) = "foi"
+                    yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
+                    e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, fonteTexto, Brushes.Black, margemEsq, yPos, New StringFormat())
+                    linha = linha + 20
+                    nLinha += 1
+                End If
             End If
         End If
 
@@ -1521,7 +1529,7 @@ Partial Class Anam
                 e.Graphics.DrawString("Está grávida? " & ComboBox31.Text, fonteTexto, Brushes.Black, margemEsq, yPos, New StringFormat())
                 linha = linha + 20
                 nLinha += 1
-                If TextBox20.Text <> "" And Module1.pri(33) <> "foi" Then
+                If TextBox20.Text <> "" Then
                     Module1.parouno = "33"
                     Module1.pri(33) = "foi"
                     yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
@@ -1632,7 +1640,9 @@ Partial Class Anam
                 Module1.pri(35) = "foi"
                 ' The face picture is drawn 300 units right of the left margin, at the heading
                 ' row, so the list of findings runs down its left side.
-                e.Graphics.DrawImage(My.Resources.face, margemEsq + 300, yPos)
+                Using imagemFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imagemFace, margemEsq + 300, yPos)
+                End Using
                 ' The heading uses the underlined title font, but rows are still spaced by the
                 ' height of fonteTexto.
                 e.Graphics.DrawString("Fisiognomonia:", fonteTitulo, Brushes.Black, margemEsq, yPos, New StringFormat())
@@ -1775,11 +1785,13 @@ Partial Class Anam
                 End If
             End If
 
-            ' Tongue section: threshold 5 + 45 - checked = 50 - checked. It is tested only after
+            ' Tongue section: threshold 3 + 47 - checked = 50 - checked. It is tested only after
             ' the face block, inside the same gate.
-            paradiminuir = 5
+            paradiminuir = 3
             If Not CheckBox4.Checked Then paradiminuir = paradiminuir + 1
-            If Not CheckBox6.Checked Then paradiminuir = paradiminuir + 1
+            If Not CheckBox3.Checked Then paradiminuir = paradiminuir + 1
+            If Not CheckBox40.Checked Then paradiminuir = paradiminuir + 1
+            If Not CheckBox44.Checked Then paradiminuir = paradiminuir + 1
             If Not CheckBox21.Checked Then paradiminuir = paradiminuir + 1
             If Not CheckBox20.Checked Then paradiminuir = paradiminuir + 1
             If Not CheckBox32.Checked Then paradiminuir = paradiminuir + 1
@@ -1835,7 +1847,9 @@ Partial Class Anam
                     ' picture.
                     Dim limiteLingua As Integer = nLinha + 20
                     ' The picture is placed 240 units right of the margin, beside the list.
-                    e.Graphics.DrawImage(My.Resources.lingua2, margemEsq + 240, yPos)
+                    Using imagemLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imagemLingua, margemEsq + 240, yPos)
+                    End Using
                     e.Graphics.DrawString("Língua:", fonteTitulo, Brushes.Black, margemEsq, yPos, New StringFormat())
                     yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
                     nLinha += 1
@@ -2113,7 +2127,9 @@ Partial Class Anam
                     Module1.pri(37) = "foi"
                     Dim limiteOlho As Integer = nLinha + 11
                     ' The picture is placed 150 units right of the margin at the heading row.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, margemEsq + 150, yPos)
+                    Using imagemOlho As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imagemOlho, margemEsq + 150, yPos)
+                    End Using
                     ' The eye picture is drawn beside the heading. The counter then jumps 14 rows
                     ' so the findings list starts below the picture, while the heading itself
                     ' stays on the row computed before the jump.
@@ -2608,7 +2624,7 @@ Partial Class Anam
                     End If
                 End If
                 If RadioButton154.Checked Or RadioButton155.Checked Then
-                    If RadioButton155.Checked Then
+                    If RadioButton154.Checked Then
                         e.Graphics.DrawString("F14 superficial", fonteTexto, Brushes.Black, margemEsq, yPos, New StringFormat())
                         yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
                         nLinha += 1
@@ -3112,7 +3128,7 @@ Partial Class Anam
         ' above has not already printed on this or an earlier pass, so the list appears at most
         ' once.
         If nLinha <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked Or RadioButton129.Checked Or RadioButton130.Checked Or RadioButton131.Checked Or RadioButton132.Checked Or RadioButton133.Checked Or RadioButton152.Checked Or RadioButton153.Checked Or RadioButton154.Checked Or RadioButton155.Checked Or RadioButton156.Checked Or RadioButton157.Checked Or RadioButton158.Checked Or RadioButton159.Checked Or RadioButton160.Checked Or RadioButton161.Checked Or RadioButton162.Checked Or RadioButton163.Checked Or RadioButton164.Checked Or RadioButton165.Checked Or RadioButton166.Checked Or RadioButton167.Checked Or RadioButton168.Checked Or RadioButton169.Checked) AndAlso Module1.pri(40) <> "foi" Then
                 Module1.pri(40) = "foi"
                 yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
@@ -3165,7 +3181,7 @@ Partial Class Anam
                     End If
                 End If
                 If RadioButton154.Checked Or RadioButton155.Checked Then
-                    If RadioButton155.Checked Then
+                    If RadioButton154.Checked Then
                         e.Graphics.DrawString("F14 superficial", fonteTexto, Brushes.Black, margemEsq, yPos, New StringFormat())
                         yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
                         nLinha += 1
@@ -3395,10 +3411,10 @@ Partial Class Anam
                         If contadorPontos <> 1 Then
                             unun = CStr(unun + ", " + Module1.oDataRow("ponto"))
                         End If
-                        ' contadorPontos doubles on every row (1, 2, 4, 8, ...). It therefore
+                        ' contadorPontos grows by one on every row (1, 2, 3, 4, ...). It therefore
                         ' equals 1 only for the first row: the first point starts the list, and
                         ' each later one is appended after a comma.
-                        contadorPontos = contadorPontos + contadorPontos
+                        contadorPontos = contadorPontos + 1
                     End If
                 Next
                 ' The joined points go through the unir control like the other lists, and are
@@ -3431,9 +3447,8 @@ Partial Class Anam
             acabou(45) = "sim"
             If Module1.pri(45) <> "foi" Then
                 Module1.pri(45) = "foi"
-                ' Count - 1 > 0 means the list must hold two or more entries. A single entry
-                ' prints nothing.
-                If Listquiro.Items.Count - 1 > 0 Then
+                ' Count - 1 >= 0 means the list must hold at least one entry.
+                If Listquiro.Items.Count - 1 >= 0 Then
                     ' The first entry is taken even when empty. Later empty entries are skipped.
                     unun = Listquiro.Items(0).SubItems(0).Text
                     For indice As Integer = 1 To Listquiro.Items.Count - 1
@@ -3522,6 +3537,17 @@ Partial Class Anam
         e.Graphics.DrawString("Página : 7", fonteNota, Brushes.Black, margemDir - 50, margemInf, New StringFormat())
         ' Leaves PaginaAtual at "8" after this page.
         PaginaAtual = CStr(CDbl(PaginaAtual) + 1)
+        myPen.Dispose()
+        fonteTexto.Dispose()
+        fonteTitulo.Dispose()
+        fontegrande.Dispose()
+        fontegrandeunder.Dispose()
+        fonteGrandeOriginal.Dispose()
+        fonteNota.Dispose()
+        fonte.Dispose()
+        formatoQuebra.Dispose()
+        sF.Dispose()
+        format1.Dispose()
     End Sub
 
 End Class
