@@ -120,7 +120,7 @@ Partial Public Class Anam
                     unir.Text = ""
                     unun = ""
                     ' Comma-joined list of the first column. Items A, B and C give "A, B, C".
-                    If dorpaciente.Items(0).SubItems(0).Text <> "" Then
+                    If dorpaciente.Items.Count > 0 AndAlso dorpaciente.Items(0).SubItems(0).Text <> "" Then
 
                         unun = dorpaciente.Items(0).SubItems(0).Text
                     End If
@@ -995,6 +995,14 @@ Partial Public Class Anam
                         ' Second column on the "Enxerga bem?" row, at the absolute X 360.
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fntHeader, System.Drawing.Brushes.Black, 360, yPos, New StringFormat())
                         linha = linha + 20
+                    End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, fntHeader, System.Drawing.Brushes.Black, leftMargin, yPos, New StringFormat())
+                        linha = linha + 20
+                        x = x + 1
                     End If
 
                 End If
@@ -2122,7 +2130,9 @@ Partial Public Class Anam
                     pri(35) = "foi"
                     ' The image is drawn at its own size, 300 units right of the margin, level
                     ' with the header.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, yPos)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin + 300, yPos)
+                    End Using
                     e.Graphics.DrawString("Fisiognomonia:", fntBigHeader, System.Drawing.Brushes.Black, leftMargin, yPos, New StringFormat())
                     yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
                     x = x + 1
@@ -2266,13 +2276,19 @@ Partial Public Class Anam
                 End If
             End If
             ' lingua
-            paradiminuir = 5
-            ' Tongue limit: 45 boxes on a base of 5, so nothing ticked gives 50 and every box
-            ' ticked gives 5.
+            paradiminuir = 3
+            ' Tongue limit: 47 boxes on a base of 3, so nothing ticked gives 50 and every box
+            ' ticked gives 3.
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2418,7 +2434,9 @@ Partial Public Class Anam
                         ' header, so this is header row + 22.
                         scc = x + 20
                         ' The tongue image goes 240 units right of the margin, beside the list.
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, yPos)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftMargin + 240, yPos)
+                        End Using
 
                         e.Graphics.DrawString("Língua:", fntBigHeader, System.Drawing.Brushes.Black, leftMargin, yPos, New StringFormat())
                         yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
@@ -2743,7 +2761,9 @@ Partial Public Class Anam
                         ' Holds header row + 11. The layout below goes by the 14-row jump, not by
                         ' this value.
                         scs = x + 11
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, yPos)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftMargin + 150, yPos)
+                        End Using
                         ' The iris image is drawn at the header row and the list starts 14 rows
                         ' lower. Unlike the face and tongue sections, the list runs below the
                         ' image, not beside it.
@@ -3350,7 +3370,7 @@ Partial Public Class Anam
                         End If
                     End If
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", fntHeader, System.Drawing.Brushes.Black, leftMargin, yPos, New StringFormat())
                             yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
                             x = x + 1
@@ -3944,7 +3964,7 @@ Partial Public Class Anam
         'MO---------------------------------------------------------------------------
         'MERIDIANO MO----------------------------------------MERIDIANO MO------------------------------
         If x <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
 
             'Palpação pontos Mo:******************************************
             If RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True Then
@@ -4004,7 +4024,7 @@ Partial Public Class Anam
                         End If
                     End If
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", fntHeader, System.Drawing.Brushes.Black, leftMargin, yPos, New StringFormat())
                             yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
                             x = x + 1
@@ -4269,9 +4289,9 @@ Partial Public Class Anam
                         If wawa <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        ' Doubling gives 2, 4, 8, and so on. The value only needs to leave 1 after
-                        ' the first row.
-                        wawa = wawa + wawa
+                        ' Counts 2, 3, 4, and so on. The value only needs to leave 1 after the
+                        ' first row.
+                        wawa = wawa + 1
                     End If
                 Next
 
@@ -4309,7 +4329,7 @@ Partial Public Class Anam
             If pri(45) = "foi" Then
             Else
                 pri(45) = "foi"
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
                     unun = Listquiro.Items(0).SubItems(0).Text
                     For qw As Integer = 1 To Listquiro.Items.Count - 1
                         If Listquiro.Items(qw).SubItems(0).Text <> "" Then
@@ -4418,5 +4438,16 @@ Partial Public Class Anam
         ' Leaves PaginaAtual at 9 when the handler returns.
         PaginaAtual = PaginaAtual + 1
         '----------------'
+        rectPen.Dispose()
+        fntHeader.Dispose()
+        fntBigHeader.Dispose()
+        fntTitulix.Dispose()
+        fntTitul.Dispose()
+        fntHeader2.Dispose()
+        fntHeader3.Dispose()
+        fntPage.Dispose()
+        sfWordTrim.Dispose()
+        sfFormatFlags.Dispose()
+        fmt.Dispose()
     End Sub
 End Class
