@@ -66,6 +66,11 @@ Partial Public Class Anam
         Catch ex As Exception
             Windows.Forms.MessageBox.Show(ex.ToString)
         End Try
+        MostrarPrevia.Dispose()
+        PrintDocument1.Dispose()
+        printDoc.Dispose()
+        SetupThePrinting.Dispose()
+        theprint.Dispose()
 
 
         If pula <> "nao" Then
@@ -85,6 +90,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia2.Dispose()
+            PrintDocument2.Dispose()
         End If
 
 
@@ -105,6 +112,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia3.Dispose()
+            PrintDocument3.Dispose()
         End If
 
 
@@ -124,6 +133,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia4.Dispose()
+            PrintDocument4.Dispose()
         End If
 
         If pula <> "nao" Then
@@ -143,6 +154,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia5.Dispose()
+            PrintDocument5.Dispose()
         End If
 
         If pula <> "nao" Then
@@ -161,6 +174,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia6.Dispose()
+            PrintDocument6.Dispose()
         End If
 
         If pula <> "nao" Then
@@ -180,6 +195,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia7.Dispose()
+            PrintDocument7.Dispose()
         End If
 
         If pula <> "nao" Then
@@ -199,6 +216,8 @@ Partial Public Class Anam
             Catch ex As Exception
                 Windows.Forms.MessageBox.Show(ex.ToString)
             End Try
+            MostrarPrevia8.Dispose()
+            PrintDocument8.Dispose()
         End If
 
     End Sub
