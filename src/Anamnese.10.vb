@@ -57,6 +57,10 @@ Partial Public Class Anamnese
         Catch ex As Exception
             MessageBox.Show(ex.ToString)
         End Try
+        dlgPrintPreview.Dispose()
+        PrintDoc3.Dispose()
+        printDoc.Dispose()
+        dlgPrint.Dispose()
         Dim printDoc3d As PrintDocument
         Dim dlgPrintPreview3d As PrintPreviewDialog
         ' Only Button6_Click resets pula, so once it reads "nao" every later preview in this click
@@ -78,6 +82,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d.Dispose()
+            printDoc3d.Dispose()
         End If
         Dim printDoc3d3 As PrintDocument
         Dim dlgPrintPreview3d3 As PrintPreviewDialog
@@ -97,6 +103,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d3.Dispose()
+            printDoc3d3.Dispose()
         End If
         Dim printDoc3d4 As PrintDocument
         Dim dlgPrintPreview3d4 As PrintPreviewDialog
@@ -116,6 +124,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d4.Dispose()
+            printDoc3d4.Dispose()
         End If
         Dim printDoc3d5 As PrintDocument
         Dim dlgPrintPreview3d5 As PrintPreviewDialog
@@ -135,6 +145,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d5.Dispose()
+            printDoc3d5.Dispose()
         End If
         Dim printDoc3d6 As PrintDocument
         Dim dlgPrintPreview3d6 As PrintPreviewDialog
@@ -154,6 +166,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d6.Dispose()
+            printDoc3d6.Dispose()
         End If
         Dim printDoc3d7 As PrintDocument
         Dim dlgPrintPreview3d7 As PrintPreviewDialog
@@ -173,6 +187,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d7.Dispose()
+            printDoc3d7.Dispose()
         End If
         Dim printDoc3d8 As PrintDocument
         Dim dlgPrintPreview3d8 As PrintPreviewDialog
@@ -192,6 +208,8 @@ Partial Public Class Anamnese
             Catch ex As Exception
                 MessageBox.Show(ex.ToString)
             End Try
+            dlgPrintPreview3d8.Dispose()
+            printDoc3d8.Dispose()
         End If
     End Sub
     Private Sub End_Print(ByVal sender As Object, ByVale As PrintEventArgs)
@@ -245,6 +263,7 @@ Partial Public Class Anamnese
         If e.Index = tabe1.SelectedIndex Then
             Dim b2 As New SolidBrush(Color.LightSkyBlue)
             g.FillRectangle(b2, e.Bounds)
+            b2.Dispose()
             ' The orange brush is reused as the text brush once the fill is done.
             b.Color = Color.Black
             g.DrawString(tabe1.TabPages(e.Index).Text, f, b, e.Bounds.X + 4, e.Bounds.Y + 17)
@@ -272,6 +291,7 @@ Partial Public Class Anamnese
         If e.Index = tabe2.SelectedIndex Then
             Dim b2 As New SolidBrush(Color.LightSkyBlue)
             g.FillRectangle(b2, e.Bounds)
+            b2.Dispose()
             b.Color = Color.Blue
             g.DrawString(tabe2.TabPages(e.Index).Text, f, b, e.Bounds.X + 2, e.Bounds.Y + 2)
         Else
@@ -302,6 +322,7 @@ Partial Public Class Anamnese
         If e.Index = LIN.SelectedIndex Then
             Dim b2 As New SolidBrush(Color.LightSkyBlue)
             g.FillRectangle(b2, e.Bounds)
+            b2.Dispose()
             b.Color = Color.Blue
             g.DrawString(LIN.TabPages(e.Index).Text, f, b, e.Bounds.X + 2, e.Bounds.Y + 2)
         Else
@@ -341,6 +362,7 @@ Partial Public Class Anamnese
         If e.Index = TabControl1.SelectedIndex Then
             Dim b2 As New SolidBrush(Color.LightSkyBlue)
             g.FillRectangle(b2, e.Bounds)
+            b2.Dispose()
             b.Color = Color.Blue
             g.DrawString(TabControl1.TabPages(e.Index).Text, f, b, e.Bounds.X + 2, e.Bounds.Y + 2)
         Else
