@@ -316,10 +316,10 @@ Partial Public Class Anamnese
         oDB.Close()
         AbrirBanco()
 
-        ' If this delete throws, the empty Catch swallows the error and the dor inserts at the end
-        ' of the method still run. They add to whatever dor rows remain for this nome and busca.
-        ' ExecuteNonQuery also throws when oDB is not open, so this step relies on AbrirBanco
-        ' having left oDB open.
+        ' If this delete throws, the dor inserts at the end of the method are skipped, so the
+        ' rows left in place are not doubled. ExecuteNonQuery also throws when oDB is not open, so
+        ' this step relies on AbrirBanco having left oDB open.
+        Dim dorLimpo As Boolean = True
         Try
             ' The asterisk form of DELETE is Jet SQL syntax for OleDb. Every dor row for this nome
             ' and busca is removed before the new list is written.
@@ -327,6 +327,7 @@ Partial Public Class Anamnese
             Dim APAGAR As OleDb.OleDbCommand = New OleDb.OleDbCommand(apaga, oDB)
             APAGAR.ExecuteNonQuery()
         Catch erro As System.Exception
+            dorLimpo = False
         End Try
 
         ' The connection is reset between the two deletes. A failure in the dor delete therefore
@@ -334,8 +335,9 @@ Partial Public Class Anamnese
         oDB.Close()
         AbrirBanco()
 
-        ' This follows the dor delete's pattern. A failure here is ignored, and the tratamento
-        ' inserts below still run against whatever rows were left in place.
+        ' This follows the dor delete's pattern. A failure here skips the tratamento inserts
+        ' below, so the rows left in place are not doubled.
+        Dim tratLimpo As Boolean = True
         Try
             ' Removes every tratamento row for this nome and busca. The list is always rewritten
             ' in full, never merged with existing rows.
@@ -343,6 +345,7 @@ Partial Public Class Anamnese
             Dim APAGAR As OleDb.OleDbCommand = New OleDb.OleDbCommand(apaga, oDB)
             APAGAR.ExecuteNonQuery()
         Catch erro As System.Exception
+            tratLimpo = False
         End Try
 
         oDB.Close()
@@ -357,7 +360,7 @@ Partial Public Class Anamnese
 
         ' With an empty list the loop body never runs, so tratamento ends with no rows for this
         ' patient. Non-empty lists are inserted one row per item, in list order.
-        For k = 0 To pontostratado.Items.Count - 1
+        For k = 0 To If(tratLimpo, pontostratado.Items.Count - 1, -1)
             tratamentos(0) = pontostratado.Items(k).SubItems(0).Text
             tratamentos(1) = pontostratado.Items(k).SubItems(1).Text
             tratamentos(2) = pontostratado.Items(k).SubItems(2).Text
@@ -467,7 +470,6 @@ Partial Public Class Anamnese
         SQL = SQL & " WHERE nome = '" & pesquisa & "' AND busca = '" & EscaparAspas(tud.Text) & "'"
         ExecutarComando(SQL)
 
-        Close()
 
         oDB.Close()
         AbrirBanco()
@@ -568,9 +570,9 @@ Partial Public Class Anamnese
         SQL = SQL & " WHERE nome = '" & pesquisa & "' AND busca = '" & EscaparAspas(tud.Text) & "'"
         ExecutarComando(SQL)
 
-        ' A failure here is ignored as well, and the outro inserts below still run. No close and
-        ' reopen comes before this delete, so it runs on oDB in whatever state the ficha3 update
-        ' left it.
+        ' A failure here skips the outro inserts below as well. No close and reopen comes before
+        ' this delete, so it runs on oDB in whatever state the ficha3 update left it.
+        Dim outroLimpo As Boolean = True
         Try
             ' Removes every outro row for this nome and busca before the symptom list is rewritten
             ' in full.
@@ -578,6 +580,7 @@ Partial Public Class Anamnese
             Dim APAGAR As OleDb.OleDbCommand = New OleDb.OleDbCommand(apaga, oDB)
             APAGAR.ExecuteNonQuery()
         Catch err As System.Exception
+            outroLimpo = False
         End Try
         oDB.Close()
         AbrirBanco()
@@ -589,7 +592,7 @@ Partial Public Class Anamnese
 
         ' An empty list inserts nothing, so outro is left with no rows for this nome and busca
         ' after the delete above.
-        For ii = 0 To sintomaspaciente.Items.Count - 1
+        For ii = 0 To If(outroLimpo, sintomaspaciente.Items.Count - 1, -1)
             sintomas(0) = sintomaspaciente.Items(ii).SubItems(0).Text
             sintomas(1) = sintomaspaciente.Items(ii).SubItems(1).Text
             sintomas(2) = sintomaspaciente.Items(ii).SubItems(2).Text
@@ -631,7 +634,7 @@ Partial Public Class Anamnese
         Dim dores(10) As String
         ' An empty list inserts nothing, so dor keeps no rows for this nome and busca after the
         ' delete near the top.
-        For i = 0 To dorpaciente.Items.Count - 1
+        For i = 0 To If(dorLimpo, dorpaciente.Items.Count - 1, -1)
             dores(0) = dorpaciente.Items(i).SubItems(0).Text
             dores(1) = dorpaciente.Items(i).SubItems(1).Text
             dores(2) = dorpaciente.Items(i).SubItems(2).Text
@@ -667,6 +670,8 @@ Partial Public Class Anamnese
         ' The method ends with oDB closed. Any later caller has to reopen it before running a
         ' command.
         oDB.Close()
+
+        Close()
 
     End Sub
 
