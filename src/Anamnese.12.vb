@@ -10,7 +10,7 @@ Partial Public Class Anamnese
     ''' <summary>
     ''' Loads one saved record into the form, matched by the name typed in TextBox1 and the search
     ''' key already in tud. Every field is read in a single Try, so the first read that fails ends
-    ''' the load silently, and fields set before it keep their new values.
+    ''' the load with a message, and fields set before it keep their new values.
     ''' </summary>
     Private Sub consultaficha()
         ' The shared connection is closed and reopened so the query starts on a fresh connection,
@@ -24,8 +24,8 @@ Partial Public Class Anamnese
         ' The name is upper-cased and trimmed before matching, but the search key from tud is
         ' passed exactly as typed.
         valor = valor.ToString().ToUpper().Trim()
-        Dim command As OleDbCommand
-        Dim reader As OleDbDataReader
+        Dim command As OleDbCommand = Nothing
+        Dim reader As OleDbDataReader = Nothing
 
         Try
 
@@ -36,7 +36,7 @@ Partial Public Class Anamnese
             command.Parameters.AddWithValue("?", tud.Text)
             reader = command.ExecuteReader()
             ' The result of Read is not checked. If no row matches, the first field read raises
-            ' and the Catch leaves the form as it was.
+            ' and the Catch shows a message, leaving the form as it was.
             reader.Read()
 
 
@@ -99,7 +99,10 @@ Partial Public Class Anamnese
             CheckBox101.Checked = reader("fala10")
 
         Catch ex As Exception
-
+            MessageBox.Show("Não foi possível carregar a ficha completa: " & ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If command IsNot Nothing Then command.Dispose()
         End Try
 
     End Sub
@@ -150,6 +153,7 @@ Partial Public Class Anamnese
 
             ' Pintamos o fundo com a nova cor
             g.FillRectangle(b, e.Bounds)
+            b.Dispose()
 
             ' como estamos no caso em que a TAB esta selecionada,
             ' colocamos o texto em azul
