@@ -96,11 +96,6 @@ Partial Public Class Anamnese
             listItem1.SubItems.Add("-")
             listItem1.SubItems.Add("ID")
             listItem1.SubItems.Add("-")
-            ' The same complaint, code and sign were already added above. Selecting both rows
-            ' returns the same values twice.
-            listItem1 = dortodas.Items.Add("Dor e distensão epigástrica")
-            listItem1.SubItems.Add("IG")
-            listItem1.SubItems.Add("+")
             listItem1 = dortodas.Items.Add("Dor abdominal repentina")
             listItem1.SubItems.Add("IG")
             listItem1.SubItems.Add("-")
@@ -270,11 +265,14 @@ Partial Public Class Anamnese
                         sText = li.Text
                         sAllItems = sAllItems & sText & ControlChars.NewLine
                     Else
-                        ' Rows have different subitem counts. Asking for a column a selected row
-                        ' lacks throws, which the Catch below turns into an empty result. For
-                        ' example, column 3 on "Dor e rigidez na nuca", which has only subitems 0
-                        ' to 2, throws.
-                        sText = li.SubItems(Column).Text
+                        ' Rows have different subitem counts. A selected row that lacks the
+                        ' requested column gives an empty line, so each line stays with its row.
+                        ' For example, column 3 on "Dor e rigidez na nuca", which has only
+                        ' subitems 0 to 2, gives "".
+                        sText = ""
+                        If li.SubItems.Count > Column Then
+                            sText = li.SubItems(Column).Text
+                        End If
                         sAllItems = sAllItems & sText & ControlChars.NewLine
                     End If
                 Next
