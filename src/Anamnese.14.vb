@@ -826,7 +826,7 @@ Partial Public Class Anamnese
             If a(1) = "P" And a(2) = "-" Then
                 pmenos = pmenos + 1
             End If
-            If a(1) = "Bp" And a(2) = "+" Then
+            If a(1) = "BP" And a(2) = "+" Then
                 bpmais = bpmais + 1
             End If
             If a(1) = "BP" And a(2) = "-" Then
@@ -901,7 +901,7 @@ Partial Public Class Anamnese
             If a(3) = "P" And a(4) = "-" Then
                 pmenos = pmenos + 1
             End If
-            If a(3) = "Bp" And a(4) = "+" Then
+            If a(3) = "BP" And a(4) = "+" Then
                 bpmais = bpmais + 1
             End If
             If a(3) = "BP" And a(4) = "-" Then
@@ -976,7 +976,7 @@ Partial Public Class Anamnese
             If a(5) = "P" And a(6) = "-" Then
                 pmenos = pmenos + 1
             End If
-            If a(5) = "Bp" And a(6) = "+" Then
+            If a(5) = "BP" And a(6) = "+" Then
                 bpmais = bpmais + 1
             End If
             If a(5) = "BP" And a(6) = "-" Then
@@ -1050,7 +1050,7 @@ Partial Public Class Anamnese
             If a(7) = "P" And a(8) = "-" Then
                 pmenos = pmenos + 1
             End If
-            If a(7) = "Bp" And a(8) = "+" Then
+            If a(7) = "BP" And a(8) = "+" Then
                 bpmais = bpmais + 1
             End If
             If a(7) = "BP" And a(8) = "-" Then
@@ -1489,7 +1489,7 @@ Partial Public Class Anamnese
         ''''''''''caso se apaixona
         If CheckBox146.Checked = True Then
             rmais = rmais + 1
-            pmenos = pmenos
+            pmenos = pmenos + 1
         End If
         '''''agitação no peito meio besta no desmaio
         If CheckBox92.Checked = True Then
@@ -2554,6 +2554,8 @@ Partial Public Class Anamnese
         pcme = ""
         ofmais.Text = ""
         ofmenos.Text = ""
+        oigmais.Text = ""
+        oigmenos.Text = ""
         ovbmais.Text = ""
         ovbmenos.Text = ""
         ormais.Text = ""
