@@ -154,13 +154,13 @@ Partial Public Class Anamnese
             If DIAG.Text = "" Then
                 DIAG.Text = "Excesso de Yin Qi ou Deficiência de Yang Qi do " & mamada2
                 obje1.Text = "Sedar o Yin Qi ou tonificar o Yang Qi do " & mamada2
-                diagnostico1 = dididi
+                diagnostico1 = DIAG.Text
                 objetivo1 = obje1.Text
             Else
                 DIAG2.Text = "Excesso de Yin Qi ou Deficiência de Yang Qi do " & mamada2
                 obje2.Text = "Sedar o Yin Qi ou tonificar o Yang Qi do " & mamada2
-                diagnostico2 = dididi
-                objetivo2 = obje1.Text
+                diagnostico2 = DIAG2.Text
+                objetivo2 = obje2.Text
             End If
 
         End If
@@ -174,14 +174,14 @@ Partial Public Class Anamnese
                 DIAG.Text = mostrayin
                 obje1.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 bonito = "S"
             End If
             If yyang < yyin Then
                 DIAG.Text = mostrayin
                 obje1.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 bonito = "S"
             End If
 
@@ -209,14 +209,14 @@ Partial Public Class Anamnese
                 DIAGYINYANG.Text = mostrayin
                 objeyinyang.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 bonito = "S"
             End If
             If yyang < yyin Then
                 DIAGYINYANG.Text = mostrayin
                 objeyinyang.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 bonito = "S"
             End If
 
@@ -295,7 +295,7 @@ Partial Public Class Anamnese
             If Trim(orgaotodos(vanessa)) = "Intestino delgado" Then
 
                 yyo = yyo & " T12 "
-                bixinho(hji) = "T2"
+                bixinho(hji) = "T12"
                 bxz(hji) = 2
                 hji = hji + 1
             End If
@@ -1008,7 +1008,6 @@ Partial Public Class Anamnese
                     pontus = "VB38"
                     qual = "Filho"
                     oque = "Sedar"
-                    qual = "Mãe"
                     fantas = tratamento.Items.Add(pontus)
                     fantas.SubItems.Add(oque)
                     fantas.SubItems.Add(qual)
@@ -1272,13 +1271,13 @@ Partial Public Class Anamnese
                     fantas.SubItems.Add(oque)
                     fantas.SubItems.Add(qual)
                     pontus = "BP1"
-                    oque = "Tonifica"
+                    oque = "Tonificar"
                     qual = "Madeira"
                     fantas = tratamento.Items.Add(pontus)
                     fantas.SubItems.Add(oque)
                     fantas.SubItems.Add(qual)
                     pontus = "F1"
-                    oque = "Tonifica"
+                    oque = "Tonificar"
                     qual = "Madeira"
                     fantas = tratamento.Items.Add(pontus)
                     fantas.SubItems.Add(oque)
@@ -1543,13 +1542,14 @@ Partial Public Class Anamnese
         End If
 
         ' This adds the yuan point for the organ at index 1. The action follows its tag: only the
-        ' exact text "Yang" gives Sedar, and anything else gives Tonificar.
+        ' exact text "yang" gives Sedar, and anything else gives Tonificar.
         vanessa = 1
         oque = ""
+        pontus = ""
         If Trim(orgaotodos(vanessa)) = "Coração" Then
             pontus = "C7"
             qual = "Yuan do C"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1558,7 +1558,7 @@ Partial Public Class Anamnese
         If Trim(orgaotodos(vanessa)) = "Intestino delgado" Then
             pontus = "ID4"
             qual = "Yuan do ID"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1567,7 +1567,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Intestino grosso" Then
             pontus = "IG4"
             qual = "Yuan do IG"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1576,7 +1576,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Pulmão" Then
             pontus = "P9"
             qual = "Yuan do P"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1585,7 +1585,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Rim" Then
             pontus = "R3"
             qual = "Yuan do R"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1594,7 +1594,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Bexiga" Then
             pontus = "B64"
             qual = "Yuan da B"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1603,7 +1603,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Fígado" Then
             pontus = "F3"
             qual = "Yuan da F"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1612,7 +1612,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Vesícula biliar" Then
             pontus = "VB40"
             qual = "Yuan da VB"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1621,7 +1621,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Triplo aquecedor" Then
             pontus = "TA4"
             qual = "Yuan do TA"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1630,7 +1630,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Pericárdio" Then
             pontus = "PC7"
             qual = "Yuan do PC"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1639,7 +1639,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Estômago" Then
             pontus = "E42"
             qual = "Yuan do E"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1648,7 +1648,7 @@ Partial Public Class Anamnese
         If orgaotodos(vanessa) = "Baço pâncreas" Then
             pontus = "BP3"
             qual = "Yuan do BP"
-            If orgaotodosnumero(vanessa) = "Yang" Then
+            If orgaotodosnumero(vanessa) = "yang" Then
                 oque = "Sedar"
             Else
                 oque = "Tonificar"
@@ -1679,7 +1679,7 @@ Partial Public Class Anamnese
                 pontus = "E39" 'influencia yanglias
                 qual = "Ho do ID"
                 bira = "S"
-                If orgaotodosnumero(cont) = "Yang" Then
+                If orgaotodosnumero(cont) = "yang" Then
                     oque = "Sedar"
                 Else
                     oque = "Tonificar"
@@ -1688,7 +1688,7 @@ Partial Public Class Anamnese
             End If
             If orgaotodos(cont) = "Intestino grosso" Then
                 pontus = "E37" 'influencia yanglias
-                If orgaotodosnumero(cont) = "Yang" Then
+                If orgaotodosnumero(cont) = "yang" Then
                     oque = "Sedar"
                 Else
                     oque = "Tonificar"
@@ -1700,7 +1700,7 @@ Partial Public Class Anamnese
 
             If orgaotodos(cont) = "Bexiga" Then
                 pontus = "B40" 'influencia yanglias
-                If orgaotodosnumero(cont) = "Yang" Then
+                If orgaotodosnumero(cont) = "yang" Then
                     oque = "Sedar"
                 Else
                     oque = "Tonificar"
@@ -1714,7 +1714,7 @@ Partial Public Class Anamnese
                 pontus = "VB34" 'influencia yanglias
                 couruja = cont
                 qual = "Ho da VB"
-                If orgaotodosnumero(cont) = "Yang" Then
+                If orgaotodosnumero(cont) = "yang" Then
                     oque = "Sedar"
                 Else
                     oque = "Tonificar"
@@ -1726,7 +1726,7 @@ Partial Public Class Anamnese
                 pontus = "B39" 'influencia yanglias
                 couruja = cont
                 qual = "Ho do TA"
-                If orgaotodosnumero(cont) = "Yang" Then
+                If orgaotodosnumero(cont) = "yang" Then
                     oque = "Sedar"
                 Else
                     oque = "Tonificar"
@@ -1737,7 +1737,7 @@ Partial Public Class Anamnese
 
             If orgaotodos(cont) = "Estômago" Then
                 pontus = "E36" 'influencia yanglias
-                If orgaotodosnumero(cont) = "Yang" Then
+                If orgaotodosnumero(cont) = "yang" Then
                     oque = "Sedar"
                 Else
                     oque = "Tonificar"
@@ -2110,7 +2110,7 @@ Partial Public Class Anamnese
         ' row found, the third the first row tagged with mother or son plus the organ clock. A
         ' list of 13 rows is left alone.
         If tratamento.Items.Count - 1 > 12 Then
-            For i = 0 To tratamento.Items.Count - 1
+            For i = tratamento.Items.Count - 1 To 0 Step -1
 
                 maria = tratamento.Items.Item(i).SubItems(2).Text
                 If tratamento.Items.Item(i).SubItems(2).Text = "Influência e ho" Then
