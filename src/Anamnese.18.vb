@@ -1787,12 +1787,12 @@ Partial Public Class Anamnese
             End With
 
             With sintoma.Items.Add("Tendões fracos")
-                .SubItems.Add("VB34")
-                .SubItems.Add("Tonificar")
-                .SubItems.Add("Influência e Ho da VB")
                 .SubItems.Add("F")
                 .SubItems.Add("-")
                 .SubItems.Add(" ")
+                .SubItems.Add("VB34")
+                .SubItems.Add("Tonificar")
+                .SubItems.Add("Influência e Ho da VB")
             End With
 
             With sintoma.Items.Add("Tendinite")
@@ -2539,7 +2539,6 @@ Partial Public Class Anamnese
             With sintoma.Items.Add("Pânico")
                 .SubItems.Add("R")
                 .SubItems.Add("+")
-                .SubItems.Add("-")
             End With
 
             'Exclusivamente Moléstias Reumáticas
