@@ -74,17 +74,20 @@ Partial Public Class Anamnese
         Dim s As String = ""
         Dim s1 As String = ""
         Dim i As Integer = 0
-        ' Copies subitems 1 through Columns.Count - 1. The floor of 1 means at least one subitem
-        ' is always read.
+        ' Copies subitems 1 through Columns.Count - 1. The floor of 0 means a list with one
+        ' column or none reads no subitem.
         ncColumns = lvwView.Columns.Count - 1
         If ncColumns < 1 Then
-            ncColumns = 1
+            ncColumns = 0
         End If
         Try
             With lvwView
                 For Each itm1 In .CheckedItems
                     s = itm1.Text
                     itm = pontostratado.Items.Add(s)
+                    If ncColumns >= 1 Then
+                        s &= sSeparator
+                    End If
                     For i = 1 To ncColumns
                         Dim CNAME As String = "0"
                         Dim CDESC As String = "1"
