@@ -44,10 +44,11 @@ Partial Public Class Anamnese
     ''' without updating the clause leaves the link doing nothing.
     ''' </summary>
     Private Sub LinkLabel32_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel32.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         ' Every handler fills all seven parts of Pontos: meridian, point, dermatome, nerve,
         ' surface picture, needling picture and text. The same Pontos window is reused on each
-        ' click, so any part left unset would still show the previous point.
+        ' click; LiberarImagensPontos clears its four pictures first, so one left unset is blank.
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P6 - Kongzui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOP5P6
@@ -67,6 +68,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel33_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel33.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
 
 
@@ -83,6 +85,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel34_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel34.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
@@ -96,6 +99,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel35_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel35.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP8 - Diji"
 
@@ -114,6 +118,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel36_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel36.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.qualponto.Text = "PONTO: F6 - Zhongdu"
 
@@ -132,6 +137,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel31_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel31.LinkClicked
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.qualponto.Text = "PONTO: R5 - Shuiquan"
@@ -149,6 +155,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel30_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel30.LinkClicked
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
@@ -167,6 +174,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel29_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel29.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA7 - Huizong"
 
@@ -185,6 +193,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel28_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel28.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Delgado - Xiaochang - Tai Yang da mão"
         Pontos.qualponto.Text = "PONTO: ID6 - Yanglao"
 
@@ -201,6 +210,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel27_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel27.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
 
         Pontos.qualponto.Text = "PONTO: E34 - Liangqiu"
@@ -217,6 +227,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel26_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
@@ -231,6 +242,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel25_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel25.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B63 - Jinmen"
 
@@ -247,6 +259,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B13 - Feishu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
 
@@ -265,6 +278,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B14 - Jueyingshu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -281,6 +295,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B15 - Xinshu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -296,6 +311,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B20 - Pishu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
 
@@ -310,6 +326,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B18 - Ganshu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -325,6 +342,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B23 - Shenhu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -339,6 +357,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B25 - Dachangshu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
 
@@ -353,6 +372,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B22 - Sanjiaoshu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -368,6 +388,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B27 - Xiaochangshu"
 
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
