@@ -1003,6 +1003,14 @@ Partial Public Class Anamnese
                         linha = linha + 20
                     End If
 
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " + sentenosolhos.Text, fontArial, Brushes.Black, leftMargin, pos, New StringFormat)
+                        linha = linha + 20
+                        Cont = Cont + 1
+                    End If
                 End If
             End If
         End If
@@ -1999,7 +2007,7 @@ Partial Public Class Anamnese
                     linha = linha + 20
                     Cont = Cont + 1
 
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
 
                         pri(33) = "foi"
@@ -2174,7 +2182,9 @@ Partial Public Class Anamnese
                     ' The picture is drawn to the right of the list, starting at leftMargin + 300,
                     ' with its top level with the heading. A point drawn image keeps its own size,
                     ' which is what the 24 reserved slots stand for.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, pos)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin + 300, pos)
+                    End Using
                     ' The heading uses the 10 point bold underlined font, but still takes one 9
                     ' point slot.
                     e.Graphics.DrawString("Fisiognomonia:", fontArial10, Brushes.Black, leftMargin, pos, New StringFormat)
@@ -2323,13 +2333,13 @@ Partial Public Class Anamnese
                 End If
             End If
 
-            ' The tongue list limit is 5 plus 1 for each of its 45 counted boxes left unticked, so
-            ' from 5 up to 50. Example: 3 ticked gives 5 + 42 = 47.
-            paradiminuir = 5
+            ' The tongue list limit is 3 plus 1 for each of its 47 counted boxes left unticked, so
+            ' from 3 up to 50. Example: 3 ticked gives 3 + 44 = 47.
+            paradiminuir = 3
             If CheckBox4.Checked <> True Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked <> True Then
+            If CheckBox3.Checked <> True Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked <> True Then
@@ -2461,6 +2471,12 @@ Partial Public Class Anamnese
             If CheckBox63.Checked <> True Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked <> True Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked <> True Then
+                paradiminuir = paradiminuir + 1
+            End If
 
             ' Uses the limit from the ticked tongue boxes above. It is only reached when the face
             ' limit was met on this pass.
@@ -2496,7 +2512,9 @@ Partial Public Class Anamnese
 
                         ' The tongue picture is drawn at leftMargin + 240, level with the heading,
                         ' beside the list.
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, pos)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftMargin + 240, pos)
+                        End Using
                         e.Graphics.DrawString("Língua:", fontArial10, Brushes.Black, leftMargin, pos, New StringFormat)
 
                         pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
@@ -2826,7 +2844,9 @@ Partial Public Class Anamnese
                         pri(37) = "foi"
                         IRVO = Cont + 11
                         ' The iris picture is drawn at leftMargin + 150, level with the heading.
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, pos)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftMargin + 150, pos)
+                        End Using
                         ' The iris picture takes the 14 slots from the heading down. The heading
                         ' is drawn over its top row, and the list starts under the picture.
                         Cont = Cont + 14
@@ -3419,7 +3439,7 @@ Partial Public Class Anamnese
                         End If
                     End If
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", fontArial, Brushes.Black, leftMargin, pos, New StringFormat)
                             pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
                             Cont = Cont + 1
@@ -3962,7 +3982,7 @@ Partial Public Class Anamnese
         ' A second chance for the Mo palpation list under a fixed limit of 55.
         If Cont <= 55 Then
 
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True Then
                 ' This uses the same pri(40) as the Mo block above, so the Mo list prints at most
                 ' once in all.
@@ -4019,7 +4039,7 @@ Partial Public Class Anamnese
                         End If
                     End If
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", fontArial, Brushes.Black, leftMargin, pos, New StringFormat)
                             pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
                             Cont = Cont + 1
@@ -4279,7 +4299,7 @@ Partial Public Class Anamnese
                             unun = unun + ", " + oDataRow("ponto")
                         End If
 
-                        ts = ts + ts
+                        ts = ts + 1
 
                     End If
                 Next
@@ -4417,5 +4437,18 @@ Partial Public Class Anamnese
         ' into the margin.
         e.Graphics.DrawString("Página : 2", fontArial8, Brushes.Black, rightMargin - 50, yBottom, New StringFormat)
         PaginaAtual = PaginaAtual + 1
+
+        fontArial.Dispose()
+        fontArial10.Dispose()
+        fontArial15.Dispose()
+        fontArial15Sub.Dispose()
+        fontArial12.Dispose()
+        fontArial8.Dispose()
+        fontArialbold.Dispose()
+        blackPen.Dispose()
+        centerFormat.Dispose()
+        MyStringFormat.Dispose()
+        format.Dispose()
+
     End Sub
 End Class
