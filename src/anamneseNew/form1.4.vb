@@ -881,6 +881,14 @@ Partial Public Class form1
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, printFontbolo, System.Drawing.Brushes.Black, 360, y, New StringFormat)
                         linha = linha + 20
                     End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, printFontbolo, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
+                        linha = linha + 20
+                        count = count + 1
+                    End If
                 End If
             End If
         End If
@@ -1956,7 +1964,9 @@ Partial Public Class form1
                     pri(35) = "foi"
                     ' The face image's top-left corner is on the title row, 300 units right of
                     ' leftMargin. The findings run down the left side next to it.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, y)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin + 300, y)
+                    End Using
                     e.Graphics.DrawString("Fisiognomonia:", printFontbolininha, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
                     y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
                     count = count + 1
@@ -2098,13 +2108,13 @@ Partial Public Class form1
             ' The tongue and eye-sign sections below sit inside the physiognomy room test, so they
             ' are tried only when count was under that section's threshold. When it was not,
             ' acabou(36) and acabou(37) stay unset. The diagnosis block further down needs acabou
-            ' 7 through 41, so it cannot print either. The tongue threshold is 5 plus one per
-            ' unchecked box among the 45 listed, so at most 50; with 6 checked it is 44.
-            paradiminuir = 5
+            ' 7 through 41, so it cannot print either. The tongue threshold is 3 plus one per
+            ' unchecked box among the 47 listed, so at most 50; with 6 checked it is 44.
+            paradiminuir = 3
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2236,6 +2246,12 @@ Partial Public Class form1
             If CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
             If count < paradiminuir Then
                 acabou(36) = "sim"
                 If CheckBox4.Checked = True Or CheckBox3.Checked = True Or CheckBox21.Checked = True Or CheckBox23.Checked = True Or CheckBox20.Checked = True Or CheckBox24.Checked = True Or CheckBox32.Checked = True Or CheckBox35.Checked = True Or CheckBox22.Checked = True Or CheckBox25.Checked = True Or CheckBox62.Checked = True Or CheckBox31.Checked = True Or CheckBox34.Checked = True Or CheckBox33.Checked = True Or CheckBox29.Checked = True Or CheckBox28.Checked = True Or CheckBox27.Checked = True Or CheckBox26.Checked = True Or CheckBox30.Checked = True Or CheckBox49.Checked = True Or CheckBox50.Checked = True Or CheckBox51.Checked = True Or CheckBox36.Checked = True Or CheckBox52.Checked = True Or CheckBox41.Checked = True Or CheckBox37.Checked = True Or CheckBox53.Checked = True Or CheckBox40.Checked = True Or CheckBox48.Checked = True Or CheckBox39.Checked = True Or CheckBox47.Checked = True Or CheckBox46.Checked = True Or CheckBox61.Checked = True Or CheckBox60.Checked = True Or CheckBox55.Checked = True Or CheckBox58.Checked = True Or CheckBox44.Checked = True Or CheckBox38.Checked = True Or CheckBox42.Checked = True Or CheckBox59.Checked = True Or CheckBox57.Checked = True Or CheckBox56.Checked = True Or CheckBox43.Checked = True Or CheckBox45.Checked = True Or CheckBox54.Checked = True Or CheckBox64.Checked = True Or CheckBox63.Checked = True Then
@@ -2251,7 +2267,9 @@ Partial Public Class form1
                         Dim tism As Integer = count + 20
                         ' The tongue image's top-left corner is on the title row, 240 units right
                         ' of leftMargin.
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, y)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftMargin + 240, y)
+                        End Using
                         e.Graphics.DrawString("Língua:", printFontbolininha, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
                         y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
                         count = count + 1
@@ -2568,7 +2586,9 @@ Partial Public Class form1
                         y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
                         pri(37) = "foi"
                         Dim fisona As Integer = count + 11
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, y)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftMargin + 150, y)
+                        End Using
                         ' The eye image is drawn on the title row and count jumps 14 rows at once.
                         ' The title sits beside the image, while "Sinais dos olhos" and the
                         ' findings start 14 rows lower. Unlike the face and tongue sections, the
@@ -3144,7 +3164,7 @@ Partial Public Class form1
                         End If
                     End If
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", printFontbolo, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
                             y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
                             count = count + 1
@@ -3681,7 +3701,7 @@ Partial Public Class form1
         ' from whichever of the two blocks reaches it first. This block uses the fixed test count
         ' <= 55 instead of a computed threshold.
         If count <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True Then
                 If pri(40) = "foi" Then
                 Else
@@ -3736,7 +3756,7 @@ Partial Public Class form1
                         End If
                     End If
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", printFontbolo, System.Drawing.Brushes.Black, leftMargin, y, New StringFormat)
                             y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
                             count = count + 1
@@ -3980,9 +4000,9 @@ Partial Public Class form1
                             unun = unun + ", " + oDataRow.Item("ponto")
                         End If
                         ' li65numa only tells the first row from the rest. It starts at 1 and
-                        ' doubles on each row (1, 2, 4, ...), never returning to 1, so every row
-                        ' after the first is appended after ", ".
-                        li65numa = li65numa + li65numa
+                        ' counts up on each row, never returning to 1, so every row after the
+                        ' first is appended after ", ".
+                        li65numa = li65numa + 1
                     End If
                 Next
                 unir.Text = unun
@@ -4020,7 +4040,7 @@ Partial Public Class form1
 
             Else
                 pri(45) = "foi"
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
                     unun = Listquiro.Items(0).SubItems(0).Text
                     ' Entries after the first with empty text are skipped. The first entry is
                     ' taken as it is.
@@ -4119,6 +4139,19 @@ Partial Public Class form1
         ' edge.
         e.Graphics.DrawString("Página : 2", printFontbolofio, System.Drawing.Brushes.Black, rightMargin - 50, bottomMargin, New StringFormat)
         PaginaAtual = PaginaAtual + 1
+
+        printFontbolo.Dispose()
+        printFontbolininha.Dispose()
+        printFontbolininhasublinhadaGRANDE.Dispose()
+        printFontbolininhasublinhada.Dispose()
+        printFont.Dispose()
+        printFontbolofio.Dispose()
+        printFontbolofioGRANDE.Dispose()
+        lapis.Dispose()
+        formatoString.Dispose()
+        sf.Dispose()
+        stf.Dispose()
+
     End Sub
 
 End Class
