@@ -154,7 +154,7 @@ Partial Public Class Anamnese
         ' the title, one per finding, and one blank row after.
         If contLinhas < 68 Then
             acabou(8) = "sim"
-            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or (CheckBox115.Checked = True And pri(8) <> "foi") Then
+            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or (CheckBox114.Checked = True And pri(8) <> "foi") Then
                 If pri(8) <> "foi" Then
                     linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
                     contLinhas = contLinhas + 1
@@ -906,6 +906,14 @@ Partial Public Class Anamnese
                         linha = linha + 20
                     End If
 
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, f9, Brushes.Black, esquerda, linhaAtual, New StringFormat)
+                        linha = linha + 20
+                        contLinhas = contLinhas + 1
+                    End If
                 End If
             End If
         End If
@@ -1807,7 +1815,7 @@ Partial Public Class Anamnese
                     e.Graphics.DrawString("Está grávida? " & ComboBox31.Text, f9, Brushes.Black, esquerda, linhaAtual, New StringFormat)
                     linha = linha + 20
                     contLinhas = contLinhas + 1
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
                         pri(33) = "foi"
                         linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
@@ -1979,7 +1987,9 @@ Partial Public Class Anamnese
                 pri(35) = "foi"
                 ' The face image is drawn 300 units right of the margin at the title's row, so the
                 ' findings run down its left side.
-                e.Graphics.DrawImage(My.Resources.face, esquerda + 300, linhaAtual)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, esquerda + 300, linhaAtual)
+                End Using
                 ' The title uses f (10 pt bold underlined), but the row step is still one f9 row.
                 e.Graphics.DrawString("Fisiognomonia:", f, Brushes.Black, esquerda, linhaAtual, New StringFormat)
                 linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
@@ -2124,13 +2134,13 @@ Partial Public Class Anamnese
 
             End If '35
 
-            ' Tongue limit: 5 plus one per listed box left unchecked. With none of the 45 listed
+            ' Tongue limit: 3 plus one per listed box left unchecked. With none of the 47 listed
             ' boxes checked the limit is 50.
-            paradiminuir = 5
+            paradiminuir = 3
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2262,6 +2272,12 @@ Partial Public Class Anamnese
             If CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
 
             If contLinhas < paradiminuir Then
 
@@ -2279,7 +2295,9 @@ Partial Public Class Anamnese
                     contl36 = contLinhas + 20
                     ' The tongue image goes 240 units right of the margin, starting at the title
                     ' row.
-                    e.Graphics.DrawImage(My.Resources.lingua2, esquerda + 240, linhaAtual)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, esquerda + 240, linhaAtual)
+                    End Using
                     e.Graphics.DrawString("Língua:", f, Brushes.Black, esquerda, linhaAtual, New StringFormat)
                     linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
                     contLinhas = contLinhas + 1
@@ -2599,7 +2617,9 @@ Partial Public Class Anamnese
                     Dim cont37 As Integer
                     cont37 = contLinhas + 11
                     ' The iris image goes 150 units right of the margin, at the title row.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, esquerda + 150, linhaAtual)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, esquerda + 150, linhaAtual)
+                    End Using
 
                     ' The title sits beside the eye image at the starting row. The list of signs
                     ' begins 14 rows lower, below the image.
@@ -3190,7 +3210,7 @@ Partial Public Class Anamnese
                 End If
 
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", f9, Brushes.Black, esquerda, linhaAtual, New StringFormat)
                         linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
                         contLinhas = contLinhas + 1
@@ -3732,7 +3752,7 @@ Partial Public Class Anamnese
         ' shares pri(40) with the block above, so the list is drawn by at most one of the two
         ' during a job.
         If contLinhas <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
                 pri(40) = "foi"
 
@@ -3791,7 +3811,7 @@ Partial Public Class Anamnese
                 End If
 
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", f9, Brushes.Black, esquerda, linhaAtual, New StringFormat)
                         linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
                         contLinhas = contLinhas + 1
@@ -4040,7 +4060,7 @@ Partial Public Class Anamnese
                         If salva <> 1 Then
                             unun = (unun + ", " + oDataRow.Item("ponto"))
                         End If
-                        salva = salva + salva
+                        salva = salva + 1
                     End If
                 Next
                 unir.Text = unun
@@ -4076,7 +4096,7 @@ Partial Public Class Anamnese
             acabou(45) = "sim"
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
 
                     unun = Listquiro.Items(0).SubItems(0).Text
                     For cn = 1 To Listquiro.Items.Count - 1
@@ -4166,6 +4186,18 @@ Partial Public Class Anamnese
         ' The page number is the literal 3; PaginaAtual is not used for it.
         e.Graphics.DrawString("Página : 3", f8, Brushes.Black, direita - 50, fundo, New StringFormat)
         PaginaAtual = PaginaAtual + 1
+
+        f9.Dispose()
+        f.Dispose()
+        fc.Dispose()
+        fcU.Dispose()
+        f12.Dispose()
+        f8.Dispose()
+        Fonte.Dispose()
+        mypen.Dispose()
+        formatoCent.Dispose()
+        strFormat.Dispose()
+        strFormatLinha.Dispose()
 
     End Sub
 
