@@ -174,10 +174,10 @@ Partial Public Class form1
         If numero < 68 Then
             acabou(8) = "sim"
             ' And binds tighter than Or in VB, so the pri(8) test in this condition applies only
-            ' to the last CheckBox115 term. The inner pri(8) test below is the one that keeps the
+            ' to the last CheckBox114 term. The inner pri(8) test below is the one that keeps the
             ' section from printing a second time. Sections 10, 11, 12, 14 and 17 use the same
             ' outer form and rely on their inner test in the same way.
-            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox115.Checked = True And pri(8) <> "foi" Then
+            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox114.Checked = True And pri(8) <> "foi" Then
 
                 If pri(8) <> "foi" Then
 
@@ -982,6 +982,19 @@ Partial Public Class form1
                     ' This answer shares the row of the previous answer, at the fixed x = 360.
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fonteNomeEmpresa, Brushes.Black, 360, valor, New StringFormat())
                     linha = linha + 20
+
+                End If
+
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+
+                    valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
+
+                    e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, fonteNomeEmpresa, Brushes.Black, leftMargin, valor, New StringFormat())
+                    linha = linha + 20
+
+                    numero = numero + 1
 
                 End If
 
@@ -1931,7 +1944,7 @@ Partial Public Class form1
                 linha = linha + 20
                 numero = numero + 1
 
-                If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                If TextBox20.Text <> "" Then
 
                     parouno = "33"
                     pri(33) = "foi"
@@ -2106,7 +2119,9 @@ Partial Public Class form1
                 pri(35) = "foi"
                 ' DrawImage with only a position draws the picture at its own physical size, here
                 ' 300 units right of the margin on the heading row.
-                e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, valor)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, leftMargin + 300, valor)
+                End Using
 
                 e.Graphics.DrawString("Fisiognomonia:", fonte12, Brushes.Black, leftMargin, valor, New StringFormat())
                 valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
@@ -2249,13 +2264,13 @@ Partial Public Class form1
 
             End If
 
-            paradiminuir = 5
-            ' Limit for section 36, tongue: 5 plus one for each counted box left unchecked. It is
+            paradiminuir = 3
+            ' Limit for section 36, tongue: 3 plus one for each counted box left unchecked. It is
             ' tested only after the face limit has passed.
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2387,6 +2402,12 @@ Partial Public Class form1
             If CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
 
             If numero < paradiminuir Then
                 acabou(36) = "sim"
@@ -2402,7 +2423,9 @@ Partial Public Class form1
 
                     ' The tongue picture is drawn 240 units right of the margin, level with the
                     ' heading.
-                    e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, valor)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, leftMargin + 240, valor)
+                    End Using
 
                     '*************LINGUA*****************************************
 
@@ -2746,7 +2769,9 @@ Partial Public Class form1
                     valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
                     pri(37) = "foi"
                     Dim paraIrem7 As Integer = numero + 11
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, valor)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, leftMargin + 150, valor)
+                    End Using
                     ' The title is drawn at the row taken before this jump. The "Sinais dos olhos"
                     ' label and its items start 14 rows lower, beneath the iris picture drawn 150
                     ' units right of the margin.
@@ -3363,9 +3388,7 @@ Partial Public Class form1
                 End If
 
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    ' In this pair the second button, 155, prints "superficial" and 154 prints
-                    ' "profundo", the reverse of the other pairs.
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", fonteNomeEmpresa, Brushes.Black, leftMargin, valor, New StringFormat())
                         valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
                         numero = numero + 1
@@ -3983,9 +4006,9 @@ Partial Public Class form1
 
 
         ' This repeats the Mo list under pri(40), so it prints only when section 40 did not print
-        ' above. It uses its own limit of 55 or less and marks acabou(35), not acabou(40).
+        ' above. It uses its own limit of 55 or less.
         If numero <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
 
                 pri(40) = "foi"
@@ -4045,8 +4068,7 @@ Partial Public Class form1
                 End If
 
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    ' As in section 40, button 155 prints "superficial" and 154 prints "profundo".
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", fonteNomeEmpresa, Brushes.Black, leftMargin, valor, New StringFormat())
                         valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
                         numero = numero + 1
@@ -4304,7 +4326,7 @@ Partial Public Class form1
                         If si <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        si = si + si
+                        si = si + 1
                     End If
                 Next
 
@@ -4449,6 +4471,18 @@ Partial Public Class form1
         e.Graphics.DrawString("Página : 3", fonteRodape, Brushes.Black, rightMargin - 50, bottomMargin, New StringFormat())
 
         PaginaAtual = PaginaAtual + 1
+
+        fonteNomeEmpresa.Dispose()
+        fonte12.Dispose()
+        fonte.Dispose()
+        fonte1.Dispose()
+        fonte11.Dispose()
+        fonteRodape.Dispose()
+        fonteCabeçalho.Dispose()
+        caneta.Dispose()
+        centro.Dispose()
+        formato.Dispose()
+        formatoTexto.Dispose()
 
     End Sub
 
