@@ -61,4 +61,25 @@ Public Class PrintTests
         Assert.Contains("Endereço : Rua do Ouvidor", text)
         Assert.Contains("A que horas costuma se deitar? Deita as 23h, impresso", text)
     End Sub
+
+    <Fact>
+    Public Sub IntakeWithManyEarPointsIsPrinted()
+        Dim since As Date = Date.Now.AddSeconds(-1)
+        Dim p = EvaluationTests.ComPaciente("TESTE IMPRESSAO ORELHA")
+        Using d As New Dialogs()
+            d.OnShown = Sub(f)
+                            Dim form = DirectCast(f, anamneseNew.form1)
+                            ' 32 ear points saved for this evaluation, as the auricular window saves them
+                            For i = 1 To 32
+                                Db.Run("INSERT INTO auricula(nome, codpac, busca, ponto) VALUES (?, ?, ?, ?)", form.TextBox1.Text, CLng(p.codigu.Text), form.tud.Text, "A" & i.ToString("00"))
+                            Next
+                            Using inner As New Dialogs()
+                                Ui.Raise(form.CloudStartMenuButton5, "Click")
+                            End Using
+                        End Sub
+            Ui.Raise(p.Button6, "Click")
+        End Using
+        p.Close()
+        Assert.Contains("Pontos auriculares: A01, A02, A03", Printed(since, "Pontos auriculares: A01, A02, A03"))
+    End Sub
 End Class
