@@ -373,7 +373,7 @@ Partial Public Class form1
             If sss(1) = "TA" And sss(2) = "-" Then tamenos += 1
             If sss(1) = "P" And sss(2) = "+" Then pmais += 1
             If sss(1) = "P" And sss(2) = "-" Then pmenos += 1
-            If sss(1) = "Bp" And sss(2) = "+" Then bpmais += 1
+            If sss(1) = "BP" And sss(2) = "+" Then bpmais += 1
             If sss(1) = "BP" And sss(2) = "-" Then bpmenos += 1
             If sss(1) = "PC" And sss(2) = "+" Then pcmais += 1
             If sss(1) = "PC" And sss(2) = "-" Then pcmenos += 1
@@ -398,7 +398,7 @@ Partial Public Class form1
             If sss(3) = "TA" And sss(4) = "-" Then tamenos += 1
             If sss(3) = "P" And sss(4) = "+" Then pmais += 1
             If sss(3) = "P" And sss(4) = "-" Then pmenos += 1
-            If sss(3) = "Bp" And sss(4) = "+" Then bpmais += 1
+            If sss(3) = "BP" And sss(4) = "+" Then bpmais += 1
             If sss(3) = "BP" And sss(4) = "-" Then bpmenos += 1
             If sss(3) = "PC" And sss(4) = "+" Then pcmais += 1
             If sss(3) = "PC" And sss(4) = "-" Then pcmenos += 1
@@ -423,7 +423,7 @@ Partial Public Class form1
             If sss(5) = "TA" And sss(6) = "-" Then tamenos += 1
             If sss(5) = "P" And sss(6) = "+" Then pmais += 1
             If sss(5) = "P" And sss(6) = "-" Then pmenos += 1
-            If sss(5) = "Bp" And sss(6) = "+" Then bpmais += 1
+            If sss(5) = "BP" And sss(6) = "+" Then bpmais += 1
             If sss(5) = "BP" And sss(6) = "-" Then bpmenos += 1
             If sss(5) = "PC" And sss(6) = "+" Then pcmais += 1
             If sss(5) = "PC" And sss(6) = "-" Then pcmenos += 1
@@ -448,7 +448,7 @@ Partial Public Class form1
             If sss(7) = "TA" And sss(8) = "-" Then tamenos += 1
             If sss(7) = "P" And sss(8) = "+" Then pmais += 1
             If sss(7) = "P" And sss(8) = "-" Then pmenos += 1
-            If sss(7) = "Bp" And sss(8) = "+" Then bpmais += 1
+            If sss(7) = "BP" And sss(8) = "+" Then bpmais += 1
             If sss(7) = "BP" And sss(8) = "-" Then bpmenos += 1
             If sss(7) = "PC" And sss(8) = "+" Then pcmais += 1
             If sss(7) = "PC" And sss(8) = "-" Then pcmenos += 1
@@ -599,7 +599,7 @@ Partial Public Class form1
         If CheckBox94.Checked = True Then pmais += 1
         If CheckBox98.Checked = True Then pmenos += 1
         If CheckBox97.Checked = True Then pmais += 1
-        If CheckBox146.Checked = True Then rmais += 1 : pmenos += 0
+        If CheckBox146.Checked = True Then rmais += 1 : pmenos += 1
         If CheckBox92.Checked = True Then pmenos += 1
         If CheckBox205.Checked = True Then pmais += 1
         If CheckBox206.Checked = True Then pmais += 1
@@ -967,6 +967,8 @@ Partial Public Class form1
         ' The o-prefixed labels mirror the masked boxes and are cleared for the same reason.
         ofmais.Text = ""
         ofmenos.Text = ""
+        oigmais.Text = ""
+        oigmenos.Text = ""
         ovbmais.Text = ""
         ovbmenos.Text = ""
         ormais.Text = ""
