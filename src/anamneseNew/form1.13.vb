@@ -141,13 +141,13 @@ Partial Public Class form1
             If DIAG.Text = "" Then
                 DIAG.Text = "Excesso de Yin Qi do " & mamada2
                 obje1.Text = "Sedar o Yin Qi do " & mamada2
-                diagnostico1 = dididi
+                diagnostico1 = DIAG.Text
                 objetivo1 = obje1.Text
             Else
                 DIAG2.Text = "Excesso de Yin Qi do " & mamada2
                 obje2.Text = "Sedar o Yin Qi do " & mamada2
-                diagnostico2 = dididi
-                objetivo2 = obje1.Text
+                diagnostico2 = DIAG2.Text
+                objetivo2 = obje2.Text
             End If
         End If
 
@@ -160,14 +160,14 @@ Partial Public Class form1
                 DIAG.Text = mostrayin
                 obje1.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 preenchido = "S"
             End If
             If yyang < yyin Then
                 DIAG.Text = mostrayin
                 obje1.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 preenchido = "S"
             End If
         End If
@@ -188,14 +188,14 @@ Partial Public Class form1
                 DIAGYINYANG.Text = mostrayin
                 objeyinyang.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 preenchido = "S"
             End If
             If yyang < yyin Then
                 DIAGYINYANG.Text = mostrayin
                 objeyinyang.Text = mostrayang
                 diagnostico3 = mostrayin
-                objetivo3 = mostrayin
+                objetivo3 = mostrayang
                 preenchido = "S"
             End If
         End If
@@ -848,7 +848,6 @@ Partial Public Class form1
                     pontus = "VB38"
                     qual = "Filho"
                     acao = "Sedar"
-                    qual = "Mãe"
                     item = tratamento.Items.Add(pontus)
                     item.SubItems.Add(acao)
                     item.SubItems.Add(qual)
@@ -1063,13 +1062,13 @@ Partial Public Class form1
                     item.SubItems.Add(acao)
                     item.SubItems.Add(qual)
                     pontus = "BP1"
-                    acao = "Tonifica"
+                    acao = "Tonificar"
                     qual = "Madeira"
                     item = tratamento.Items.Add(pontus)
                     item.SubItems.Add(acao)
                     item.SubItems.Add(qual)
                     pontus = "F1"
-                    acao = "Tonifica"
+                    acao = "Tonificar"
                     qual = "Madeira"
                     item = tratamento.Items.Add(pontus)
                     item.SubItems.Add(acao)
@@ -1302,10 +1301,11 @@ Partial Public Class form1
 
         ordem = 1
         acao = ""
+        pontus = ""
         If Trim(orgaotodos(ordem)) = "Coração" Then
             pontus = "C7"
             qual = "Yuan do C"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1314,7 +1314,7 @@ Partial Public Class form1
         If Trim(orgaotodos(ordem)) = "Intestino delgado" Then
             pontus = "ID4"
             qual = "Yuan do ID"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1323,7 +1323,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Intestino grosso" Then
             pontus = "IG4"
             qual = "Yuan do IG"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1332,7 +1332,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Pulmão" Then
             pontus = "P9"
             qual = "Yuan do P"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1341,7 +1341,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Rim" Then
             pontus = "R3"
             qual = "Yuan do R"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1350,7 +1350,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Bexiga" Then
             pontus = "B64"
             qual = "Yuan da B"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1359,7 +1359,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Fígado" Then
             pontus = "F3"
             qual = "Yuan da F"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1368,7 +1368,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Vesícula biliar" Then
             pontus = "VB40"
             qual = "Yuan da VB"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1377,7 +1377,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Triplo aquecedor" Then
             pontus = "TA4"
             qual = "Yuan do TA"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1386,7 +1386,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Pericárdio" Then
             pontus = "PC7"
             qual = "Yuan do PC"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1395,7 +1395,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Estômago" Then
             pontus = "E42"
             qual = "Yuan do E"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1404,7 +1404,7 @@ Partial Public Class form1
         If orgaotodos(ordem) = "Baço pâncreas" Then
             pontus = "BP3"
             qual = "Yuan do BP"
-            If orgaotodosnumero(ordem) = "Yang" Then
+            If orgaotodosnumero(ordem) = "yang" Then
                 acao = "Sedar"
             Else
                 acao = "Tonificar"
@@ -1431,7 +1431,7 @@ Partial Public Class form1
                 pontus = "E39"
                 qual = "Ho do ID"
                 achou = "S"
-                If orgaotodosnumero(posOrgao) = "Yang" Then
+                If orgaotodosnumero(posOrgao) = "yang" Then
                     acao = "Sedar"
                 Else
                     acao = "Tonificar"
@@ -1439,7 +1439,7 @@ Partial Public Class form1
             End If
             If orgaotodos(posOrgao) = "Intestino grosso" Then
                 pontus = "E37"
-                If orgaotodosnumero(posOrgao) = "Yang" Then
+                If orgaotodosnumero(posOrgao) = "yang" Then
                     acao = "Sedar"
                 Else
                     acao = "Tonificar"
@@ -1449,7 +1449,7 @@ Partial Public Class form1
             End If
             If orgaotodos(posOrgao) = "Bexiga" Then
                 pontus = "B40"
-                If orgaotodosnumero(posOrgao) = "Yang" Then
+                If orgaotodosnumero(posOrgao) = "yang" Then
                     acao = "Sedar"
                 Else
                     acao = "Tonificar"
@@ -1460,7 +1460,7 @@ Partial Public Class form1
             If orgaotodos(posOrgao) = "Vesícula biliar" Then
                 pontus = "VB34"
                 qual = "Ho da VB"
-                If orgaotodosnumero(posOrgao) = "Yang" Then
+                If orgaotodosnumero(posOrgao) = "yang" Then
                     acao = "Sedar"
                 Else
                     acao = "Tonificar"
@@ -1470,7 +1470,7 @@ Partial Public Class form1
             If orgaotodos(posOrgao) = "Triplo aquecedor" Then
                 pontus = "B39"
                 qual = "Ho do TA"
-                If orgaotodosnumero(posOrgao) = "Yang" Then
+                If orgaotodosnumero(posOrgao) = "yang" Then
                     acao = "Sedar"
                 Else
                     acao = "Tonificar"
@@ -1479,7 +1479,7 @@ Partial Public Class form1
             End If
             If orgaotodos(posOrgao) = "Estômago" Then
                 pontus = "E36"
-                If orgaotodosnumero(posOrgao) = "Yang" Then
+                If orgaotodosnumero(posOrgao) = "yang" Then
                     acao = "Sedar"
                 Else
                     acao = "Tonificar"
