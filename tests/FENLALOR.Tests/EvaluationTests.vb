@@ -155,6 +155,40 @@ Public Class EvaluationTests
     End Sub
 
     <Fact>
+    Public Sub AYangSecondOrganAndAYangBowelAreSedatedAtTheirYuanAndHoPoints()
+        Dim f = Ficha()
+        Try
+            ' Fígado excess three times, Estômago excess twice, Bexiga excess once
+            f.emoco.Text = "Raiva"
+            f.CheckBox65.Checked = True
+            f.CheckBox1.Checked = True
+            f.CheckBox13.Checked = True
+            f.CheckBox15.Checked = True
+            f.CheckBox27.Checked = True
+            Dim pontos = Resultado(f)
+            Assert.Equal({"94|yang|Fígado", "96|yang|Estômago", "98|yang|Bexiga"}, Sql("SELECT * FROM todos ORDER BY total", {"total", "ma", "orgao"}))
+            ' main points, Shu of the first, Yuan of the second, Ho of the first bowel from the third on
+            Assert.Equal({"F2 Sedar", "E45 Sedar", "B65 Sedar", "B18 Sedar", "E42 Sedar", "B40 Sedar"}, pontos.Take(6))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AsthmaWithWeakShallowBreathingCountsAKidneyExcessAndALungDeficiency()
+        Dim f = Ficha()
+        Try
+            f.CheckBox146.Checked = True
+            Resultado(f)
+            Assert.Equal({"+ ", "- "}, {f.MaskedTextBox19.Text, f.MaskedTextBox12.Text})
+            Assert.Equal({"98|yin|Pulmão", "98|yang|Rim"}, Sql("SELECT * FROM todos ORDER BY orgao", {"total", "ma", "orgao"}))
+            Assert.Equal("Excesso de Yin Qi do Pulmão", f.DIAG2.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReviewOpensTheIntakeFilledFromTheSelectedVisitAmongVisitsOnOtherDays()
         Dim p = ComPaciente("TESTE AVALIACAO REVER")
         Try
