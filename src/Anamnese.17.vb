@@ -8,7 +8,15 @@ Partial Public Class Anamnese
     Public Function Eliminar(ByVal LB As System.Windows.Forms.ListView) As Integer
         Dim conta As Integer
         conta = 0
-        ' With no items or a single item no pass runs, and 0 is returned.
+        ' Blank items (a single space) are removed first, from the end down, so none is kept
+        ' wherever it stands.
+        For j As Integer = LB.Items.Count - 1 To 0 Step -1
+            If LB.Items(j).Text = " " Then
+                LB.Items.RemoveAt(j)
+                conta = conta + 1
+            End If
+        Next
+        ' With no items or a single item left no pass of this loop runs.
         For i As Integer = 0 To LB.Items.Count - 2
             ' Walking j downward means RemoveAt(j) only shifts items above j, so the indexes still
             ' to be visited keep pointing at the same items.
@@ -16,10 +24,6 @@ Partial Public Class Anamnese
                 ' Items are compared by their ToString text. The later copy is removed and the
                 ' first occurrence at i is kept.
                 If LB.Items(i).ToString = LB.Items(j).ToString Then
-                    LB.Items.RemoveAt(j)
-                    conta = conta + 1
-                End If
-                If LB.Items(i).ToString = " " Then
                     LB.Items.RemoveAt(j)
                     conta = conta + 1
                 End If
