@@ -7,20 +7,24 @@ Partial Public Class form1
     Inherits KryptonForm
     'esse módulo retira os valores repetidos
     Public Function Eliminar(ByVal LB As System.Windows.Forms.ListView) As Integer
-        ' Removes repeated items from the list and returns how many removals were made. A list
-        ' with zero or one item is left as is and gives 0. Items are compared by the text their
-        ' ToString returns.
+        ' Removes blank items and repeated items from the list and returns how many removals were
+        ' made. An empty list, or one with a single item that is not blank, is left as is and
+        ' gives 0. Items are compared by the text their ToString returns.
         Dim a, count, d As Integer
+        ' Blank items (a single space) are removed first, from the end down, so none is kept
+        ' wherever it stands.
+        For d = LB.Items.Count - 1 To 0 Step -1
+            If LB.Items(d).Text = " " Then
+                LB.Items.RemoveAt(d) 'exclui o item cujo valor é um espaço em branco
+                count += 1
+            End If
+        Next d
         For a = 0 To LB.Items.Count - 2
             ' The inner loop runs from the end down to a + 1, so RemoveAt(d) only shifts items
             ' that were already visited, and every later copy of item a is removed.
             For d = LB.Items.Count - 1 To a + 1 Step -1
                 If LB.Items(a).ToString = LB.Items(d).ToString Then
                     LB.Items.RemoveAt(d) 'exclui o item cujo valor é igual ao já existente
-                    count += 1
-                End If
-                If LB.Items(a).ToString = " " Then
-                    LB.Items.RemoveAt(d) 'exclui o item cujo valor é um espaço em branco
                     count += 1
                 End If
             Next d
