@@ -1684,12 +1684,12 @@ Partial Public Class form1
                 .SubItems.Add("+")
             End With
             With sintoma.Items.Add("Tendões fracos")
-                .SubItems.Add("VB34")
-                .SubItems.Add("Tonificar")
-                .SubItems.Add("Influência e Ho da VB")
                 .SubItems.Add("F")
                 .SubItems.Add("-")
                 .SubItems.Add(" ")
+                .SubItems.Add("VB34")
+                .SubItems.Add("Tonificar")
+                .SubItems.Add("Influência e Ho da VB")
             End With
             ' The organ pair is at 1 and 2, the space at 3, and VB34 with its action and role at 4
             ' to 6, seven columns.
@@ -2403,8 +2403,6 @@ Partial Public Class form1
             With sintoma.Items.Add("Pânico")
                 .SubItems.Add("R")
                 .SubItems.Add("+")
-
-                .SubItems.Add("-")
 
             End With
             ' One point triple after the separator gives seven columns. The point is at index 4,
