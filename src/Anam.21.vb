@@ -1530,8 +1530,7 @@ Partial Public Class Anam
             End With
         End If
         ' Most rows in this category are plain pairs. "Tendões fracos", "Tendinite", "Osteoporose"
-        ' and "Ossos moles" also carry a point triplet, placed differently as described at each
-        ' row.
+        ' and "Ossos moles" also carry a point triplet after the pair and the spacer.
         If ComboBox6.Text = "Pele, músculos, nervos e ossos" Then
             sintoma.Items.Clear()
             With sintoma
@@ -1548,17 +1547,13 @@ Partial Public Class Anam
                 item.SubItems.Add("F")
                 item.SubItems.Add("+")
 
-                ' This row puts the point triplet first (indexes 1–3), then the F "-" pair (4–5),
-                ' then the spacer (6). "Tendinite" below has the pair at 1–2, the spacer at 3 and
-                ' VB34 at 4–6. Column position alone does not tell a point name from an organ code
-                ' across these two rows.
                 item = .Items.Add("Tendões fracos")
-                item.SubItems.Add("VB34")
-                item.SubItems.Add("Tonificar")
-                item.SubItems.Add("Influência e Ho da VB")
                 item.SubItems.Add("F")
                 item.SubItems.Add("-")
                 item.SubItems.Add(" ")
+                item.SubItems.Add("VB34")
+                item.SubItems.Add("Tonificar")
+                item.SubItems.Add("Influência e Ho da VB")
 
                 ' Pair, spacer, then a single VB34 triplet. The row ends at index 6, with no
                 ' second point.
@@ -2173,7 +2168,6 @@ Partial Public Class Anam
                 item = .Items.Add("Pânico")
                 item.SubItems.Add("R")
                 item.SubItems.Add("+")
-                item.SubItems.Add("-")
 
             End With
         End If
