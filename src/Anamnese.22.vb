@@ -204,7 +204,6 @@ Partial Public Class Anamnese
                 For Each row As ListViewItem In .Items
                     row.Checked = True
                 Next row
-                .EndUpdate()
             End With
         Catch ex As Exception
             MessageBox.Show("Error while checking items", _
