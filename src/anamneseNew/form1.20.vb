@@ -111,7 +111,6 @@ Partial Public Class form1
                 For Each LItem As ListViewItem In .Items
                     LItem.Checked = True
                 Next
-                .EndUpdate()
             End With
         Catch ex As Exception
             MessageBox.Show("Error while checking items", "Check Error", MessageBoxButtons.OK)
