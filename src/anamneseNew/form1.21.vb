@@ -116,10 +116,6 @@ Partial Public Class form1 : Inherits KryptonForm
                 .SubItems.Add("ID")
                 .SubItems.Add("-")
             End With
-            With dortodas.Items.Add("Dor e distensão epigástrica")
-                .SubItems.Add("IG")
-                .SubItems.Add("+")
-            End With
             With dortodas.Items.Add("Dor abdominal repentina")
                 .SubItems.Add("IG")
                 .SubItems.Add("-")
@@ -582,7 +578,6 @@ Partial Public Class form1 : Inherits KryptonForm
                 For Each lvwItems As ListViewItem In .Items
                     lvwItems.Checked = True
                 Next lvwItems
-                .EndUpdate()
             End With
         Catch ex As Exception
             MessageBox.Show("Error while checking items", "Check Error", MessageBoxButtons.OK)
