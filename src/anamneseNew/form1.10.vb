@@ -419,10 +419,6 @@ Partial Public Class form1
             item1.SubItems.Add("ID")
             item1.SubItems.Add("-")
 
-            item1 = dortodas.Items.Add("Dor e distensão epigástrica")
-            item1.SubItems.Add("IG")
-            item1.SubItems.Add("+")
-
             item1 = dortodas.Items.Add("Dor abdominal repentina")
             item1.SubItems.Add("IG")
             item1.SubItems.Add("-")
