@@ -134,6 +134,16 @@ Public Class PointTests
         Assert.Equal("II", Db.Rows("SELECT biotipo FROM ficha WHERE nome = ? AND busca = ?", "PointTests Constitucional", "pt-09").Cast(Of DataRow).Single()("biotipo"))
     End Sub
 
+    ''' <summary>J08's pain by region: the abdominal region lists each pain once.</summary>
+    <Fact>
+    Public Sub J08_AbdominalRegionListsEachPainOnce()
+        Dim form As New Global.FENLALOR.anamneseNew.form1
+        form.ComboBox1.Text = "Abdominal"
+        Dim texts = form.dortodas.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
+        Assert.Contains("Dor e distensão epigástrica", texts)
+        Assert.Equal(texts.Distinct().ToList(), texts)
+    End Sub
+
     <Fact>
     Public Sub J10_AuricularSairSavesThePickedPoints()
         coisona = "PointTests Auricular"
