@@ -1020,6 +1020,15 @@ Partial Public Class Anamnese
 
                 End If
 
+                If Not sentenosolhos.Text = "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+                    alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
+                    e.Graphics.DrawString("O que sente nos olhos? " + sentenosolhos.Text, TextoNeg, Brushes.Black, areaS, alturaimp, New StringFormat())
+                    linha = linha + 20
+                    registro = registro + 1
+                End If
+
             End If
         End If
 
@@ -2109,7 +2118,7 @@ Partial Public Class Anamnese
                     linha = linha + 20
                     registro = registro + 1
 
-                    If Not TextBox20.Text = "" And Not pri(33) = "foi" Then
+                    If Not TextBox20.Text = "" Then
 
                         parouno = "33"
 
@@ -2303,7 +2312,9 @@ Partial Public Class Anamnese
                 ' which follows from its pixel size and resolution rather than from the row band.
                 ' The picture starts 300 units (3 inches) right of the left margin, so the list
                 ' runs down its left side.
-                e.Graphics.DrawImage(My.Resources.face, areaS + 300, alturaimp)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, areaS + 300, alturaimp)
+                End Using
 
                 ' The heading shares its row with the top edge of the picture.
                 e.Graphics.DrawString("Fisiognomonia:", Label3, Brushes.Black, areaS, alturaimp, New StringFormat())
@@ -2481,14 +2492,20 @@ Partial Public Class Anamnese
 
             'Lingua
             Dim ffgg As Integer
-            paradiminuir = 5
-            ' For the tongue section, the base is 5 with 45 counted boxes, so paradiminuir runs
-            ' from 5 to 50. The section holds at least 22 rows for its picture. Example: 3 ticks
+            paradiminuir = 3
+            ' For the tongue section, the base is 3 with 47 counted boxes, so paradiminuir runs
+            ' from 3 to 50. The section holds at least 22 rows for its picture. Example: 3 ticks
             ' give 47, and a start on row 46 sends the next section to row 68.
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2635,7 +2652,9 @@ Partial Public Class Anamnese
 
                     ' The tongue picture sits 240 units right of the margin, on the heading's row,
                     ' beside the list.
-                    e.Graphics.DrawImage(My.Resources.lingua2, areaS + 240, alturaimp)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, areaS + 240, alturaimp)
+                    End Using
                     e.Graphics.DrawString("Língua:", Label3, Brushes.Black, areaS, alturaimp, New StringFormat())
 
                     alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
@@ -3010,7 +3029,9 @@ Partial Public Class Anamnese
                     pri(37) = "foi"
                     sldshhks = registro + 11
                     ' The iris picture sits 150 units right of the margin, on the heading's row.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, areaS + 150, alturaimp)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, areaS + 150, alturaimp)
+                    End Using
 
                     ' The heading and the iris picture share the starting row. Adding 14 rows here
                     ' puts "Sinais dos olhos" and the list under the picture rather than beside
@@ -3678,7 +3699,7 @@ Partial Public Class Anamnese
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", TextoNeg, Brushes.Black, areaS, alturaimp, New StringFormat())
 
                         alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
@@ -4315,7 +4336,7 @@ Partial Public Class Anamnese
 
         'Palpação Mo - 2ª parte
         If registro <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
                 pri(40) = "foi"
                 alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
@@ -4385,7 +4406,7 @@ Partial Public Class Anamnese
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", TextoNeg, Brushes.Black, areaS, alturaimp, New StringFormat())
 
                         alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
@@ -4661,7 +4682,7 @@ Partial Public Class Anamnese
                         If oqueemextenso <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        oqueemextenso = oqueemextenso + oqueemextenso
+                        oqueemextenso = oqueemextenso + 1
                     End If
                 Next
                 unir.Text = unun
@@ -4698,7 +4719,7 @@ Partial Public Class Anamnese
             acabou(45) = "sim"
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
                     unun = Listquiro.Items(0).SubItems(0).Text
                     For i = 1 To Listquiro.Items.Count - 1
                         If Not Listquiro.Items(i).SubItems(0).Text = "" Then
@@ -4802,6 +4823,17 @@ Partial Public Class Anamnese
         ' margin edge.
         e.Graphics.DrawString("Página : 6", rodape3, Brushes.Black, areaX - 50, areaW, New StringFormat)
         PaginaAtual += 1
+        caneta.Dispose()
+        TextoNeg.Dispose()
+        Label3.Dispose()
+        TitleFont.Dispose()
+        Titlesublinhado.Dispose()
+        SubTitleFont.Dispose()
+        rodape3.Dispose()
+        TextFont.Dispose()
+        formatoLinha.Dispose()
+        pontoImp.Dispose()
+        MyFleft.Dispose()
     End Sub
 
 
