@@ -125,7 +125,7 @@ Partial Public Class Anamnese
 
                     ' Column 0 of every pain item is joined with ", ". If the first item is empty,
                     ' the list starts with ", " followed by the second item.
-                    If dorpaciente.Items(0).SubItems(0).Text <> "" Then
+                    If dorpaciente.Items.Count > 0 AndAlso dorpaciente.Items(0).SubItems(0).Text <> "" Then
 
                         unun = dorpaciente.Items(0).SubItems(0).Text
 
@@ -1330,6 +1330,16 @@ Partial Public Class Anamnese
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, speHead, Brushes.Black, 360, lineOffsety, New StringFormat)
                         linha = linha + 20
 
+                    End If
+
+                    If sentenosolhos.Text <> "" Then
+
+                        parouno = "23"
+                        pri(23) = "foi"
+                        lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, speHead, Brushes.Black, leftMargin, lineOffsety, New StringFormat)
+                        linha = linha + 20
+                        countLines = countLines + 1
                     End If
 
                 End If
@@ -2899,7 +2909,9 @@ Partial Public Class Anamnese
                     pri(35) = "foi"
                     ' DrawImage with only a point draws the image at its own size, 300 units right
                     ' of the left margin, with its top on the title row.
-                    e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, lineOffsety)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftMargin + 300, lineOffsety)
+                    End Using
 
                     ' The title is drawn on the same row as the top of the face image.
                     e.Graphics.DrawString("Fisiognomonia:", SubTitulo, Brushes.Black, leftMargin, lineOffsety, New StringFormat)
@@ -3136,15 +3148,21 @@ Partial Public Class Anamnese
 
             End If
 
-            ' Fit limit for the tongue section. It starts at 5 and gains one row per unchecked box
-            ' in this list of 45 boxes, so the limit runs from 5 with every box checked to 50 with
+            ' Fit limit for the tongue section. It starts at 3 and gains one row per unchecked box
+            ' in this list of 47 boxes, so the limit runs from 3 with every box checked to 50 with
             ' none checked.
-            paradiminuir = 5
+            paradiminuir = 3
 
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -3311,7 +3329,9 @@ Partial Public Class Anamnese
                         ' The tongue image is about 20 rows tall and is drawn 240 units right of
                         ' the margin. linhacuati is the row below it.
                         linhacuati = countLines + 20
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, lineOffsety)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftMargin + 240, lineOffsety)
+                        End Using
 
                         e.Graphics.DrawString("Língua:", SubTitulo, Brushes.Black, leftMargin, lineOffsety, New StringFormat)
                         lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
@@ -3800,7 +3820,9 @@ Partial Public Class Anamnese
                         linhacuatrocinto = countLines + 11
                         ' The eye image goes 150 units right of the margin with its top on the
                         ' title row.
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, lineOffsety)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftMargin + 150, lineOffsety)
+                        End Using
 
                         ' The title stays beside the image, and the list of signs begins 14 rows
                         ' lower, under the image. This is why the cursor jumps by 14 here.
@@ -4753,7 +4775,7 @@ Partial Public Class Anamnese
 
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
 
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
 
                             e.Graphics.DrawString("F14 superficial", speHead, Brushes.Black, leftMargin, lineOffsety, New StringFormat)
 
@@ -5609,7 +5631,7 @@ Partial Public Class Anamnese
         ' there first.
         If countLines <= 55 Then
 
-            acabou(35) = "sim"
+            acabou(40) = "sim"
 
             If RadioButton128.Checked = True Or RadioButton129.Checked = True Or
                                            RadioButton130.Checked = True Or RadioButton131.Checked = True Or
@@ -5716,7 +5738,7 @@ Partial Public Class Anamnese
 
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
 
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
 
                             e.Graphics.DrawString("F14 superficial", speHead, Brushes.Black, leftMargin, lineOffsety, New StringFormat)
 
@@ -6102,7 +6124,7 @@ Partial Public Class Anamnese
                             unun = unun + ", " + oDataRow.Item("ponto")
                         End If
 
-                        conta = conta + conta
+                        conta = conta + 1
 
                     End If
                 Next
@@ -6280,6 +6302,17 @@ Partial Public Class Anamnese
         e.Graphics.DrawString(("Página : 7"), TitulofonPE, Brushes.Black, rightMargin - 50, bottomMargin, New StringFormat)
 
         PaginaAtual = PaginaAtual + 1
+        CaneAzui.Dispose()
+        speHead.Dispose()
+        SubTitulo.Dispose()
+        TitulofonTeste.Dispose()
+        TitulofonTestesl.Dispose()
+        Titulofon.Dispose()
+        TitulofonPE.Dispose()
+        Titulo.Dispose()
+        strFor.Dispose()
+        formatoincio.Dispose()
+        string_format.Dispose()
 
     End Sub
 
