@@ -169,7 +169,7 @@ Partial Public Class Anamnese
             If CheckBox117.Checked = True Or _
             CheckBox116.Checked = True Or _
             CheckBox115.Checked = True Or _
-            CheckBox115.Checked = True And "foi" <> pri(8) Then
+            CheckBox114.Checked = True And "foi" <> pri(8) Then
                 If "foi" <> pri(8) Then
 
                     ' Draws a heading line, then one line per checked finding. paginat moves once
@@ -1014,6 +1014,14 @@ Partial Public Class Anamnese
                     ' paginat are not moved.
                     e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, f9, Brushes.Black, 360, z, New StringFormat)
                     linha = linha + 20
+                End If
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+                    z = y + paginat * f9.GetHeight(e.Graphics)
+                    e.Graphics.DrawString("O que sente nos olhos? " + sentenosolhos.Text, f9, Brushes.Black, inicio, z, New StringFormat)
+                    linha = linha + 20
+                    paginat = paginat + 1
                 End If
             End If
         End If
@@ -2111,7 +2119,9 @@ Partial Public Class Anamnese
                 z = y + paginat * f9.GetHeight(e.Graphics)
                 paginat = paginat + 1
                 pri(35) = "foi"
-                e.Graphics.DrawImage(My.Resources.face, inicio + 300, z)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, inicio + 300, z)
+                End Using
                 e.Graphics.DrawString("Fisiognomonia:", f1, Brushes.Black, inicio, z, New StringFormat)
 
                 z = y + paginat * f9.GetHeight(e.Graphics)
@@ -2308,11 +2318,13 @@ Partial Public Class Anamnese
                 If paginat < zz2 Then paginat = zz2
             End If
 
-            ' Tongue limit is 5 plus 45 counted boxes, 50 minus the number checked. This code runs
+            ' Tongue limit is 3 plus 47 counted boxes, 50 minus the number checked. This code runs
             ' only inside the face block's If.
-            paradiminuir = 5
+            paradiminuir = 3
             If CheckBox4.Checked = False Then paradiminuir = paradiminuir + 1
-            If CheckBox6.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox3.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox40.Checked = False Then paradiminuir = paradiminuir + 1
+            If CheckBox44.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox21.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox20.Checked = False Then paradiminuir = paradiminuir + 1
             If CheckBox32.Checked = False Then paradiminuir = paradiminuir + 1
@@ -2419,7 +2431,9 @@ Partial Public Class Anamnese
                     pri(36) = "foi"
                     zz1 = paginat + 20
 
-                    e.Graphics.DrawImage(My.Resources.lingua2, inicio + 240, z)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, inicio + 240, z)
+                    End Using
                     e.Graphics.DrawString("Língua:", f1, Brushes.Black, inicio, z, New StringFormat)
 
                     z = y + paginat * f9.GetHeight(e.Graphics)
@@ -2818,7 +2832,9 @@ Partial Public Class Anamnese
 
                     ' The iris image is drawn on the heading row. The jump of 14 lines after it
                     ' puts the list of findings below the picture rather than beside it.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, inicio + 150, z)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, inicio + 150, z)
+                    End Using
                     paginat = paginat + 14
                     e.Graphics.DrawString("Olho segundo a MTC:", f1, Brushes.Black, inicio, z, New StringFormat)
 
@@ -3565,7 +3581,7 @@ Partial Public Class Anamnese
 
                 If RadioButton154.Checked = True Or _
                 RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", f9, Brushes.Black, inicio, z, New StringFormat)
 
                         z = y + paginat * f9.GetHeight(e.Graphics)
@@ -4244,10 +4260,10 @@ Partial Public Class Anamnese
             End If
         End If
         '#############################################################
-        '###### 35
+        '###### 40
         If paginat <= 55 Then
 
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or _
            RadioButton129.Checked = True Or
            RadioButton130.Checked = True Or
@@ -4344,7 +4360,7 @@ Partial Public Class Anamnese
 
                 If RadioButton154.Checked = True Or _
                 RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", f9, Brushes.Black, inicio, z, New StringFormat)
 
                         z = y + paginat * f9.GetHeight(e.Graphics)
@@ -4631,7 +4647,7 @@ Partial Public Class Anamnese
                         If ppj <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        ppj = ppj + ppj
+                        ppj = ppj + 1
                     End If
                 Next
 
@@ -4760,6 +4776,17 @@ Partial Public Class Anamnese
         e.Graphics.DrawString("Página : 8", fn, Brushes.Black, fim - 50, fim2, New StringFormat)
         ' PaginaAtual is left one past this page's number.
         PaginaAtual = PaginaAtual + 1
+        pen1.Dispose()
+        f9.Dispose()
+        f1.Dispose()
+        ft.Dispose()
+        ft2.Dispose()
+        f9t.Dispose()
+        fn.Dispose()
+        font6.Dispose()
+        strFormat.Dispose()
+        strFormat2.Dispose()
+        fmt.Dispose()
 
 
 
