@@ -127,7 +127,7 @@ Partial Public Class form1
             acabou(8) = "sim"
             ' In VB, And binds tighter than Or, so the pri(8) test here qualifies only the last
             ' CheckBox term. The nested If below is what stops a second print.
-            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox115.Checked = True And pri(8) <> "foi" Then
+            If CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox114.Checked = True And pri(8) <> "foi" Then
                 If pri(8) <> "foi" Then
                     ' Pattern used by every checkbox section: y takes the row at count, count
                     ' moves on by one, then the text is drawn at y. After the heading, one row is
@@ -858,6 +858,14 @@ Partial Public Class form1
                         ' its own.
                         e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, pdfont, Brushes.Black, 360, y, New StringFormat())
                         linha = linha + 20
+                    End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        y = topM + (count * pdfont.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " + sentenosolhos.Text, pdfont, Brushes.Black, leftM, y, New StringFormat())
+                        linha = linha + 20
+                        count = count + 1
                     End If
                 End If
             End If
@@ -1781,7 +1789,7 @@ Partial Public Class form1
                     e.Graphics.DrawString("Está grávida? " + ComboBox31.Text, pdfont, Brushes.Black, leftM, y, New StringFormat())
                     linha = linha + 20
                     count = count + 1
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
                         pri(33) = "foi"
                         y = topM + (count * pdfont.GetHeight(e.Graphics))
@@ -1948,7 +1956,9 @@ Partial Public Class form1
 
                     ' The picture is drawn at the heading's row, 300 units right of the margin.
                     ' The point overload of DrawImage uses the image's own physical size.
-                    e.Graphics.DrawImage(My.Resources.face, leftM + 300, y)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, leftM + 300, y)
+                    End Using
                     e.Graphics.DrawString("Fisiognomonia:", pdfont4, Brushes.Black, leftM, y, New StringFormat())
                     y = topM + (count * pdfont.GetHeight(e.Graphics))
                     count = count + 1
@@ -2093,13 +2103,19 @@ Partial Public Class form1
             End If
 
             '********BOXPADRÃO COMEÇAR
-            paradiminuir = 5
-            ' The tongue bound is 5 plus one per unchecked box among these 45. It is 50 with none
+            paradiminuir = 3
+            ' The tongue bound is 3 plus one per unchecked box among these 47. It is 50 with none
             ' checked and 40 with ten checked.
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2243,7 +2259,9 @@ Partial Public Class form1
                         count = count + 2
                         pri(36) = "foi"
                         Dim count17xx As Integer = count + 20
-                        e.Graphics.DrawImage(My.Resources.lingua2, leftM + 240, y)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, leftM + 240, y)
+                        End Using
                         e.Graphics.DrawString("Língua:", pdfont4, Brushes.Black, leftM, y, New StringFormat())
                         y = topM + (count * pdfont.GetHeight(e.Graphics))
                         count = count + 1
@@ -2562,7 +2580,9 @@ Partial Public Class form1
                         y = topM + (count * pdfont.GetHeight(e.Graphics))
                         pri(37) = "foi"
                         Dim count18xx As Integer = count + 11
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftM + 150, y)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, leftM + 150, y)
+                        End Using
                         ' The heading is drawn on the picture's top row. Item rows start 14 rows
                         ' further down, below the iris picture drawn 150 units right of the
                         ' margin.
@@ -3166,7 +3186,7 @@ Partial Public Class form1
                     End If
                     'mo5
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", pdfont, Brushes.Black, leftM, y, New StringFormat())
                             y = topM + (count * pdfont.GetHeight(e.Graphics))
                             count = count + 1
@@ -3731,7 +3751,7 @@ Partial Public Class form1
         If count <= 55 Then
             ' This repeats the Mo palpation block with a bound of 55. It draws only when pri(40)
             ' is still not "foi", that is, when the earlier Mo block did not print it.
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True Then
                 If pri(40) <> "foi" Then
                     pri(40) = "foi"
@@ -3790,7 +3810,7 @@ Partial Public Class form1
                     End If
                     'mo5
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", pdfont, Brushes.Black, leftM, y, New StringFormat())
                             y = topM + (count * pdfont.GetHeight(e.Graphics))
                             count = count + 1
@@ -4155,6 +4175,17 @@ Partial Public Class form1
         e.Graphics.DrawString("Página : 6", drawFont, Brushes.Black, rightM - 50, bottomM, New StringFormat)
 
         PaginaAtual = PaginaAtual + 1
+        boxP.Dispose()
+        pdfont.Dispose()
+        pdfont4.Dispose()
+        printFont3.Dispose()
+        titulonegritoundeline.Dispose()
+        printFontNEG.Dispose()
+        drawFont.Dispose()
+        pdfont2.Dispose()
+        formato.Dispose()
+        centralizar.Dispose()
+        drawFormat.Dispose()
     End Sub
 End Class
 End Namespace
