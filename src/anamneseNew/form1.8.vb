@@ -191,7 +191,7 @@ Partial Public Class form1
             If CheckBox117.Checked = True Or
                 CheckBox116.Checked = True Or
                 CheckBox115.Checked = True Or
-                CheckBox115.Checked = True And pri(8) <> "foi" Then
+                CheckBox114.Checked = True And pri(8) <> "foi" Then
                 If pri(8) <> "foi" Then
                     ' Row pattern used by every list section. The header goes on the current row,
                     ' then altura moves to the next row. Each item is drawn, then altura moves on
@@ -1012,6 +1012,14 @@ Partial Public Class form1
                     linha += 20
 
                 End If
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+                    altura = lines * f.GetHeight(e.Graphics)
+                    e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, f, Brushes.Black, w, altura)
+                    linha += 20
+                    lines += 1
+                End If
             End If
 
         End If
@@ -1824,8 +1832,7 @@ Partial Public Class form1
                     e.Graphics.DrawString("Está grávida? " & ComboBox31.Text, f, Brushes.Black, w, altura)
                     linha += 20
                     lines += 1
-                    If TextBox20.Text <> "" And
-                                     pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
                         pri(33) = "foi"
                         altura = lines * f.GetHeight(e.Graphics)
@@ -1974,7 +1981,9 @@ Partial Public Class form1
                     pri(35) = "foi"
                     ' The image is drawn at its own size, at w + 300 on the header row. The text
                     ' column runs to its left.
-                    e.Graphics.DrawImage(My.Resources.face, w + 300, altura)
+                    Using imgFace As Image = My.Resources.face
+                        e.Graphics.DrawImage(imgFace, w + 300, altura)
+                    End Using
                     ' Section headings use F1. The row unit stays the height of f.
                     e.Graphics.DrawString("Fisiognomonia:", F1, Brushes.Black, w, altura)
                     altura = lines * f.GetHeight(e.Graphics)
@@ -2113,12 +2122,14 @@ Partial Public Class form1
                     If lines < linna Then lines = linna
                 End If
             End If
-            ' This tongue section is reached only when the face check above passed. The limit is 5
-            ' plus one per unchecked box among the 45 counted here, so the last item row is capped
+            ' This tongue section is reached only when the face check above passed. The limit is 3
+            ' plus one per unchecked box among the 47 counted here, so the last item row is capped
             ' at 50.
-            paradiminuir = 5
+            paradiminuir = 3
             If CheckBox4.Checked = False Then paradiminuir += 1
-            If CheckBox6.Checked = False Then paradiminuir += 1
+            If CheckBox3.Checked = False Then paradiminuir += 1
+            If CheckBox40.Checked = False Then paradiminuir += 1
+            If CheckBox44.Checked = False Then paradiminuir += 1
             If CheckBox21.Checked = False Then paradiminuir += 1
             If CheckBox20.Checked = False Then paradiminuir += 1
             If CheckBox32.Checked = False Then paradiminuir += 1
@@ -2225,7 +2236,9 @@ Partial Public Class form1
                         Dim linhinha = lines + 20
                         ' The image is drawn at its own size on the heading row, to the right of
                         ' the list.
-                        e.Graphics.DrawImage(My.Resources.lingua2, w + 240, altura)
+                        Using imgLingua As Image = My.Resources.lingua2
+                            e.Graphics.DrawImage(imgLingua, w + 240, altura)
+                        End Using
                         e.Graphics.DrawString("Língua:", F1, Brushes.Black, w, altura)
                         altura = lines * f.GetHeight(e.Graphics)
                         lines += 1
@@ -2519,7 +2532,9 @@ Partial Public Class form1
 
                         pri(37) = "foi"
                         Dim linhua = lines + 11
-                        e.Graphics.DrawImage(My.Resources.iris_chinesa2, w + 150, altura)
+                        Using imgIris As Image = My.Resources.iris_chinesa2
+                            e.Graphics.DrawImage(imgIris, w + 150, altura)
+                        End Using
                         ' The iris image sits at w + 150 on the heading row. The "Sinais" label
                         ' and the items go 14 rows down, below the image. With the heading on row
                         ' 30, the label is on row 44 and the first item on row 45.
@@ -3155,7 +3170,7 @@ Partial Public Class form1
                     End If
                     If RadioButton154.Checked = True Or
                         RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", f, Brushes.Black, w, altura)
                             altura = lines * f.GetHeight(e.Graphics)
                             lines += 1
@@ -3854,10 +3869,10 @@ Partial Public Class form1
         End If
         ' This is a second chance for the Mo palpation list, with a fixed limit of row 55. It
         ' draws only while pri(40) is still unset, that is when the block above has not drawn the
-        ' list on this or an earlier call. It sets acabou(35), not acabou(40). With all 12 points
-        ' chosen and a start at row 55, the header is on row 55 and the last point on row 67.
+        ' list on this or an earlier call. With all 12 points chosen and a start at row 55, the
+        ' header is on row 55 and the last point on row 67.
         If lines <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If RadioButton128.Checked = True Or
             RadioButton129.Checked = True Or
             RadioButton130.Checked = True Or
@@ -3940,7 +3955,7 @@ Partial Public Class form1
                     End If
                     If RadioButton154.Checked = True Or
                         RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
                             e.Graphics.DrawString("F14 superficial", f, Brushes.Black, w, altura)
                             altura = lines * f.GetHeight(e.Graphics)
                             lines += 1
@@ -4258,9 +4273,8 @@ Partial Public Class form1
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
 
-                ' Count - 1 > 0 needs at least two entries. With a single entry nothing is drawn,
-                ' and pri(45) is still marked.
-                If Listquiro.Items.Count - 1 > 0 Then
+                ' Count - 1 >= 0 needs at least one entry.
+                If Listquiro.Items.Count - 1 >= 0 Then
 
                     ' The first entry is taken as is. Later entries are appended only when they
                     ' have text.
@@ -4368,6 +4382,17 @@ Partial Public Class form1
         e.Graphics.DrawString("Página : " & "7", f8, Brushes.Black, s - 50, t)
 
         PaginaAtual += 1
+        a.Dispose()
+        f.Dispose()
+        F1.Dispose()
+        fterra.Dispose()
+        ft1.Dispose()
+        f2.Dispose()
+        f8.Dispose()
+        f9.Dispose()
+        d.Dispose()
+        string1.Dispose()
+        format.Dispose()
     End Sub
 
 End Class
