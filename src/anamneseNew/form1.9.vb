@@ -76,7 +76,7 @@ Partial Public Class form1
                     pri(7) = "foi"
                     unir.Text = ""
                     unun = ""
-                    If dorpaciente.Items(0).SubItems(0).Text <> "" Then
+                    If dorpaciente.Items.Count <> 0 AndAlso dorpaciente.Items(0).SubItems(0).Text <> "" Then
                         unun = dorpaciente.Items(0).SubItems(0).Text
                     End If
                     ' Joins the first column of every row with ", ".
@@ -852,6 +852,14 @@ Partial Public Class form1
                     ' Same row as "Enxerga bem?", at x = 360.
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, lft, Brushes.Black, 360.0F, yPos, New StringFormat)
                     linha = linha + 20
+                End If
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+                    pri(23) = "foi"
+                    yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
+                    e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, lft, Brushes.Black, leftMargin4, yPos, New StringFormat)
+                    linha = linha + 20
+                    lineCount4 += 1
                 End If
             End If
         End If
@@ -1756,7 +1764,7 @@ Partial Public Class form1
                     e.Graphics.DrawString("Está grávida? " & ComboBox31.Text, lft, Brushes.Black, leftMargin4, yPos, New StringFormat)
                     linha = linha + 20
                     lineCount4 += 1
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
                         pri(33) = "foi"
                         yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
@@ -1920,7 +1928,9 @@ Partial Public Class form1
                 pri(35) = "foi"
                 ' The picture goes 300 units right of the margin, on the heading row. The list
                 ' runs down the left side.
-                e.Graphics.DrawImage(My.Resources.Resources.face, leftMargin4 + 300.0F, yPos)
+                Using imgFace As Image = My.Resources.Resources.face
+                    e.Graphics.DrawImage(imgFace, leftMargin4 + 300.0F, yPos)
+                End Using
                 e.Graphics.DrawString("Fisiognomonia:", linhaunder, Brushes.Black, leftMargin4, yPos, New StringFormat)
 
                 yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
@@ -2065,13 +2075,19 @@ Partial Public Class form1
             End If
             'LÍNGUA
 
-            paradiminuir = 5
-            ' Língua limit: 5 plus one per unchecked box among the 45 listed, which is 50 minus
+            paradiminuir = 3
+            ' Língua limit: 3 plus one per unchecked box among the 47 listed, which is 50 minus
             ' the listed boxes that are checked.
             If CheckBox4.Checked = False Then
                 paradiminuir += 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
+                paradiminuir += 1
+            End If
+            If CheckBox40.Checked = False Then
+                paradiminuir += 1
+            End If
+            If CheckBox44.Checked = False Then
                 paradiminuir += 1
             End If
             If CheckBox21.Checked = False Then
@@ -2214,7 +2230,9 @@ Partial Public Class form1
                     lineCount4 += 2
                     pri(36) = "foi"
                     Dim lu As Integer = lineCount4 + 20
-                    e.Graphics.DrawImage(My.Resources.Resources.lingua2, leftMargin4 + 240.0F, yPos)
+                    Using imgLingua As Image = My.Resources.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, leftMargin4 + 240.0F, yPos)
+                    End Using
                     e.Graphics.DrawString("Língua:", linhaunder, Brushes.Black, leftMargin4, yPos, New StringFormat)
 
                     yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
@@ -2546,7 +2564,9 @@ Partial Public Class form1
                     ' The iris picture sits 150 units right of the margin, and the list starts 14
                     ' rows lower, below it. The heading still uses the yPos from before the jump,
                     ' so it sits beside the picture.
-                    e.Graphics.DrawImage(My.Resources.Resources.iris_chinesa2, leftMargin4 + 150.0F, yPos)
+                    Using imgIris As Image = My.Resources.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, leftMargin4 + 150.0F, yPos)
+                    End Using
                     lineCount4 = lineCount4 + 14
 
                     e.Graphics.DrawString("Olho segundo a MTC:", linhaunder, Brushes.Black, leftMargin4, yPos, New StringFormat)
@@ -3130,7 +3150,7 @@ Partial Public Class form1
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", lft, Brushes.Black, leftMargin4, yPos, New StringFormat)
                         yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
                         lineCount4 += 1
@@ -3659,11 +3679,11 @@ Partial Public Class form1
             End If
 
         End If
-        'PALPAÇÃO PONTOS MO 35
+        'PALPAÇÃO PONTOS MO 40
         If lineCount4 <= 55 Then
             ' Second Mo palpation block, also guarded by pri(40). It draws only if the earlier Mo
             ' block has not, and it uses a fixed limit of 55 rows instead of the per-point count.
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
                 pri(40) = "foi"
                 yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
@@ -3716,7 +3736,7 @@ Partial Public Class form1
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", lft, Brushes.Black, leftMargin4, yPos, New StringFormat)
                         yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
                         lineCount4 += 1
@@ -3966,7 +3986,7 @@ Partial Public Class form1
                         If ir <> 1 Then
                             unun = unun + ", " + oDataRow.Item("ponto")
                         End If
-                        ir = ir + ir
+                        ir = ir + 1
                     End If
                 Next
                 unir.Text = unun
@@ -4001,7 +4021,7 @@ Partial Public Class form1
             acabou(45) = "sim"
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
                     unun = Listquiro.Items(0).SubItems(0).Text
                     For i As Integer = 1 To Listquiro.Items.Count - 1
                         If Listquiro.Items(i).SubItems(0).Text <> "" Then
@@ -4095,6 +4115,17 @@ Partial Public Class form1
         e.Graphics.DrawString("Página : 8", lfr, Brushes.Black, rightMargin4 - 50.0F, bottomMargin4, New StringFormat)
 
         PaginaAtual += 1
+        p8.Dispose()
+        lft.Dispose()
+        linhaunder.Dispose()
+        tit.Dispose()
+        titsu.Dispose()
+        tit2.Dispose()
+        lfr.Dispose()
+        dck.Dispose()
+        ag.Dispose()
+        f9.Dispose()
+        f23.Dispose()
 
 
     End Sub
