@@ -105,7 +105,7 @@ Partial Public Class form1
                     unir.Text = ""
                     unun = ""
 
-                    If dorpaciente.Items(0).SubItems(0).Text <> "" Then
+                    If dorpaciente.Items.Count <> 0 AndAlso dorpaciente.Items(0).SubItems(0).Text <> "" Then
                         unun = dorpaciente.Items(0).SubItems(0).Text
                     End If
                     ' Items after the first are appended with ", " even when their text is empty.
@@ -178,7 +178,7 @@ Partial Public Class form1
             ' This gate uses >= where the others use >, so section 8 starts only while c is at
             ' most 67. It prints at most 4 findings (6 rows), so it ends by row 73.
             acabou(8) = "sim"
-            If (CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox115.Checked = True And Not pri(8) = "foi") Then
+            If (CheckBox117.Checked = True Or CheckBox116.Checked = True Or CheckBox115.Checked = True Or CheckBox114.Checked = True And Not pri(8) = "foi") Then
 
                 ' The pri test that takes effect is this one. And binds tighter than Or, so the
                 ' pri term in the line above joins only its last alternative.
@@ -1002,8 +1002,8 @@ Partial Public Class form1
         'DEFINO CONTALINHA = AO VALOR DA LINHA
         '16
         If Not c > 66 Then
-            ' Section 23 starts only while c is at most 66. It uses up to 3 rows, so it ends by
-            ' row 69.
+            ' Section 23 starts only while c is at most 66. It uses up to 4 rows, so it ends by
+            ' row 70.
             acabou(23) = "sim"
             If (ComboBox25.Text <> "" Or algoolhos.Text <> "" Or sentenosolhos.Text <> "") AndAlso pri(23) <> "foi" Then
 
@@ -1027,6 +1027,17 @@ Partial Public Class form1
                     ' Page x 360, on the row of the vision answer; c is not advanced.
                     e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, prim, Brushes.Black, 360, contalinha, New StringFormat())
                     linha += 20
+                End If
+
+                If sentenosolhos.Text <> "" Then
+                    parouno = "23"
+
+                    pri(23) = "foi"
+                    contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
+
+                    e.Graphics.DrawString("O que sente nos olhos? " + sentenosolhos.Text, prim, Brushes.Black, leftMargin, contalinha, New StringFormat())
+                    linha += 20
+                    c = c + 1
                 End If
             End If
         End If
@@ -2034,8 +2045,8 @@ Partial Public Class form1
 
         '26
         If Not c > 66 Then
-            ' Section 33 starts only while c is at most 66. Answer plus blank row, so it ends by
-            ' row 68.
+            ' Section 33 starts only while c is at most 66. Answer plus blank row, and the same
+            ' for the duration, so it ends by row 70.
             acabou(33) = "sim"
             If ComboBox31.Text <> "" And Not pri(33) = "foi" Then
 
@@ -2052,7 +2063,7 @@ Partial Public Class form1
                     linha += 20
                     c = c + 1
 
-                    If TextBox20.Text <> "" And Not pri(33) = "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
 
                         pri(33) = "foi"
@@ -2225,7 +2236,9 @@ Partial Public Class form1
                 pri(35) = "foi"
                 ' The picture's top edge is on the heading's row, 300 units right of the margin.
                 ' The heading and findings are drawn to its left on the same rows.
-                e.Graphics.DrawImage(My.Resources.face, leftMargin + 300, contalinha)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, leftMargin + 300, contalinha)
+                End Using
 
                 ' The heading uses the 10-point underlined font, but the row height stays Prim's
                 ' 9-point height.
@@ -2387,11 +2400,11 @@ Partial Public Class form1
                 End If
 
             End If
-            paradiminuir = 5
+            paradiminuir = 3
             If Me.CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If Me.CheckBox6.Checked = False Then
+            If Me.CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If Me.CheckBox21.Checked = False Then
@@ -2524,7 +2537,13 @@ Partial Public Class form1
             If Me.CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            ' Tongue gate: 5 plus one per unticked box in the list above, so the base of 5 is
+            If Me.CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If Me.CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            ' Tongue gate: 3 plus one per unticked box in the list above, so the base of 3 is
             ' offset by the long list. It is evaluated only when the face gate passed.
             If c < paradiminuir Then
 
@@ -2540,7 +2559,9 @@ Partial Public Class form1
                     pri(36) = "foi"
                     Dim sm As Integer = c + 20
                     ' Tongue picture on the heading's row, 240 units right of the margin.
-                    e.Graphics.DrawImage(My.Resources.lingua2, leftMargin + 240, contalinha)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, leftMargin + 240, contalinha)
+                    End Using
                     e.Graphics.DrawString("Língua:", subtitu, Brushes.Black, leftMargin, contalinha, New StringFormat())
                     contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
 
@@ -2870,7 +2891,9 @@ Partial Public Class form1
                     Dim olho2 As Integer = c + 11
                     ' Eye picture on the heading's row, 150 units right of the margin. The heading
                     ' is drawn on that same row.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftMargin + 150, contalinha)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, leftMargin + 150, contalinha)
+                    End Using
                     ' c jumps 14 rows so that the "Sinais dos olhos" line and the findings start
                     ' below the eye picture, not beside it.
                     c = c + 14
@@ -3486,7 +3509,7 @@ Partial Public Class form1
                 End If
 
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", prim, Brushes.Black, leftMargin, contalinha, New StringFormat())
                         contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
                         c = c + 1
@@ -4136,7 +4159,7 @@ Partial Public Class form1
         ' A second place where the Mo palpation can print. It draws the same list only while
         ' pri(40) is still unset, and only while c is at most 55.
         If c <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (Me.RadioButton128.Checked = True Or Me.RadioButton129.Checked = True Or Me.RadioButton130.Checked = True Or Me.RadioButton131.Checked = True Or Me.RadioButton132.Checked = True Or Me.RadioButton133.Checked = True Or Me.RadioButton152.Checked = True Or Me.RadioButton153.Checked = True Or Me.RadioButton154.Checked = True Or Me.RadioButton155.Checked = True Or Me.RadioButton156.Checked = True Or Me.RadioButton157.Checked = True Or Me.RadioButton158.Checked = True Or Me.RadioButton159.Checked = True Or Me.RadioButton160.Checked = True Or Me.RadioButton161.Checked = True Or Me.RadioButton162.Checked = True Or Me.RadioButton163.Checked = True Or Me.RadioButton164.Checked = True Or Me.RadioButton165.Checked = True Or Me.RadioButton166.Checked = True Or Me.RadioButton167.Checked = True Or Me.RadioButton168.Checked = True Or Me.RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
                 pri(40) = "foi"
 
@@ -4198,7 +4221,7 @@ Partial Public Class form1
                 End If
 
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", prim, Brushes.Black, leftMargin, contalinha, New StringFormat())
                         contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
                         c = c + 1
@@ -4451,7 +4474,7 @@ Partial Public Class form1
                         If LinhaAtual <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        LinhaAtual = LinhaAtual + LinhaAtual
+                        LinhaAtual = LinhaAtual + 1
                     End If
                 Next oDataRow
                 unir.Text = unun
@@ -4484,9 +4507,7 @@ Partial Public Class form1
             acabou(45) = "sim"
             If pri(45) <> "foi" Then
                 pri(45) = "foi"
-                ' Count - 1 > 0 needs at least two items; with exactly one item nothing is
-                ' printed, though pri(45) is already set.
-                If Listquiro.Items.Count - 1 > 0 Then
+                If Listquiro.Items.Count - 1 >= 0 Then
                     ' The first item is taken as it is; later items with empty text are left out
                     ' of the list.
                     unun = Listquiro.Items(0).SubItems(0).Text
@@ -4601,6 +4622,17 @@ Partial Public Class form1
         ' PaginaAtual ends at 5. e.HasMorePages is never set in this handler, so it keeps its
         ' default of False and the print job ends after this page.
         PaginaAtual = PaginaAtual + 1
+        g.Dispose()
+        prim.Dispose()
+        subtitu.Dispose()
+        titu.Dispose()
+        tituu.Dispose()
+        segu.Dispose()
+        Crys.Dispose()
+        Mid.Dispose()
+        gf.Dispose()
+        sf.Dispose()
+        format1.Dispose()
     End Sub
 
 End Class
