@@ -949,6 +949,14 @@ Partial Public Class Anamnese
                         linha = linha + 20
 
                     End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, Arial9Bold, Brushes.Black, esquerdoPagina, ok, New StringFormat)
+                        linha = linha + 20
+                        o = o + 1
+                    End If
 
                 End If
             End If
@@ -1898,7 +1906,7 @@ Partial Public Class Anamnese
                     linha = linha + 20
                     ' The pregnancy answer takes two rows: one before drawing and one after.
                     o = o + 1
-                    If TextBox20.Text <> "" And pri(33) <> "foi" Then
+                    If TextBox20.Text <> "" Then
                         parouno = "33"
 
                         pri(33) = "foi"
@@ -2067,7 +2075,9 @@ Partial Public Class Anamnese
 
                 ' DrawImage with only a position draws the resource at its own physical size. It
                 ' is placed 300 units right of the margin, beside the text column.
-                e.Graphics.DrawImage(My.Resources.face, esquerdoPagina + 300, ok)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, esquerdoPagina + 300, ok)
+                End Using
 
                 ' The heading shares its row with the top of the face picture.
                 e.Graphics.DrawString("Fisiognomonia:", Arial10Bold2, Brushes.Black, esquerdoPagina, ok, New StringFormat)
@@ -2210,13 +2220,13 @@ Partial Public Class Anamnese
                     o = ficar
                 End If
             End If
-            ' Base 5 plus one per unchecked box in the 45-entry list below. With 10 of those
+            ' Base 3 plus one per unchecked box in the 47-entry list below. With 10 of those
             ' checked, the tongue section starts only while o < 40.
-            paradiminuir = 5
+            paradiminuir = 3
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2348,6 +2358,12 @@ Partial Public Class Anamnese
             If CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
             If o < paradiminuir Then
                 acabou(36) = "sim"
                 If (CheckBox4.Checked = True Or CheckBox3.Checked = True Or CheckBox21.Checked = True Or CheckBox23.Checked = True Or CheckBox20.Checked = True Or CheckBox24.Checked = True Or CheckBox32.Checked = True Or CheckBox35.Checked = True Or CheckBox22.Checked = True Or CheckBox25.Checked = True Or CheckBox62.Checked = True Or CheckBox31.Checked = True Or CheckBox34.Checked = True Or CheckBox33.Checked = True Or CheckBox29.Checked = True Or CheckBox28.Checked = True Or CheckBox27.Checked = True Or CheckBox26.Checked = True Or CheckBox30.Checked = True Or CheckBox49.Checked = True Or CheckBox50.Checked = True Or CheckBox51.Checked = True Or CheckBox36.Checked = True Or CheckBox52.Checked = True Or CheckBox41.Checked = True Or CheckBox37.Checked = True Or CheckBox53.Checked = True Or CheckBox40.Checked = True Or CheckBox48.Checked = True Or CheckBox39.Checked = True Or CheckBox47.Checked = True Or CheckBox46.Checked = True Or CheckBox61.Checked = True Or CheckBox60.Checked = True Or CheckBox55.Checked = True Or CheckBox58.Checked = True Or CheckBox44.Checked = True Or CheckBox38.Checked = True Or CheckBox42.Checked = True Or CheckBox59.Checked = True Or CheckBox57.Checked = True Or CheckBox56.Checked = True Or CheckBox43.Checked = True Or CheckBox45.Checked = True Or CheckBox54.Checked = True Or CheckBox64.Checked = True Or CheckBox63.Checked = True) AndAlso pri(36) <> "foi" Then
@@ -2362,7 +2378,9 @@ Partial Public Class Anamnese
                     ' the margin.
                     ficar = o + 20
 
-                    e.Graphics.DrawImage(My.Resources.lingua2, esquerdoPagina + 240, ok)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, esquerdoPagina + 240, ok)
+                    End Using
 
                     e.Graphics.DrawString("Língua:", Arial10Bold2, Brushes.Black, esquerdoPagina, ok, New StringFormat)
                     ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
@@ -2683,7 +2701,9 @@ Partial Public Class Anamnese
                     ficar3 = o + 11
                     ' The iris picture is drawn 150 units right of the margin, with its top on the
                     ' current row.
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, esquerdoPagina + 150, ok)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, esquerdoPagina + 150, ok)
+                    End Using
 
                     ' The heading stays on the picture's top row, but the list starts 14 rows
                     ' lower, below the picture rather than beside it.
@@ -3259,7 +3279,7 @@ Partial Public Class Anamnese
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", Arial9Bold, Brushes.Black, esquerdoPagina, ok, New StringFormat)
                         ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
                         o = o + 1
@@ -3807,7 +3827,7 @@ Partial Public Class Anamnese
         ' Prints the Mo palpation list again with a lower limit of o <= 55. It shares pri(40) with
         ' the earlier Mo block, so it draws only when that block has not.
         If o <= 55 Then
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If (RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True Or RadioButton161.Checked = True Or RadioButton162.Checked = True Or RadioButton163.Checked = True Or RadioButton164.Checked = True Or RadioButton165.Checked = True Or RadioButton166.Checked = True Or RadioButton167.Checked = True Or RadioButton168.Checked = True Or RadioButton169.Checked = True) AndAlso pri(40) <> "foi" Then
                 pri(40) = "foi"
 
@@ -3863,7 +3883,7 @@ Partial Public Class Anamnese
                     End If
                 End If
                 If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                    If RadioButton155.Checked = True Then
+                    If RadioButton154.Checked = True Then
                         e.Graphics.DrawString("F14 superficial", Arial9Bold, Brushes.Black, esquerdoPagina, ok, New StringFormat)
                         ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
                         o = o + 1
@@ -4124,7 +4144,7 @@ Partial Public Class Anamnese
                         If conta <> 1 Then
                             unun = unun + ", " + oDataRow("ponto")
                         End If
-                        conta = conta + conta
+                        conta = conta + 1
                     End If
                 Next
                 unir.Text = unun
@@ -4277,6 +4297,17 @@ Partial Public Class Anamnese
         e.Graphics.DrawString(("Página : 5"), Arial8, Brushes.Black, (DireitoPagina - 50), Ultimalinhadapagina, New StringFormat)
 
         PaginaAtual = PaginaAtual + 1
+        darlinha.Dispose()
+        Arial9Bold.Dispose()
+        Arial10Bold2.Dispose()
+        Arial15Bold.Dispose()
+        Arial15Bold2.Dispose()
+        Arial12Bold.Dispose()
+        Arial8.Dispose()
+        Arial9.Dispose()
+        alinha.Dispose()
+        formato.Dispose()
+        format.Dispose()
 
     End Sub
 
