@@ -828,6 +828,14 @@ Partial Public Class form1
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, cellFont, Brushes.Black, 360, celHeight, New StringFormat())
                         linha = linha + 20
                     End If
+                    If sentenosolhos.Text <> "" Then
+                        parouno = "23"
+                        pri(23) = "foi"
+                        celHeight = topM + min * cellFont.GetHeight(e.Graphics)
+                        e.Graphics.DrawString("O que sente nos olhos? " & sentenosolhos.Text, cellFont, Brushes.Black, leftM, celHeight, New StringFormat())
+                        linha = linha + 20
+                        min = min + 1
+                    End If
                 End If
             End If
         End If
@@ -1897,7 +1905,9 @@ Partial Public Class form1
                 min = min + 1
                 pri(35) = "foi"
                 ' The picture's top edge is aligned with the heading row.
-                e.Graphics.DrawImage(My.Resources.face, leftM + 300, celHeight)
+                Using imgFace As Image = My.Resources.face
+                    e.Graphics.DrawImage(imgFace, leftM + 300, celHeight)
+                End Using
                 e.Graphics.DrawString("Fisiognomonia:", cellFont8, Brushes.Black, leftM, celHeight, New StringFormat())
                 celHeight = topM + min * cellFont.GetHeight(e.Graphics)
                 min = min + 1
@@ -2038,12 +2048,12 @@ Partial Public Class form1
                 End If
             End If
             'Língua
-            paradiminuir = 5
-            ' Base 5 plus 45 boxes gives 50 minus the number checked.
+            paradiminuir = 3
+            ' Base 3 plus 47 boxes gives 50 minus the number checked.
             If CheckBox4.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
-            If CheckBox6.Checked = False Then
+            If CheckBox3.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
             If CheckBox21.Checked = False Then
@@ -2175,6 +2185,12 @@ Partial Public Class form1
             If CheckBox63.Checked = False Then
                 paradiminuir = paradiminuir + 1
             End If
+            If CheckBox40.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
+            If CheckBox44.Checked = False Then
+                paradiminuir = paradiminuir + 1
+            End If
             If min < paradiminuir Then
                 acabou(36) = "sim"
                 If (CheckBox4.Checked = True Or CheckBox3.Checked = True Or CheckBox21.Checked = True Or CheckBox23.Checked = True Or CheckBox20.Checked = True Or CheckBox24.Checked = True Or CheckBox32.Checked = True Or _
@@ -2189,7 +2205,9 @@ Partial Public Class form1
                     ' jj reserves 20 rows for the tongue picture at leftM + 240. After the list,
                     ' min is raised to jj for the same reason as the face picture.
                     Dim jj As Integer = min + 20
-                    e.Graphics.DrawImage(My.Resources.lingua2, leftM + 240, celHeight)
+                    Using imgLingua As Image = My.Resources.lingua2
+                        e.Graphics.DrawImage(imgLingua, leftM + 240, celHeight)
+                    End Using
 
                     e.Graphics.DrawString("Língua:", cellFont8, Brushes.Black, leftM, celHeight, New StringFormat())
                     celHeight = topM + min * cellFont.GetHeight(e.Graphics)
@@ -2506,7 +2524,9 @@ Partial Public Class form1
                     celHeight = topM + min * cellFont.GetHeight(e.Graphics)
                     pri(37) = "foi"
                     Dim iii As Integer = min + 11
-                    e.Graphics.DrawImage(My.Resources.iris_chinesa2, leftM + 150, celHeight)
+                    Using imgIris As Image = My.Resources.iris_chinesa2
+                        e.Graphics.DrawImage(imgIris, leftM + 150, celHeight)
+                    End Using
 
                     ' The iris picture is drawn at leftM + 150, inside the text column, so the
                     ' list skips 14 rows and starts below it. The heading "Olho segundo a MTC:"
@@ -3169,7 +3189,7 @@ Partial Public Class form1
                     End If
                     'F14
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
 
                             e.Graphics.DrawString("F14 superficial", cellFont, Brushes.Black, leftM, celHeight, New StringFormat())
                             celHeight = topM + min * cellFont.GetHeight(e.Graphics)
@@ -3740,7 +3760,7 @@ Partial Public Class form1
             ' Second place where the Mo palpation can print. If the block above did not print it,
             ' it is drawn here, after both pulse sections, when min ≤ 55. pri(40) keeps it from
             ' appearing twice.
-            acabou(35) = "sim"
+            acabou(40) = "sim"
             If RadioButton128.Checked = True Or RadioButton129.Checked = True Or RadioButton130.Checked = True Or RadioButton131.Checked = True Or RadioButton132.Checked = True _
            Or RadioButton133.Checked = True Or RadioButton152.Checked = True Or RadioButton153.Checked = True Or RadioButton154.Checked = True Or RadioButton155.Checked = True _
            Or RadioButton156.Checked = True Or RadioButton157.Checked = True Or RadioButton158.Checked = True Or RadioButton159.Checked = True Or RadioButton160.Checked = True _
@@ -3807,7 +3827,7 @@ Partial Public Class form1
                     End If
                     'F14
                     If RadioButton154.Checked = True Or RadioButton155.Checked = True Then
-                        If RadioButton155.Checked = True Then
+                        If RadioButton154.Checked = True Then
 
                             e.Graphics.DrawString("F14 superficial", cellFont, Brushes.Black, leftM, celHeight, New StringFormat())
                             celHeight = topM + min * cellFont.GetHeight(e.Graphics)
@@ -4173,6 +4193,17 @@ Partial Public Class form1
         ' footer.
         e.Graphics.DrawString("Página : 5", footerFont, Brushes.Black, rightM - 50, bottomM, New StringFormat())
         PaginaAtual = PaginaAtual + 1
+        cellPen.Dispose()
+        cellFont.Dispose()
+        cellFont8.Dispose()
+        titleFont.Dispose()
+        titleFontSub.Dispose()
+        cellFont9.Dispose()
+        footerFont.Dispose()
+        cellFont2.Dispose()
+        stringFormat.Dispose()
+        format.Dispose()
+        StrFm3.Dispose()
     End Sub
 
 End Class
