@@ -70,6 +70,11 @@ Partial Public Class form1
         Catch ex As Exception
             MessageBox.Show(ex.ToString())
         End Try
+        Dialog.Dispose()
+        prtApp.Dispose()
+        MyPrintDocument.Dispose()
+        MyPrintDialog1.Dispose()
+        MyPrintDialog2.Dispose()
 
         '....SEGUNDA FICHA
         If pula <> "nao" Then
@@ -88,6 +93,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog2.Dispose()
+            prtApp2.Dispose()
         End If
         '....TERCEIRA FICHA
         If pula <> "nao" Then
@@ -106,6 +113,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog3.Dispose()
+            prtApp3.Dispose()
         End If
         '....QUARTA FICHA
         If pula <> "nao" Then
@@ -124,6 +133,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog4.Dispose()
+            prtApp4.Dispose()
         End If
         '....QUINTA FICHA
         If pula <> "nao" Then
@@ -142,6 +153,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog5.Dispose()
+            prtApp5.Dispose()
         End If
         '....SEXTA FICHA
         If pula <> "nao" Then
@@ -160,6 +173,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog6.Dispose()
+            prtApp6.Dispose()
         End If
         '....sétima FICHA IMPRESSAO
         If pula <> "nao" Then
@@ -178,6 +193,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog7.Dispose()
+            prtApp7.Dispose()
         End If
         ' ....oitava FICHA IMPRESSAO
         If pula <> "nao" Then
@@ -196,6 +213,8 @@ Partial Public Class form1
             Catch ex As Exception
                 MessageBox.Show(ex.ToString())
             End Try
+            Dialog8.Dispose()
+            prtApp8.Dispose()
         End If
     End Sub
 
