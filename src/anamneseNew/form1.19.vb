@@ -319,9 +319,10 @@ Partial Public Class form1
         AbrirBanco()
 
 
-        ' Any exception from the delete is caught and discarded, so the method goes on to the next
-        ' step whether or not the rows were removed. DELETE * is Access SQL syntax and is not
-        ' accepted by standard SQL engines.
+        ' If the delete fails, the dor inserts at the end are skipped, so the rows left in place
+        ' are not doubled. DELETE * is Access SQL syntax and is not accepted by standard SQL
+        ' engines.
+        Dim dorLimpo As Boolean = True
         Try
             Dim Consulta87
             ' The dor rows are deleted here but only re-inserted at the very end of the method. If
@@ -331,6 +332,7 @@ Partial Public Class form1
             Dim comm87 As New System.Data.OleDb.OleDbCommand(Consulta87, oDB)
             comm87.ExecuteNonQuery()
         Catch ex As Exception
+            dorLimpo = False
         End Try
         oDB.Close()
         AbrirBanco()
@@ -338,7 +340,8 @@ Partial Public Class form1
 
         ' Clears the treatment points for this consultation so that the loop below writes the
         ' current list in full. Without this step, saving twice would duplicate every point.
-        ' Errors are discarded as in the dor delete.
+        ' A failure skips the inserts below, as in the dor delete.
+        Dim tratLimpo As Boolean = True
         Try
             Dim Consulta87
             Consulta87 = "DELETE * FROM tratamento  WHERE nome = '" & nomepaciente & "' AND busca = '" & tud.Text.Replace("'", "''") & "'"
@@ -346,6 +349,7 @@ Partial Public Class form1
             Dim comm87 As New System.Data.OleDb.OleDbCommand(Consulta87, oDB)
             comm87.ExecuteNonQuery()
         Catch ex As Exception
+            tratLimpo = False
         End Try
         oDB.Close()
         AbrirBanco()
@@ -354,7 +358,7 @@ Partial Public Class form1
         Dim j As Integer
         ' Each pontostratado row needs at least 3 subitems, mapped to ponto, acao and tecnica. An
         ' empty list runs no iterations, so the tratamento rows deleted above are not replaced.
-        For j = 0 To pontostratado.Items.Count - 1
+        For j = 0 To If(tratLimpo, pontostratado.Items.Count - 1, -1)
             tr1(0) = pontostratado.Items(j).SubItems(0).Text
             tr1(1) = pontostratado.Items(j).SubItems(1).Text
             tr1(2) = pontostratado.Items(j).SubItems(2).Text
@@ -460,7 +464,6 @@ Partial Public Class form1
 
 
         ExecutarComando(Consulta)
-        Me.Close()
         oDB.Close()
         AbrirBanco()
 
@@ -567,6 +570,7 @@ Partial Public Class form1
 
         ' Same replace pattern as dor and tratamento. The outro rows are removed, and the loop
         ' below re-inserts one row per sintomaspaciente item.
+        Dim outroLimpo As Boolean = True
         Try
             Dim Consulta87
             Consulta87 = "DELETE * FROM outro  WHERE nome = '" & nomepaciente & "' AND busca = '" & tud.Text.Replace("'", "''") & "'"
@@ -574,6 +578,7 @@ Partial Public Class form1
             Dim comm87 As New System.Data.OleDb.OleDbCommand(Consulta87, oDB)
             comm87.ExecuteNonQuery()
         Catch ex As Exception
+            outroLimpo = False
         End Try
         oDB.Close()
         AbrirBanco()
@@ -585,7 +590,7 @@ Partial Public Class form1
         ' ArgumentOutOfRangeException on a shorter row. The 4 key values plus tr(0) to tr(9) make
         ' the 14 listed columns, so the column list and the VALUES list must grow together. With
         ' an empty list, outro ends with no rows for this consultation.
-        For j = 0 To sintomaspaciente.Items.Count - 1
+        For j = 0 To If(outroLimpo, sintomaspaciente.Items.Count - 1, -1)
             tr(0) = sintomaspaciente.Items(j).SubItems(0).Text
             tr(1) = sintomaspaciente.Items(j).SubItems(1).Text
             tr(2) = sintomaspaciente.Items(j).SubItems(2).Text
@@ -623,7 +628,7 @@ Partial Public Class form1
         ' at least 9 subitems; SubItems(8) throws ArgumentOutOfRangeException on a shorter row.
         ' Each row supplies 9 values, which with the 4 key columns makes the 13 columns listed. An
         ' empty dorpaciente list runs no iterations, so the consultation keeps no pain rows.
-        For j = 0 To dorpaciente.Items.Count - 1
+        For j = 0 To If(dorLimpo, dorpaciente.Items.Count - 1, -1)
             dor(0) = dorpaciente.Items(j).SubItems(0).Text
             dor(1) = dorpaciente.Items(j).SubItems(1).Text
             dor(2) = dorpaciente.Items(j).SubItems(2).Text
@@ -655,6 +660,7 @@ Partial Public Class form1
         ' The connection is left closed when the method returns. Code that runs after a save must
         ' call AbrirBanco before using oDB.
         oDB.Close()
+        Me.Close()
 
     End Sub
 
