@@ -52,6 +52,7 @@ Partial Public Class form1
             pd = New System.Drawing.Printing.PrintDocument()
             AddHandler pd.PrintPage, AddressOf pdRelatorios_PrintPage
             pd.Print()
+            pd.Dispose()
             ' PrintDocument.Print runs each document to completion before returning. So pula is
             ' read again before every later page, and any page after the first is printed only
             ' while pula is not "nao". Clearing it above keeps a value left over from an earlier
@@ -60,42 +61,49 @@ Partial Public Class form1
                 pee = New System.Drawing.Printing.PrintDocument()
                 AddHandler pee.PrintPage, AddressOf pdd2_PrintPage
                 pee.Print()
+                pee.Dispose()
             End If
             If pula <> "nao" Then
                 Dim pe3 As System.Drawing.Printing.PrintDocument
                 pe3 = New System.Drawing.Printing.PrintDocument()
                 AddHandler pe3.PrintPage, AddressOf pdd3_PrintPage
                 pe3.Print()
+                pe3.Dispose()
             End If
             If pula <> "nao" Then
                 Dim pe4 As System.Drawing.Printing.PrintDocument
                 pe4 = New System.Drawing.Printing.PrintDocument()
                 AddHandler pe4.PrintPage, AddressOf pdd4_PrintPage
                 pe4.Print()
+                pe4.Dispose()
             End If
             If pula <> "nao" Then
                 Dim pe5 As System.Drawing.Printing.PrintDocument
                 pe5 = New System.Drawing.Printing.PrintDocument()
                 AddHandler pe5.PrintPage, AddressOf pdd5_PrintPage
                 pe5.Print()
+                pe5.Dispose()
             End If
             If pula <> "nao" Then
                 Dim pe6 As System.Drawing.Printing.PrintDocument
                 pe6 = New System.Drawing.Printing.PrintDocument()
                 AddHandler pe6.PrintPage, AddressOf pdd6_PrintPage
                 pe6.Print()
+                pe6.Dispose()
             End If
             If pula <> "nao" Then
                 Dim pe7 As System.Drawing.Printing.PrintDocument
                 pe7 = New System.Drawing.Printing.PrintDocument()
                 AddHandler pe7.PrintPage, AddressOf pdd7_PrintPage
                 pe7.Print()
+                pe7.Dispose()
             End If
             If pula <> "nao" Then
                 Dim pe8 As System.Drawing.Printing.PrintDocument
                 pe8 = New System.Drawing.Printing.PrintDocument()
                 AddHandler pe8.PrintPage, AddressOf pdd8_PrintPage
                 pe8.Print()
+                pe8.Dispose()
             End If
         End If
     End Sub
