@@ -38,10 +38,11 @@ Partial Public Class form1
     ''' <summary>
     ''' Pontos is used through its default instance, so every link below reuses the same form and
     ''' controls. Each handler sets all seven fields: meridian, point, dermatome, nerve, surface
-    ''' picture, needling picture and text. A field left out would keep whatever the previously
-    ''' opened point put there.
+    ''' picture, needling picture and text. LiberarImagensPontos first clears the four pictures, so
+    ''' a picture left out would be blank.
     ''' </summary>
     Private Sub LinkLabel32_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel32.LinkClicked
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         ' Image.FromFile throws if the file is missing or is not a readable image. The handler
@@ -62,6 +63,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel33_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel33.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pericárdio - Xinbao - Chueh Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p186-2.JPG")
         Pontos.qualponto.Text = "PONTO: PC4 - Ximen"
@@ -73,6 +75,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel34_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel34.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
@@ -84,6 +87,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel35_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel35.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP8 - Diji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Dermatomobp6atebp9
@@ -98,6 +102,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel36_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel36.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.qualponto.Text = "PONTO: F6 - Zhongdu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoF5F6F7
@@ -109,6 +114,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel31_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel31.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.qualponto.Text = "PONTO: R5 - Shuiquan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOR2AOR8
@@ -120,6 +126,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel30_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel30.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG7 - Wenliu"
@@ -131,6 +138,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel29_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel29.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA7 - Huizong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
@@ -144,6 +152,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel28_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel28.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Delgado - Xiaochang - Tai Yang da mão"
         Pontos.qualponto.Text = "PONTO: ID6 - Yanglao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6
@@ -156,6 +165,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel27_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel27.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E34 - Liangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE34E33E32E31
@@ -167,6 +177,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel26_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
@@ -178,6 +189,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel25_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel25.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B63 - Jinmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -196,6 +208,7 @@ Partial Public Class form1
     ''' needling picture and the rtf file differ between them.
     ''' </summary>
     Private Sub LinkLabel15_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B13 - Feishu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -207,6 +220,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B14 - Jueyingshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -218,6 +232,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B15 - Xinshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -229,6 +244,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B20 - Pishu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -240,6 +256,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B18 - Ganshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -251,6 +268,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B23 - Shenhu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -262,6 +280,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B25 - Dachangshu"
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -273,6 +292,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B22 - Sanjiaoshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -284,6 +304,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B27 - Xiaochangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
