@@ -60,9 +60,9 @@ Partial Public Class form1
         ' This is the index of the last subitem. A list with five columns copies subitems 1 to 4.
         colVisible = lvwView.Columns.Count - 1
 
-        ' If no columns left set colVisible to 1
+        ' If no columns left set colVisible to 0, so no subitem is read
         If colVisible < 1 Then
-            colVisible = 1
+            colVisible = 0
         End If
 
         Try
@@ -76,6 +76,9 @@ Partial Public Class form1
                     ' Every checked row is added to pontostratado, whichever ListView was passed
                     ' in, while the clipboard text is being built.
                     nextItem = pontostratado.Items.Add(sTemp)
+                    If colVisible >= 1 Then
+                        sTemp = sTemp & sSeparator
+                    End If
                     For x = 1 To colVisible
                         Dim PELE As String = "0"
                         Dim PESO As String = "1"
