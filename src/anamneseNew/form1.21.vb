@@ -329,9 +329,8 @@ Partial Public Class form1 : Inherits KryptonForm
                 'Ir por cada item que esteja selecionado
                 With lvwView
                     For Each Lvi As ListViewItem In .SelectedItems
-                        ' Column 0 is the item's own text, and higher columns read a subitem. If
-                        ' an item has fewer subitems than Column, the read throws, and the Catch
-                        ' turns the whole result into Nothing.
+                        ' Column 0 is the item's own text, and higher columns read a subitem. An
+                        ' item with fewer subitems than Column gives an empty line.
                         If Column = 0 Then
                             'obter o texto do item
                             Cell = (Lvi.Text)
@@ -339,7 +338,8 @@ Partial Public Class form1 : Inherits KryptonForm
                             Cells = Cells & Cell & vbCrLf
                         Else
                             'obter o texto do sub item
-                            Cell = (Lvi.SubItems(Column).Text)
+                            Cell = ""
+                            If Lvi.SubItems.Count > Column Then Cell = (Lvi.SubItems(Column).Text)
                             'acrescentar esse texto a uma string com um quebra de linha no fim
                             Cells = Cells & Cell & vbCrLf
                         End If
