@@ -219,10 +219,7 @@ Module Module1
         If mostraponto = "" Then Exit Sub
         Pontos.qualmeridiano.Text = ""
         Pontos.qualponto.Text = "PONTO: " & mostraponto
-        Pontos.FIGURASUPERFICIAL.Image = Nothing
-        Pontos.FIGURADERMATOMO.Image = Nothing
-        Pontos.FIGURANERVO.Image = Nothing
-        Pontos.agulha.Image = Nothing
+        LiberarImagensPontos()
         Pontos.rtbdoc.Clear()
         Dim arquivo As String = textoDoPonto(mostraponto)
         If arquivo <> "" Then Pontos.rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
