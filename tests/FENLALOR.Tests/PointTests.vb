@@ -43,6 +43,22 @@ Public Class PointTests
         Assert.Equal("P9", p.rtbdoc.Text.Trim())
     End Sub
 
+    ''' <summary>J12 from the intake form: the next point link disposes the pictures the last one put on Pontos.</summary>
+    <Fact>
+    Public Sub PointLinkReleasesThePicturesOfThePointShownBefore()
+        Dim form As New Global.FENLALOR.anamneseNew.form1
+        Dim p = OpenPoint(form.LinkLabel32)
+        Dim antigas = {p.FIGURASUPERFICIAL.Image, p.FIGURADERMATOMO.Image, p.FIGURANERVO.Image, p.agulha.Image}
+        p.DialogResult = DialogResult.None
+        Using d As New Dialogs()
+            ClickLink(form.LinkLabel33)
+            Assert.Same(p, d.Forms.Single())
+        End Using
+        Global.FENLALOR.My.MyProject.Forms.Pontos = Nothing
+        Assert.Equal("PONTO: PC4 - Ximen", p.qualponto.Text)
+        Assert.All(antigas, Sub(i) Assert.Throws(Of ArgumentException)(Function() i.Width))
+    End Sub
+
     <Fact>
     Public Sub J21_MeasuresButtonOpensMeasuresAndItsZoomShowsTheChart()
         Dim chart As Medidas
@@ -193,6 +209,21 @@ Public Class PointTests
         Dim esperado As New RichTextBox()
         esperado.LoadFile(Path.Combine(dir, "config", "ig4.rtf"), RichTextBoxStreamType.RichText)
         Assert.Equal(esperado.Text, texto)
+    End Sub
+
+    ''' <summary>J11's copy button: the treatment rows go to the treated points and to the clipboard, one
+    ''' tab between each field.</summary>
+    <Fact>
+    Public Sub CopyingTheTreatmentPutsItsRowsOnTheClipboardWithTabsBetweenFields()
+        Dim form As New Global.FENLALOR.anamneseNew.form1
+        form.tratamento.Items.Add("P9").SubItems.AddRange({"Tonificar", "Yuan"})
+        form.tratamento.Items.Add("IG4").SubItems.AddRange({"Sedar", "Dor"})
+        Using d As New Dialogs()
+            Ui.Raise(form.KryptonButton1, "Click")
+            Assert.Empty(d.Seen)
+        End Using
+        Assert.Equal({"P9|Tonificar|Yuan", "IG4|Sedar|Dor"}, Rows(form.pontostratado))
+        Assert.Equal("P9" & vbTab & "Tonificar" & vbTab & "Yuan" & vbCrLf & "IG4" & vbTab & "Sedar" & vbTab & "Dor", Clipboard.GetText())
     End Sub
 
     ' ---- rules and branches the jobs rest on ----
