@@ -14,6 +14,7 @@ Partial Public Class Anam
     ''' opening.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
 
         ' Each point handler writes all six fields: title, meridian, dermatome, nerve, surface and
@@ -40,6 +41,7 @@ Partial Public Class Anam
     ''' and the notes file differ between them.
     ''' </summary>
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: B19 - Danshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -52,6 +54,7 @@ Partial Public Class Anam
 
     End Sub
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: B28 - Pangguangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -64,6 +67,7 @@ Partial Public Class Anam
 
     End Sub
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
 
         ' The assignments before ShowDialog do not depend on each other's order. Here the meridian
@@ -83,6 +87,7 @@ Partial Public Class Anam
     ''' p278-2 surface picture. The needling page and the notes file are the only per-point values.
     ''' </summary>
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: VC17 - Shanzhong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -94,6 +99,7 @@ Partial Public Class Anam
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel24_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -106,6 +112,7 @@ Partial Public Class Anam
     End Sub
 
     Private Sub LinkLabel46_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         ' F13 and F14 share the F13F14 resources and the p244-4 surface page. Their needling
         ' images are different pictures from the same page, p254.
@@ -121,6 +128,7 @@ Partial Public Class Anam
     End Sub
 
     Private Sub LinkLabel47_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: F14 - Qimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
@@ -138,6 +146,7 @@ Partial Public Class Anam
     ''' image means changing both handlers.
     ''' </summary>
     Private Sub LinkLabel48_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
@@ -151,6 +160,7 @@ Partial Public Class Anam
     End Sub
 
     Private Sub LinkLabel49_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: E25 - Tianshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
@@ -165,6 +175,7 @@ Partial Public Class Anam
 
 
     Private Sub LinkLabel50_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: VC5 - Shimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -178,6 +189,7 @@ Partial Public Class Anam
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel51_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
 
         Pontos.qualponto.Text = "PONTO: VC4 - Guanyuan"
@@ -190,6 +202,7 @@ Partial Public Class Anam
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel52_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC12 - Zhongwan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -200,6 +213,7 @@ Partial Public Class Anam
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel53_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
@@ -211,6 +225,7 @@ Partial Public Class Anam
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel54_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        LiberarImagensPontos()
 
         Pontos.qualponto.Text = "PONTO: VC3 - Zhongji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22

@@ -16,6 +16,7 @@ Partial Public Class Anamnese
     ''' matter, as long as ShowDialog comes last.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B21 - Weishu"
         ' My.Resources images are compiled into the assembly, so only the file-based pictures and
         ' notes in this handler can fail at run time.
@@ -37,6 +38,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         ' B21, B19 and B28 share the same dermatome, nerve and surface pictures. They differ only
         ' in the needling page and the RTF notes file.
         Pontos.qualponto.Text = "PONTO: B19 - Danshu"
@@ -49,6 +51,7 @@ Partial Public Class Anamnese
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B28 - Pangguangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -59,6 +62,7 @@ Partial Public Class Anamnese
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         ' For P1 the surface picture is an atlas page, not a meridian image. It is assigned here
         ' before the point title, which is harmless because nothing shows before ShowDialog.
@@ -72,6 +76,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         ' VC17, VC14, VC12, VC5, VC4 and VC3 all use the same dermatome, nerve and surface images.
         ' Only the needling page and notes file change between them.
         Pontos.qualponto.Text = "PONTO: VC17 - Shanzhong"
@@ -84,6 +89,7 @@ Partial Public Class Anamnese
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel24_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel24.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -95,6 +101,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel46_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel46.LinkClicked
+        LiberarImagensPontos()
         ' F13 and F14 share dermatome, nerve and surface images. Their needling pictures come from
         ' the same atlas page, entries 4 and 2.
         Pontos.qualponto.Text = "PONTO: F13 - Zhangmen"
@@ -107,6 +114,7 @@ Partial Public Class Anamnese
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel47_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel47.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: F14 - Qimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
@@ -118,6 +126,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel48_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel48.LinkClicked
+        LiberarImagensPontos()
         ' VB25 and VB24 share the dermatome, nerve and surface images. Only the needling page and
         ' notes differ.
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
@@ -131,6 +140,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel49_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel49.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: E25 - Tianshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
         Pontos.FIGURANERVO.Image = My.Resources.E13ateE30
@@ -142,6 +152,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel50_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel50.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC5 - Shimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -156,6 +167,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel51_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel51.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC4 - Guanyuan"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -167,6 +179,7 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub LinkLabel52_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel52.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC12 - Zhongwan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -177,6 +190,7 @@ Partial Public Class Anamnese
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel53_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel53.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
@@ -187,6 +201,7 @@ Partial Public Class Anamnese
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel54_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel54.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC3 - Zhongji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"

@@ -15,6 +15,7 @@ Public Class tratB
     ''' LinkLabel14.
     ''' </summary>
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
@@ -38,6 +39,7 @@ Public Class tratB
     ''' B67 under TONIFICAÇÃO in the YUAN/LO table. It shares its body with the other B67 links.
     ''' </summary>
     Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
@@ -53,6 +55,7 @@ Public Class tratB
     ''' B67 under METAL in the five-element table.
     ''' </summary>
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
@@ -69,6 +72,7 @@ Public Class tratB
     ''' if that file fails, the meridian text is new but the point name is stale.
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p30-2.JPG")
         Pontos.qualponto.Text = "PONTO: IG1 - Shangyang"
@@ -84,6 +88,7 @@ Public Class tratB
     ''' B54, first tonify/sedate row. The same body appears for LinkLabel2 and LinkLabel11.
     ''' </summary>
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B54 - Zhibian"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB54B53B52B51B50
@@ -99,6 +104,7 @@ Public Class tratB
     ''' B54 again, in the sedate half of the first row.
     ''' </summary>
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B54 - Zhibian"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB54B53B52B51B50
@@ -113,6 +119,7 @@ Public Class tratB
     ''' B54 under TERRA in the five-element table.
     ''' </summary>
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B54 - Zhibian"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB54B53B52B51B50
@@ -129,6 +136,7 @@ Public Class tratB
     ''' E36 in the first row. LinkLabel8 repeats this body.
     ''' </summary>
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
@@ -144,6 +152,7 @@ Public Class tratB
     ''' E36 again, last column of the first row.
     ''' </summary>
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
@@ -159,6 +168,7 @@ Public Class tratB
     ''' B28, under SHU.
     ''' </summary>
     Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel18.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B28 - Pangguangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -171,6 +181,7 @@ Public Class tratB
     End Sub
 
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B63 - Jinmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -187,6 +198,7 @@ Public Class tratB
     ''' handlers, so a missing surface JPG leaves new text beside an old figure.
     ''' </summary>
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.qualponto.Text = "PONTO: VC3 - Zhongji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -204,6 +216,7 @@ Public Class tratB
     ''' B1, under ENTRADA.
     ''' </summary>
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B1 - Jingmingg"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB1B2B3B4B5B6
@@ -220,6 +233,7 @@ Public Class tratB
     ''' B67, under SAÍDA.
     ''' </summary>
     Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B67 - Zhiyin"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOB67
@@ -235,6 +249,7 @@ Public Class tratB
     ''' B64, under YUAN.
     ''' </summary>
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B64 - Jinggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -250,6 +265,7 @@ Public Class tratB
     ''' B58, under LO.
     ''' </summary>
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B58 - Feiyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB57B58B59
@@ -265,6 +281,7 @@ Public Class tratB
     ''' B65, under SEDAÇÃO. LinkLabel13 repeats this body.
     ''' </summary>
     Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B65 - Shugu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -279,6 +296,7 @@ Public Class tratB
     ''' B65, under MADEIRA in the five-element table.
     ''' </summary>
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B65 - Shugu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -293,6 +311,7 @@ Public Class tratB
     ''' B60, under FOGO.
     ''' </summary>
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B60 - Kunlun"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -307,6 +326,7 @@ Public Class tratB
     ''' B66, under ÁGUA.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60

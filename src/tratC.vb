@@ -9,6 +9,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
         ' Pontos is one shared object refilled on every click, so each handler must set all six
         ' fields: meridian, point, three figures and the document. Any field a handler leaves out
         ' would still show the last point opened.
@@ -38,6 +39,7 @@ Public Class tratC
     ''' C9 data must be made in all four handlers or the tables will disagree.
     ''' </summary>
     Private Sub LinkLabel14_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
@@ -53,6 +55,7 @@ Public Class tratC
     ''' Third copy of the C9 handler; keep it in step with LinkLabel3, LinkLabel13 and LinkLabel14.
     ''' </summary>
     Private Sub LinkLabel21_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
@@ -65,6 +68,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel13_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C9 - Shaochong"
@@ -79,6 +83,7 @@ Public Class tratC
     ''' C8 has its own dermatome and nerve resources, unlike C4 to C7, which share one pair.
     ''' </summary>
     Private Sub LinkLabel12_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C8 - Shaofu"
@@ -94,6 +99,7 @@ Public Class tratC
     ''' handlers in step.
     ''' </summary>
     Private Sub LinkLabel11_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
@@ -105,6 +111,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel23_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
@@ -116,6 +123,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel20_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
@@ -127,6 +135,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C7 - Shenmen"
@@ -138,6 +147,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C4 - Lingdao"
@@ -153,6 +163,7 @@ Public Class tratC
     ''' step.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C3 - Shaohai"
@@ -164,6 +175,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C3 - Shaohai"
@@ -175,6 +187,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C3 - Shaohai"
@@ -186,6 +199,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.qualponto.Text = "PONTO: F1 - Dadun"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
@@ -205,6 +219,7 @@ Public Class tratC
     ''' only at the end.
     ''' </summary>
     Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: R10 - Yingu"
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMAROMOR9R10
@@ -216,6 +231,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP3 - Taibai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -232,6 +248,7 @@ Public Class tratC
     ''' Same content as LinkLabel4, for point R10. Keep both handlers in step.
     ''' </summary>
     Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: R10 - Yingu"
         Pontos.qualmeridiano.Text = "Meridiano do Rim - Shen - Shao Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMAROMOR9R10
@@ -243,6 +260,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel18_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel18.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B15 - Xinshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -256,6 +274,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel17_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -273,6 +292,7 @@ Public Class tratC
     ''' C4C5C6C7). Only the needling picture and the document tell these points apart.
     ''' </summary>
     Private Sub LinkLabel16_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.qualponto.Text = "PONTO: C6 - Yinxi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOC4C5C6C7
@@ -284,6 +304,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C1 - Jiquan"
@@ -295,6 +316,7 @@ Public Class tratC
     End Sub
 
     Private Sub LinkLabel22_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C5 - Tongli"

@@ -17,6 +17,7 @@ Public Class tratEs
     ''' handler leaves out keeps whatever the dialog last held.
     ''' </summary>
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E41 - Jiexi"
         ' The dermatome and nerve figures are embedded resources, one pair per range of points.
@@ -40,6 +41,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E43 - Xiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -51,6 +53,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E45 - Lidui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -65,6 +68,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E43 - Xiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -76,6 +80,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E43 - Xiangu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -87,6 +92,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E41 - Jiexi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -98,6 +104,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E41 - Jiexi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -109,6 +116,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E45 - Lidui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -120,6 +128,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E45 - Lidui"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -131,6 +140,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E34 - Liangqiu"
         ' E34 uses the resource pair for the E31 to E34 range.
@@ -143,6 +153,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E1 - Chengqi"
         ' E1 falls in the E1 to E8 resource pair.
@@ -157,6 +168,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E42 - Chongyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -168,6 +180,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E42 - Chongyang"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -179,6 +192,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E40 - Fenglong"
         ' E40 uses the E35 to E40 resource pair, which the E36 handler shares.
@@ -191,6 +205,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
@@ -202,6 +217,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E44 - Neiting"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE45E44E43E42E41
@@ -213,6 +229,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VB41 - Zulinqi"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         ' Gallbladder points use their own chart and the VB44 to VB40 resource pair rather than
@@ -226,6 +243,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Grosso - Dachang - Yang Ming da mão"
         ' For IG1, the surface chart is set before the point label. The order of these assignments
         ' does not matter, because the dialog is shown only after all of them.
@@ -239,6 +257,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VB41 - Zulinqi"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB44ateVB40
@@ -251,6 +270,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel18.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B21 - Weishu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -264,6 +284,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
         Pontos.qualponto.Text = "PONTO: VC12 - Zhongwan"
@@ -277,6 +298,7 @@ Public Class tratEs
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: ID5 - Yanggu"
         Pontos.qualmeridiano.Text = "Meridiano do Intestino Delgado - Xiaochang - Tai Yang da mão"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOID1ateID6

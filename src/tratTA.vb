@@ -14,6 +14,7 @@ Public Class tratTA
     ''' LinkLabel13 handlers, so an edit here has to be made in all three.
     ''' </summary>
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA3 - Zhongzhu"
@@ -41,6 +42,7 @@ Public Class tratTA
     ''' LinkLabel21 sits in TableLayoutPanel3 column 2, under TONIFICAÇÃO. Same body as LinkLabel3.
     ''' </summary>
     Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA3 - Zhongzhu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -55,6 +57,7 @@ Public Class tratTA
     ''' LinkLabel13 sits in TableLayoutPanel1 column 0, under MADEIRA. Same body as LinkLabel3.
     ''' </summary>
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA3 - Zhongzhu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -70,6 +73,7 @@ Public Class tratTA
     ''' and must be kept in step with them.
     ''' </summary>
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA2 - Yemen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -85,6 +89,7 @@ Public Class tratTA
     ''' body as LinkLabel6.
     ''' </summary>
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA2 - Yemen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -99,6 +104,7 @@ Public Class tratTA
     ''' LinkLabel9 sits in TableLayoutPanel1 column 4, under ÁGUA. Same body as LinkLabel6.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA2 - Yemen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -114,6 +120,7 @@ Public Class tratTA
     ''' else has to change with it.
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
 
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-2.JPG")
@@ -131,6 +138,7 @@ Public Class tratTA
     ''' in step.
     ''' </summary>
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -145,6 +153,7 @@ Public Class tratTA
     ''' LinkLabel8 sits in CINCOYIN column 8, the 81-pixel column. Same body as LinkLabel4.
     ''' </summary>
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B66 - Zutonggu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomob66B65B64B63B62B61B60
@@ -161,6 +170,7 @@ Public Class tratTA
     ''' is shared with LinkLabel11 and LinkLabel20.
     ''' </summary>
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA10 - Tianjing"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA10ateTA14
@@ -175,6 +185,7 @@ Public Class tratTA
     ''' LinkLabel11 sits in TableLayoutPanel1 column 2, under TERRA. Same body as LinkLabel5.
     ''' </summary>
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA10 - Tianjing"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA10ateTA14
@@ -189,6 +200,7 @@ Public Class tratTA
     ''' LinkLabel7 sits in CINCOYIN column 6. This is the only handler for E36.
     ''' </summary>
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Estômago - Wei - Yang Ming da perna"
         Pontos.qualponto.Text = "PONTO: E36 - Zusanli"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE40E39E38E37E36E35
@@ -205,6 +217,7 @@ Public Class tratTA
     ''' images changes nothing; only being before ShowDialog matters.
     ''' </summary>
     Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel18.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B22 - Sanjiaoshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -219,6 +232,7 @@ Public Class tratTA
     ''' LinkLabel17 sits in TableLayoutPanel2 column 1, under MO.
     ''' </summary>
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC5 - Shimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -233,6 +247,7 @@ Public Class tratTA
     ''' LinkLabel16 sits in TableLayoutPanel2 column 2, under ALARME.
     ''' </summary>
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA7 - Huizong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9
@@ -249,6 +264,7 @@ Public Class tratTA
     ''' LinkLabel10.
     ''' </summary>
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA1 - Guanchong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -263,6 +279,7 @@ Public Class tratTA
     ''' LinkLabel10 sits in TableLayoutPanel1 column 3, under METAL. Same body as LinkLabel15.
     ''' </summary>
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA1 - Guanchong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -278,6 +295,7 @@ Public Class tratTA
     ''' here, its FIGURASUPERFICIAL file is p194-2 rather than p194-4.
     ''' </summary>
     Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA23 - Sizhukong"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA17aoTA23
@@ -292,6 +310,7 @@ Public Class tratTA
     ''' LinkLabel22 sits in TableLayoutPanel3 column 1, under LO.
     ''' </summary>
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA5 - Waiguan"
         Pontos.agulha.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p198-4.JPG")
@@ -307,6 +326,7 @@ Public Class tratTA
     ''' link, and its header Label17 has no text.
     ''' </summary>
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA4 - Yangchi"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoTA1TA2TA3TA4
@@ -321,6 +341,7 @@ Public Class tratTA
     ''' LinkLabel20 sits in TableLayoutPanel3 column 3, under SEDAÇÃO. Same body as LinkLabel5.
     ''' </summary>
     Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA10 - Tianjing"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA10ateTA14
@@ -336,6 +357,7 @@ Public Class tratTA
     ''' LinkLabel12 sits in TableLayoutPanel1 column 1, under FOGO.
     ''' </summary>
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Triplo Aquecedor - Sanjiao - Shai Yang da mão"
         Pontos.qualponto.Text = "PONTO: TA6 - Zhigou"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOTA5TA6TA7TA8TA9

@@ -10,6 +10,7 @@ Public Class tratbp
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        LiberarImagensPontos()
         ' Every handler sets all seven members of Pontos: qualmeridiano, qualponto, the three
         ' figures, agulha and rtbdoc. The same window is reused, so a member left unset would
         ' still show the previous point.
@@ -35,6 +36,7 @@ Public Class tratbp
     ''' points use the embedded bpmeridiano resource instead.
     ''' </summary>
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P8 - Jingqu"
@@ -49,6 +51,7 @@ Public Class tratbp
     ''' C8 sits in column 1 of CINCOYIN, on the hypoactive side.
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Coração - Xin - Shao Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/" & "atlas_gráfico_de_acupunturaseirin-p94-2.JPG")
         Pontos.qualponto.Text = "PONTO: C8 - Shaofu"
@@ -64,6 +67,7 @@ Public Class tratbp
     ''' YUAN cell. This body matches LinkLabel11, so a change to BP3 content must be made in both.
     ''' </summary>
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP3 - Taibai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -78,6 +82,7 @@ Public Class tratbp
     ''' TERRA cell in the five-element table. It duplicates LinkLabel23.
     ''' </summary>
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP3 - Taibai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -93,6 +98,7 @@ Public Class tratbp
     ''' LinkLabel15 repeat the same BP1 body separately, so edit all three bodies together.
     ''' </summary>
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked, LinkLabel2.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP1 - Yinbai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -108,6 +114,7 @@ Public Class tratbp
     ''' CINCOYIN column 5. The same BP5 body appears in LinkLabel20 and LinkLabel10.
     ''' </summary>
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP5 - Shangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -122,6 +129,7 @@ Public Class tratbp
     ''' ENTRADA cell, a separate copy of the BP1 body.
     ''' </summary>
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP1 - Yinbai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -136,6 +144,7 @@ Public Class tratbp
     ''' MADEIRA cell, a separate copy of the BP1 body.
     ''' </summary>
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP1 - Yinbai"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -150,6 +159,7 @@ Public Class tratbp
     ''' TONIFICAÇÃO cell. LinkLabel3 and LinkLabel12 hold the same BP2 body.
     ''' </summary>
     Private Sub LinkLabel21_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel21.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP2 - Dadu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -164,6 +174,7 @@ Public Class tratbp
     ''' FOGO cell in the five-element table.
     ''' </summary>
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP2 - Dadu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -179,6 +190,7 @@ Public Class tratbp
     ''' has neither header text nor a link.
     ''' </summary>
     Private Sub LinkLabel20_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel20.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP5 - Shangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -193,6 +205,7 @@ Public Class tratbp
     ''' METAL cell in the five-element table.
     ''' </summary>
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP5 - Shangqiu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -208,6 +221,7 @@ Public Class tratbp
     ''' BP1-to-BP6 pair.
     ''' </summary>
     Private Sub LinkLabel14_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP21 - Dabao"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoBP14ateBP21
@@ -222,6 +236,7 @@ Public Class tratbp
     ''' LO cell. This is the only handler that loads bp4.rtf.
     ''' </summary>
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP4 - Gongsun"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DermatomoBP1atebp6
@@ -236,6 +251,7 @@ Public Class tratbp
     ''' ÁGUA cell. The BP6-to-BP9 dermatome and nerve pair is also used by BP8.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP9 - Yinlingquan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Dermatomobp6atebp9
@@ -251,6 +267,7 @@ Public Class tratbp
     ''' is harmless because nothing is shown until ShowDialog.
     ''' </summary>
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: F1 - Dadun"
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
@@ -265,6 +282,7 @@ Public Class tratbp
     ''' CINCOYIN column 8, the same F1 content as LinkLabel4.
     ''' </summary>
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: F1 - Dadun"
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF1F2F3F4
@@ -279,6 +297,7 @@ Public Class tratbp
     ''' MO cell. It loads the F13/F14 resource pair and two atlas files.
     ''' </summary>
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
         Pontos.qualponto.Text = "PONTO: F13 - Zhangmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
@@ -294,6 +313,7 @@ Public Class tratbp
     ''' than an atlas page.
     ''' </summary>
     Private Sub LinkLabel18_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel18.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
         Pontos.qualponto.Text = "PONTO: B20 - Pishu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -308,6 +328,7 @@ Public Class tratbp
     ''' ALARME cell. It shares the BP6-to-BP9 resource pair with BP9.
     ''' </summary>
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Baço/Pâncreas - Tai Yin do pé"
         Pontos.qualponto.Text = "PONTO: BP8 - Diji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.Dermatomobp6atebp9

@@ -17,6 +17,7 @@ Partial Public Class form1
     ''' show the previous point's value.
     ''' </summary>
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        LiberarImagensPontos()
         ' All file paths are built on dir, so the \imagem and \config folders must sit under it.
         Pontos.qualponto.Text = "PONTO: B21 - Weishu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
@@ -37,6 +38,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B19 - Danshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -50,6 +52,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: B28 - Pangguangshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.dermatomoB30aB11
         Pontos.qualmeridiano.Text = "Meridiano da Bexiga - Pangguang - Tai Yang do perna"
@@ -60,6 +63,7 @@ Partial Public Class form1
         Pontos.ShowDialog()
     End Sub
     Private Sub LinkLabel22_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel22.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano do Pulmão - Fei - Tai Yin da mão"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p20-1.JPG")
         Pontos.qualponto.Text = "PONTO: P1 - Zongfu"
@@ -71,6 +75,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel23_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel23.LinkClicked
+        LiberarImagensPontos()
         ' The VC points (VC17, VC14, VC5, VC4, VC12, VC3) share the dermatome, nerve and surface
         ' pictures. Each one differs only in its needling page and rtf file.
         Pontos.qualponto.Text = "PONTO: VC17 - Shanzhong"
@@ -84,6 +89,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel24_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel24.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC14 - Juque"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -97,6 +103,7 @@ Partial Public Class form1
 
 
     Private Sub LinkLabel46_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel46.LinkClicked
+        LiberarImagensPontos()
         ' F13 and F14 share the surface, dermatome and nerve pictures. They differ only by
         ' needling page 254-4 versus 254-2.
         Pontos.qualponto.Text = "PONTO: F13 - Zhangmen"
@@ -110,6 +117,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel47_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel47.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: F14 - Qimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOF13F14
         Pontos.qualmeridiano.Text = "Meridiano do Fígado - Gan - Chueh Yin do pé"
@@ -121,6 +129,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel48_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel48.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB25 - Jingmen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
@@ -133,6 +142,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel49_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel49.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: E25 - Tianshu"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOE13AOE30
         Pontos.FIGURANERVO.Image = My.Resources.E13ateE30
@@ -144,6 +154,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel50_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel50.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC5 - Shimen"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -157,6 +168,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel51_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel51.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC4 - Guanyuan"
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
@@ -168,6 +180,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel52_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel52.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC12 - Zhongwan"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
@@ -179,6 +192,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel53_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel53.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.qualponto.Text = "PONTO: VB24 - Riyue"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB22ateVB29
@@ -190,6 +204,7 @@ Partial Public Class form1
     End Sub
 
     Private Sub LinkLabel54_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel54.LinkClicked
+        LiberarImagensPontos()
         Pontos.qualponto.Text = "PONTO: VC3 - Zhongji"
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVC2ateVC22
         Pontos.qualmeridiano.Text = "Meridiano do Vaso Concepção - Ren"
