@@ -261,7 +261,7 @@ Partial Public Class Anamnese
 
         Next
         Eliminar(pontostratado)
-        ColorStripeListViewRowsBackColor(alter.poshu, Color.White, Color.Orange)
+        ColorStripeListViewRowsBackColor(pontostratado, Color.White, Color.Orange)
         NUMBRO()
     End Sub
 
@@ -357,7 +357,7 @@ Partial Public Class Anamnese
         zezinho = ""
         alter = New AConstitucional
 
-        For i = 0 To 50
+        For i = 0 To 99
             acres(i) = ""
             acres1(i) = ""
             acres2(i) = ""
