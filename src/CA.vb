@@ -51,6 +51,7 @@ Public Class Ca
     ''' </summary>
     Private Sub Registro_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
+            If TextBox11.Focused Then TextBox11.Text = TextBox11.Text.ToUpper
             e.Handled = True
             System.Windows.Forms.SendKeys.Send("{TAB}")
         End If
@@ -138,8 +139,8 @@ Public Class Ca
 
     ''' <summary>
     ''' Builds the one-page anamnesis form. Header lines, footer and logo path come from the first
-    ''' row of usuario. If the read fails, the empty Catch leaves desenhu, cabeca1..3 and rodinha
-    ''' with whatever they held before.
+    ''' row of usuario. If the read fails, a message is shown and desenhu, cabeca1..3 and rodinha
+    ''' keep whatever they held before.
     ''' </summary>
     Private Sub pdRelatorios_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
 
@@ -158,6 +159,7 @@ Public Class Ca
 
         Dim stringFormat As New StringFormat()
         stringFormat.Alignment = StringAlignment.Center
+        Dim formatoLinha As New StringFormat()
 
         Dim myPen As Pen
         myPen = New Pen(Drawing.Color.Black, 1)
@@ -201,7 +203,7 @@ Public Class Ca
         AbrirBanco()
 
         Dim cmd As OleDbCommand
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
 
 
         Try
@@ -216,7 +218,9 @@ Public Class Ca
             rodinha = reader("RODAP")
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
 
@@ -225,15 +229,17 @@ Public Class Ca
             ' The logo is drawn at its own pixel size from y = 20. The header text starts 110
             ' units to the right, so a logo wider than that overlaps it. The file dialog asks for
             ' at most 95 x 110 for this reason.
-            e.Graphics.DrawImage(Drawing.Image.FromFile(desenhu.ToString), leftMargin, 20)
+            Using logo As Image = Drawing.Image.FromFile(desenhu.ToString)
+                e.Graphics.DrawImage(logo, leftMargin, 20)
+            End Using
 
         End If
 
         ' The three header lines sit at y = 50, 70 and 90, just to the right of the logo area.
         ' Their y positions are absolute and do not follow topMargin.
-        e.Graphics.DrawString(cabeca1, fontPrintingTitle, Brushes.Black, leftMargin + 110, 50, New StringFormat())
-        e.Graphics.DrawString(cabeca2, fontPrintingTitle, Brushes.Black, leftMargin + 110, 70, New StringFormat())
-        e.Graphics.DrawString(cabeca3, fontPrintingTitle, Brushes.Black, leftMargin + 110, 90, New StringFormat())
+        e.Graphics.DrawString(cabeca1, fontPrintingTitle, Brushes.Black, leftMargin + 110, 50, formatoLinha)
+        e.Graphics.DrawString(cabeca2, fontPrintingTitle, Brushes.Black, leftMargin + 110, 70, formatoLinha)
+        e.Graphics.DrawString(cabeca3, fontPrintingTitle, Brushes.Black, leftMargin + 110, 90, formatoLinha)
         ' This is a fixed box from y = 138 to 280 (138 + 142) around the client block. The label
         ' rows at y = 160 to 260 must stay inside it.
         e.Graphics.DrawRectangle(Pens.Black, 99, 138, 650, 142)
@@ -243,24 +249,24 @@ Public Class Ca
         ' 850 and text width 150 give x = (850 - 150) / 2 = 350. Assigning to the Integer x rounds
         ' the result.
         x = (e.PageBounds.Width - tamanhoString.Width) / 2
-        e.Graphics.DrawString("Ficha do cliente", titulox, Brushes.Black, x, 140, New StringFormat())
+        e.Graphics.DrawString("Ficha do cliente", titulox, Brushes.Black, x, 140, formatoLinha)
 
-        e.Graphics.DrawString(tt1, fontPrintingTitle, Brushes.Black, leftMargin, 160, New StringFormat())
-        e.Graphics.DrawString(tt2, fontPrintingTitle, Brushes.Black, leftMargin, 180, New StringFormat())
-        e.Graphics.DrawString(tt3, fontPrintingTitle, Brushes.Black, leftMargin + 530, 180, New StringFormat())
-        e.Graphics.DrawString(tt8, fontPrintingTitle, Brushes.Black, leftMargin, 200, New StringFormat())
-        e.Graphics.DrawString(tt7, fontPrintingTitle, Brushes.Black, leftMargin + 450, 200, New StringFormat())
-        e.Graphics.DrawString(tt10, fontPrintingTitle, Brushes.Black, leftMargin, 220, New StringFormat())
-        e.Graphics.DrawString(mm3, fontPrintingTitle, Brushes.Black, leftMargin + 450, 220, New StringFormat())
+        e.Graphics.DrawString(tt1, fontPrintingTitle, Brushes.Black, leftMargin, 160, formatoLinha)
+        e.Graphics.DrawString(tt2, fontPrintingTitle, Brushes.Black, leftMargin, 180, formatoLinha)
+        e.Graphics.DrawString(tt3, fontPrintingTitle, Brushes.Black, leftMargin + 530, 180, formatoLinha)
+        e.Graphics.DrawString(tt8, fontPrintingTitle, Brushes.Black, leftMargin, 200, formatoLinha)
+        e.Graphics.DrawString(tt7, fontPrintingTitle, Brushes.Black, leftMargin + 450, 200, formatoLinha)
+        e.Graphics.DrawString(tt10, fontPrintingTitle, Brushes.Black, leftMargin, 220, formatoLinha)
+        e.Graphics.DrawString(mm3, fontPrintingTitle, Brushes.Black, leftMargin + 450, 220, formatoLinha)
 
-        e.Graphics.DrawString(mm1, fontPrintingTitle, Brushes.Black, leftMargin, 240, New StringFormat())
-        e.Graphics.DrawString(tt9, fontPrintingTitle, Brushes.Black, leftMargin + 160, 240, New StringFormat())
-        e.Graphics.DrawString(mm4, fontPrintingTitle, Brushes.Black, leftMargin, 260, New StringFormat())
-        e.Graphics.DrawString(cc1, fontPrintingTitle, Brushes.Black, leftMargin + 450, 260, New StringFormat())
+        e.Graphics.DrawString(mm1, fontPrintingTitle, Brushes.Black, leftMargin, 240, formatoLinha)
+        e.Graphics.DrawString(tt9, fontPrintingTitle, Brushes.Black, leftMargin + 160, 240, formatoLinha)
+        e.Graphics.DrawString(mm4, fontPrintingTitle, Brushes.Black, leftMargin, 260, formatoLinha)
+        e.Graphics.DrawString(cc1, fontPrintingTitle, Brushes.Black, leftMargin + 450, 260, formatoLinha)
 
         tamanhoString = e.Graphics.MeasureString("Anamnese", titulo2, e.PageBounds.Width)
         x = (e.PageBounds.Width - tamanhoString.Width) / 2
-        e.Graphics.DrawString("Anamnese", titulo2, Brushes.Black, x, 285, New StringFormat())
+        e.Graphics.DrawString("Anamnese", titulo2, Brushes.Black, x, 285, formatoLinha)
 
         ' The rule is drawn 10 units above the bottom margin. The footer text starts at the margin
         ' itself, so it prints below the margin area.
@@ -269,10 +275,23 @@ Public Class Ca
         ' The date goes through a short-date string and back into a Date, so only the day is kept.
         ' The footer then shows the date without a time.
         dataImp = FormatDateTime(Date.Now, DateFormat.ShortDate)
-        e.Graphics.DrawString(rodinha & " -- " & "Data da impressão " & dataImp, FontDescri, Brushes.Black, leftMargin, bottomMargin, New StringFormat())
+        e.Graphics.DrawString(rodinha & " -- " & "Data da impressão " & dataImp, FontDescri, Brushes.Black, leftMargin, bottomMargin, formatoLinha)
         ' HasMorePages is never set, so the document always ends after this page. That is why the
         ' page number can be a fixed string.
-        e.Graphics.DrawString("Página : 1", FontDescri, Brushes.Black, rightMargin - 50, bottomMargin, New StringFormat())
+        e.Graphics.DrawString("Página : 1", FontDescri, Brushes.Black, rightMargin - 50, bottomMargin, formatoLinha)
+
+        formatoLinha.Dispose()
+        sf.Dispose()
+        stringFormat.Dispose()
+        myPen.Dispose()
+        fontPrintingTitle.Dispose()
+        fontPrintingTitleSub.Dispose()
+        fontPrintingTitleSubx.Dispose()
+        titulox.Dispose()
+        titulo2.Dispose()
+        fontPrintingText.Dispose()
+        FontDescri.Dispose()
+        FontDescri1.Dispose()
 
 
     End Sub
@@ -446,10 +465,9 @@ Public Class Ca
 
     End Sub
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
-        ' With On Error Resume Next, a failing statement is skipped, for example CDate or
-        ' ExecutarComando. Execution goes on to close the form, so the dialog closes even when
-        ' nothing was saved.
-        On Error Resume Next
+        ' With On Error GoTo, a failing statement, for example CDate or ExecutarComando, jumps to
+        ' the message below. The form then stays open, so the edits are not lost.
+        On Error GoTo FalhaGravacao
 
 
         oDB.Close()
@@ -488,6 +506,9 @@ Public Class Ca
 
         oDB.Close()
         Me.Close()
+        Exit Sub
+FalhaGravacao:
+        MessageBox.Show(Err.Description)
     End Sub
 
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
@@ -502,7 +523,7 @@ Public Class Ca
             ' path, so the logo disappears from the form if the file is moved or deleted.
             ' Image.FromFile keeps the file open while cara shows the image.
             logotipo = strFilePath
-            cara.Image = Image.FromFile(strFilePath)
+            Dim novaImagem As Image = Image.FromFile(strFilePath)
 
             oDB.Close()
             AbrirBanco()
@@ -514,8 +535,11 @@ Public Class Ca
                 up = up & " WHERE nome <> '----' "
 
                 ExecutarComando(up)
+                Dim imagemAnterior As Image = cara.Image
+                cara.Image = novaImagem
+                If imagemAnterior IsNot Nothing Then imagemAnterior.Dispose()
             Catch ex As Exception
-
+                novaImagem.Dispose()
             End Try
 
         End If
@@ -541,14 +565,14 @@ Public Class Ca
                 up = up & " WHERE nome <> '----' "
 
                 ExecutarComando(up)
+                ' Resets the picture box to the resource image so it matches the cleared database
+                ' value.
+                cara.Image = My.Resources.branco
             Catch ex As Exception
 
             End Try
 
             oDB.Close()
-            ' Resets the picture box to the resource image so it matches the cleared database
-            ' value.
-            cara.Image = My.Resources.branco
         End If
     End Sub
 
