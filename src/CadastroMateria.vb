@@ -132,17 +132,20 @@ Public Class CadastroMateria
         Dim strarquivo As String = TextBox1.Text.ToUpper.Trim
 
 
+        fulanu = ""
         Try
 
             Dim oCommand As New OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
             oCommand.Parameters.AddWithValue("@materia", strarquivo)
             Dim oReader As OleDbDataReader
             oReader = oCommand.ExecuteReader
-            oReader.Read()
 
-            ' fulanu is a field. When no row matches, the read throws, the empty Catch runs, and
-            ' fulanu keeps whatever an earlier lookup left in it.
-            fulanu = oReader("materia")
+            ' fulanu is a field. It is emptied before the lookup, so when no row matches it stays
+            ' empty.
+            If oReader.Read() Then
+                fulanu = oReader("materia")
+            End If
+            oReader.Close()
 
 
         Catch ex As Exception
@@ -150,9 +153,9 @@ Public Class CadastroMateria
         End Try
 
 
-        ' With an empty name and fulanu still empty, this match fires before the empty-field check
-        ' below.
-        If (fulanu = TextBox1.Text.ToUpper.Trim) Then
+        ' An empty fulanu means no row matched, so an empty name falls through to the empty-field
+        ' check below.
+        If (fulanu <> "") And (fulanu = TextBox1.Text.ToUpper.Trim) Then
 
             MsgBox("Texto já existe", MsgBoxStyle.Information, "FENLALOR - Cadastro de Texto")
             Exit Sub
@@ -172,9 +175,17 @@ Public Class CadastroMateria
             ' date carries no time of day.
             oInsert.Parameters.Add("@data", OleDbType.Date).Value = CDate(criada.Text)
 
-            ' This path only inserts the row. No RTF file is copied from the template, unlike
+            ' After the row is inserted, its RTF file is copied from the template, as in
             ' salvar1_MenuItemActivated.
             ExecutarComandoParametrizado(oInsert)
+
+            Dim oBusca As New OleDbCommand("select arquivo from aulacriada WHERE materia = ?", oDB)
+            oBusca.Parameters.AddWithValue("@materia", TextBox1.Text.ToUpper)
+            Dim oLido As OleDbDataReader = oBusca.ExecuteReader
+            If oLido.Read() Then
+                File.Copy(dir + "\estudo\modelo.rtf", dir + "\materiacriada\" & oLido("arquivo") & ".RTF")
+            End If
+            oLido.Close()
 
             Limpar()
 
@@ -243,11 +254,24 @@ Public Class CadastroMateria
                 ' executa comando
                 Dim objcmd As OleDbCommand
                 Dim strsqld As Object
-                ' Deletes by name only; the RTF file under materiacriada is left on disk.
+                ' Deletes by name; the arquivo read first names the RTF file removed under
+                ' materiacriada.
                 strsqld = "DELETE * FROM aulacriada WHERE materia = ?"
                 objcmd = New OleDbCommand(strsqld, oDB)
                 objcmd.Parameters.AddWithValue("@materia", stmaterial)
+                Dim oBusca As New OleDbCommand("select arquivo from aulacriada WHERE materia = ?", oDB)
+                oBusca.Parameters.AddWithValue("@materia", stmaterial)
+                Dim oLido As OleDbDataReader = oBusca.ExecuteReader
+                Dim arquivoExcluido As String = ""
+                If oLido.Read() Then arquivoExcluido = oLido("arquivo")
+                oLido.Close()
                 objcmd.ExecuteNonQuery()
+                If arquivoExcluido <> "" Then
+                    Dim local As String = dir + "\materiacriada\" & arquivoExcluido & ".RTF"
+                    If File.Exists(local) Then
+                        File.Delete(local)
+                    End If
+                End If
 
             Catch ex As Exception
                 MsgBox("Erro no Acesso do Banco de Dados", MsgBoxStyle.Information, oie)
@@ -673,23 +697,24 @@ Public Class CadastroMateria
             Dim strarquivo As String = TextBox1.Text.ToUpper.Trim
 
 
+            fulanu = ""
             Try
 
                 Dim oCommand As New OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
                 oCommand.Parameters.AddWithValue("@materia", strarquivo)
                 Dim oReader As OleDbDataReader
                 oReader = oCommand.ExecuteReader
-                oReader.Read()
-
-                fulanu = oReader("materia")
+                If oReader.Read() Then
+                    fulanu = oReader("materia")
+                End If
+                oReader.Close()
 
 
             Catch ex As Exception
 
             End Try
 
-            ' The same fulanu rule applies here: a lookup that finds no row leaves the previous
-            ' value in place.
+            ' The same fulanu rule applies here: a lookup that finds no row leaves it empty.
             If (fulanu = TextBox1.Text.ToUpper.Trim) Then
 
                 MsgBox("  Texto já existe  ", MsgBoxStyle.Information, "FENLALOR - Cadastro de Texto")
@@ -718,6 +743,7 @@ Public Class CadastroMateria
 
                 'criando arquivo
 
+                Dim encontrado As Boolean = False
                 Try
 
                     ' arquivo is not part of the INSERT, so the value the database stored for it
@@ -727,13 +753,15 @@ Public Class CadastroMateria
                     oCommand.Parameters.AddWithValue("@materia", nom)
                     Dim oReader As OleDbDataReader
                     oReader = oCommand.ExecuteReader
-                    oReader.Read()
 
 
-                    ' When no row is found, reading the column throws and the empty Catch runs.
-                    ' numbromateria then keeps its earlier value (0 on a fresh form), and the copy
-                    ' below uses that number.
-                    numbromateria = oReader("arquivo")
+                    ' When no row is found, numbromateria is not used and no file is copied
+                    ' below.
+                    If oReader.Read() Then
+                        numbromateria = oReader("arquivo")
+                        encontrado = True
+                    End If
+                    oReader.Close()
 
 
                 Catch ex As Exception
@@ -761,7 +789,9 @@ Public Class CadastroMateria
 
                 ' File.Copy without the overwrite flag throws when the target already exists, and
                 ' nothing here catches it. The row has already been inserted by then.
-                File.Copy(local2, arquivoL)
+                If encontrado Then
+                    File.Copy(local2, arquivoL)
+                End If
 
 
 
