@@ -72,18 +72,21 @@ Public Class EscolherMateria
 
         Dim nome As String = TextBox1.Text.ToUpper.Trim
 
+        fulanu = ""
         Try
 
-            Dim oCMD As New OleDb.OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
-            oCMD.Parameters.AddWithValue("?", nome)
-            Dim oLeitor As OleDb.OleDbDataReader
-            oLeitor = oCMD.ExecuteReader()
-
-            oLeitor.Read()
-            fulanu = oLeitor("materia")
+            Using oCMD As New OleDb.OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
+                oCMD.Parameters.AddWithValue("?", nome)
+                Using oLeitor As OleDb.OleDbDataReader = oCMD.ExecuteReader()
+                    If oLeitor.Read() Then
+                        fulanu = oLeitor("materia")
+                    End If
+                End Using
+            End Using
 
         Catch ex As Exception
-
+            MsgBox("Erro no Acesso do Banco de Dados", MsgBoxStyle.Information, oie)
+            Return
         End Try
 
         'testa se já existe o usuario no AB
@@ -128,6 +131,8 @@ Public Class EscolherMateria
             iDSelect = GetSelectedColumnItemsInListView(viwPrincipal, [short].ToString)
 
         Next
+
+        If viwPrincipal.SelectedItems.Count = 0 Then Return
 
         Dim SQL As String
 
@@ -217,13 +222,13 @@ Public Class EscolherMateria
 
             Try
 
-                Dim oCMD As New OleDb.OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
-                oCMD.Parameters.AddWithValue("?", nome)
-                Dim oLeitor As OleDb.OleDbDataReader
-                oLeitor = oCMD.ExecuteReader()
-
-                oLeitor.Read()
-                fulanu = oLeitor("materia")
+                Using oCMD As New OleDb.OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
+                    oCMD.Parameters.AddWithValue("?", nome)
+                    Using oLeitor As OleDb.OleDbDataReader = oCMD.ExecuteReader()
+                        oLeitor.Read()
+                        fulanu = oLeitor("materia")
+                    End Using
+                End Using
 
             Catch ex As Exception
 
@@ -256,13 +261,13 @@ Public Class EscolherMateria
 
                 Try
 
-                    Dim oCMD As New OleDb.OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
-                    oCMD.Parameters.AddWithValue("?", nome5)
-                    Dim oLeitor As OleDb.OleDbDataReader
-                    oLeitor = oCMD.ExecuteReader()
-
-                    oLeitor.Read()
-                    numbromateria = oLeitor("arquivo")
+                    Using oCMD As New OleDb.OleDbCommand("select * from aulacriada WHERE materia = ?  ORDER BY materia", oDB)
+                        oCMD.Parameters.AddWithValue("?", nome5)
+                        Using oLeitor As OleDb.OleDbDataReader = oCMD.ExecuteReader()
+                            oLeitor.Read()
+                            numbromateria = oLeitor("arquivo")
+                        End Using
+                    End Using
 
                 Catch ex As Exception
 
