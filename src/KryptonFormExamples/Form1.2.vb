@@ -193,10 +193,10 @@ Partial Public Class form1
 
         sql = ""
 
-        ' The date-time is turned into text with the current culture, and the query matches rows
+        ' The date is turned into short-date text with the current culture, and the query matches rows
         ' whose data value starts with that text.
         sql = " SELECT * FROM compromisso " & _
-        " WHERE data LIKE '" & hoje & "%' " & _
+        " WHERE data LIKE '" & FormatDateTime(hoje, DateFormat.ShortDate) & "%' " & _
         " ORDER BY data "
         CarregarDataSet(sql)
         a.agendaC.Items.Clear()
@@ -310,7 +310,7 @@ Partial Public Class form1
         sql = ""
 
         sql = " SELECT * FROM compromisso " & _
-        " WHERE data LIKE '" & hoje & "%' " & _
+        " WHERE data LIKE '" & FormatDateTime(hoje, DateFormat.ShortDate) & "%' " & _
         " ORDER BY data "
         CarregarDataSet(sql)
         a.agendaC.Items.Clear()
@@ -422,14 +422,19 @@ Partial Public Class form1
             Ca.TextBox16.Text = R.Item("CA3")
             Ca.TextBox17.Text = R.Item("RODAP")
             carregou = R.Item("logo")
-            ' The logo loads only when the stored path exists. Image.FromFile keeps the file open
-            ' while the image is in use.
+            ' The logo loads only when the stored path exists. The image is copied so the file
+            ' is not kept open.
             If System.IO.File.Exists(carregou) Then
-                Ca.cara.Image = Image.FromFile(R.Item("logo"))
+                If Ca.cara.Image IsNot Nothing Then Ca.cara.Image.Dispose()
+                Using img As Image = Image.FromFile(R.Item("logo"))
+                    Ca.cara.Image = New Bitmap(img)
+                End Using
             End If
+            R.Close()
         Catch ex As Exception
 
         End Try
+        oDB.Close()
 
         Ca.ShowDialog()
 
