@@ -118,9 +118,10 @@ Partial Public Class form1
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
-        Dim form22 As New Paciente
-        ' ShowDialog blocks this window until the Paciente form is closed.
-        form22.ShowDialog()
+        Using form22 As New Paciente
+            ' ShowDialog blocks this window until the Paciente form is closed.
+            form22.ShowDialog()
+        End Using
 
     End Sub
 
