@@ -83,7 +83,7 @@ Partial Public Class MENU
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         Dim selection As New selecao
 
-        selecao.ShowDialog()
+        selection.ShowDialog()
 
     End Sub
 
@@ -97,13 +97,16 @@ Partial Public Class MENU
         ' abrindo is shown only while the file loads and is closed before the modal text window
         ' opens, so it does not sit behind or over the dialog.
         abrindo.Show()
-        ' Each path is dir joined to a relative path that starts with a backslash. With dir =
-        ' "C:\FENLALOR" this gives "C:\FENLALOR\materias\Constitucional.rtf". LoadFile with RichText
-        ' throws if the file is missing or is not RTF, and nothing in these handlers catches it.
-        ClasseRtf.textor.LoadFile(dir & "\materias\Constitucional.rtf", RichTextBoxStreamType.RichText)
-        ClasseRtf.faixa.BackColor = Color.Tomato
-        ClasseRtf.faixa.Text = "Acupuntura Constitucional"
-        abrindo.Close()
+        Try
+            ' Each path is dir joined to a relative path that starts with a backslash. With dir =
+            ' "C:\FENLALOR" this gives "C:\FENLALOR\materias\Constitucional.rtf". LoadFile with RichText
+            ' throws if the file is missing or is not RTF, and nothing in these handlers catches it.
+            ClasseRtf.textor.LoadFile(dir & "\materias\Constitucional.rtf", RichTextBoxStreamType.RichText)
+            ClasseRtf.faixa.BackColor = Color.Tomato
+            ClasseRtf.faixa.Text = "Acupuntura Constitucional"
+        Finally
+            abrindo.Close()
+        End Try
         ' ShowDialog blocks until the window closes, so every property has to be assigned before
         ' this call. A change made after it reaches a window the user has already closed.
         ClasseRtf.ShowDialog()
