@@ -26,6 +26,7 @@ Partial Public Class MENU
         ' ShowDialog is modal and blocks until the reader closes the window. Only one chapter
         ' window from this menu can be open at a time, and the menu cannot be used meanwhile.
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FisiologiaCardíacaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FisiologiaCardíacaToolStripMenuItem.Click
