@@ -109,7 +109,7 @@ Partial Public Class MENU
 
     Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click
         Dim vSelecao1 As New selecao
-        selecao.ShowDialog()
+        vSelecao1.ShowDialog()
     End Sub
 
     Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem60.Click
