@@ -14,6 +14,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "ORGANIZAÇÃO MORFOLÓGICA E DIFERENÇAS ANATÔMICAS DO SISTEMA NERVOSO AUTÔNOMO"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem119.Click
@@ -61,7 +62,12 @@ Partial Public Class MENU
         ' The abrindo form stays up only while the file loads and is closed before the lesson
         ' dialog opens, so it is not left over the modal window.
         abrindo.Show()
-        rt.textor.LoadFile(dir & "\materias\" & "Constitucional.rtf", RichTextBoxStreamType.RichText)
+        Try
+            rt.textor.LoadFile(dir & "\materias\" & "Constitucional.rtf", RichTextBoxStreamType.RichText)
+        Catch
+            abrindo.Close()
+            Throw
+        End Try
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Acupuntura Constitucional"
         abrindo.Close()
@@ -398,7 +404,7 @@ Partial Public Class MENU
 
         Dim li As ListViewItem
         Dim data As Date
-        data = Now()
+        data = Today
 
         Dim dtt As Date
         ' FormatDateTime gives the date as text with no time, and assigning it back leaves
@@ -411,7 +417,7 @@ Partial Public Class MENU
         sSql = ""
 
         sSql = ""
-        ' The filter is a text prefix match: the current date and time are turned into text in the
+        ' The filter is a text prefix match: the current date is turned into text in the
         ' current culture's format, and only rows whose data column begins with that text are
         ' returned.
         sSql = " SELECT * FROM compromisso  WHERE data LIKE '" & data & "%' ORDER BY data "
@@ -450,8 +456,8 @@ Partial Public Class MENU
 
         ' If any step fails, the remaining fields stay unfilled and the form still opens. This
         ' covers an empty table, a DBNull column that cannot become text, or an unreadable date.
+        Dim oRd As OleDbDataReader = Nothing
         Try
-            Dim oRd As OleDbDataReader
             Dim cmd = New OleDbCommand("select * from USUARIO ", oDB)
             oRd = cmd.ExecuteReader
             ' Only the first USUARIO row is read. If the table is empty, reading the first column
@@ -483,13 +489,16 @@ Partial Public Class MENU
             ' The logo is loaded only when the stored path points to an existing file. Otherwise
             ' the picture box keeps whatever image it already had.
             If File.Exists(diretor) Then
-                Ca.cara.Image = Image.FromFile(oRd("logo"))
+                Using img As Image = Image.FromFile(diretor)
+                    Ca.cara.Image = New Bitmap(img)
+                End Using
 
             End If
         Catch ex As Exception
 
         End Try
-
+        If oRd IsNot Nothing Then oRd.Close()
+        oDB.Close()
 
         Ca.ShowDialog()
     End Sub
@@ -517,7 +526,7 @@ Partial Public Class MENU
 
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Dim rt As New selecao
-        selecao.ShowDialog()
+        rt.ShowDialog()
     End Sub
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
