@@ -18,9 +18,9 @@ Partial Public Class MENU
 
         Dim sql As String = ""
         sql = ""
-        ' agora is turned into text with the machine's current date format and still carries the
+        ' agora is turned into text with the machine's current short date format, without the
         ' time, so the LIKE prefix follows that format.
-        sql = " SELECT * FROM compromisso  WHERE data LIKE '" & agora & "%' ORDER BY data "
+        sql = " SELECT * FROM compromisso  WHERE data LIKE '" & FormatDateTime(agora, DateFormat.ShortDate) & "%' ORDER BY data "
         CarregarDataSet(sql)
         Mycls.agendaC.Items.Clear()
         For Each oDataRow In oDataTable.Rows
