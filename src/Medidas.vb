@@ -232,6 +232,7 @@ Public Class Medidas
         i = FIGURADERMATOMO.Image.ToString
         t.figurazoom.Image = FIGURADERMATOMO.Image
         t.ShowDialog()
+        t.Dispose()
     End Sub
 
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
@@ -240,6 +241,7 @@ Public Class Medidas
         i = PictureBox1.Image.ToString
         t.figurazoom.Image = PictureBox1.Image
         t.ShowDialog()
+        t.Dispose()
     End Sub
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
@@ -248,6 +250,7 @@ Public Class Medidas
         i = FIGURANERVO.Image.ToString
         t.figurazoom.Image = FIGURANERVO.Image
         t.ShowDialog()
+        t.Dispose()
     End Sub
 
     Private Sub KryptonButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton4.Click
@@ -256,6 +259,7 @@ Public Class Medidas
         i = FIGURASUPERFICIAL.Image.ToString
         t.figurazoom.Image = FIGURASUPERFICIAL.Image
         t.ShowDialog()
+        t.Dispose()
     End Sub
 
     Private Sub KryptonButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton5.Click
@@ -264,5 +268,6 @@ Public Class Medidas
         i = PictureBox2.Image.ToString
         t.figurazoom.Image = PictureBox2.Image
         t.ShowDialog()
+        t.Dispose()
     End Sub
 End Class

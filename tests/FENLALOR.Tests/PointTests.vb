@@ -66,10 +66,13 @@ Public Class PointTests
             Ui.Raise(New Meridiano().KryptonButton2, "Click")
             chart = Assert.IsType(Of Medidas)(d.Forms.Single())
         End Using
+        Dim shown As Image = Nothing
         Using d As New Dialogs()
+            d.OnShown = Sub(f) shown = DirectCast(f, zoom).figurazoom.Image
             Ui.Raise(chart.KryptonButton1, "Click")
-            Assert.Same(chart.FIGURADERMATOMO.Image, Assert.IsType(Of zoom)(d.Forms.Single()).figurazoom.Image)
+            Assert.IsType(Of zoom)(d.Forms.Single())
         End Using
+        Assert.Same(chart.FIGURADERMATOMO.Image, shown)
     End Sub
 
     <Fact>
