@@ -40,8 +40,8 @@ Partial Public Class Meridiano
             End If
         Else
             If COMBO1.SelectionLength = 0 Then
-                'append new character to combo box .text
-                strFind = COMBO1.Text & e.KeyChar
+                'insert new character at the caret in combo box .text
+                strFind = COMBO1.Text.Insert(COMBO1.SelectionStart, e.KeyChar.ToString())
             Else
                 ' The typed key replaces the selection. For example, "Pulmão" with "mão" selected
                 ' from 3, plus "m", searches for "Pulm".
@@ -256,6 +256,7 @@ Partial Public Class Meridiano
         ' The zoom window gets the same Image instance, not a copy.
         z.figurazoom.Image = FIGURADERMATOMO.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
