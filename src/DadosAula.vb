@@ -153,8 +153,8 @@ Public Class DadosAula
         strSQL &= " WHERE arquivoaula = '" & Replace(quivu, "'", "''") & "'"
         ExecutarComando(strSQL)
 
-        ' A failed load is swallowed, and the list below is then rebuilt from oDataTable as it
-        ' stands.
+        ' A failed load is reported by CarregarDataSet, which then leaves oDataTable empty, so the
+        ' list below is rebuilt empty.
         Try
             strSQL = ""
             strSQL &= " SELECT * FROM editar WHERE numeromateria = '" & Replace(achei, "'", "''") & "'"

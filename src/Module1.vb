@@ -172,8 +172,7 @@ Module Module1
             'Aceita todos os registros no Dataset.
             oDataSet.AcceptChanges()
 
-            ' oDataTable is only replaced when the query succeeds; after an error it still holds
-            ' the previous result, which may not match the last SQL.
+            ' oDataTable receives the query result; after an error it is left as an empty table.
             oDataTable = oDataSet.Tables(0)
             oDataSet.Dispose()
 
@@ -181,6 +180,7 @@ Module Module1
             MessageBox.Show(oErr.Message + vbCrLf + _
             "Se o problema continuar entre em contato com o departamento responsável.", _
             "Atenção", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            oDataTable = New System.Data.DataTable()
 
         End Try
 
