@@ -77,11 +77,14 @@ Partial Public Class Paciente
 
         Catch ex As Exception
 
+        Finally
+            If leitor IsNot Nothing Then leitor.Close()
+            If cmd1 IsNot Nothing Then cmd1.Dispose()
         End Try
 
-        ' Exits only when the stored name matches the text box exactly and the stored key matches
-        ' today's key.
-        If fulanu = TextBox1.Text And xurume = put Then
+        ' Exits only when the stored name matches the uppercased, trimmed name and the stored key
+        ' matches today's key.
+        If fulanu = chato And xurume = put Then
             MsgBox("Já existe ficha nesta data para esse cliente ", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "FENLALOR")
 
             Exit Sub
@@ -161,6 +164,7 @@ Partial Public Class Paciente
         ' ShowDialog is modal, so the record list is refreshed only after the anamnesis form
         ' closes.
         chatu.ShowDialog()
+        chatu.Dispose()
 
         Preencherdaficha()
 
