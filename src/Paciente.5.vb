@@ -97,6 +97,7 @@ Partial Public Class Paciente
             ' Every table in this method is keyed by the same pair: the upper-cased, trimmed name
             ' and the value read from column "1" of the selected row in descricao.
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             ' The result of Read() is not checked. If no row matches, the first column access
             ' throws, the empty Catch swallows it, and every control in this block keeps its
@@ -631,6 +632,7 @@ Partial Public Class Paciente
             oCommand = New OleDbCommand(sSQL2, oDB)
             oCommand.Parameters.AddWithValue("@nome", nome)
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             oDataReader.Read()
 
@@ -722,6 +724,7 @@ Partial Public Class Paciente
             oCommand = New OleDbCommand(sSQL2, oDB)
             oCommand.Parameters.AddWithValue("@nome", nome)
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             oDataReader.Read()
 
@@ -768,6 +771,7 @@ Partial Public Class Paciente
             oCommand = New OleDbCommand(sSQL2, oDB)
             oCommand.Parameters.AddWithValue("@nome", nome)
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             oDataReader.Read()
 
@@ -1233,6 +1237,7 @@ Partial Public Class Paciente
             oCommand = New OleDbCommand(sSQL2, oDB)
             oCommand.Parameters.AddWithValue("@nome", nome)
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             oDataReader.Read()
 
@@ -1276,6 +1281,7 @@ Partial Public Class Paciente
             oCommand = New OleDbCommand(sSQL3, oDB)
             oCommand.Parameters.AddWithValue("@nome", nome)
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             oDataReader.Read()
 
@@ -1430,6 +1436,7 @@ Partial Public Class Paciente
             oCommand = New OleDbCommand(sSQL2, oDB)
             oCommand.Parameters.AddWithValue("@nome", nome)
             oCommand.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, contafoto1.ToString))
+            If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             oDataReader.Read()
 
@@ -1504,6 +1511,7 @@ Partial Public Class Paciente
         Catch ex As Exception
 
         End Try
+        If oDataReader IsNot Nothing Then oDataReader.Close()
 
         ' lesa is only ever enabled here, never disabled. funca and humo below are set both ways.
         ' These checks run outside any Try, so they apply even when the ficha1 read failed and the
