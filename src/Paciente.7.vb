@@ -299,6 +299,7 @@ Partial Public Class Paciente
                 ' Only the first returned row is read in this block and the other single-row
                 ' blocks. ORDER BY nome cannot order rows that all share the filtered name, so
                 ' when there are duplicates, the row used is up to the database.
+                If DR1 IsNot Nothing Then DR1.Close()
                 objCMD = New OleDbCommand("select * from fichaa WHERE nome = ?  AND busca = ?  ORDER BY nome", oDB)
                 objCMD.Parameters.AddWithValue("@nome", cod)
                 objCMD.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, var.ToString))
@@ -383,6 +384,7 @@ Partial Public Class Paciente
 
             Try
 
+                If DR1 IsNot Nothing Then DR1.Close()
                 objCMD = New OleDbCommand("select * from ficha3 WHERE nome = ?  AND busca = ?  ORDER BY nome", oDB)
                 objCMD.Parameters.AddWithValue("@nome", cod)
                 objCMD.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, var.ToString))
@@ -426,6 +428,7 @@ Partial Public Class Paciente
 
             Try
 
+                If DR1 IsNot Nothing Then DR1.Close()
                 objCMD = New OleDbCommand("select * from fichab WHERE nome = ?  AND busca = ?  ORDER BY nome", oDB)
                 objCMD.Parameters.AddWithValue("@nome", cod)
                 objCMD.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, var.ToString))
@@ -571,6 +574,8 @@ Partial Public Class Paciente
 
             End Try
 
+            If DR1 IsNot Nothing Then DR1.Close()
+
             Try
 
                 objCMD = New OleDbCommand("select * from ficha1 WHERE nome = ?  AND busca = ?  ORDER BY nome", oDB)
@@ -622,6 +627,7 @@ Partial Public Class Paciente
 
             Try
 
+                If DR1 IsNot Nothing Then DR1.Close()
                 objCMD = New OleDbCommand("select * from pulso WHERE nome = ?  AND busca = ?  ORDER BY nome", oDB)
                 objCMD.Parameters.AddWithValue("@nome", cod)
                 objCMD.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, var.ToString))
@@ -772,6 +778,7 @@ Partial Public Class Paciente
             ' above. If this block fails before reaching those two, they keep the values loaded
             ' earlier.
             Try
+                If DR1 IsNot Nothing Then DR1.Close()
 
                 objCMD = New OleDbCommand("select * from ficha1 WHERE nome = ?  AND busca = ?  ORDER BY nome", oDB)
                 objCMD.Parameters.AddWithValue("@nome", cod)
@@ -840,6 +847,8 @@ Partial Public Class Paciente
 
             End Try
 
+            If DR1 IsNot Nothing Then DR1.Close()
+
             ' These checks run after every load and use whatever text the combos ended up with,
             ' including designer defaults when a block failed. lesa is only ever enabled here,
             ' never disabled. funca and humo are set both ways, on an exact match with "Sim".
@@ -861,6 +870,8 @@ Partial Public Class Paciente
             form.ShowDialog()
 
         End If
+
+        form.Dispose()
 
     End Sub
 End Class
