@@ -22,21 +22,25 @@ Public Class ProcAula
                 aula.textor.LoadFile(dir + "\aula\1.1 aula de acupuntura.rtf", RichTextBoxStreamType.RichText)
                 aula.faixa.Text = "Aula 1"
                 aula.ShowDialog()
+                aula.Dispose()
             Case "AULA 1.2"
                 Dim aula As New textoRtf
                 aula.textor.LoadFile(dir + "\aula\1.2 aula de acupuntura.rtf", RichTextBoxStreamType.RichText)
                 aula.faixa.Text = "Aula 1"
                 aula.ShowDialog()
+                aula.Dispose()
             Case "AULA 2.0"
                 Dim aula As New textoRtf
                 aula.textor.LoadFile(dir + "\aula\2.0 aula de acupuntura.rtf", RichTextBoxStreamType.RichText)
-                aula.faixa.Text = "Aula 1"
+                aula.faixa.Text = "Aula 2"
                 aula.ShowDialog()
+                aula.Dispose()
             Case "AULA 2.1"
                 Dim aula As New textoRtf
                 aula.textor.LoadFile(dir + "\aula\2.1 aula de acupuntura.rtf", RichTextBoxStreamType.RichText)
-                aula.faixa.Text = "Aula 1"
+                aula.faixa.Text = "Aula 2"
                 aula.ShowDialog()
+                aula.Dispose()
         End Select
 
     End Sub
