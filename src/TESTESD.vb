@@ -34,6 +34,8 @@ Public Class TESTESD
         ' Use a line of dots only
         linePen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dot
         g.DrawLine(linePen, x1, 250, x2, 250)
+        linePen.Dispose()
+        g.Dispose()
     End Sub
 
     Dim p As Point
@@ -60,6 +62,8 @@ Public Class TESTESD
             formGraphics = Me.CreateGraphics
             myPen = New Pen(System.Drawing.Color.Blue, 5)   'Create a line
             formGraphics.DrawLine(myPen, p.x, p.y, p2.x, p2.y)
+            myPen.Dispose()
+            formGraphics.Dispose()
 
             ' Set the mouse coordinates
             ' in p to (0,0).
@@ -100,6 +104,9 @@ Public Class TESTESD
         Dim drawBrush As Brush = System.Drawing.Brushes.YellowGreen()
         ' The text is drawn last, so it lies over the rectangle outline.
         g.DrawString(".NET", drawFont, drawBrush, 160, 200)
+        drawFont.Dispose()
+        pen.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -165,6 +172,9 @@ Public Class TESTESD
         g.FillEllipse(greenBrush, 70, 170, 100, 60)
         ' Draw a filled rectangle
         g.FillRectangle(greenBrush, 175, 200, 195, 200)
+        greenBrush.Dispose()
+        pen.Dispose()
+        g.Dispose()
     End Sub
 
 End Class
