@@ -18,12 +18,14 @@ Public Class ajuda
         ' closed, and the menu takes no clicks meanwhile.
         frmAjuda.helpi.LoadFile(dir & "\Help\help Meridianos e Pontos.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\help Pontos Principais.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
@@ -32,47 +34,55 @@ Public Class ajuda
         ' Matérias.
         frmAjuda.helpi.LoadFile(dir & "\Help\Síndromes.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel5_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\Língua.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\Matérias.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\sobre FENLALOR.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\Manual do Aluno.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\ler Materias.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\aula.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked
         Dim frmAjuda As New ajuda1()
         frmAjuda.helpi.LoadFile(dir & "\Help\help cliente.rtf", RichTextBoxStreamType.RichText)
         frmAjuda.ShowDialog()
+        frmAjuda.Dispose()
     End Sub
 End Class
