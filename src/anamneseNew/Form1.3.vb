@@ -244,7 +244,9 @@ Partial Public Class form1
         If (System.IO.File.Exists(desenhu)) And (desenhu <> "") Then
             ' The logo sits at y = 20, measured in hundredths of an inch from the page top, so it
             ' is 0.2 inch down and above the top margin rather than inside MarginBounds.
-            e.Graphics.DrawImage(Image.FromFile(desenhu.ToString), m_fltLeachtMargin, 20)
+            Using logo As Image = Image.FromFile(desenhu.ToString)
+                e.Graphics.DrawImage(logo, m_fltLeachtMargin, 20)
+            End Using
         End If
 
 
@@ -254,6 +256,16 @@ Partial Public Class form1
         e.Graphics.DrawString(cabeca1, objFont, Brushes.Black, m_fltLeachtMargin + 110, 50, New StringFormat)
         e.Graphics.DrawString(cabeca2, objFont, Brushes.Black, m_fltLeachtMargin + 110, 50 + 20, New StringFormat)
         e.Graphics.DrawString(cabeca3, objFont, Brushes.Black, m_fltLeachtMargin + 110, 50 + 40, New StringFormat)
+
+        objFont.Dispose()
+        objFontU.Dispose()
+        objFontT2.Dispose()
+        objFont2.Dispose()
+        objFontR2.Dispose()
+        objFontA4.Dispose()
+        objFontD.Dispose()
+        objFontAA.Dispose()
+        m_myPen.Dispose()
 
     End Sub
 
