@@ -65,6 +65,8 @@ Partial Public Class form1
                 ' ShowDialog is modal, so the pages open one after another in order. Each later
                 ' document is created only after the previous preview has been closed.
                 .ShowDialog()
+                .Dispose()
+                prtApp.Dispose()
 
             End With
         Catch ex As Exception
@@ -88,6 +90,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp2.Dispose()
 
                 End With
             Catch ex As Exception
@@ -108,6 +112,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp3.Dispose()
 
                 End With
             Catch ex As Exception
@@ -128,6 +134,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp4.Dispose()
 
                 End With
             Catch ex As Exception
@@ -148,6 +156,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp5.Dispose()
 
                 End With
             Catch ex As Exception
@@ -168,6 +178,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp6.Dispose()
 
                 End With
             Catch ex As Exception
@@ -188,6 +200,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp7.Dispose()
 
                 End With
             Catch ex As Exception
@@ -208,6 +222,8 @@ Partial Public Class form1
                     .PrintPreviewControl.Zoom = 1.0
                     .Text = "Impressão - Ficha de anamnese"
                     .ShowDialog()
+                    .Dispose()
+                    prtApp8.Dispose()
 
                 End With
             Catch ex As Exception
