@@ -181,7 +181,7 @@ Partial Public Class form1
             End If
         Next
         Eliminar(pontostratado)
-        ColorStripeListViewRowsBackColor(d.poshu, Color.White, Color.Orange)
+        ColorStripeListViewRowsBackColor(pontostratado, Color.White, Color.Orange)
         NUMBRO()
 
     End Sub
@@ -274,7 +274,7 @@ Partial Public Class form1
         Next
         Dim biotipooo As String = ""
         Dim re As New AConstitucional
-        For i3 As Integer = 0 To 50
+        For i3 As Integer = 0 To 99
             acres(i3) = ""
             acres1(i3) = ""
             acres2(i3) = ""
