@@ -633,7 +633,7 @@ Partial Public Class form1 : Inherits KryptonForm
             End If
         Next
         Eliminar(pontostratado)
-        ColorStripeListViewRowsBackColor(form.poshu, Color.White, Color.Orange)
+        ColorStripeListViewRowsBackColor(pontostratado, Color.White, Color.Orange)
         NUMBRO()
 
     End Sub

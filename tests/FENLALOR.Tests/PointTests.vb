@@ -203,7 +203,7 @@ Public Class PointTests
         form.Show()
         form.tabe1.ActiveTabPage = form.QTabPage7
         form.tratei.ActiveTabPage = form.QTabPage13
-        form.pontostratado.Items(1).Selected = True
+        form.pontostratado.FindItemWithText("IG4").Selected = True
         Dim texto As String = Nothing
         Using d As New Dialogs()
             d.OnShown = Sub(f) texto = DirectCast(f, Pontos).rtbdoc.Text
