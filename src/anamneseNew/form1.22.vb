@@ -57,7 +57,7 @@ Partial Public Class form1
         Dim horu As Integer
         ' The acres slots are emptied before the dialog opens, so any text in them afterwards
         ' comes from the dialog.
-        For horu = 0 To 50
+        For horu = 0 To 99
             acres(horu) = ""
             acres1(horu) = ""
             acres2(horu) = ""
