@@ -182,7 +182,7 @@ Partial Public Class Paciente
                     ' against that form.
                     strSQL += " INSERT INTO Paciente(nome,          "
                     strSQL += "endereco, numero, cidade, bairro, estado, cep, complemento, telefone, nascimento, civil, profissao, religiao, cpf, sexo )        "
-                    strSQL += " VALUES ('" & TextoSql(TextBox1.Text.ToUpper) & "',     "
+                    strSQL += " VALUES ('" & TextoSql(NOMAO) & "',     "
                     strSQL += "         '" & TextoSql(TextBox2.Text) & "',   "
                     strSQL += "         '" & TextoSql(TextBox3.Text) & "',   "
                     strSQL += "         '" & TextoSql(TextBox8.Text) & "',   "
@@ -204,6 +204,7 @@ Partial Public Class Paciente
                     ' The new row's cod comes from the database, so the patient is read back by
                     ' name to fill codigu. The update, delete and assessment actions all rely on
                     ' codigu.
+                    codigu.Text = ""
                     Try
                         Dim comando As New OleDb.OleDbCommand("select * from Paciente WHERE nome = '" & TextoSql(NOMAO) & "'  ORDER BY nome", oDB)
                         Dim dr As OleDb.OleDbDataReader
@@ -215,10 +216,12 @@ Partial Public Class Paciente
                     End Try
 
                     ' The new-assessment button is enabled only after a patient has been saved
-                    ' here.
-                    Button6.ForeColor = System.Drawing.Color.Black
-                    Button6.Enabled = True
-                    Button6.ForeColor = System.Drawing.Color.Black
+                    ' here and read back.
+                    If codigu.Text <> "" Then
+                        Button6.ForeColor = System.Drawing.Color.Black
+                        Button6.Enabled = True
+                        Button6.ForeColor = System.Drawing.Color.Black
+                    End If
                 Else
                     MsgBox("Preencha todos os campos", MsgBoxStyle.Information, "FENLALOR")
                 End If
@@ -420,7 +423,7 @@ Partial Public Class Paciente
             Dim strSQL As String = ""
             strSQL += " INSERT INTO ficha(nome,          "
             strSQL += "codpac, data, busca  )        "
-            strSQL += " VALUES ('" & TextoSql(Me.TextBox1.Text.ToUpper) & "',     "
+            strSQL += " VALUES ('" & TextoSql(NOMAO) & "',     "
             strSQL += "         '" & TextoSql(Me.codigu.Text) & "',   "
             strSQL += "         '" & Date.Now & "',   "
             strSQL += "         '" & gerador & "')   "
@@ -428,7 +431,7 @@ Partial Public Class Paciente
             Dim strSQLf As String = ""
             strSQLf += " INSERT INTO fichaa(nome,          "
             strSQLf += "codpac, data, busca  )        "
-            strSQLf += " VALUES ('" & TextoSql(Me.TextBox1.Text.ToUpper) & "',     "
+            strSQLf += " VALUES ('" & TextoSql(NOMAO) & "',     "
             strSQLf += "         '" & TextoSql(Me.codigu.Text) & "',   "
             strSQLf += "         '" & Date.Now & "',   "
             strSQLf += "         '" & gerador & "')   "
@@ -436,7 +439,7 @@ Partial Public Class Paciente
             Dim strSQLc As String = ""
             strSQLc += " INSERT INTO ficha1(nome,          "
             strSQLc += "codpac, data, busca  )        "
-            strSQLc += " VALUES ('" & TextoSql(Me.TextBox1.Text.ToUpper) & "',     "
+            strSQLc += " VALUES ('" & TextoSql(NOMAO) & "',     "
             strSQLc += "         '" & TextoSql(Me.codigu.Text) & "',   "
             strSQLc += "         '" & Date.Now & "',   "
             strSQLc += "         '" & gerador & "')   "
@@ -444,7 +447,7 @@ Partial Public Class Paciente
             Dim strSQLcv As String = ""
             strSQLcv += " INSERT INTO ficha3(nome,          "
             strSQLcv += "codpac, data, busca  )        "
-            strSQLcv += " VALUES ('" & TextoSql(Me.TextBox1.Text.ToUpper) & "',     "
+            strSQLcv += " VALUES ('" & TextoSql(NOMAO) & "',     "
             strSQLcv += "         '" & TextoSql(Me.codigu.Text) & "',   "
             strSQLcv += "         '" & Date.Now & "',   "
             strSQLcv += "         '" & gerador & "')   "
@@ -452,7 +455,7 @@ Partial Public Class Paciente
             Dim strSQLcvb As String = ""
             strSQLcvb += " INSERT INTO fichab(nome,          "
             strSQLcvb += "codpac, data, busca  )        "
-            strSQLcvb += " VALUES ('" & TextoSql(Me.TextBox1.Text.ToUpper) & "',     "
+            strSQLcvb += " VALUES ('" & TextoSql(NOMAO) & "',     "
             strSQLcvb += "         '" & TextoSql(Me.codigu.Text) & "',   "
             strSQLcvb += "         '" & Date.Now & "',   "
             strSQLcvb += "         '" & gerador & "')   "
@@ -460,7 +463,7 @@ Partial Public Class Paciente
             Dim strSQLcy As String = ""
             strSQLcy += " INSERT INTO pulso(nome,          "
             strSQLcy += "codpac, data, busca  )        "
-            strSQLcy += " VALUES ('" & TextoSql(Me.TextBox1.Text.ToUpper) & "',     "
+            strSQLcy += " VALUES ('" & TextoSql(NOMAO) & "',     "
             strSQLcy += "         '" & TextoSql(Me.codigu.Text) & "',   "
             strSQLcy += "         '" & Date.Now & "',   "
             strSQLcy += "         '" & gerador & "')   "
@@ -469,6 +472,7 @@ Partial Public Class Paciente
         ' Only reached when a new assessment was just written, because the duplicate branch exits
         ' first.
         form1.ShowDialog()
+        form1.Dispose()
 
         Preencherdaficha()
     End Sub
