@@ -84,6 +84,7 @@ Partial Public Class MENU
         Dim selection As New selecao
 
         selection.ShowDialog()
+        selection.Dispose()
 
     End Sub
 
@@ -110,6 +111,7 @@ Partial Public Class MENU
         ' ShowDialog blocks until the window closes, so every property has to be assigned before
         ' this call. A change made after it reaches a window the user has already closed.
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -121,6 +123,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Cinco Elementos"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
 
     End Sub
@@ -133,6 +136,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Moxabustão"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -145,6 +149,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Ventosaterapia"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
 
     End Sub
@@ -157,6 +162,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Pulsologia"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -168,6 +174,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Zang Fu"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -179,6 +186,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Teoria Yin Yang"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -190,6 +198,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Relógio Cósmico"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -202,6 +211,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Fisiognomonia"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -214,6 +224,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Noções Gerais de Acupuntura"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -227,6 +238,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Inter Relações entre Zang e Fu"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -240,6 +252,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Sintomas de Excesso e Deficiência dos Zang Fu"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
 
     End Sub
@@ -252,6 +265,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Relações entre Zang e Fu"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -275,6 +289,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Sobre os Meridianos"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
 
     End Sub
@@ -291,6 +306,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Iridologia"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -306,6 +322,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Sistema Digestório"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -317,6 +334,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Sistema Imunológico"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -328,6 +346,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Sistema Nervoso"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -339,6 +358,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Medula"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -350,6 +370,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Miologia"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -363,6 +384,7 @@ Partial Public Class MENU
         qdserv.textos.Navigate(dir & "\materias\diagrama.htm")
         qdserv.Text = "Diagrama do Estimulo da Acupuntura, Auriculoacupuntura e Moxa"
         qdserv.ShowDialog()
+        qdserv.Dispose()
     End Sub
 
 
@@ -375,6 +397,7 @@ Partial Public Class MENU
         ClasseRtf.introducao.LoadFile(dir & "\lingua\Língua Introdução.rtf", RichTextBoxStreamType.RichText)
         ClasseRtf.hipoglossoR.LoadFile(dir & "\lingua\A Região do Hipoglosso.rtf", RichTextBoxStreamType.RichText)
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
     End Sub
 
@@ -386,6 +409,7 @@ Partial Public Class MENU
         telo.AxShockwaveFlash1.Movie = dir & "\materias\mus_sup_fr.swf"
         telo.Label1.Text = "FENLALOR - Imagem de Anatomia Muscular, Vista Frontal Superficial"
         telo.ShowDialog()
+        telo.Dispose()
 
 
     End Sub
@@ -398,6 +422,7 @@ Partial Public Class MENU
         tela.AxShockwaveFlash1.Movie = dir & "\materias\dermafr.swf"
         tela.Label1.Text = "FENLALOR - Dermátomo da Região Frontal"
         tela.ShowDialog()
+        tela.Dispose()
 
 
     End Sub
@@ -406,6 +431,7 @@ Partial Public Class MENU
         Dim tela As New sobre
 
         tela.ShowDialog()
+        tela.Dispose()
 
     End Sub
 
@@ -432,17 +458,20 @@ Partial Public Class MENU
             ' from the same dir and arquivo.
             Classerft.Ed.LoadFile(dir & arquivo, RichTextBoxStreamType.RichText)
             Classerft.ShowDialog()
+            Classerft.Dispose()
         End If
     End Sub
 
     Private Sub CriarAulaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CriarAulaToolStripMenuItem1.Click
         Dim aula As New CadastroAula
         aula.ShowDialog()
+        aula.Dispose()
     End Sub
 
     Private Sub VerAulaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerAulaToolStripMenuItem1.Click
         Dim aula As New procuraAula
         aula.ShowDialog()
+        aula.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem33.Click
@@ -454,6 +483,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Terapia Floral de Bach"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
 
 
     End Sub
@@ -462,11 +492,13 @@ Partial Public Class MENU
         Dim abibliografia As New biblio
 
         abibliografia.ShowDialog()
+        abibliografia.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem34.Click
         Dim cadastramateria As New CadastroMateria
         cadastramateria.ShowDialog()
+        cadastramateria.Dispose()
 
     End Sub
 
@@ -480,6 +512,7 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "CLASSIFICAÇÃO FUNCIONAL DO CÓRTEX"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
     End Sub
 
     Private Sub FisiologiaDeMembranasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FisiologiaDeMembranasToolStripMenuItem.Click
@@ -490,5 +523,6 @@ Partial Public Class MENU
         ClasseRtf.faixa.BackColor = Color.Tomato
         ClasseRtf.faixa.Text = "Fisiologia de Membranas"
         ClasseRtf.ShowDialog()
+        ClasseRtf.Dispose()
     End Sub
 End Class

@@ -38,6 +38,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fisiologia Cardiovascular"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FisiologiaRespiratóriaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FisiologiaRespiratóriaToolStripMenuItem.Click
@@ -47,6 +48,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fisiologia Respiratória"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FisiologiaDoTratoGastrintestinalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FisiologiaDoTratoGastrintestinalToolStripMenuItem.Click
@@ -56,6 +58,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fisiologia do Trato Gastrintestinal"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub OsRinsEOsLíquidosCorporaisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OsRinsEOsLíquidosCorporaisToolStripMenuItem.Click
@@ -67,6 +70,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Os Rins e os Líquidos Corporais"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub MetabolismoERegulaçãoDaTemperaturaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MetabolismoERegulaçãoDaTemperaturaToolStripMenuItem.Click
@@ -76,6 +80,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Metabolismo e Regulação da Temperatura"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub CélulasDoSangueToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CélulasDoSangueToolStripMenuItem.Click
@@ -85,6 +90,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Células do Sangue"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub EndocrinologiaEReproduçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndocrinologiaEReproduçãoToolStripMenuItem.Click
@@ -94,6 +100,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Endocrinologia e Reprodução"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub GeneralidadesFormaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeneralidadesFormaToolStripMenuItem.Click
@@ -106,6 +113,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Generalidades, forma estrutura geral"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ConecçãoComOsNervosEspinhaisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConecçãoComOsNervosEspinhaisToolStripMenuItem.Click
@@ -115,6 +123,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "CONEXÕES COM OS NERVOS ESPINHAIS"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub AnestesiasNosEspaçosMeníngeosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnestesiasNosEspaçosMeníngeosToolStripMenuItem.Click
@@ -124,6 +133,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "ANESTESIAS NOS ESPAÇOS MENÍNGEO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub EstruturaDoSistemaNervosoCentralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EstruturaDoSistemaNervosoCentralToolStripMenuItem.Click
@@ -133,6 +143,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "ESTRUTURA DO SISTEMA NERVOSO CENTRAL"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub IdentificaçãoDeTractosEFascículosEViasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IdentificaçãoDeTractosEFascículosEViasToolStripMenuItem.Click
@@ -142,6 +153,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "IDENTIFICAÇÃO DE TRACTOS E FASCÍCULOS E VIAS"
         trela.ShowDialog()
+        trela.Dispose()
 
     End Sub
 
@@ -152,6 +164,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "TRONCO ENCEFÁLICO"
         trela.ShowDialog()
+        trela.Dispose()
 
 
     End Sub
@@ -163,6 +176,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "SUBSTÂNCIA CINZENTA DO BULBO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub SubastânciaBrancaDoBulboToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubastânciaBrancaDoBulboToolStripMenuItem.Click
@@ -172,6 +186,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "SUBSTÂNCIA BRANCA DO BULBO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FormaçãoReticularDoBulboEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormaçãoReticularDoBulboEToolStripMenuItem.Click
@@ -181,6 +196,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "FORMAÇÃO RETICULAR DO BULBO E CORRELAÇÕES ANATOMOCLÍNICAS"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub TálamoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TálamoToolStripMenuItem.Click
@@ -190,6 +206,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "TÁLAMO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub RelaçõesTálamoCorticaisEToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RelaçõesTálamoCorticaisEToolStripMenuItem.Click
@@ -199,6 +216,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "RELAÇÕES TÁLAMO CORTICAIS E CONSIDERAÇÕES FUNCIONAIS SOBRE O TÁLAMO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub CórtexCerebralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CórtexCerebralToolStripMenuItem.Click
@@ -208,6 +226,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "CÓRTEX CEREBRAL"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ÁreasSensitivasDoCórtexToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÁreasSensitivasDoCórtexToolStripMenuItem.Click
@@ -217,6 +236,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "ÁREAS SENSITIVAS DO CÓRTEX"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FormaçãoReticularToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormaçãoReticularToolStripMenuItem.Click
@@ -226,6 +246,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "FORMAÇÃO RETICULAR"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ConexõesDaFormaçãoReticularEControlesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConexõesDaFormaçãoReticularEControlesToolStripMenuItem.Click
@@ -235,6 +256,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "CONEXÕES DA FORMAÇÃO RETICULAR E CONTROLES"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub NeurôniosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeurôniosToolStripMenuItem.Click
@@ -246,6 +268,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "NEURÔNIOS"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub HipotálamoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HipotálamoToolStripMenuItem.Click
@@ -255,6 +278,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "HIPOTÁLAMO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub IntroduçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntroduçãoToolStripMenuItem.Click
@@ -266,6 +290,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Introdução"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub SistemaLocomotorCranioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SistemaLocomotorCranioToolStripMenuItem.Click
@@ -275,6 +300,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Sistema Locomotor - Crânio"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub SistemaLocomotorColunaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SistemaLocomotorColunaToolStripMenuItem.Click
@@ -284,6 +310,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Sistema Locomotor - Coluna"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     ''' <summary>
@@ -298,6 +325,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Auriculoterapia - Definição e História"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
@@ -307,6 +335,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Anatomia da Orelha"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
@@ -316,6 +345,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Auriculoterapia - Teoria Neuro humoral e Diagnostico"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem29.Click
@@ -325,6 +355,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Auriculoterapia Chinesa"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem30.Click
@@ -334,6 +365,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Auriculoterapia Francesa"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
 
@@ -344,6 +376,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Relação das Doenças na Medicina Ocidental com Auriculoterapia"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem32.Click
@@ -353,6 +386,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Auriculoterapia - Sistema e Tratamentos"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub OrganizaçãoMofofuncionalDoSistemaNervosoAutônomoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrganizaçãoMofofuncionalDoSistemaNervosoAutônomoToolStripMenuItem.Click
@@ -362,6 +396,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "ORGANIZAÇÃO MORFOFUNCIONAL DO SISTEMA NERVOSO AUTÔNOMO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub OrganizaçãoMorfológicaEDiferençasAnatômicasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OrganizaçãoMorfológicaEDiferençasAnatômicasToolStripMenuItem.Click
@@ -371,6 +406,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "ORGANIZAÇÃO MORFOLÓGICA E DIFERENÇAS ANATÔMICAS DO SISTEMA NERVOSO AUTÔNOMO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub AspectosFuncionaisDoSistemaNervosoAutônomoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AspectosFuncionaisDoSistemaNervosoAutônomoToolStripMenuItem.Click
@@ -380,6 +416,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "ASPECTOS FUNCIONAIS DO SISTEMA NERVOSO AUTÔNOMO"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem36.Click
@@ -389,6 +426,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "HISTÓRIA DA ACUPUNTURA"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem37.Click
@@ -398,6 +436,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Diagnóstico da dor segundo a Medicina Tradicional Chinesa"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FisiologiaDoSistemaNervosoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FisiologiaDoSistemaNervosoToolStripMenuItem.Click
@@ -409,6 +448,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fisiologia do Sistema Nervoso"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
@@ -418,6 +458,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Emoções na MTC"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
 
@@ -428,6 +469,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Divisão Anatômica do Sistema Nervoso"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem39.Click
@@ -437,6 +479,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Manual de Biossegurança em Acupuntura"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem40.Click
@@ -446,6 +489,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Pontos Extrameridianos"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem41.Click
@@ -455,6 +499,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Quiropraxia"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem42.Click
@@ -464,6 +509,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fitoterapia"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub FisiologiaDoExercícioETreinamentoResistivoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FisiologiaDoExercícioETreinamentoResistivoToolStripMenuItem.Click
@@ -475,6 +521,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fisiologia do Exercício e Treinamento Resistivo"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem43.Click
@@ -484,6 +531,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Sistema Muscular"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem44.Click
@@ -493,6 +541,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Biofísica e Fisiologia do Edema"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem45.Click
@@ -504,6 +553,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fisiologia Renal"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem46.Click
@@ -513,6 +563,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Histologia"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem47.Click
@@ -524,6 +575,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Doenças do Sistema Nervoso"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
 
@@ -534,6 +586,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "VÍRUS Características Gerais e Classificação"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem48.Click
@@ -543,6 +596,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Vermes e Bactérias - Doenças Infecciosas"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem49.Click
@@ -554,6 +608,7 @@ Partial Public Class MENU
         trela.faixa.BackColor = Color.Tomato
         trela.faixa.Text = "Fungos"
         trela.ShowDialog()
+        trela.Dispose()
     End Sub
 
 

@@ -22,6 +22,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Salmonelas"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem51.Click
@@ -31,6 +32,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Anatomia, resumo"
         vtexto.ShowDialog()
+        vtexto.Dispose()
 
     End Sub
 
@@ -40,6 +42,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Vitaminas"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem52.Click
@@ -48,6 +51,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Lian Gong"
         vtexto.ShowDialog()
+        vtexto.Dispose()
 
     End Sub
 
@@ -56,6 +60,7 @@ Partial Public Class MENU
         ' loads an RTF into textoRtf.
         Dim vlian As New Lian
         vlian.ShowDialog()
+        vlian.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem54.Click
@@ -64,6 +69,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Tai Chi Chuan"
         vtexto.ShowDialog()
+        vtexto.Dispose()
 
     End Sub
 
@@ -74,6 +80,7 @@ Partial Public Class MENU
         ' registered on the machine for the form to be created.
         vTaichi.AxShockwaveFlash1.Movie = dir + "\materias\TaiChiyang24.SWF"
         vTaichi.ShowDialog()
+        vTaichi.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem56.Click
@@ -82,6 +89,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Termos Anatômicos Descritivos"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     ''' <summary>
@@ -91,6 +99,7 @@ Partial Public Class MENU
     Private Sub AjudaToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim vajuda As New ajuda
         vajuda.ShowDialog()
+        vajuda.Dispose()
     End Sub
 
     Private Sub MENU_PreviewKeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
@@ -100,21 +109,25 @@ Partial Public Class MENU
     Private Sub ToolStripMenuItem168_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem168.Click
         Dim biblio As New biblio
         biblio.ShowDialog()
+        biblio.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem58.Click
         Dim vmeridiano As New Meridiano
         vmeridiano.ShowDialog()
+        vmeridiano.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem59.Click
         Dim vSelecao1 As New selecao
         vSelecao1.ShowDialog()
+        vSelecao1.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem60_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem60.Click
         Dim VSindromes As New sindromeS
         VSindromes.ShowDialog()
+        VSindromes.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem61_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem61.Click
@@ -127,6 +140,7 @@ Partial Public Class MENU
         ' The second pane takes a separate file from the lingua folder, not from materias.
         lingua.hipoglossoR.LoadFile(dir + "\lingua\A Região do Hipoglosso.rtf", RichTextBoxStreamType.RichText)
         lingua.ShowDialog()
+        lingua.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem62.Click
@@ -139,16 +153,19 @@ Partial Public Class MENU
     Private Sub ToolStripMenuItem164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem164.Click
         Dim vCadastroMateria As New CadastroMateria
         vCadastroMateria.ShowDialog()
+        vCadastroMateria.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem162.Click
         Dim vcadastroaula As New CadastroAula
         vcadastroaula.ShowDialog()
+        vcadastroaula.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem163.Click
         Dim vprocuraaula As New procuraAula
         vprocuraaula.ShowDialog()
+        vprocuraaula.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem165_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem165.Click
@@ -171,17 +188,20 @@ Partial Public Class MENU
             ' refer to one file.
             tedita.Ed.LoadFile(dir + arquivo, RichTextBoxStreamType.RichText)
             tedita.ShowDialog()
+            tedita.Dispose()
         End If
     End Sub
 
     Private Sub ToolStripMenuItem169_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem169.Click
         Dim vsobre As New sobre
         vsobre.ShowDialog()
+        vsobre.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem167_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem167.Click
         Dim vajuda As New ajuda
         vajuda.ShowDialog()
+        vajuda.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem66.Click
@@ -191,6 +211,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Anatomia, resumo"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem67.Click
@@ -200,6 +221,7 @@ Partial Public Class MENU
         vanatomia.AxShockwaveFlash1.Movie = dir + "\materias\mus_sup_fr.swf"
         vanatomia.Label1.Text = "FENLALOR - Imagem de Anatomia Muscular, Vista Frontal Superficial"
         vanatomia.ShowDialog()
+        vanatomia.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem68_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem68.Click
@@ -207,6 +229,7 @@ Partial Public Class MENU
         vimagens.AxShockwaveFlash1.Movie = dir + "\materias\dermafr.swf"
         vimagens.Label1.Text = "FENLALOR - Dermátomo da Região Frontal"
         vimagens.ShowDialog()
+        vimagens.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem69.Click
@@ -216,6 +239,7 @@ Partial Public Class MENU
         ' it, unlike the Tomato band on the other texts.
         vtexto.faixa.Text = "Divisão Anatômica do Sistema Nervoso"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem70_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem70.Click
@@ -225,6 +249,7 @@ Partial Public Class MENU
         vtexto.textor.LoadFile(dir + "\materias\DOENÇAS DO SITEMA NERVOSO.rtf", RichTextBoxStreamType.RichText)
         vtexto.faixa.Text = "Doenças do Sistema Nervoso"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem71_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem71.Click
@@ -233,6 +258,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Histologia"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem73_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem73.Click
@@ -241,6 +267,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Introdução"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem74.Click
@@ -249,6 +276,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Sistema Locomotor - Crânio"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem75_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem75.Click
@@ -257,6 +285,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Sistema Locomotor - Coluna"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem77_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem77.Click
@@ -265,6 +294,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Biofísica e Fisiologia do Edema"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem78_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem78.Click
@@ -273,6 +303,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia de Membranas"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem79_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem79.Click
@@ -281,6 +312,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia Circulatória"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem80_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem80.Click
@@ -289,6 +321,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia Cardiovascular"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem81_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem81.Click
@@ -297,6 +330,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia Renal"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem82_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem82.Click
@@ -305,6 +339,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia Respiratória"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem83.Click
@@ -313,6 +348,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia do Trato Gastrintestinal"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem84.Click
@@ -321,6 +357,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Os Rins e os Líquidos Corporais"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem85.Click
@@ -329,6 +366,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Metabolismo e Regulação da Temperatura"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem86.Click
@@ -337,6 +375,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Células do Sangue"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem87.Click
@@ -345,6 +384,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Endocrinologia e Reprodução"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem88.Click
@@ -353,6 +393,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia do Exercício e Treinamento Resistivo"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem89.Click
@@ -361,6 +402,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fungos"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem91.Click
@@ -371,6 +413,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Generalidades, forma estrutura geral"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem92.Click
@@ -379,6 +422,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "CONEXÕES COM OS NERVOS ESPINHAIS"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem93.Click
@@ -387,6 +431,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "ANESTESIAS NOS ESPAÇOS MENÍNGEO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem94.Click
@@ -395,6 +440,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "ESTRUTURA DO SISTEMA NERVOSO CENTRAL"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem95.Click
@@ -403,6 +449,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "IDENTIFICAÇÃO DE TRACTOS E FASCÍCULOS E VIAS"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem96.Click
@@ -411,6 +458,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "TRONCO ENCEFÁLICO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem97.Click
@@ -419,6 +467,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "SUBSTÂNCIA CINZENTA DO BULBO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem98.Click
@@ -427,6 +476,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "SUBSTÂNCIA BRANCA DO BULBO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem99.Click
@@ -435,6 +485,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "FORMAÇÃO RETICULAR DO BULBO E CORRELAÇÕES ANATOMOCLÍNICAS"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem100.Click
@@ -443,6 +494,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "TÁLAMO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem101.Click
@@ -451,6 +503,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "RELAÇÕES TÁLAMO CORTICAIS E CONSIDERAÇÕES FUNCIONAIS SOBRE O TÁLAMO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem102.Click
@@ -459,6 +512,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "CÓRTEX CEREBRAL"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem103.Click
@@ -467,6 +521,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "CLASSIFICAÇÃO FUNCIONAL DO CÓRTEX"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem104.Click
@@ -475,6 +530,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "ÁREAS SENSITIVAS DO CÓRTEX"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem105.Click
@@ -483,6 +539,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "FORMAÇÃO RETICULAR"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem106.Click
@@ -491,6 +548,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "CONEXÕES DA FORMAÇÃO RETICULAR E CONTROLES"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem107.Click
@@ -501,6 +559,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "NEURÔNIOS"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem108.Click
@@ -509,6 +568,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "HIPOTÁLAMO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem109.Click
@@ -517,6 +577,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Miologia"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     ''' <summary>
@@ -528,6 +589,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Salmonelas"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem111.Click
@@ -536,6 +598,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Sistema Digestório"
         vtexto.ShowDialog()
+        vtexto.Dispose()
 
     End Sub
 
@@ -545,6 +608,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Sistema Imunológico"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem113.Click
@@ -553,6 +617,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Sistema Muscular"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem114.Click
@@ -563,6 +628,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Fisiologia do Sistema Nervoso"
         vtexto.ShowDialog()
+        vtexto.Dispose()
 
     End Sub
 
@@ -574,6 +640,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "Sistema Nervoso"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem117.Click
@@ -582,6 +649,7 @@ Partial Public Class MENU
         vtexto.faixa.BackColor = Color.Tomato
         vtexto.faixa.Text = "ORGANIZAÇÃO MORFOFUNCIONAL DO SISTEMA NERVOSO AUTÔNOMO"
         vtexto.ShowDialog()
+        vtexto.Dispose()
     End Sub
 
 End Class

@@ -23,6 +23,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "ASPECTOS FUNCIONAIS DO SISTEMA NERVOSO AUTÔNOMO"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem120.Click
@@ -31,6 +32,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Vermes e Bactérias - Doenças Infecciosas"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem121.Click
@@ -39,6 +41,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "VÍRUS Características Gerais e Classificação"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem122.Click
@@ -47,6 +50,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Vitaminas"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem124.Click
@@ -55,6 +59,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Noções Gerais de Acupuntura"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem125.Click
@@ -72,6 +77,7 @@ Partial Public Class MENU
         rt.faixa.Text = "Acupuntura Constitucional"
         abrindo.Close()
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -81,6 +87,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Auriculoterapia - Definição e História"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem128.Click
@@ -89,6 +96,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Anatomia da Orelha"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -98,6 +106,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Auriculoterapia - Teoria Neuro humoral e Diagnostico"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -107,6 +116,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Auriculoterapia Chinesa"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem131.Click
@@ -115,6 +125,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Auriculoterapia Francesa"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem132.Click
@@ -123,6 +134,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Relação das Doenças na Medicina Ocidental com Auriculoterapia"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem133.Click
@@ -131,6 +143,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Auriculoterapia - Sistema e Tratamentos"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem134.Click
@@ -139,6 +152,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Avaliação Psico - Orgânica na MTC"
         rt.ShowDialog()
+        rt.Dispose()
 
 
     End Sub
@@ -149,6 +163,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Diagnóstico da dor segundo a Medicina Tradicional Chinesa"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -158,6 +173,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Diagrama do Estimulo da Acupuntura, Auriculoacupuntura e Moxa"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem137.Click
@@ -166,6 +182,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Fitoterapia"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem138.Click
@@ -174,6 +191,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Fisiognomonia"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -183,6 +201,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "HISTÓRIA DA ACUPUNTURA"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -192,6 +211,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Inter Relações entre Zang e Fu"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -201,6 +221,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Iridologia"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem142.Click
@@ -209,6 +230,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Lian Gong"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -218,6 +240,7 @@ Partial Public Class MENU
     Private Sub ToolStripMenuItem143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem143.Click
         Dim rt As New Lian
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem144.Click
@@ -226,6 +249,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Manual de Biossegurança em Acupuntura"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -235,6 +259,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Pontos Extrameridianos"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -244,6 +269,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Pulsologia"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -262,6 +288,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Quiropraxia"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -271,6 +298,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Relações entre Zang e Fu"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -280,6 +308,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Sintomas de Excesso e Deficiência dos Zang Fu"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem151.Click
@@ -288,6 +317,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Sobre os Meridianos"
         rt.ShowDialog()
+        rt.Dispose()
 
 
     End Sub
@@ -298,6 +328,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Tai Chi Chuan"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -307,6 +338,7 @@ Partial Public Class MENU
         ' when the form opens.
         rt.AxShockwaveFlash1.Movie = dir & "\materias\" & "TaiChiyang24.SWF"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem154.Click
@@ -315,6 +347,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Ventosaterapia"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem155.Click
@@ -323,6 +356,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Moxabustão"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -332,6 +366,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Relógio Cósmico"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -341,6 +376,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Cinco Elementos"
         rt.ShowDialog()
+        rt.Dispose()
 
 
     End Sub
@@ -351,6 +387,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Teoria Yin Yang"
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
@@ -360,6 +397,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Terapia Floral de Bach"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub ToolStripMenuItem160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem160.Click
@@ -368,6 +406,7 @@ Partial Public Class MENU
         rt.faixa.BackColor = Color.Tomato
         rt.faixa.Text = "Zang Fu"
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
 
@@ -443,6 +482,7 @@ Partial Public Class MENU
         ' user reads the agenda.
         oDB.Close()
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     ''' <summary>
@@ -522,16 +562,19 @@ Partial Public Class MENU
         ' A new Meridiano is created on each click, so no state is kept between openings.
         Dim rt As New Meridiano
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Dim rt As New selecao
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Dim rt As New sindromeS
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
@@ -541,17 +584,20 @@ Partial Public Class MENU
         rt.introducao.LoadFile(dir & "\lingua\" & "Língua Introdução.rtf", RichTextBoxStreamType.RichText)
         rt.hipoglossoR.LoadFile(dir & "\lingua\" & "A Região do Hipoglosso.rtf", RichTextBoxStreamType.RichText)
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton8.Click
         Dim rt As New CadastroAula
         rt.ShowDialog()
+        rt.Dispose()
 
     End Sub
 
     Private Sub CloudStartMenuButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton7.Click
         Dim rt As New procuraAula
         rt.ShowDialog()
+        rt.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton6.Click

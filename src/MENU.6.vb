@@ -34,6 +34,7 @@ Partial Public Class MENU
 
         oDB.Close()
         Mycls.ShowDialog()
+        Mycls.Dispose()
     End Sub
 
     Private Sub thetaSparkle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles thetaSparkle.Click

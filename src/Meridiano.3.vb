@@ -134,6 +134,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = FIGURADERMATOMO.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -144,6 +145,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = FIGURANERVO.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -154,6 +156,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = agulha.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -164,6 +167,7 @@ Partial Public Class Meridiano
 
 
         texto.ShowDialog()
+        texto.Dispose()
     End Sub
 
 
@@ -175,6 +179,7 @@ Partial Public Class Meridiano
 
 
         texto.ShowDialog()
+        texto.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -185,6 +190,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = FIGURADERMATOMO.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -197,6 +203,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = FIGURANERVO.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -206,6 +213,7 @@ Partial Public Class Meridiano
         texto.textor.Text = rtbdoc.Text.ToString
 
         texto.ShowDialog()
+        texto.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -216,6 +224,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = agulha.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -225,12 +234,14 @@ Partial Public Class Meridiano
         texto.textor.Text = sobremeridiano.Text.ToString
 
         texto.ShowDialog()
+        texto.Dispose()
     End Sub
 
     Private Sub CloudStartMenuButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim s As New Medidas
 
         s.ShowDialog()
+        s.Dispose()
     End Sub
 
     ''' <summary>
@@ -240,6 +251,7 @@ Partial Public Class Meridiano
         Dim s As New Medidas
 
         s.ShowDialog()
+        s.Dispose()
     End Sub
 
 #Region "Motor de busca no Textbox"
@@ -267,6 +279,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = FIGURANERVO.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub KryptonButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -279,6 +292,7 @@ Partial Public Class Meridiano
         texto.textor.Text = rtbdoc.Text.ToString
 
         texto.ShowDialog()
+        texto.Dispose()
     End Sub
 
     Private Sub KryptonButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -289,6 +303,7 @@ Partial Public Class Meridiano
 
         z.figurazoom.Image = agulha.Image
         z.ShowDialog()
+        z.Dispose()
     End Sub
 
     Private Sub KryptonButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -298,6 +313,7 @@ Partial Public Class Meridiano
         texto.textor.Text = sobremeridiano.Text.ToString
 
         texto.ShowDialog()
+        texto.Dispose()
     End Sub
 
 #End Region

@@ -61,18 +61,25 @@ Public Class PointTests
 
     <Fact>
     Public Sub J21_MeasuresButtonOpensMeasuresAndItsZoomShowsTheChart()
-        Dim chart As Medidas
-        Using d As New Dialogs()
-            Ui.Raise(New Meridiano().KryptonButton2, "Click")
-            chart = Assert.IsType(Of Medidas)(d.Forms.Single())
-        End Using
+        Dim chart As Image = Nothing
         Dim shown As Image = Nothing
+        Dim zooms As New List(Of Form)
         Using d As New Dialogs()
-            d.OnShown = Sub(f) shown = DirectCast(f, zoom).figurazoom.Image
-            Ui.Raise(chart.KryptonButton1, "Click")
-            Assert.IsType(Of zoom)(d.Forms.Single())
+            ' the zoom is opened while the measures window is shown, as the user does
+            d.OnShown = Sub(f)
+                            chart = DirectCast(f, Medidas).FIGURADERMATOMO.Image
+                            Using inner As New Dialogs()
+                                inner.OnShown = Sub(z) shown = DirectCast(z, zoom).figurazoom.Image
+                                Ui.Raise(DirectCast(f, Medidas).KryptonButton1, "Click")
+                                zooms.AddRange(inner.Forms)
+                            End Using
+                        End Sub
+            Ui.Raise(New Meridiano().KryptonButton2, "Click")
+            Assert.IsType(Of Medidas)(d.Forms.Single())
         End Using
-        Assert.Same(chart.FIGURADERMATOMO.Image, shown)
+        Assert.IsType(Of zoom)(zooms.Single())
+        Assert.NotNull(shown)
+        Assert.Same(chart, shown)
     End Sub
 
     <Fact>
