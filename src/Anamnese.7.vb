@@ -157,11 +157,11 @@ Partial Public Class Anamnese
 
                 alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
 
-                ' This estimates about 90 characters per printed row and counts only the joined
-                ' items, not the label. Example: 200 characters add Int(2.22) = 2 rows, while
-                ' anything under 90 characters gets a fixed 6 rows.
+                ' This estimates about 90 characters per printed row from the joined items, plus
+                ' one row for the label and the 6-unit drop. Example: 200 characters add
+                ' Int(2.22) + 1 = 3 rows, while anything under 90 characters gets a fixed 6 rows.
                 If Int(Len(unir.Text) / 90) > 0 Then
-                    registro = registro + Int(Len(unir.Text) / 90)
+                    registro = registro + Int(Len(unir.Text) / 90) + 1
                 Else
                     registro = registro + 6
                 End If
@@ -2209,8 +2209,8 @@ Partial Public Class Anamnese
 
         ' Fisiognomonia
         Dim ee As Integer
-        paradiminuir = 26
-        ' For the face section, the base is 26 with 25 counted boxes, so paradiminuir runs from 26
+        paradiminuir = 25
+        ' For the face section, the base is 25 with 26 counted boxes, so paradiminuir runs from 25
         ' to 51. The section also holds at least 24 rows for the picture, which is why this limit
         ' is far lower than for the text-only lists. Example: 3 ticks give 48, and a start on row
         ' 47 sends the next section to row 71.
@@ -2288,6 +2288,9 @@ Partial Public Class Anamnese
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
 
