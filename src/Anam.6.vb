@@ -107,11 +107,12 @@ Partial Public Class Anam
                     ' count6 relies on the character estimate below.
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, fontToUse6, Brushes.Black, area43, strFormat6)
                     yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
-                    ' Rough wrap estimate of about 90 characters per printed line. For
-                    ' example, 250 characters add Int(2.78) = 2 rows. Text under 90 characters
-                    ' reserves a fixed 6 rows instead.
+                    ' Rough wrap estimate of about 90 characters per printed line, plus one row
+                    ' for the label and the 6-unit drop. For example, 250 characters add
+                    ' Int(2.78) + 1 = 3 rows. Text under 90 characters reserves a fixed 6 rows
+                    ' instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        count6 = count6 + Int(Len(unir.Text) / 90)
+                        count6 = count6 + Int(Len(unir.Text) / 90) + 1
                     Else
                         count6 = count6 + 6
                     End If
@@ -1723,9 +1724,9 @@ Partial Public Class Anam
                 unir.Text = ""
             End If
         End If
-        ' Face room check: base 26 plus one for each of 25 unchecked boxes gives 51 minus the
+        ' Face room check: base 25 plus one for each of 26 unchecked boxes gives 51 minus the
         ' number checked.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox66.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox65.Checked = False Then paradiminuir = paradiminuir + 1
@@ -1753,6 +1754,7 @@ Partial Public Class Anam
         If CheckBox255.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox254.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox253.Checked = False Then paradiminuir = paradiminuir + 1
+        If CheckBox80.Checked = False Then paradiminuir = paradiminuir + 1
 
 
         If count6 < paradiminuir Then
