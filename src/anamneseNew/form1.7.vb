@@ -91,11 +91,11 @@ Partial Public Class form1
                     e.Graphics.DrawString("Dores do cliente: " + unir.Text, pdfont, Brushes.Black, rect7, formato)
 
                     y = topM + (count * pdfont.GetHeight(e.Graphics))
-                    ' The row estimate assumes about 90 characters per printed line. 250
-                    ' characters adds Int(2.77) = 2 rows. Anything under 90 characters reserves a
-                    ' flat 6 rows.
+                    ' The row estimate assumes about 90 characters per printed line, plus one row
+                    ' for the label and the 6-unit drop. 250 characters adds Int(2.77) + 1 = 3
+                    ' rows. Anything under 90 characters reserves a flat 6 rows.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        count = count + Int(Len(unir.Text) / 90)
+                        count = count + Int(Len(unir.Text) / 90) + 1
                     Else
                         count = count + 6
                     End If
@@ -1856,9 +1856,9 @@ Partial Public Class form1
             End If
         End If
         '********BOXPADRÃO COMEÇAR
-        paradiminuir = 26
-        ' The face bound is 26 plus one per unchecked box among these 25. It is 51 with none
-        ' checked and 26 with all checked.
+        paradiminuir = 25
+        ' The face bound is 25 plus one per unchecked box among these 26. It is 51 with none
+        ' checked and 25 with all checked.
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -1932,6 +1932,9 @@ Partial Public Class form1
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
 
