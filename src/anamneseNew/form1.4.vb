@@ -1866,9 +1866,9 @@ Partial Public Class form1
                 unir.Text = ""
             End If
         End If
-        ' Physiognomy: 26 plus one per unchecked box among the 25 counted here, at most 51. With 4
+        ' Physiognomy: 25 plus one per unchecked box among the 26 counted here, at most 51. With 4
         ' checked the threshold is 47.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -1942,6 +1942,9 @@ Partial Public Class form1
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
         If count < paradiminuir Then
