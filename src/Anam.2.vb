@@ -2019,9 +2019,9 @@ Partial Public Class Anam
             End If
             unir.Text = ""
         End If
-        ' Face limit: 26 plus one per unchecked box of the 25 counted here. That gives 51 with
+        ' Face limit: 25 plus one per unchecked box of the 26 counted here. That gives 51 with
         ' none checked and 46 with five checked.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox66.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox65.Checked = False Then paradiminuir = paradiminuir + 1
@@ -2047,6 +2047,7 @@ Partial Public Class Anam
         If CheckBox255.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox254.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox253.Checked = False Then paradiminuir = paradiminuir + 1
+        If CheckBox80.Checked = False Then paradiminuir = paradiminuir + 1
 
         If cont < paradiminuir Then
             ' Row 9 is the earliest start for the face block, as for section 34.
