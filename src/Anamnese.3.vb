@@ -2082,9 +2082,9 @@ Partial Public Class Anamnese
             End If
         End If
 
-        ' The face list limit is 26 plus 1 for each of its 25 counted boxes left unticked, so from
-        ' 26 up to 51. Example: 6 ticked gives 45.
-        paradiminuir = 26
+        ' The face list limit is 25 plus 1 for each of its 26 counted boxes left unticked, so from
+        ' 25 up to 51. Example: 6 ticked gives 45.
+        paradiminuir = 25
         If CheckBox67.Checked <> True Then
             paradiminuir = paradiminuir + 1
         End If
@@ -2158,6 +2158,9 @@ Partial Public Class Anamnese
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked <> True Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked <> True Then
             paradiminuir = paradiminuir + 1
         End If
 
