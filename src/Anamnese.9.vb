@@ -904,8 +904,9 @@ Partial Public Class Anamnese
                 If ComboBox15.Text <> "" Then
                     parouno = "20"
                     pri(20) = "foi"
-                    ' Shares the row of the appetite answer in a second column at x 360. z and
-                    ' paginat are not moved.
+                    ' Shares the row of the appetite answer in a second column at x 360. When the
+                    ' appetite answer is empty it takes a row of its own.
+                    If ComboBox14.Text = "" Then z = y + paginat * f9.GetHeight(e.Graphics) : paginat = paginat + 1
                     e.Graphics.DrawString("Come muito? " + ComboBox15.Text, f9, Brushes.Black, 360, z, New StringFormat)
                     linha = linha + 20
                 End If
@@ -939,8 +940,9 @@ Partial Public Class Anamnese
                 If ComboBox18.Text <> "" Then
                     parouno = "21"
                     pri(21) = "foi"
-                    ' Shares the row of the thirst answer in a second column at x 360. z and
-                    ' paginat are not moved.
+                    ' Shares the row of the thirst answer in a second column at x 360. When the
+                    ' thirst answer is empty it takes a row of its own.
+                    If ComboBox17.Text = "" Then z = y + paginat * f9.GetHeight(e.Graphics) : paginat = paginat + 1
                     e.Graphics.DrawString("Bebe muito líquido? " + ComboBox18.Text, f9, Brushes.Black, 360, z, New StringFormat)
                     linha = linha + 20
                 End If
@@ -974,8 +976,9 @@ Partial Public Class Anamnese
                 If senteouvidu.Text <> "" Then
                     parouno = "22"
                     pri(22) = "foi"
-                    ' Shares the row of the hearing answer in a second column at inicio + 360. z
-                    ' and paginat are not moved.
+                    ' Shares the row of the hearing answer in a second column at inicio + 360.
+                    ' When the hearing answer is empty it takes a row of its own.
+                    If ComboBox22.Text = "" Then z = y + paginat * f9.GetHeight(e.Graphics) : paginat = paginat + 1
                     e.Graphics.DrawString("Sente algo nos ouvidos? " + senteouvidu.Text, f9, Brushes.Black, inicio + 360, z, New StringFormat)
                     linha = linha + 20
                 End If
@@ -1010,8 +1013,9 @@ Partial Public Class Anamnese
                 If algoolhos.Text <> "" Then
                     parouno = "23"
                     pri(23) = "foi"
-                    ' Shares the row of the eyesight answer in a second column at x 360. z and
-                    ' paginat are not moved.
+                    ' Shares the row of the eyesight answer in a second column at x 360. When the
+                    ' eyesight answer is empty it takes a row of its own.
+                    If ComboBox25.Text = "" Then z = y + paginat * f9.GetHeight(e.Graphics) : paginat = paginat + 1
                     e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, f9, Brushes.Black, 360, z, New StringFormat)
                     linha = linha + 20
                 End If
