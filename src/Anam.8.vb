@@ -864,8 +864,12 @@ Partial Public Class Anam
                         parouno = "20"
                         pri(20) = "foi"
                         ' Reuses yPos from the line above, so the answer sits in a second column
-                        ' on the same row. X is the absolute 360, not offset by leftMargin, and x
-                        ' does not move.
+                        ' on the same row. X is the absolute 360, not offset by leftMargin. With no
+                        ' appetite answer it takes a row of its own.
+                        If ComboBox14.Text = "" Then
+                            yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
+                            x = x + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, fntHeader, System.Drawing.Brushes.Black, 360, yPos, New StringFormat())
                         linha = linha + 20
                     End If
@@ -909,6 +913,10 @@ Partial Public Class Anam
                         pri(21) = "foi"
                         ' Second column on the row of "Sente muita sede?", again at the absolute X
                         ' 360.
+                        If ComboBox17.Text = "" Then
+                            yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
+                            x = x + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, fntHeader, System.Drawing.Brushes.Black, 360, yPos, New StringFormat())
                         linha = linha + 20
                     End If
@@ -951,6 +959,10 @@ Partial Public Class Anam
                         pri(22) = "foi"
                         ' This X is offset by leftMargin, unlike the 360 used by the appetite,
                         ' thirst and eye sections.
+                        If ComboBox22.Text = "" Then
+                            yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
+                            x = x + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, fntHeader, System.Drawing.Brushes.Black, leftMargin + 360, yPos, New StringFormat())
                         linha = linha + 20
                     End If
@@ -993,6 +1005,10 @@ Partial Public Class Anam
                         parouno = "23"
                         pri(23) = "foi"
                         ' Second column on the "Enxerga bem?" row, at the absolute X 360.
+                        If ComboBox25.Text = "" Then
+                            yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
+                            x = x + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fntHeader, System.Drawing.Brushes.Black, 360, yPos, New StringFormat())
                         linha = linha + 20
                     End If
