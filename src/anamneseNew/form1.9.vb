@@ -745,8 +745,12 @@ Partial Public Class form1
                     parouno = "20"
                     pri(20) = "foi"
 
-                    ' Drawn on the same row as "Tem um bom apetite?", because yPos has not moved.
-                    ' The x of 360 is absolute, not offset by the margin.
+                    ' Drawn on the same row as "Tem um bom apetite?", or on a row of its own when
+                    ' that answer is empty. The x of 360 is absolute, not offset by the margin.
+                    If ComboBox14.Text = "" Then
+                        yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
+                        lineCount4 += 1
+                    End If
                     e.Graphics.DrawString("Come muito? " & ComboBox15.Text, lft, Brushes.Black, 360.0F, yPos, New StringFormat)
                     linha = linha + 20
                 End If
@@ -783,6 +787,10 @@ Partial Public Class form1
                     pri(21) = "foi"
 
                     ' Same row as the thirst answer, in the right column at x = 360.
+                    If ComboBox17.Text = "" Then
+                        yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
+                        lineCount4 += 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, lft, Brushes.Black, 360.0F, yPos, New StringFormat)
                     linha = linha + 20
                 End If
@@ -818,6 +826,10 @@ Partial Public Class form1
                     parouno = "22"
                     pri(22) = "foi"
                     ' Same row as "Ouve bem?", 360 units right of the left margin.
+                    If ComboBox22.Text = "" Then
+                        yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
+                        lineCount4 += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, lft, Brushes.Black, leftMargin4 + 360.0F, yPos, New StringFormat)
                     linha = linha + 20
                 End If
@@ -850,6 +862,10 @@ Partial Public Class form1
                     parouno = "23"
                     pri(23) = "foi"
                     ' Same row as "Enxerga bem?", at x = 360.
+                    If ComboBox25.Text = "" Then
+                        yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
+                        lineCount4 += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, lft, Brushes.Black, 360.0F, yPos, New StringFormat)
                     linha = linha + 20
                 End If
