@@ -77,6 +77,13 @@ Public Class PatientTests
             End Using
             Assert.Equal(1L, Quantos("paciente", "nome", "TESTE PACIENTE LOGIN SALVAR"))
             Assert.Equal(1L, Quantos("paciente", "nome", "TESTE PACIENTE LOGIN SALVAR OUTRO"))
+            ' a name typed with spaces around it is stored trimmed, and its code is shown
+            Using d As New Dialogs()
+                Salvar(p, " Teste Paciente Login Salvar Espacos ")
+                Assert.Empty(d.Messages())
+            End Using
+            Dim espacos = Rows("SELECT * FROM paciente WHERE nome = ?", "TESTE PACIENTE LOGIN SALVAR ESPACOS")
+            Assert.Equal(CStr(Assert.Single(espacos)("cod")), p.codigu.Text)
         Finally
             p.Close()
         End Try
