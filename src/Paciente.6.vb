@@ -120,7 +120,7 @@ Partial Public Class Paciente
 
     Private Sub CloudStartMenuButton5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim mostro As New selecao
-        selecao.ShowDialog()
+        mostro.ShowDialog()
     End Sub
 
     Private Sub CloudStartMenuButton3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)

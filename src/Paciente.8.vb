@@ -116,7 +116,7 @@ Partial Public Class Paciente
 
     Private Sub KryptonButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton7.Click
         Dim osele As New selecao
-        selecao.ShowDialog()
+        osele.ShowDialog()
     End Sub
 
     Private Sub KryptonButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton8.Click

@@ -225,7 +225,7 @@ Partial Public Class form1
     Private Sub QMenuItem11_MenuItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QMenuEventArgs) Handles QMenuItem11.MenuItemActivated
 
         Dim s As New selecao
-        selecao.ShowDialog()
+        s.ShowDialog()
     End Sub
 
 
@@ -233,7 +233,7 @@ Partial Public Class form1
 
     Private Sub KryptonButton17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton17.Click
         Dim s As New selecao
-        selecao.ShowDialog()
+        s.ShowDialog()
     End Sub
 
     ''' <summary>
