@@ -122,10 +122,11 @@ Partial Public Class Anamnese
 
                     pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
                     ' Estimates the rows the wrapped pain list took, at about 90 characters per
-                    ' printed line. Example: a 250 character list gives Int(2.77) = 2 extra slots.
-                    ' Under 90 characters the quotient is 0, so a fixed 6 slots are added instead.
+                    ' printed line, plus one slot for the label and the 6-unit drop. Example: a 250
+                    ' character list gives Int(2.77) + 1 = 3 extra slots. Under 90 characters the
+                    ' quotient is 0, so a fixed 6 slots are added instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        Cont = Cont + Int(Len(unir.Text) / 90)
+                        Cont = Cont + Int(Len(unir.Text) / 90) + 1
                     Else
                         Cont = Cont + 6
                     End If
@@ -872,7 +873,11 @@ Partial Public Class Anamnese
                         parouno = "20"
                         pri(20) = "foi"
                         ' Drawn at x 360 from the page edge, on the same row as the appetite
-                        ' answer. It takes no slot of its own, so Cont does not move.
+                        ' answer, or in a slot of its own when that answer is empty.
+                        If ComboBox14.Text = "" Then
+                            pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
+                            Cont = Cont + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " + ComboBox15.Text, fontArial, Brushes.Black, 360, pos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -916,7 +921,12 @@ Partial Public Class Anamnese
                     If ComboBox18.Text <> "" Then
                         parouno = "21"
                         pri(21) = "foi"
-                        ' Shares the thirst row at x 360 from the page edge, and takes no slot.
+                        ' Shares the thirst row at x 360 from the page edge, or takes a slot of its
+                        ' own when the thirst answer is empty.
+                        If ComboBox17.Text = "" Then
+                            pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
+                            Cont = Cont + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " + ComboBox18.Text, fontArial, Brushes.Black, 360, pos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -960,6 +970,10 @@ Partial Public Class Anamnese
                         pri(22) = "foi"
                         ' Shares the hearing row, but this x is 360 to the right of the left
                         ' margin, not 360 from the page edge as in the appetite and thirst rows.
+                        If ComboBox22.Text = "" Then
+                            pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
+                            Cont = Cont + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " + senteouvidu.Text, fontArial, Brushes.Black, leftMargin + 360, pos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -998,7 +1012,12 @@ Partial Public Class Anamnese
                     If algoolhos.Text <> "" Then
                         parouno = "23"
                         pri(23) = "foi"
-                        ' Shares the sight row at x 360 from the page edge, and takes no slot.
+                        ' Shares the sight row at x 360 from the page edge, or takes a slot of its
+                        ' own when the sight answer is empty.
+                        If ComboBox25.Text = "" Then
+                            pos = posy + (Cont * fontArial.GetHeight(e.Graphics))
+                            Cont = Cont + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, fontArial, Brushes.Black, 360, pos, New StringFormat)
                         linha = linha + 20
                     End If
