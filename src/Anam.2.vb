@@ -140,11 +140,12 @@ Partial Public Class Anam
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, f, Brushes.Black, rectangle55, strFormat)
                     ylinha = CabecY + cont * f.GetHeight(e.Graphics)
 
-                    ' Rough wrap estimate: one extra row per 90 characters of the joined list, not
-                    ' counting the label. A 250-character list adds Int(2.77) = 2 rows. Anything
-                    ' under 90 characters adds a fixed 6 rows instead.
+                    ' Rough wrap estimate: one extra row per 90 characters of the joined list, plus
+                    ' one row for the label and the 6-unit drop. A 250-character list adds
+                    ' Int(2.77) + 1 = 3 rows. Anything under 90 characters adds a fixed 6 rows
+                    ' instead.
                     If (Int(Len(unir.Text) / 90)) > 0 Then
-                        cont = cont + (Int(Len(unir.Text) / 90))
+                        cont = cont + (Int(Len(unir.Text) / 90)) + 1
                     Else
                         cont = cont + 6
                     End If
@@ -875,8 +876,12 @@ Partial Public Class Anam
                     parouno = "20"
                     pri(20) = "foi"
 
-                    ' Drawn on the same row as the appetite answer, at x 360, without advancing
-                    ' cont. It uses whatever ylinha was last set.
+                    ' Drawn on the same row as the appetite answer, at x 360, or on a row of
+                    ' its own when that answer is empty.
+                    If ComboBox14.Text = "" Then
+                        ylinha = CabecY + cont * f.GetHeight(e.Graphics)
+                        cont = cont + 1
+                    End If
                     e.Graphics.DrawString("Come muito? " & ComboBox15.Text, f, Brushes.Black, 360, ylinha, New StringFormat())
                     linha = linha + 20
                 End If
@@ -920,6 +925,10 @@ Partial Public Class Anam
                     pri(21) = "foi"
 
                     ' Same row as the thirst answer, at x 360.
+                    If ComboBox17.Text = "" Then
+                        ylinha = CabecY + cont * f.GetHeight(e.Graphics)
+                        cont = cont + 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, f, Brushes.Black, 360, ylinha, New StringFormat())
                     linha = linha + 20
                 End If
@@ -962,6 +971,10 @@ Partial Public Class Anam
 
                     ' Placed 360 units right of the left margin, on the same row as the hearing
                     ' answer.
+                    If ComboBox22.Text = "" Then
+                        ylinha = CabecY + cont * f.GetHeight(e.Graphics)
+                        cont = cont + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, f, Brushes.Black, CabecX + 360, ylinha, New StringFormat())
                     linha = linha + 20
                 End If
@@ -1002,6 +1015,10 @@ Partial Public Class Anam
                     parouno = "23"
                     pri(23) = "foi"
 
+                    If ComboBox25.Text = "" Then
+                        ylinha = CabecY + cont * f.GetHeight(e.Graphics)
+                        cont = cont + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, f, Brushes.Black, 360, ylinha, New StringFormat())
                     linha = linha + 20
                 End If
