@@ -113,11 +113,12 @@ Partial Public Class form1
                     e.Graphics.MeasureString("Dores do cliente: " & unir.Text, printFontbolo, sv007z, sf, 50, 15)
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, printFontbolo, System.Drawing.Brushes.Black, rv007, sf)
                     y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
-                    ' Rows used are estimated at 90 characters per printed line, not measured. A
-                    ' 250-character list advances Int(250 / 90) = 2 rows. Under 90 characters the
-                    ' block takes a fixed 6 rows instead.
+                    ' Rows used are estimated at 90 characters per printed line, not measured, plus
+                    ' one row for the label and the 6-unit drop. A 250-character list advances
+                    ' Int(250 / 90) + 1 = 3 rows. Under 90 characters the block takes a fixed 6
+                    ' rows instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        count = count + Int(Len(unir.Text) / 90)
+                        count = count + Int(Len(unir.Text) / 90) + 1
                     Else
                         count = count + 6
                     End If
@@ -770,9 +771,13 @@ Partial Public Class form1
                     If ComboBox15.Text <> "" Then
                         parouno = "20"
                         pri(20) = "foi"
-                        ' Reuses the y of the appetite line and adds no row, so both answers share
-                        ' one row. x = 360 is measured from the drawing origin, not from
-                        ' leftMargin.
+                        ' Reuses the y of the appetite line, so both answers share one row, or
+                        ' takes a row of its own when that answer is empty. x = 360 is measured
+                        ' from the drawing origin, not from leftMargin.
+                        If ComboBox14.Text = "" Then
+                            y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, printFontbolo, System.Drawing.Brushes.Black, 360, y, New StringFormat)
                         linha = linha + 20
                     End If
@@ -808,6 +813,10 @@ Partial Public Class form1
                     If ComboBox18.Text <> "" Then
                         parouno = "21"
                         pri(21) = "foi"
+                        If ComboBox17.Text = "" Then
+                            y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, printFontbolo, System.Drawing.Brushes.Black, 360, y, New StringFormat)
                         linha = linha + 20
                     End If
@@ -843,6 +852,10 @@ Partial Public Class form1
                     If senteouvidu.Text <> "" Then
                         parouno = "22"
                         pri(22) = "foi"
+                        If ComboBox22.Text = "" Then
+                            y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, printFontbolo, System.Drawing.Brushes.Black, leftMargin + 360, y, New StringFormat)
                         linha = linha + 20
                     End If
@@ -878,6 +891,10 @@ Partial Public Class form1
                     If algoolhos.Text <> "" Then
                         parouno = "23"
                         pri(23) = "foi"
+                        If ComboBox25.Text = "" Then
+                            y = topMargin + (count * printFontbolo.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, printFontbolo, System.Drawing.Brushes.Black, 360, y, New StringFormat)
                         linha = linha + 20
                     End If
