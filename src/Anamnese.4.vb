@@ -113,11 +113,11 @@ Partial Public Class Anamnese
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, f9, Brushes.Black, box, strFormat)
                     linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
                     ' Rows for the wrapped text come from its length, not from a measured height.
-                    ' The estimate is about 90 characters per printed row; for example, 200
-                    ' characters adds Int(2.22) = 2 rows. Text under 90 characters takes the fixed
-                    ' branch instead.
+                    ' The estimate is about 90 characters per printed row plus one row for the
+                    ' label and the 6-unit drop; for example, 200 characters adds Int(2.22) + 1 = 3
+                    ' rows. Text under 90 characters takes the fixed branch instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        contLinhas = contLinhas + Int(Len(unir.Text) / 90)
+                        contLinhas = contLinhas + Int(Len(unir.Text) / 90) + 1
                     Else
                         contLinhas = contLinhas + 6
                     End If
@@ -792,7 +792,11 @@ Partial Public Class Anamnese
                         parouno = "20"
                         pri(20) = "foi"
                         ' Drawn on the same row as the appetite answer, at x = 360 from the page
-                        ' edge. It adds no row of its own.
+                        ' edge, or on a row of its own when that answer is empty.
+                        If ComboBox14.Text = "" Then
+                            linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
+                            contLinhas = contLinhas + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, f9, Brushes.Black, 360, linhaAtual, New StringFormat)
                         linha = linha + 20
                     End If
@@ -827,8 +831,12 @@ Partial Public Class Anamnese
                     If ComboBox18.Text <> "" Then
                         parouno = "21"
                         pri(21) = "foi"
-                        ' Same row as the thirst answer, at x = 360 from the page edge. No row is
-                        ' added.
+                        ' Same row as the thirst answer, at x = 360 from the page edge, or a row of
+                        ' its own when that answer is empty.
+                        If ComboBox17.Text = "" Then
+                            linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
+                            contLinhas = contLinhas + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, f9, Brushes.Black, 360, linhaAtual, New StringFormat)
                         linha = linha + 20
                     End If
@@ -863,8 +871,12 @@ Partial Public Class Anamnese
                     If senteouvidu.Text <> "" Then
                         parouno = "22"
                         pri(22) = "foi"
-                        ' Drawn on the hearing answer's row, 360 units right of the left margin.
-                        ' No row is added.
+                        ' Drawn on the hearing answer's row, 360 units right of the left margin,
+                        ' or on a row of its own when that answer is empty.
+                        If ComboBox22.Text = "" Then
+                            linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
+                            contLinhas = contLinhas + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, f9, Brushes.Black, esquerda + 360, linhaAtual, New StringFormat)
                         linha = linha + 20
                     End If
@@ -901,7 +913,12 @@ Partial Public Class Anamnese
                     If algoolhos.Text <> "" Then
                         parouno = "23"
                         pri(23) = "foi"
-                        ' Same row as the vision answer, at x = 360. No row is added.
+                        ' Same row as the vision answer, at x = 360, or a row of its own when that
+                        ' answer is empty.
+                        If ComboBox25.Text = "" Then
+                            linhaAtual = (topo + contLinhas * (f9.GetHeight(e.Graphics)))
+                            contLinhas = contLinhas + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, f9, Brushes.Black, 360, linhaAtual, New StringFormat)
                         linha = linha + 20
                     End If
@@ -1886,9 +1903,9 @@ Partial Public Class Anamnese
             End If
         End If
 
-        ' Physiognomy limit: 26 plus one per listed box left unchecked. With none of the 25 listed
+        ' Physiognomy limit: 25 plus one per listed box left unchecked. With none of the 26 listed
         ' boxes checked the limit is 51, and each checked box lowers it by one.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -1962,6 +1979,9 @@ Partial Public Class Anamnese
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
 
