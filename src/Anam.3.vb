@@ -118,10 +118,11 @@ Partial Class Anam
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, h1, Brushes.Black, pageSizee, spa)
                     filled = v + (linesFilled * h1.GetHeight(e.Graphics))
                     ' The wrapped height is estimated at 90 characters per printed line, not
-                    ' measured. Example: a 250-character list adds Int(2.78) = 2 lines. A list of
-                    ' 89 characters or fewer adds a flat 6 lines.
+                    ' measured, plus one line for the label and the 6-unit drop. Example: a
+                    ' 250-character list adds Int(2.78) + 1 = 3 lines. A list of 89 characters or
+                    ' fewer adds a flat 6 lines.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        linesFilled += Int(Len(unir.Text) / 90)
+                        linesFilled += Int(Len(unir.Text) / 90) + 1
                     Else
                         linesFilled += 6
                     End If
@@ -781,9 +782,13 @@ Partial Class Anam
                 If ComboBox15.Text <> "" Then
                     parouno = "20"
                     pri(20) = "foi"
-                    ' "Come muito?" shares the row of the appetite answer. It is placed at an
-                    ' absolute x of 360, not offset by leftMargin, and does not advance the
-                    ' counter.
+                    ' "Come muito?" shares the row of the appetite answer, or takes a row of
+                    ' its own when that answer is empty. It is placed at an absolute x of 360,
+                    ' not offset by leftMargin.
+                    If ComboBox14.Text = "" Then
+                        filled = v + (linesFilled * h1.GetHeight(e.Graphics))
+                        linesFilled += 1
+                    End If
                     e.Graphics.DrawString("Come muito? " & ComboBox15.Text, h1, Brushes.Black, 360, filled, New StringFormat())
                     linha += 20
                 End If
@@ -820,7 +825,11 @@ Partial Class Anam
                     parouno = "21"
                     pri(21) = "foi"
                     ' "Bebe muito líquido?" shares the row of the thirst answer, at an absolute x
-                    ' of 360, without advancing the counter.
+                    ' of 360, or takes a row of its own when that answer is empty.
+                    If ComboBox17.Text = "" Then
+                        filled = v + (linesFilled * h1.GetHeight(e.Graphics))
+                        linesFilled += 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, h1, Brushes.Black, 360, filled, New StringFormat())
                     linha += 20
                 End If
@@ -855,6 +864,10 @@ Partial Class Anam
                     ' "Sente algo nos ouvidos?" shares the hearing row. Its x is leftMargin + 360,
                     ' offset from the margin, unlike the absolute 360 used for the appetite,
                     ' thirst and sight answers.
+                    If ComboBox22.Text = "" Then
+                        filled = v + (linesFilled * h1.GetHeight(e.Graphics))
+                        linesFilled += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, h1, Brushes.Black, leftMargin + 360, filled, New StringFormat())
                     linha += 20
                 End If
@@ -886,8 +899,12 @@ Partial Class Anam
                 If algoolhos.Text <> "" Then
                     parouno = "23"
                     pri(23) = "foi"
-                    ' "Sente algo nos olhos?" shares the sight row at an absolute x of 360 and
-                    ' does not advance the counter.
+                    ' "Sente algo nos olhos?" shares the sight row at an absolute x of 360, or
+                    ' takes a row of its own when that answer is empty.
+                    If ComboBox25.Text = "" Then
+                        filled = v + (linesFilled * h1.GetHeight(e.Graphics))
+                        linesFilled += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, h1, Brushes.Black, 360, filled, New StringFormat())
                     linha += 20
                 End If
@@ -1875,10 +1892,10 @@ Partial Class Anam
             End If
             unir.Text = ""
         End If
-        ' Physiognomy section. The limit starts at 26 and rises by one per unchecked box among the
-        ' 25 listed, a range of 26 to 51. The low base leaves room for the 24 rows the face
+        ' Physiognomy section. The limit starts at 25 and rises by one per unchecked box among the
+        ' 26 listed, a range of 25 to 51. The low base leaves room for the 24 rows the face
         ' picture needs.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -1952,6 +1969,9 @@ Partial Class Anam
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
         ' This test also encloses the tongue and eye sections, up to its matching End If after the
