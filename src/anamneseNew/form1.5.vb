@@ -125,10 +125,11 @@ Partial Public Class form1
                     valor = numero * (fonteNomeEmpresa.GetHeight(e.Graphics))
 
                     ' The wrapped height is estimated from the text length at about 90 characters
-                    ' per row rather than measured. A 200-character list adds Int(200 / 90) = 2
-                    ' rows. Any text under 90 characters reserves a fixed 6 rows instead.
+                    ' per row rather than measured, plus one row for the label and the 6-unit
+                    ' drop. A 200-character list adds Int(200 / 90) + 1 = 3 rows. Any text under
+                    ' 90 characters reserves a fixed 6 rows instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        numero = numero + Int(Len(unir.Text) / 90)
+                        numero = numero + Int(Len(unir.Text) / 90) + 1
                     Else
                         numero = numero + 6
                     End If
@@ -840,7 +841,12 @@ Partial Public Class form1
                     pri(20) = "foi"
 
                     ' This answer is drawn at the fixed x = 360 with the valor left by the
-                    ' appetite answer, so the two share one row. numero does not move for it.
+                    ' appetite answer, so the two share one row. With no appetite answer it
+                    ' takes a row of its own.
+                    If ComboBox14.Text = "" Then
+                        valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
+                        numero = numero + 1
+                    End If
                     e.Graphics.DrawString("Come muito? " & ComboBox15.Text, fonteNomeEmpresa, Brushes.Black, 360, valor, New StringFormat())
                     linha = linha + 20
 
@@ -887,6 +893,10 @@ Partial Public Class form1
                     pri(21) = "foi"
 
                     ' This answer shares the row of the previous answer, at the fixed x = 360.
+                    If ComboBox17.Text = "" Then
+                        valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
+                        numero = numero + 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, fonteNomeEmpresa, Brushes.Black, 360, valor, New StringFormat())
                     linha = linha + 20
 
@@ -935,6 +945,10 @@ Partial Public Class form1
 
                     ' Unlike sections 20 and 21, this x is measured from the left margin, 360
                     ' units in.
+                    If ComboBox22.Text = "" Then
+                        valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
+                        numero = numero + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, fonteNomeEmpresa, Brushes.Black, leftMargin + 360, valor, New StringFormat())
                     linha = linha + 20
 
@@ -980,6 +994,10 @@ Partial Public Class form1
                     pri(23) = "foi"
 
                     ' This answer shares the row of the previous answer, at the fixed x = 360.
+                    If ComboBox25.Text = "" Then
+                        valor = (numero * fonteNomeEmpresa.GetHeight(e.Graphics))
+                        numero = numero + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fonteNomeEmpresa, Brushes.Black, 360, valor, New StringFormat())
                     linha = linha + 20
 
@@ -2020,8 +2038,8 @@ Partial Public Class form1
             End If
         End If
 
-        paradiminuir = 26
-        ' Limit for section 35, face: 26 plus one for each of its 25 counted boxes left unchecked,
+        paradiminuir = 25
+        ' Limit for section 35, face: 25 plus one for each of its 26 counted boxes left unchecked,
         ' at most 51.
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
@@ -2096,6 +2114,9 @@ Partial Public Class form1
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
 
