@@ -100,11 +100,11 @@ Partial Public Class Anam
                     e.Graphics.MeasureString("Dores do cliente: " & unir.Text, fnt9n, printAreaManualSizeF, st, 50, 15)
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, fnt9n, Brushes.Black, printAreaManualRectangle1, st)
                     spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
-                    ' Rows for the wrapped list are estimated at one per 90 characters, truncated.
-                    ' A 250-character list adds Int(2.77) = 2 rows, and any list under 90
-                    ' characters adds a fixed 6.
+                    ' Rows for the wrapped list are estimated at one per 90 characters, truncated,
+                    ' plus one for the label and the 6-unit drop. A 250-character list adds
+                    ' Int(2.77) + 1 = 3 rows, and any list under 90 characters adds a fixed 6.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        count1 += CInt(Int(Len(unir.Text) / 90))
+                        count1 += CInt(Int(Len(unir.Text) / 90)) + 1
                     Else
                         count1 += 6
                     End If
@@ -801,9 +801,13 @@ Partial Public Class Anam
                         pri(20) = "foi"
 
 
-                        ' This answer has no row of its own. It reuses the last spaceDiff at
-                        ' absolute x 360, not offset by leftMargin, so when ComboBox14 has text it
-                        ' shares that answer's row.
+                        ' This answer reuses the spaceDiff of the appetite answer at absolute x 360,
+                        ' not offset by leftMargin, so it shares that answer's row. When ComboBox14
+                        ' is empty it takes a row of its own.
+                        If ComboBox14.Text = "" Then
+                            spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
+                            count1 += 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, fnt9n, Brushes.Black, 360, spaceDiff, New StringFormat)
                         linha = linha + 20
 
@@ -857,6 +861,10 @@ Partial Public Class Anam
 
                         ' This shares the row of the thirst answer at absolute x 360, in the same
                         ' way as the appetite line above.
+                        If ComboBox17.Text = "" Then
+                            spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
+                            count1 += 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, fnt9n, Brushes.Black, 360, spaceDiff, New StringFormat)
                         linha = linha + 20
 
@@ -909,6 +917,10 @@ Partial Public Class Anam
                         ' This second answer shares the hearing answer's row, but at leftMargin +
                         ' 360, so unlike the appetite and thirst lines it moves with the left
                         ' margin.
+                        If ComboBox22.Text = "" Then
+                            spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
+                            count1 += 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, fnt9n, Brushes.Black, leftMargin + 360, spaceDiff, New StringFormat)
                         linha = linha + 20
 
@@ -959,6 +971,10 @@ Partial Public Class Anam
                         pri(23) = "foi"
 
                         ' This shares the sight answer's row at absolute x 360.
+                        If ComboBox25.Text = "" Then
+                            spaceDiff = topMargin + (count1 * fnt9n.GetHeight(e.Graphics))
+                            count1 += 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fnt9n, Brushes.Black, 360, spaceDiff, New StringFormat)
                         linha = linha + 20
 
@@ -1851,8 +1867,8 @@ Partial Public Class Anam
         End If
         '*****************************************************
 
-        paradiminuir = 26
-        ' The face limit starts at 26 and gains one for each of the 25 boxes counted here that is
+        paradiminuir = 25
+        ' The face limit starts at 25 and gains one for each of the 26 boxes counted here that is
         ' unchecked, so with none checked the face section may start at row 50.
         If CheckBox67.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox66.Checked = False Then paradiminuir = paradiminuir + 1
@@ -1882,6 +1898,7 @@ Partial Public Class Anam
         If CheckBox255.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox254.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox253.Checked = False Then paradiminuir = paradiminuir + 1
+        If CheckBox80.Checked = False Then paradiminuir = paradiminuir + 1
         '*****
         If count1 < paradiminuir Then
             ' This is the same minimum start row of 9 as the symptoms block.
