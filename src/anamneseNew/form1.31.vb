@@ -139,11 +139,11 @@ Partial Public Class form1
 
                     contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
                     ' Rows for the wrapped list are estimated at 90 characters per printed line,
-                    ' counting only the list and not the label. Example: a 200-character list adds
-                    ' Int(200 / 90) = 2 rows. Anything under 90 characters takes the Else branch
-                    ' and adds 6.
+                    ' plus one row for the label and the 6-unit drop. Example: a 200-character
+                    ' list adds Int(200 / 90) + 1 = 3 rows. Anything under 90 characters takes the
+                    ' Else branch and adds 6.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        c = c + Int(Len(unir.Text) / 90)
+                        c = c + Int(Len(unir.Text) / 90) + 1
                     Else
                         c = c + 6
                     End If
@@ -892,9 +892,13 @@ Partial Public Class form1
                     parouno = "20"
 
                     pri(20) = "foi"
-                    ' Drawn at page x 360 on the same row as the appetite answer, without
-                    ' advancing c. The 360 is measured from the page's left edge, not from
-                    ' leftMargin.
+                    ' Drawn at page x 360 on the same row as the appetite answer, or on a row
+                    ' of its own when that answer is empty. The 360 is measured from the page's
+                    ' left edge, not from leftMargin.
+                    If ComboBox14.Text = "" Then
+                        contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
+                        c = c + 1
+                    End If
                     e.Graphics.DrawString("Come muito? " + ComboBox15.Text, prim, Brushes.Black, 360, contalinha, New StringFormat())
                     linha += 20
 
@@ -939,7 +943,12 @@ Partial Public Class form1
                     parouno = "21"
 
                     pri(21) = "foi"
-                    ' Page x 360, on the row of the thirst answer; c is not advanced.
+                    ' Page x 360, on the row of the thirst answer, or on its own row when that
+                    ' answer is empty.
+                    If ComboBox17.Text = "" Then
+                        contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
+                        c = c + 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " + ComboBox18.Text, prim, Brushes.Black, 360, contalinha, New StringFormat())
                     linha += 20
 
@@ -982,6 +991,10 @@ Partial Public Class form1
                     pri(22) = "foi"
                     ' Offset is leftMargin + 360, so this answer sits further right than the x 360
                     ' used in sections 20, 21 and 23 by the width of the left margin.
+                    If ComboBox22.Text = "" Then
+                        contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
+                        c = c + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " + senteouvidu.Text, prim, Brushes.Black, leftMargin + 360, contalinha, New StringFormat())
                     linha += 20
                 End If
@@ -1024,7 +1037,12 @@ Partial Public Class form1
                     parouno = "23"
 
                     pri(23) = "foi"
-                    ' Page x 360, on the row of the vision answer; c is not advanced.
+                    ' Page x 360, on the row of the vision answer, or on its own row when that
+                    ' answer is empty.
+                    If ComboBox25.Text = "" Then
+                        contalinha = linhaX + c * Prim.GetHeight(e.Graphics)
+                        c = c + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, prim, Brushes.Black, 360, contalinha, New StringFormat())
                     linha += 20
                 End If
@@ -2136,7 +2154,7 @@ Partial Public Class form1
             End If
         End If
         '28
-        paradiminuir = 26
+        paradiminuir = 25
         If Me.CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -2211,6 +2229,9 @@ Partial Public Class form1
             paradiminuir = paradiminuir + 1
         End If
         If Me.CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If Me.CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
         ' Sections 35, 36 and 37 (face, tongue and eye) all sit inside this gate. When the face
