@@ -131,10 +131,10 @@ Partial Public Class Anamnese
                     ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
 
                     ' Rows for wrapped text are estimated at 90 characters per line from the
-                    ' joined list alone; the label is not counted. A 250-character list adds 2
-                    ' rows, while anything under 90 characters adds a flat 6 rows.
+                    ' joined list, plus one row for the label and the 6-unit drop. A 250-character
+                    ' list adds 3 rows, while anything under 90 characters adds a flat 6 rows.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        o = o + Int(Len(unir.Text) / 90)
+                        o = o + Int(Len(unir.Text) / 90) + 1
                     Else
                         o = o + 6
                     End If
@@ -834,8 +834,12 @@ Partial Public Class Anamnese
                         pri(20) = "foi"
 
                         ' Printed on the same row as the appetite answer, in a second column at x
-                        ' = 360 page units from the page edge rather than from the margin. o is
-                        ' not advanced.
+                        ' = 360 page units from the page edge rather than from the margin. With no
+                        ' appetite answer it takes a row of its own.
+                        If ComboBox14.Text = "" Then
+                            ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
+                            o = o + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, Arial9Bold, Brushes.Black, 360, ok, New StringFormat)
                         linha = linha + 20
 
@@ -871,7 +875,11 @@ Partial Public Class Anamnese
                         pri(21) = "foi"
 
                         ' Second column on the row of the thirst answer, at x = 360 from the page
-                        ' edge. o is not advanced.
+                        ' edge, or on a row of its own when that answer is empty.
+                        If ComboBox17.Text = "" Then
+                            ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
+                            o = o + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, Arial9Bold, Brushes.Black, 360, ok, New StringFormat)
                         linha = linha + 20
 
@@ -909,6 +917,10 @@ Partial Public Class Anamnese
 
                         ' This answer is offset 360 from the left margin, not from the page edge
                         ' like the other second-column answers.
+                        If ComboBox22.Text = "" Then
+                            ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
+                            o = o + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, Arial9Bold, Brushes.Black, esquerdoPagina + 360, ok, New StringFormat)
                         linha = linha + 20
 
@@ -945,6 +957,10 @@ Partial Public Class Anamnese
                         pri(23) = "foi"
 
                         ' Second column at x = 360 on the row of the vision answer.
+                        If ComboBox25.Text = "" Then
+                            ok = meiodapagina + (o * Arial9Bold.GetHeight(e.Graphics))
+                            o = o + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, Arial9Bold, Brushes.Black, 360, ok, New StringFormat)
                         linha = linha + 20
 
@@ -1978,9 +1994,9 @@ Partial Public Class Anamnese
                 unir.Text = ""
             End If
         End If
-        ' Base 26 plus one per unchecked face box among the 25 counted. With 10 checked, the
+        ' Base 25 plus one per unchecked face box among the 26 counted. With 10 checked, the
         ' section starts only while o < 41.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -2054,6 +2070,9 @@ Partial Public Class Anamnese
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
         ' The tongue and eye sections are nested inside this check, so they are considered only
