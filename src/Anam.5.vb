@@ -130,11 +130,12 @@ Partial Public Class Anam
                     ' single-row DrawString calls that take an x,y point do not wrap.
                     e.Graphics.DrawString("Dores do cliente: " + unir.Text, fonte, Brushes.Black, b9, strFormat)
                     vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
-                    ' The rows a wrapped paragraph uses are estimated at one per 90 characters. A
-                    ' 200-character list moves the counter Int(200 / 90) = 2 rows. Anything under
-                    ' 90 characters reserves a fixed 6 rows instead.
+                    ' The rows a wrapped paragraph uses are estimated at one per 90 characters,
+                    ' plus one for the label and the 6-unit drop. A 200-character list moves the
+                    ' counter Int(200 / 90) + 1 = 3 rows. Anything under 90 characters reserves a
+                    ' fixed 6 rows instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        numeroPagina = numeroPagina + Int(Len(unir.Text) / 90)
+                        numeroPagina = numeroPagina + Int(Len(unir.Text) / 90) + 1
                     Else
                         numeroPagina = numeroPagina + 6
                     End If
@@ -820,9 +821,12 @@ Partial Public Class Anam
                     If ComboBox15.Text <> "" Then
                         parouno = "20"
                         pri(20) = "foi"
-                        ' "Come muito?" reuses the appetite row's vPos at x = 360 and consumes no
-                        ' row of its own. When ComboBox14 is empty, it lands on whatever row vPos
-                        ' last held.
+                        ' "Come muito?" reuses the appetite row's vPos at x = 360. When ComboBox14
+                        ' is empty, it takes a row of its own.
+                        If ComboBox14.Text = "" Then
+                            vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
+                            numeroPagina = numeroPagina + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " + ComboBox15.Text, fonte, Brushes.Black, 360.0F, vPos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -863,7 +867,12 @@ Partial Public Class Anam
                     If ComboBox18.Text <> "" Then
                         parouno = "21"
                         pri(21) = "foi"
-                        ' "Bebe muito líquido?" shares the thirst row at x = 360 and takes no row.
+                        ' "Bebe muito líquido?" shares the thirst row at x = 360, or takes a row of
+                        ' its own when that answer is empty.
+                        If ComboBox17.Text = "" Then
+                            vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
+                            numeroPagina = numeroPagina + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " + ComboBox18.Text, fonte, Brushes.Black, 360.0F, vPos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -901,6 +910,10 @@ Partial Public Class Anam
                         pri(22) = "foi"
                         ' This answer shares the hearing row. It is placed 360 units to the right
                         ' of marginLeft rather than at a fixed x.
+                        If ComboBox22.Text = "" Then
+                            vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
+                            numeroPagina = numeroPagina + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " + senteouvidu.Text, fonte, Brushes.Black, marginLeft + 360.0F, vPos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -935,7 +948,12 @@ Partial Public Class Anam
                     If algoolhos.Text <> "" Then
                         parouno = "23"
                         pri(23) = "foi"
-                        ' This answer shares the vision row at x = 360 and takes no row.
+                        ' This answer shares the vision row at x = 360, or takes a row of its own
+                        ' when that answer is empty.
+                        If ComboBox25.Text = "" Then
+                            vPos = hPos + (numeroPagina * fonte.GetHeight(e.Graphics))
+                            numeroPagina = numeroPagina + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, fonte, Brushes.Black, 360.0F, vPos, New StringFormat)
                         linha = linha + 20
                     End If
@@ -1975,7 +1993,7 @@ Partial Public Class Anam
 
         '******************************
         'FISIOGNOMONIA
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
@@ -2051,7 +2069,10 @@ Partial Public Class Anam
         If CheckBox253.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
-        ' The face section's limit is 26 plus one per unchecked box. With all 25 boxes clear that
+        If CheckBox80.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        ' The face section's limit is 25 plus one per unchecked box. With all 26 boxes clear that
         ' is 51, and each checked box lowers it by one. The tongue and eye sections further down
         ' sit inside this If. When this check fails, acabou(35), acabou(36) and acabou(37) all
         ' stay unset.
