@@ -93,11 +93,11 @@ Partial Public Class form1
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, cellFont, Brushes.Black, RectF3, stringFormat)
                     celHeight = topM + min * cellFont.GetHeight(e.Graphics)
                     ' Rows are estimated from the text length at 90 characters per row, not
-                    ' measured. 250 characters gives Int(2.78) = 2 more rows, while anything under
-                    ' 90 characters reserves a fixed 6. The "Dores do cliente: " prefix is not
-                    ' counted.
+                    ' measured, plus one row for the "Dores do cliente: " label and the 6-unit
+                    ' drop. 250 characters gives Int(2.78) + 1 = 3 more rows, while anything under
+                    ' 90 characters reserves a fixed 6.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        min = min + Int(Len(unir.Text) / 90)
+                        min = min + Int(Len(unir.Text) / 90) + 1
                     Else
                         min = min + 6
                     End If
@@ -722,9 +722,13 @@ Partial Public Class form1
                     If ComboBox15.Text <> "" Then
                         parouno = "20"
                         pri(20) = "foi"
-                        ' Drawn on the same row as the appetite answer (celHeight is not
-                        ' recomputed), in a second column at x = 360 page units. This position is
-                        ' absolute, not offset from leftM.
+                        ' Drawn on the same row as the appetite answer, or on a row of its own
+                        ' when that answer is empty, in a second column at x = 360 page units. This
+                        ' position is absolute, not offset from leftM.
+                        If ComboBox14.Text = "" Then
+                            celHeight = topM + min * cellFont.GetHeight(e.Graphics)
+                            min = min + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, cellFont, Brushes.Black, 360, celHeight, New StringFormat())
                         linha = linha + 20
                     End If
@@ -758,6 +762,10 @@ Partial Public Class form1
                         parouno = "21"
                         pri(21) = "foi"
                         ' Shares the row of the thirst answer, at the absolute x = 360.
+                        If ComboBox17.Text = "" Then
+                            celHeight = topM + min * cellFont.GetHeight(e.Graphics)
+                            min = min + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, cellFont, Brushes.Black, 360, celHeight, New StringFormat())
                         linha = linha + 20
                     End If
@@ -792,6 +800,10 @@ Partial Public Class form1
                         pri(22) = "foi"
                         ' Shares the row of the hearing answer, but at leftM + 360 rather than at
                         ' an absolute x.
+                        If ComboBox22.Text = "" Then
+                            celHeight = topM + min * cellFont.GetHeight(e.Graphics)
+                            min = min + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, cellFont, Brushes.Black, leftM + 360, celHeight, New StringFormat())
                         linha = linha + 20
                     End If
@@ -825,6 +837,10 @@ Partial Public Class form1
                         parouno = "23"
                         pri(23) = "foi"
                         ' Shares the row of the eyesight answer, at the absolute x = 360.
+                        If ComboBox25.Text = "" Then
+                            celHeight = topM + min * cellFont.GetHeight(e.Graphics)
+                            min = min + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, cellFont, Brushes.Black, 360, celHeight, New StringFormat())
                         linha = linha + 20
                     End If
@@ -1806,8 +1822,8 @@ Partial Public Class form1
             End If
         End If
         'Fisiognomonia - Observar a face na página 15 colorido -
-        paradiminuir = 26
-        ' Base 26 plus 25 boxes gives 51 minus the number checked. The 24-row reserve for the face
+        paradiminuir = 25
+        ' Base 25 plus 26 boxes gives 51 minus the number checked. The 24-row reserve for the face
         ' picture applies after this threshold.
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
@@ -1882,6 +1898,9 @@ Partial Public Class form1
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
         If min < paradiminuir Then
