@@ -155,11 +155,11 @@ Partial Public Class Anamnese
                     ' height of the wrapped text.
                     lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
 
-                    ' The number of extra rows is guessed at about 90 characters per printed line.
-                    ' 200 characters gives Int(2.22) = 2 rows. Under 90 characters, a flat 6 rows
-                    ' are reserved.
+                    ' The number of extra rows is guessed at about 90 characters per printed line,
+                    ' plus one row for the label and the 6-unit drop. 200 characters gives
+                    ' Int(2.22) + 1 = 3 rows. Under 90 characters, a flat 6 rows are reserved.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        countLines = countLines + Int(Len(unir.Text) / 90)
+                        countLines = countLines + Int(Len(unir.Text) / 90) + 1
                     Else
 
                         countLines = countLines + 6
@@ -1171,7 +1171,11 @@ Partial Public Class Anamnese
                         pri(20) = "foi"
 
                         ' The second appetite answer sits at x = 360 on the same row as the first,
-                        ' as a second column, and does not move the cursor.
+                        ' as a second column, or on a row of its own when the first is empty.
+                        If ComboBox14.Text = "" Then
+                            lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
+                            countLines = countLines + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, speHead, Brushes.Black, 360, lineOffsety, New StringFormat)
                         linha = linha + 20
 
@@ -1224,6 +1228,10 @@ Partial Public Class Anamnese
                         pri(21) = "foi"
                         ' Second thirst answer in a second column at x = 360, on the first
                         ' answer's row.
+                        If ComboBox17.Text = "" Then
+                            lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
+                            countLines = countLines + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, speHead, Brushes.Black, 360, lineOffsety, New StringFormat)
                         linha = linha + 20
 
@@ -1276,6 +1284,10 @@ Partial Public Class Anamnese
                         pri(22) = "foi"
                         ' This second column is placed at leftMargin + 360, unlike the absolute
                         ' 360 used for appetite and thirst.
+                        If ComboBox22.Text = "" Then
+                            lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
+                            countLines = countLines + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, speHead, Brushes.Black, leftMargin + 360, lineOffsety, New StringFormat)
                         linha = linha + 20
 
@@ -1327,6 +1339,10 @@ Partial Public Class Anamnese
                         parouno = "23"
                         pri(23) = "foi"
                         ' Second vision answer in the x = 360 column, on the row of the first.
+                        If ComboBox25.Text = "" Then
+                            lineOffsety = textWidth + countLines * (speHead.GetHeight(e.Graphics))
+                            countLines = countLines + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, speHead, Brushes.Black, 360, lineOffsety, New StringFormat)
                         linha = linha + 20
 
@@ -2792,9 +2808,8 @@ Partial Public Class Anamnese
 
         End If
 
-        ' Face fit limit: 26 plus one per unchecked box among 25, so from 26 to 51. CheckBox80
-        ' prints in this section but is not counted here.
-        paradiminuir = 26
+        ' Face fit limit: 25 plus one per unchecked box among 26, so from 25 to 51.
+        paradiminuir = 25
 
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
@@ -2869,6 +2884,9 @@ Partial Public Class Anamnese
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
 
