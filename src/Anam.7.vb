@@ -109,11 +109,11 @@ Partial Class Anam
                 e.Graphics.DrawString("Dores do cliente: " & unir.Text, fonteTexto, Brushes.Black, rectDores, formatoQuebra)
                 yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
                 ' The number of wrapped lines is guessed at 90 characters per printed line, and
-                ' the counter is advanced by that many rows. Example: 250 characters gives
-                ' Int(2.77) = 2 extra rows. Any text under 90 characters gets a fixed 6 rows
-                ' instead.
+                ' the counter is advanced by that many rows plus one for the label and the 6-unit
+                ' drop. Example: 250 characters gives Int(2.77) + 1 = 3 extra rows. Any text
+                ' under 90 characters gets a fixed 6 rows instead.
                 If Int(Len(unir.Text) / 90) > 0 Then
-                    nLinha = CInt(nLinha + Int(Len(unir.Text) / 90))
+                    nLinha = CInt(nLinha + Int(Len(unir.Text) / 90) + 1)
                 Else
                     nLinha += 6
                 End If
@@ -714,8 +714,12 @@ Partial Class Anam
                 If ComboBox15.Text <> "" Then
                     Module1.parouno = "20"
                     Module1.pri(20) = "foi"
-                    ' Drawn at x = 360 page units on the same row as the question before it, so it
-                    ' takes no row of its own and nLinha does not move.
+                    ' Drawn at x = 360 page units on the same row as the question before it, or
+                    ' on a row of its own when that question has no answer.
+                    If ComboBox14.Text = "" Then
+                        yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
+                        nLinha += 1
+                    End If
                     e.Graphics.DrawString("Come muito? " & ComboBox15.Text, fonteTexto, Brushes.Black, 360, yPos, New StringFormat())
                     linha = linha + 20
                 End If
@@ -749,8 +753,12 @@ Partial Class Anam
                 If ComboBox18.Text <> "" Then
                     Module1.parouno = "21"
                     Module1.pri(21) = "foi"
-                    ' Right-hand column at x = 360 on the same row as the thirst question. It does
-                    ' not advance nLinha.
+                    ' Right-hand column at x = 360 on the same row as the thirst question, or on
+                    ' a row of its own when that question has no answer.
+                    If ComboBox17.Text = "" Then
+                        yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
+                        nLinha += 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, fonteTexto, Brushes.Black, 360, yPos, New StringFormat())
                     linha = linha + 20
                 End If
@@ -784,6 +792,10 @@ Partial Class Anam
                     Module1.pri(22) = "foi"
                     ' Offset 360 from the left margin, not from the page edge, so it sits as far
                     ' right as the margin is wide.
+                    If ComboBox22.Text = "" Then
+                        yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
+                        nLinha += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, fonteTexto, Brushes.Black, margemEsq + 360, yPos, New StringFormat())
                     linha = linha + 20
                 End If
@@ -818,6 +830,10 @@ Partial Class Anam
                     Module1.pri(23) = "foi"
                     ' Right-hand column at x = 360 page units, sharing the row of the vision
                     ' question.
+                    If ComboBox25.Text = "" Then
+                        yPos = pos + nLinha * fonteTexto.GetHeight(e.Graphics)
+                        nLinha += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fonteTexto, Brushes.Black, 360, yPos, New StringFormat())
                     linha = linha + 20
                 End If
@@ -1594,9 +1610,9 @@ Partial Class Anam
             unir.Text = ""
         End If
 
-        ' Face reading section: threshold 26 + 25 - checked = 51 - checked. Example: 6 boxes
+        ' Face reading section: threshold 25 + 26 - checked = 51 - checked. Example: 6 boxes
         ' checked gives nLinha < 45.
-        paradiminuir = 26
+        paradiminuir = 25
         If Not CheckBox67.Checked Then paradiminuir = paradiminuir + 1
         If Not CheckBox66.Checked Then paradiminuir = paradiminuir + 1
         If Not CheckBox65.Checked Then paradiminuir = paradiminuir + 1
@@ -1622,6 +1638,7 @@ Partial Class Anam
         If Not CheckBox255.Checked Then paradiminuir = paradiminuir + 1
         If Not CheckBox254.Checked Then paradiminuir = paradiminuir + 1
         If Not CheckBox253.Checked Then paradiminuir = paradiminuir + 1
+        If Not CheckBox80.Checked Then paradiminuir = paradiminuir + 1
         ' This gate also encloses the tongue and eye blocks. If the face section does not fit,
         ' neither of those is considered on this pass, and acabou(36) and acabou(37) stay unset.
         If nLinha < paradiminuir Then
