@@ -145,10 +145,10 @@ Partial Public Class form1
 
                     altura = lines * f.GetHeight(e.Graphics)
                     ' The rows reserved come from the character count, not from the drawn height.
-                    ' That is one row per full 90 characters of the joined list, with the label
-                    ' not counted. A 200-character list adds 2 rows. A list under 90 characters
-                    ' gives 0, so 6 rows are reserved instead.
-                    lines += If(Int(Len(unir.Text) / 90) > 0, Int(Len(unir.Text) / 90), 6)
+                    ' That is one row per full 90 characters of the joined list, plus one for the
+                    ' label and the 6-unit drop. A 200-character list adds 3 rows. A list under 90
+                    ' characters gives 0, so 6 rows are reserved instead.
+                    lines += If(Int(Len(unir.Text) / 90) > 0, Int(Len(unir.Text) / 90) + 1, 6)
 
                     ' The second question sits inside the pri(7) block, so it is drawn only on the
                     ' same call as the pain list.
@@ -864,8 +864,13 @@ Partial Public Class form1
                     parouno = "20"
                     pri(20) = "foi"
 
-                    ' Uses the current altura without advancing lines, so this answer shares the
-                    ' row above at x 360. That x is an absolute position, not an offset from w.
+                    ' Uses the altura of the row above, so this answer shares it at x 360, or
+                    ' takes a row of its own when that answer is empty. That x is an absolute
+                    ' position, not an offset from w.
+                    If ComboBox14.Text = "" Then
+                        altura = lines * f.GetHeight(e.Graphics)
+                        lines += 1
+                    End If
                     e.Graphics.DrawString("Come muito? " & ComboBox15.Text, f, Brushes.Black, 360, altura)
 
                     linha += 20
@@ -916,6 +921,10 @@ Partial Public Class form1
                     pri(21) = "foi"
 
                     ' Shares the "Sente muita sede?" row at the fixed x of 360.
+                    If ComboBox17.Text = "" Then
+                        altura = lines * f.GetHeight(e.Graphics)
+                        lines += 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, f, Brushes.Black, 360, altura)
 
                     linha += 20
@@ -964,6 +973,10 @@ Partial Public Class form1
 
                     ' Placed at w + 360, so unlike the fixed 360 in the blocks above it moves with
                     ' the left margin.
+                    If ComboBox22.Text = "" Then
+                        altura = lines * f.GetHeight(e.Graphics)
+                        lines += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, f, Brushes.Black, w + 360, altura)
                     linha += 20
 
@@ -1007,6 +1020,10 @@ Partial Public Class form1
                     pri(23) = "foi"
 
                     ' Shares the "Enxerga bem?" row at the fixed x of 360.
+                    If ComboBox25.Text = "" Then
+                        altura = lines * f.GetHeight(e.Graphics)
+                        lines += 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, f, Brushes.Black, 360, altura)
 
                     linha += 20
@@ -1907,9 +1924,9 @@ Partial Public Class form1
             End If
         End If
 
-        ' The limit is 26 plus one per unchecked box among the 25 counted here. The last item row
+        ' The limit is 25 plus one per unchecked box among the 26 counted here. The last item row
         ' is capped at 50.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then paradiminuir += 1
         If CheckBox66.Checked = False Then paradiminuir += 1
         If CheckBox65.Checked = False Then paradiminuir += 1
@@ -1935,6 +1952,7 @@ Partial Public Class form1
         If CheckBox255.Checked = False Then paradiminuir += 1
         If CheckBox254.Checked = False Then paradiminuir += 1
         If CheckBox253.Checked = False Then paradiminuir += 1
+        If CheckBox80.Checked = False Then paradiminuir += 1
 
         ' This If also encloses the tongue section and the eye section below it, down to the End
         ' If just before the Xi palpation. If this check fails, none of the three are tried on
