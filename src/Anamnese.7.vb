@@ -897,7 +897,11 @@ Partial Public Class Anamnese
 
                     ' This answer shares the row of the first appetite answer. It is set 360 units
                     ' from the left of the drawing origin, not from the margin as areaS is. If
-                    ' ComboBox14 is empty, alturaimp still holds the row last computed above.
+                    ' ComboBox14 is empty, it takes a row of its own.
+                    If ComboBox14.Text = "" Then
+                        alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
+                        registro = registro + 1
+                    End If
                     e.Graphics.DrawString("Come muito? " + ComboBox15.Text, TextoNeg, Brushes.Black, 360, alturaimp, New StringFormat())
                     linha = linha + 20
 
@@ -937,6 +941,10 @@ Partial Public Class Anamnese
                     pri(21) = "foi"
                     ' This uses the same placement as "Come muito?": the row of the thirst answer,
                     ' 360 units from the origin.
+                    If ComboBox17.Text = "" Then
+                        alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
+                        registro = registro + 1
+                    End If
                     e.Graphics.DrawString("Bebe muito líquido? " + ComboBox18.Text, TextoNeg, Brushes.Black, 360, alturaimp, New StringFormat())
                     linha = linha + 20
 
@@ -976,6 +984,10 @@ Partial Public Class Anamnese
 
                     ' This answer is placed 360 units right of the left margin (areaS + 360), on
                     ' the row of the hearing answer.
+                    If ComboBox22.Text = "" Then
+                        alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
+                        registro = registro + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos ouvidos? " + senteouvidu.Text, TextoNeg, Brushes.Black, areaS + 360, alturaimp, New StringFormat())
                     linha = linha + 20
 
@@ -1015,6 +1027,10 @@ Partial Public Class Anamnese
 
                     ' This uses the same placement as "Come muito?": 360 units from the origin, on
                     ' the row of the vision answer.
+                    If ComboBox25.Text = "" Then
+                        alturaimp = desanterior + (registro * TextoNeg.GetHeight(e.Graphics))
+                        registro = registro + 1
+                    End If
                     e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, TextoNeg, Brushes.Black, 360, alturaimp, New StringFormat())
                     linha = linha + 20
 
