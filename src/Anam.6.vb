@@ -747,7 +747,11 @@ Partial Public Class Anam
                         parouno = "20"
                         pri(20) = "foi"
                         ' Shares the row of the previous answer at a fixed x of 360 from the
-                        ' page edge, so no count6 step follows.
+                        ' page edge, or takes a row of its own when that answer is empty.
+                        If ComboBox14.Text = "" Then
+                            yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
+                            count6 += 1
+                        End If
                         e.Graphics.DrawString("Come muito? " & ComboBox15.Text, fontToUse6, Brushes.Black, 360, yPos6, New StringFormat)
                         linha = linha + 20
                     End If
@@ -785,8 +789,12 @@ Partial Public Class Anam
                     If ComboBox18.Text <> "" Then
                         parouno = "21"
                         pri(21) = "foi"
-                        ' Second column on the thirst row, at a fixed x of 360, with no row
-                        ' step.
+                        ' Second column on the thirst row, at a fixed x of 360, or on a row of
+                        ' its own when that answer is empty.
+                        If ComboBox17.Text = "" Then
+                            yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
+                            count6 += 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " & ComboBox18.Text, fontToUse6, Brushes.Black, 360, yPos6, New StringFormat)
                         linha = linha + 20
                     End If
@@ -823,7 +831,11 @@ Partial Public Class Anam
                         pri(22) = "foi"
 
                         ' Second column on the "Ouve bem?" row, offset 360 from the left
-                        ' margin, with no row step.
+                        ' margin, or on a row of its own when that answer is empty.
+                        If ComboBox22.Text = "" Then
+                            yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
+                            count6 += 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " & senteouvidu.Text, fontToUse6, Brushes.Black, leftMargin6 + 360, yPos6, New StringFormat)
                         linha = linha + 20
 
@@ -859,8 +871,12 @@ Partial Public Class Anam
                     If algoolhos.Text <> "" Then
                         parouno = "23"
                         pri(23) = "foi"
-                        ' Second column on the "Enxerga bem?" row, at a fixed x of 360, with
-                        ' no row step.
+                        ' Second column on the "Enxerga bem?" row, at a fixed x of 360, or on
+                        ' a row of its own when that answer is empty.
+                        If ComboBox25.Text = "" Then
+                            yPos6 = topMargin6 + (count6 * fontToUse6.GetHeight(e.Graphics))
+                            count6 += 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " & algoolhos.Text, fontToUse6, Brushes.Black, 360, yPos6, New StringFormat)
                         linha = linha + 20
                     End If
