@@ -748,8 +748,12 @@ Partial Public Class form1
                     If ComboBox15.Text <> "" Then
                         parouno = "20"
                         pri(20) = "foi"
-                        ' Drawn on the same row y as the appetite answer, at a fixed x of 360, so
-                        ' it takes no row of its own.
+                        ' Drawn on the same row y as the appetite answer, at a fixed x of 360, or
+                        ' on a row of its own when that answer is empty.
+                        If ComboBox14.Text = "" Then
+                            y = topM + (count * pdfont.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Come muito? " + ComboBox15.Text, pdfont, Brushes.Black, 360, y, New StringFormat())
                         linha = linha + 20
                     End If
@@ -784,6 +788,10 @@ Partial Public Class form1
                     If ComboBox18.Text <> "" Then
                         parouno = "21"
                         pri(21) = "foi"
+                        If ComboBox17.Text = "" Then
+                            y = topM + (count * pdfont.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Bebe muito líquido? " + ComboBox18.Text, pdfont, Brushes.Black, 360, y, New StringFormat())
                         linha = linha + 20
                     End If
@@ -818,8 +826,12 @@ Partial Public Class form1
                     If senteouvidu.Text <> "" Then
                         parouno = "22"
                         pri(22) = "foi"
-                        ' Shares the hearing answer's row, 360 units right of the margin, and
-                        ' takes no row of its own.
+                        ' Shares the hearing answer's row, 360 units right of the margin, or
+                        ' takes a row of its own when that answer is empty.
+                        If ComboBox22.Text = "" Then
+                            y = topM + (count * pdfont.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos ouvidos? " + senteouvidu.Text, pdfont, Brushes.Black, leftM + 360, y, New StringFormat())
                         linha = linha + 20
                     End If
@@ -854,8 +866,12 @@ Partial Public Class form1
                     If algoolhos.Text <> "" Then
                         parouno = "23"
                         pri(23) = "foi"
-                        ' Shares the eyesight answer's row at a fixed x of 360 and takes no row of
-                        ' its own.
+                        ' Shares the eyesight answer's row at a fixed x of 360, or takes a row of
+                        ' its own when that answer is empty.
+                        If ComboBox25.Text = "" Then
+                            y = topM + (count * pdfont.GetHeight(e.Graphics))
+                            count = count + 1
+                        End If
                         e.Graphics.DrawString("Sente algo nos olhos? " + algoolhos.Text, pdfont, Brushes.Black, 360, y, New StringFormat())
                         linha = linha + 20
                     End If
