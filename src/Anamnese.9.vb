@@ -129,11 +129,11 @@ Partial Public Class Anamnese
                     e.Graphics.MeasureString("Dores do cliente: " + unir.Text, f9, sizef, strFormat, 50, 15)
                     e.Graphics.DrawString("Dores do cliente: " + unir.Text, f9, Brushes.Black, idea, strFormat)
                     z = y + paginat * f9.GetHeight(e.Graphics)
-                    ' Wrapped height is estimated at about 90 characters per printed line. 200
-                    ' characters add Int(2.2) = 2 lines; text under 90 characters reserves a fixed
-                    ' 6 lines instead.
+                    ' Wrapped height is estimated at about 90 characters per printed line, plus one
+                    ' line for the label and the 6-unit drop. 200 characters add Int(2.2) + 1 = 3
+                    ' lines; text under 90 characters reserves a fixed 6 lines instead.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        paginat = paginat + Int(Len(unir.Text) / 90)
+                        paginat = paginat + Int(Len(unir.Text) / 90) + 1
                     Else
                         paginat = paginat + 6
                     End If
@@ -2058,10 +2058,10 @@ Partial Public Class Anamnese
                 unir.Text = ""
             End If
         End If
-        ' Face limit is 26 plus 25 counted boxes, 51 minus the number checked. The tongue and eye
+        ' Face limit is 25 plus 26 counted boxes, 51 minus the number checked. The tongue and eye
         ' sections further down sit inside this If, so they are reached only when this limit
         ' passes.
-        paradiminuir = 26
+        paradiminuir = 25
         If CheckBox67.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox66.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox65.Checked = False Then paradiminuir = paradiminuir + 1
@@ -2088,6 +2088,7 @@ Partial Public Class Anamnese
         If CheckBox255.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox254.Checked = False Then paradiminuir = paradiminuir + 1
         If CheckBox253.Checked = False Then paradiminuir = paradiminuir + 1
+        If CheckBox80.Checked = False Then paradiminuir = paradiminuir + 1
 
         If paginat < paradiminuir Then
             '###### 35 fisiognomonia
