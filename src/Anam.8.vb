@@ -146,10 +146,11 @@ Partial Public Class Anam
                     e.Graphics.DrawString("Dores do cliente: " & unir.Text, fntHeader, System.Drawing.Brushes.Black, rectPrintingArea, sfWordTrim)
                     yPos = topMargin + (x * fntHeader.GetHeight(e.Graphics))
                     ' Rough wrap estimate at 90 characters per row, with Int flooring the
-                    ' quotient. 179 characters give 1 extra row and 270 give 3. Text under 90
-                    ' characters takes the Else branch and gets a fixed 6 rows.
+                    ' quotient, plus one row for the label and the 6-unit drop. 179 characters
+                    ' give 2 extra rows and 270 give 4. Text under 90 characters takes the Else
+                    ' branch and gets a fixed 6 rows.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        x = x + (Int(Len(unir.Text) / 90))
+                        x = x + (Int(Len(unir.Text) / 90)) + 1
                     Else
                         ' Fixed block of 6 rows for a pain list shorter than 90 characters.
                         x = x + 6
@@ -2048,8 +2049,8 @@ Partial Public Class Anam
         '-----------
         'EEEEEEEE EXAME FISICO
         'Se tiver cabeça na anamnese, mania, faccies na palpaçao coloque fisionomica
-        paradiminuir = 26
-        ' Physiognomy has 25 boxes on a base of 26: nothing ticked gives 51, all ticked gives 26.
+        paradiminuir = 25
+        ' Physiognomy has 26 boxes on a base of 25: nothing ticked gives 51, all ticked gives 25.
         ' The tongue and eye-palpation sections below are nested inside this guard.
         If CheckBox67.Checked = False Then
             paradiminuir = paradiminuir + 1
@@ -2124,6 +2125,9 @@ Partial Public Class Anam
             paradiminuir = paradiminuir + 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir = paradiminuir + 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir = paradiminuir + 1
         End If
         ' When this fails, physiognomy, tongue and eye palpation are all skipped for this call,
