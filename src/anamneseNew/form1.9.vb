@@ -98,11 +98,11 @@ Partial Public Class form1
                     yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
 
                     ' DrawString does not report how many lines it wrapped to, so rows are
-                    ' estimated at 90 characters per line, counting the list text only. Example:
-                    ' 250 characters gives Int(2.78) = 2 extra rows. Anything under 90 characters
-                    ' reserves a fixed 6 rows.
+                    ' estimated at 90 characters per line from the list text, plus one row for the
+                    ' label and the 6-unit drop. Example: 250 characters gives Int(2.78) + 1 = 3
+                    ' extra rows. Anything under 90 characters reserves a fixed 6 rows.
                     If Int(Len(unir.Text) / 90) > 0 Then
-                        lineCount4 = lineCount4 + Int(Len(unir.Text) / 90)
+                        lineCount4 = lineCount4 + Int(Len(unir.Text) / 90) + 1
 
                     Else
                         lineCount4 += 6
@@ -1846,9 +1846,9 @@ Partial Public Class form1
         End If
         'FISIOGNOMONIA
 
-        paradiminuir = 26
+        paradiminuir = 25
 
-        ' Fisiognomonia limit: 26 plus one per unchecked box among the 25 listed. With none
+        ' Fisiognomonia limit: 25 plus one per unchecked box among the 26 listed. With none
         ' checked it is 51, and each checked listed box lowers it by one.
         If CheckBox67.Checked = False Then
             paradiminuir += 1
@@ -1923,6 +1923,9 @@ Partial Public Class form1
             paradiminuir += 1
         End If
         If CheckBox253.Checked = False Then
+            paradiminuir += 1
+        End If
+        If CheckBox80.Checked = False Then
             paradiminuir += 1
         End If
         ' The tongue and iris blocks below sit inside this If, so they are only tried on a call
