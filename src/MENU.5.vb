@@ -69,13 +69,11 @@ Partial Public Class MENU
         abrindo.Show()
         Try
             rt.textor.LoadFile(dir & "\materias\" & "Constitucional.rtf", RichTextBoxStreamType.RichText)
-        Catch
+            rt.faixa.BackColor = Color.Tomato
+            rt.faixa.Text = "Acupuntura Constitucional"
+        Finally
             abrindo.Close()
-            Throw
         End Try
-        rt.faixa.BackColor = Color.Tomato
-        rt.faixa.Text = "Acupuntura Constitucional"
-        abrindo.Close()
         rt.ShowDialog()
         rt.Dispose()
 
