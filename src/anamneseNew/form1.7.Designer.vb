@@ -821,7 +821,7 @@ Partial Class form1
         Me.QTabPage3.Controls.Add(Me.fundu2)
         Me.QTabPage3.Location = New System.Drawing.Point(0, 51)
         Me.QTabPage3.Name = "QTabPage3"
-        Me.QTabPage3.PersistGuid = New System.Guid("2470f6b5-750e-47db-8f8a-2bf39b1e0603")
+        Me.QTabPage3.PersistGuid = New System.Guid("9c3e5a41-6b2d-4f87-a1d9-3e70c8b45f12")
         Me.QTabPage3.Size = New System.Drawing.Size(1017, 547)
         Me.QTabPage3.Text = "Fisiognomonia"
         '
