@@ -55,7 +55,7 @@ Public Class aumentaraulas
         End If
 
         ' An equal count is rejected too, so the new value must be strictly higher.
-        If CDbl(TextBox1.Text) <= CDbl(TextBox4.Text) Then
+        If Not IsNumeric(TextBox1.Text) OrElse CDbl(TextBox1.Text) <= CDbl(TextBox4.Text) Then
             MsgBox("Informe a quantidade novamente", MsgBoxStyle.Information, "FENLALOR - Diminuir quantidade de aulas")
             TextBox1.Focus()
             Exit Sub

@@ -30,7 +30,7 @@ Public Class StudyTests
     ''' Changes the selected subject's lesson count through "Aumentar aulas" or "Diminuir aulas": types the count
     ''' and presses OK; when that is refused, leaves with "Sair sem alterar". Returns the messages shown.
     ''' </summary>
-    Private Shared Function ChangeCount(form As CadastroAula, materia As String, count As Integer, more As Boolean) As List(Of String)
+    Private Shared Function ChangeCount(form As CadastroAula, materia As String, count As String, more As Boolean) As List(Of String)
         Dim messages As New List(Of String)
         PickRow(form.viwPrincipal, materia)
         Using d As New Dialogs()
@@ -255,6 +255,8 @@ Public Class StudyTests
             Dim arquivo = NewSubject(form, "STUDYTEST MATERIA CONTAGEM", "T1", 2)
             Assert.Equal({"Informe a quantidade novamente"}, ChangeCount(form, "STUDYTEST MATERIA CONTAGEM", 2, True))
             Assert.Equal({"Informe a quantidade novamente"}, ChangeCount(form, "STUDYTEST MATERIA CONTAGEM", 2, False))
+            ' pasted text passes the key filter
+            Assert.Equal({"Informe a quantidade novamente"}, ChangeCount(form, "STUDYTEST MATERIA CONTAGEM", "3a", True))
             PickRow(form.viwPrincipal, "STUDYTEST MATERIA CONTAGEM")
             Using d As New Dialogs()
                 d.OnShown = Sub(f) Ui.Raise(CType(f, aumentaraulas).KryptonButton1, "Click")
