@@ -227,6 +227,17 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' Clears the Clipboard, as many form events do. When another process holds the clipboard open,
+    ''' Clipboard.Clear throws ExternalException; the clipboard is then left as it is.
+    ''' </summary>
+    Public Sub LimparClipboard()
+        Try
+            Clipboard.Clear()
+        Catch ex As System.Runtime.InteropServices.ExternalException
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Takes the four pictures off the Pontos window and disposes them (each came from its own
     ''' Image.FromFile or My.Resources call), before a point link puts the next point's pictures there.
     ''' </summary>

@@ -656,9 +656,9 @@ Partial Public Class auricular
     ''' switching back to this screen.
     ''' </summary>
     Private Sub auricular_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Clipboard.Clear must run on an STA thread, and it throws ExternalException if another
-        ' process has the clipboard open at that moment.
-        Clipboard.Clear()
+        ' Clipboard.Clear must run on an STA thread. LimparClipboard leaves the clipboard as it is
+        ' when another process has it open at that moment.
+        LimparClipboard()
     End Sub
 
 
