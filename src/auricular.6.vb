@@ -18,6 +18,9 @@ Partial Public Class auricular
             cmd.Parameters.AddWithValue("?", If(tudu1, ""))
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
         For ii = 0 To pontoauricular.Items.Count - 1
             'Agora Grava
