@@ -227,12 +227,12 @@ Partial Public Class auricular
 
         Dim Frontal As String = Me.GetSelectedColumnItemsInListView(pontoauricular, Item.ToString)
         If Frontal = "Frontal" Then
-            Me.RadioButton59.Checked = False
+            Me.RadioButton60.Checked = False
         End If
 
         Dim Temporal As String = Me.GetSelectedColumnItemsInListView(pontoauricular, Item.ToString)
         If Temporal = "Temporal" Then
-            Me.RadioButton60.Checked = False
+            Me.RadioButton61.Checked = False
         End If
 
         Dim Occipital As String = Me.GetSelectedColumnItemsInListView(pontoauricular, Item.ToString)
