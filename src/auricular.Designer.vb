@@ -2452,11 +2452,11 @@ Partial Class auricular
         '
         'ToolTip1
         '
-        Me.ToolTip1.AutomaticDelay = 50000000
+        Me.ToolTip1.AutomaticDelay = 500
         Me.ToolTip1.AutoPopDelay = 5000000
-        Me.ToolTip1.InitialDelay = 500000
+        Me.ToolTip1.InitialDelay = 500
         Me.ToolTip1.IsBalloon = True
-        Me.ToolTip1.ReshowDelay = 100000
+        Me.ToolTip1.ReshowDelay = 100
         '
         'RadioButton59
         '
