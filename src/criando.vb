@@ -41,8 +41,12 @@ Public Class criando
             ' pointing at the chosen file.
             nomi = FileName
             Me.Text = FileName
-            ' Always read as RichText, whichever filter was used.
-            Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.RichText)
+            ' Read as plain text when the text filter was used, otherwise as RichText.
+            If OpenFileDialog.FilterIndex = 2 Then
+                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.PlainText)
+            Else
+                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.RichText)
+            End If
         End If
     End Sub
 
@@ -156,8 +160,12 @@ Public Class criando
             FileName = OpenFileDialog.FileName
             nomi = FileName
             Me.Text = FileName
-            ' Always read as RichText, whichever filter was used.
-            Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.RichText)
+            ' Read as plain text when the text filter was used, otherwise as RichText.
+            If OpenFileDialog.FilterIndex = 2 Then
+                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.PlainText)
+            Else
+                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.RichText)
+            End If
         End If
     End Sub
 
@@ -210,19 +218,19 @@ Public Class criando
     ''' </summary>
     Private Sub clicadu()
         On Error Resume Next
-        If Ed.SelectionFont.Bold Then
+        If Ed.SelectionFont IsNot Nothing AndAlso Ed.SelectionFont.Bold Then
             negrito.Checked = True
         Else
             negrito.Checked = False
         End If
 
-        If Ed.SelectionFont.Italic Then
+        If Ed.SelectionFont IsNot Nothing AndAlso Ed.SelectionFont.Italic Then
             italico.Checked = True
         Else
             italico.Checked = False
         End If
 
-        If Ed.SelectionFont.Underline Then
+        If Ed.SelectionFont IsNot Nothing AndAlso Ed.SelectionFont.Underline Then
             sublinhado.Checked = True
         Else
             sublinhado.Checked = False
@@ -352,10 +360,11 @@ Public Class criando
     ''' </summary>
     Private Function is_font(ByVal obj As String) As Boolean
         Try
-            Dim fonte As New Font(obj, 8, FontStyle.Regular, GraphicsUnit.Document, 0)
-            If fonte.Name.ToLower = obj.ToLower Then
-                Return True
-            End If
+            Using fonte As New Font(obj, 8, FontStyle.Regular, GraphicsUnit.Document, 0)
+                If fonte.Name.ToLower = obj.ToLower Then
+                    Return True
+                End If
+            End Using
         Catch ex As Exception
             Return False
         End Try
