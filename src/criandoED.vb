@@ -111,8 +111,12 @@ Public Class criandoED
     SaveRich.Filter = "Rich Text Format *.rtf|*.rtf|Text Documents *.txt|*.txt"
     If SaveRich.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
       Dim sevar = SaveRich.FileName
-      ' The file is written with RichTextBoxStreamType.RichText.
-      Ed.SaveFile(sevar, RichTextBoxStreamType.RichText)
+      ' The text-document filter writes plain text. Otherwise the file is written as rich text.
+      If SaveRich.FilterIndex = 2 Then
+        Ed.SaveFile(sevar, RichTextBoxStreamType.PlainText)
+      Else
+        Ed.SaveFile(sevar, RichTextBoxStreamType.RichText)
+      End If
     End If
   End Sub
 
@@ -161,7 +165,11 @@ Public Class criandoED
     On Error Resume Next
     Clipboard.Clear()
     ' Writes to the path held in editando, always as rich text.
+    Err.Clear()
     Ed.SaveFile(editando, RichTextBoxStreamType.RichText)
+    If Err.Number <> 0 Then
+      MsgBox(Err.Description)
+    End If
   End Sub
 
   Private Sub PrintPreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -225,10 +233,14 @@ Public Class criandoED
     If OpenRich.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
       Dim Abrir = OpenRich.FileName
       ' The title and nomi are set before LoadFile, so they change even if loading fails. The file
-      ' is read as rich text whichever filter was chosen.
+      ' is read as plain text under the text-document filter, otherwise as rich text.
       Me.nomi = Abrir
       Me.Text = Abrir
-      Ed.LoadFile(Abrir.ToString, RichTextBoxStreamType.RichText)
+      If OpenRich.FilterIndex = 2 Then
+        Ed.LoadFile(Abrir.ToString, RichTextBoxStreamType.PlainText)
+      Else
+        Ed.LoadFile(Abrir.ToString, RichTextBoxStreamType.RichText)
+      End If
 
     End If
 
