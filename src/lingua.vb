@@ -73,6 +73,7 @@ Public Class lingua
         texto.faixa.BackColor = Color.Tomato
         texto.opcoes1.Visible = False
         texto.imprimirVer.Visible = False
+        texto.Show()
     End Sub
 
     Private Sub corl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles corl.SelectedIndexChanged
@@ -86,6 +87,7 @@ Public Class lingua
         Dim texto As New textoRtf
         texto.faixa.BackColor = Color.Tomato
         texto.imprimirVer.Visible = False
+        texto.Show()
     End Sub
 
     Private Sub formasl_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles formasl.SelectedIndexChanged
@@ -100,6 +102,7 @@ Public Class lingua
         Dim texto As New textoRtf
         texto.faixa.BackColor = Color.Tomato
         texto.imprimirVer.Visible = False
+        texto.Show()
     End Sub
 
     Private Sub saburral_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saburral.SelectedIndexChanged
