@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Shows one acupuncture point across five tabs. Many form events clear the Clipboard, so anything
 ''' copied is erased as the user interacts with this window. Clipboard.Clear can throw
-''' ExternalException if another process holds the clipboard, and none of these handlers catch it.
+''' ExternalException if another process holds the clipboard, so each goes through LimparClipboard.
 ''' </summary>
 Public Class Pontos
 
@@ -11,30 +11,30 @@ Public Class Pontos
     ''' when the user comes back here.
     ''' </summary>
     Private Sub pontos_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
     ''' Runs when focus moves to another window.
     ''' </summary>
     Private Sub pontos_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
 
     Private Sub pontos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
     ''' Invalidated fires on every repaint request, so this runs very often.
     ''' </summary>
     Private Sub pontos_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -42,7 +42,7 @@ Public Class Pontos
     ''' such as rtbdoc has focus.
     ''' </summary>
     Private Sub pontos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -60,7 +60,7 @@ Public Class Pontos
 
 
     Private Sub pontos_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -68,55 +68,55 @@ Public Class Pontos
     ''' buttons on top of it.
     ''' </summary>
     Private Sub pontos_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub pontos_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -161,6 +161,7 @@ Public Class Pontos
         imagemcaminho = FIGURADERMATOMO.Image.ToString
         Alterarform.figurazoom.Image = FIGURADERMATOMO.Image
         Alterarform.ShowDialog()
+        Alterarform.Dispose()
     End Sub
 
     Private Sub KryptonButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -169,6 +170,7 @@ Public Class Pontos
         imagemcaminho = FIGURADERMATOMO.Image.ToString
         Alterarform.figurazoom.Image = FIGURANERVO.Image
         Alterarform.ShowDialog()
+        Alterarform.Dispose()
     End Sub
 
     ''' <summary>
@@ -181,6 +183,7 @@ Public Class Pontos
         alterarform.textor.ZoomFactor += 1.0F
         alterarform.textor.Text = rtbdoc.Text.ToString
         alterarform.ShowDialog()
+        alterarform.Dispose()
     End Sub
 
     Private Sub KryptonButton1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
@@ -189,6 +192,7 @@ Public Class Pontos
         imagemcaminho = FIGURADERMATOMO.Image.ToString
         Alterarform.figurazoom.Image = agulha.Image
         Alterarform.ShowDialog()
+        Alterarform.Dispose()
     End Sub
 
    
