@@ -16,7 +16,12 @@ Public Class selecao
         Next
 
         ' Empties the panel so only one category table is shown at a time.
+        Dim antigos(ver.Controls.Count - 1) As Control
+        ver.Controls.CopyTo(antigos, 0)
         ver.Controls.Clear()
+        For Each antigo As Control In antigos
+            antigo.Dispose()
+        Next
 
         ' Each case must match the list item text from the designer exactly, including accents and
         ' case. Text with no matching case leaves the panel empty.
@@ -175,5 +180,6 @@ Public Class selecao
     Private Sub KryptonButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton4.Click
         Dim fin As Medidas = New Medidas
         fin.ShowDialog()
+        fin.Dispose()
     End Sub
 End Class
