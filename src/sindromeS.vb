@@ -36,6 +36,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     ''' <summary>
     ''' janela is the list on the "Rins" tab.
@@ -51,6 +53,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     ''' <summary>
     ''' ListView2 is the "Fígado" tab and holds the longest list.
@@ -66,6 +70,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     ''' <summary>
     ''' ListView4 is the fourth tab, "Coração".
@@ -81,6 +87,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     Private Sub ListView5_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView5.Click
         Dim lViewItem As ListViewItem
@@ -93,6 +101,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     Private Sub ListView6_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView6.Click
         Dim lViewItem As ListViewItem
@@ -105,6 +115,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     Private Sub ListView7_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView7.Click
         Dim lViewItem As ListViewItem
@@ -117,6 +129,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     Private Sub ListView8_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView8.Click
         Dim lViewItem As ListViewItem
@@ -129,6 +143,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     Private Sub ListView9_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView9.Click
         Dim lViewItem As ListViewItem
@@ -141,6 +157,8 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
     ''' <summary>
     ''' ListView3 belongs to the tenth tab, "Intestinos", not the third.
@@ -156,5 +174,7 @@ Public Class sindromeS
 
 
         os = New sobresind()
+        os.Text = Me.iDSelect
+        os.Show()
     End Sub
 End Class

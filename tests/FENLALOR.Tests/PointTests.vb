@@ -101,16 +101,14 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J23_ClickingASyndromeCreatesSobresindButShowsNothing()
+    Public Sub J23_ClickingASyndromeShowsSobresindTitledWithIt()
         Dim s As New sindromeS
         s.Show()
         Try
-            Using d As New Dialogs()
-                ClickItem(s.janela, "Deficiência do Yang do Rim")
-                Application.DoEvents()
-                Assert.Empty(d.Seen)
-            End Using
-            Assert.Empty(Application.OpenForms.OfType(Of sobresind)())
+            ClickItem(s.janela, "Deficiência do Yang do Rim")
+            Dim shown = Application.OpenForms.OfType(Of sobresind)().Single()
+            Assert.Equal("Deficiência do Yang do Rim", shown.Text)
+            shown.Close()
         Finally
             s.Close()
         End Try
