@@ -43,16 +43,16 @@ Public Class sobresind
 
     Private Sub QMenuItem2_MenuItemActivated(ByVal sender As System.Object, ByVal e As Qios.DevSuite.Components.QMenuEventArgs) Handles QMenuItem2.MenuItemActivated
 
-        ' The exact test against 1 works only while the factor moves in whole steps from 1. It
+        ' Each step is clamped at 1, and a factor already at or below 1 is left alone. It
         ' stops zoom-out at normal size.
-        If Not sinais.ZoomFactor = 1 Then
-            Me.sinais.ZoomFactor -= 1
+        If sinais.ZoomFactor > 1 Then
+            Me.sinais.ZoomFactor = Math.Max(1.0F, Me.sinais.ZoomFactor - 1)
 
 
         End If
 
-        If Not DOCPULSO.ZoomFactor = 1 Then
-            Me.DOCPULSO.ZoomFactor -= 1
+        If DOCPULSO.ZoomFactor > 1 Then
+            Me.DOCPULSO.ZoomFactor = Math.Max(1.0F, Me.DOCPULSO.ZoomFactor - 1)
 
         End If
     End Sub
