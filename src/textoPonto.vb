@@ -156,8 +156,8 @@ Public Class textoPonto
     End Sub
 
     Private Sub ZoomMenos_MenuItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QMenuEventArgs) Handles ZoomMenos.MenuItemActivated
-        If textor.ZoomFactor <> 1 Then
-            textor.ZoomFactor -= 1
+        If textor.ZoomFactor > 1 Then
+            textor.ZoomFactor = Math.Max(1.0F, textor.ZoomFactor - 1)
         End If
 
     End Sub
