@@ -240,8 +240,10 @@ Module Module1
     ''' <summary>
     ''' Takes the four pictures off the Pontos window and disposes them (each came from its own
     ''' Image.FromFile or My.Resources call), before a point link puts the next point's pictures there.
+    ''' Pontos is hidden first when a non-modal link left it open, as ShowDialog throws on a visible form.
     ''' </summary>
     Public Sub LiberarImagensPontos()
+        If Pontos.Visible Then Pontos.Hide()
         Dim antigas() As System.Drawing.Image = {Pontos.FIGURASUPERFICIAL.Image, Pontos.FIGURADERMATOMO.Image, Pontos.FIGURANERVO.Image, Pontos.agulha.Image}
         Pontos.FIGURASUPERFICIAL.Image = Nothing
         Pontos.FIGURADERMATOMO.Image = Nothing

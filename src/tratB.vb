@@ -206,8 +206,8 @@ Public Class tratB
         Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p280-2.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\vC3.rtf", RichTextBoxStreamType.RichText)
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p278-2.JPG")
-        ' ShowDialog blocks this screen until Pontos closes. It throws if Pontos is already
-        ' visible from a non-modal Show in another handler.
+        ' ShowDialog blocks this screen until Pontos closes. If Pontos is already visible from a
+        ' non-modal Show in another handler, LiberarImagensPontos has hidden it.
         Pontos.ShowDialog()
 
     End Sub
@@ -224,7 +224,7 @@ Public Class tratB
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir + "/imagem/meridianoB1aob10.JPG")
         Pontos.agulha.Image = Image.FromFile(dir + "/imagem/atlas_gráfico_de_acupunturaseirin-p120-6.JPG")
         Pontos.rtbdoc.LoadFile(dir + "\config\b1.rtf", RichTextBoxStreamType.RichText)
-        ' Modal like the VC3 handler, with the same restriction when Pontos is already open.
+        ' Modal like the VC3 handler, with Pontos hidden first when it is already open.
         Pontos.ShowDialog()
 
     End Sub

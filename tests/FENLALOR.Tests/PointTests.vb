@@ -41,6 +41,14 @@ Public Class PointTests
         Assert.Equal("PONTO: P9 - Taiyuan", p.qualponto.Text)
         Assert.NotNull(p.FIGURASUPERFICIAL.Image)
         Assert.Equal("P9", p.rtbdoc.Text.Trim())
+        ' a tratB link shows Pontos without waiting; a link of another table still opens it modally
+        Global.FENLALOR.My.MyProject.Forms.Pontos = Nothing
+        Using d As New Dialogs()
+            ClickLink(New tratB().LinkLabel3)
+            Assert.True(Global.FENLALOR.My.MyProject.Forms.Pontos.Visible)
+            ClickLink(New tratC().LinkLabel3)
+            Assert.Same(Global.FENLALOR.My.MyProject.Forms.Pontos, d.Forms.Single())
+        End Using
     End Sub
 
     ''' <summary>J12 from the intake form: the next point link disposes the pictures the last one put on Pontos.</summary>
