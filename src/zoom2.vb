@@ -22,19 +22,19 @@ Public Class zoom2
     ''' programs, and must run on an STA thread.
     ''' </summary>
     Private Sub zoom_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_CursorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CursorChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -42,43 +42,43 @@ Public Class zoom2
     ''' the caller.
     ''' </summary>
     Private Sub zoom_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DragLeave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragOver
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_HandleDestroyed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleDestroyed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -86,7 +86,7 @@ Public Class zoom2
     ''' while the window is visible.
     ''' </summary>
     Private Sub zoom_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -94,35 +94,35 @@ Public Class zoom2
     ''' Button1 bypass these handlers.
     ''' </summary>
     Private Sub zoom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -130,38 +130,38 @@ Public Class zoom2
     ''' over their own areas.
     ''' </summary>
     Private Sub zoom_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 End Class
