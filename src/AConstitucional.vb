@@ -322,72 +322,72 @@ Public Class AConstitucional
     ''' lost once this form is activated, gets a key press, or sees mouse movement.
     ''' </summary>
     Private Sub AConstitucional_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -446,12 +446,12 @@ Public Class AConstitucional
 
 
     Private Sub AConstitucional_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -460,27 +460,27 @@ Public Class AConstitucional
     ''' repeatedly while the mouse is here.
     ''' </summary>
     Private Sub AConstitucional_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub AConstitucional_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 

@@ -493,9 +493,9 @@ Partial Public Class Anam
     ''' to those controls instead.
     ''' </summary>
     Private Sub Anam_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        ' Clipboard.Clear needs an STA thread, which the Windows Forms UI thread is by default. It
-        ' throws ExternalException if another process holds the clipboard open.
-        Clipboard.Clear()
+        ' Clipboard.Clear needs an STA thread, which the Windows Forms UI thread is by default.
+        ' LimparClipboard leaves the clipboard as it is if another process holds it open.
+        LimparClipboard()
     End Sub
 
 
@@ -505,7 +505,7 @@ Partial Public Class Anam
     ''' </summary>
     Private Sub Anam_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
 

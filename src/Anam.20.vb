@@ -22,40 +22,40 @@ Partial Public Class Anam
     ''' changes.
     ''' </summary>
     Private Sub Anam_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub Anam_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Enter (character 13) is marked handled so no line break is inserted. A Backspace

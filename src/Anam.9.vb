@@ -282,43 +282,43 @@ Partial Public Class Anam
     ''' throws otherwise.
     ''' </summary>
     Private Sub Anam_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -326,11 +326,11 @@ Partial Public Class Anam
     ''' the form is in use.
     ''' </summary>
     Private Sub Anam_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anam_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Clipboard.Clear()
+        LimparClipboard()
 
         ' Closing first keeps AbrirBanco from opening an already open OleDb connection, which
         ' throws. Closing a closed connection does nothing.

@@ -378,61 +378,61 @@ Partial Public Class Anamnese
     Private Sub Anamnese_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Clipboard.Clear empties the system-wide clipboard, so anything the user copied in other
         ' programs is lost too.
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub Anamnese_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         ' Clearing on Deactivate also covers switching to another application after copying from
         ' this form.
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub Anamnese_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' The form-level key events fire only when the form itself has focus or KeyPreview is on,
         ' so keys typed into a child control may not clear the clipboard.
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
         ' Layout fires on every resize and control change, so the clipboard is cleared far more
         ' often than on user actions alone.
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Clipboard calls need the UI thread to be STA. They can throw ExternalException when
-        ' another process holds the clipboard.
-        Clipboard.Clear()
+        ' Clipboard calls need the UI thread to be STA. The clipboard is left as it is when
+        ' another process holds it.
+        LimparClipboard()
         ' The shared connection is closed first, and AbrirBanco runs only after it.
         oDB.Close()
         AbrirBanco()

@@ -470,10 +470,10 @@ Partial Public Class Anamnese
     ''' <summary>
     ''' This is raised only for clicks on the form's own surface, not on child controls that cover
     ''' it. Clipboard.Clear empties the system clipboard for every application, not just this form.
-    ''' It throws ExternalException if another process holds the clipboard open.
+    ''' It is left as it is if another process holds the clipboard open.
     ''' </summary>
     Private Sub Anamnese_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -481,7 +481,7 @@ Partial Public Class Anamnese
     ''' handler keeps clearing on every click of a fast pair.
     ''' </summary>
     Private Sub Anamnese_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
 End Class

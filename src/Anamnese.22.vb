@@ -24,51 +24,51 @@ Partial Public Class Anamnese
     ''' form.
     ''' </summary>
     Private Sub Anamnese_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)

@@ -146,7 +146,7 @@ Partial Public Class MENU
     Private Sub ToolStripMenuItem62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem62.Click
         ' Empties the system clipboard before Shutdown is called, so anything copied from the
         ' study texts does not stay on it after this item is used.
-        Clipboard.Clear()
+        LimparClipboard()
         Shutdown()
     End Sub
 

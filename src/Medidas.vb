@@ -11,7 +11,7 @@ Public Class Medidas
     End Sub
 
     Private Sub pontos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -20,7 +20,7 @@ Public Class Medidas
     ''' handler cancels the close and FormClosed never fires.
     ''' </summary>
     Private Sub pontos_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -29,7 +29,7 @@ Public Class Medidas
     ''' window is redrawn.
     ''' </summary>
     Private Sub pontos_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -38,7 +38,7 @@ Public Class Medidas
     ''' has focus.
     ''' </summary>
     Private Sub pontos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -61,17 +61,17 @@ Public Class Medidas
     End Sub
 
     Private Sub pontos_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -81,32 +81,32 @@ Public Class Medidas
     ''' control or the charts.
     ''' </summary>
     Private Sub pontos_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -114,22 +114,22 @@ Public Class Medidas
     ''' Fires once, after the form is first displayed.
     ''' </summary>
     Private Sub pontos_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
     Private Sub pontos_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
 
@@ -137,7 +137,7 @@ Public Class Medidas
     ''' Fires both when the form is shown and when it is hidden.
     ''' </summary>
     Private Sub pontos_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
 
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -17,7 +17,7 @@ Partial Public Class Meridiano
     End Sub
 
     Private Sub Meridianos_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_ContextMenuStripChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ContextMenuStripChanged
@@ -29,7 +29,7 @@ Partial Public Class Meridiano
     ''' user switches back here.
     ''' </summary>
     Private Sub Meridianos_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
@@ -37,7 +37,7 @@ Partial Public Class Meridiano
     End Sub
 
     Private Sub Meridianos_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -45,7 +45,7 @@ Partial Public Class Meridiano
     ''' set.
     ''' </summary>
     Private Sub Meridianos_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

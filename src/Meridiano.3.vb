@@ -84,43 +84,43 @@ Partial Public Class Meridiano
     ''' MouseMove does so on each movement over the form.
     ''' </summary>
     Private Sub Meridianos_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Meridianos_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 #End Region
 

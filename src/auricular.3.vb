@@ -667,7 +667,7 @@ Partial Public Class auricular
     ''' choosing a point on the ear map does not clear the clipboard here.
     ''' </summary>
     Private Sub auricular_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
 
@@ -679,7 +679,7 @@ Partial Public Class auricular
     Private Sub auricular_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         ' The clipboard is cleared even after the screen is gone, so content copied from it does
         ' not survive leaving it.
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
 End Class

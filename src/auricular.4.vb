@@ -7,15 +7,15 @@ Partial Public Class auricular
     ''' handlers.
     ''' </summary>
     Private Sub auricular_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DragLeave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -23,15 +23,15 @@ Partial Public Class auricular
     ''' once the close goes through, so both are handled.
     ''' </summary>
     Private Sub auricular_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -39,29 +39,29 @@ Partial Public Class auricular
     ''' the form is redrawn.
     ''' </summary>
     Private Sub auricular_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
     ''' The form's key events arrive only when KeyPreview is on or no child control has focus.
     ''' </summary>
     Private Sub auricular_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
     ''' Layout also fires on resizes and control changes, not just at startup.
     ''' </summary>
     Private Sub auricular_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -356,23 +356,23 @@ Partial Public Class auricular
     ''' clears the clipboard several times.
     ''' </summary>
     Private Sub auricular_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -380,11 +380,11 @@ Partial Public Class auricular
     ''' copied elsewhere is lost as soon as the pointer crosses it.
     ''' </summary>
     Private Sub auricular_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -392,22 +392,22 @@ Partial Public Class auricular
     ''' child control does.
     ''' </summary>
     Private Sub auricular_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub auricular_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
     ''' VisibleChanged fires both when the form is shown and when it is hidden.
     ''' </summary>
     Private Sub auricular_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
 End Class

@@ -63,7 +63,7 @@ Public Class criandoED
   Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs) Handles OpenToolStripMenuItem.Click
     On Error Resume Next
     On Error Resume Next
-    Clipboard.Clear()
+    LimparClipboard()
     Dim sOpenFileName As String
     Dim OpenRich As New OpenFileDialog
     OpenRich.Title = "Abrir Arquivo"
@@ -123,7 +123,7 @@ Public Class criandoED
 
   Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
     On Error Resume Next
-    Clipboard.Clear()
+    LimparClipboard()
     Ed.Clear()
     Me.Close()
   End Sub
@@ -133,7 +133,7 @@ Public Class criandoED
     On Error Resume Next
     ' Clearing first means that with an empty selection the clipboard ends empty rather than
     ' keeping its earlier content.
-    Clipboard.Clear()
+    LimparClipboard()
     Ed.Cut()
     Ed.Focus()
   End Sub
@@ -142,7 +142,7 @@ Public Class criandoED
     On Error Resume Next
     ' Clearing first means that with an empty selection the clipboard ends empty. The context-menu
     ' copy does not clear, so there the earlier content stays.
-    Clipboard.Clear()
+    LimparClipboard()
     Ed.Copy()
     Ed.Focus()
   End Sub
@@ -163,7 +163,7 @@ Public Class criandoED
 
   Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
     On Error Resume Next
-    Clipboard.Clear()
+    LimparClipboard()
     ' Writes to the path held in editando, always as rich text.
     Err.Clear()
     Ed.SaveFile(editando, RichTextBoxStreamType.RichText)
@@ -219,7 +219,7 @@ Public Class criandoED
 
   Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
     On Error Resume Next
-    Clipboard.Clear()
+    LimparClipboard()
     Ed.SaveFile(editando, RichTextBoxStreamType.RichText)
     MsgBox(editando)
   End Sub
@@ -610,7 +610,7 @@ Public Class criandoED
     ' file_name1 is emptied first, so a path left from an earlier pick is not reopened when the
     ' chooser closes without one.
     file_name1 = ""
-    Clipboard.Clear()
+    LimparClipboard()
 
     Dim eescolha As New EscolherMateria
     eescolha.ShowDialog()
@@ -628,7 +628,7 @@ Public Class criandoED
     ' file_name1 is emptied first, so a path left from an earlier pick is not reopened when the
     ' chooser closes without one.
     file_name1 = ""
-    Clipboard.Clear()
+    LimparClipboard()
 
     Dim eescolha As New escolher
     eescolha.ShowDialog()
@@ -683,7 +683,7 @@ Public Class criandoED
 
   Private Sub EdToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EdToolStripMenuItem.Click
     On Error Resume Next
-    Clipboard.Clear()
+    LimparClipboard()
     Dim sOpenFileName As String
     Dim OpenRich As New OpenFileDialog
     OpenRich.Title = "Abrir Arquivo"

@@ -20,19 +20,19 @@ Public Class zoom
     ''' elsewhere; coming back to this window empties it. Clipboard calls need an STA thread.
     ''' </summary>
     Private Sub zoom_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_CursorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.CursorChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -40,43 +40,43 @@ Public Class zoom
     ''' caller.
     ''' </summary>
     Private Sub zoom_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragEnter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DragLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DragLeave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragOver
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_HandleDestroyed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.HandleDestroyed
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -84,7 +84,7 @@ Public Class zoom
     ''' over while the window is on screen.
     ''' </summary>
     Private Sub zoom_Invalidated(ByVal sender As Object, ByVal e As System.Windows.Forms.InvalidateEventArgs) Handles Me.Invalidated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -92,35 +92,35 @@ Public Class zoom
     ''' going to the button skip these handlers.
     ''' </summary>
     Private Sub zoom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Me.Layout
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Leave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -128,39 +128,39 @@ Public Class zoom
     ''' those controls take their own mouse input.
     ''' </summary>
     Private Sub zoom_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Move
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub zoom_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Validating
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

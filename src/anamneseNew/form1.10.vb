@@ -337,7 +337,7 @@ Partial Public Class form1
 
         kryptonManager.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2010Silver
         ' Clears the Windows clipboard for every application, not only for this form.
-        Clipboard.Clear()
+        LimparClipboard()
         ' oDB is closed first so that AbrirBanco is always reached with the connection closed.
         oDB.Close()
         AbrirBanco()

@@ -457,10 +457,10 @@ Partial Public Class form1
     ''' <summary>
     ''' MouseClick is raised only for clicks on the form's own surface, not on its child controls.
     ''' Clipboard.Clear empties the clipboard for the whole Windows session, not just for this
-    ''' application. It can throw ExternalException while another process holds the clipboard open.
+    ''' application. It is left as it is while another process holds the clipboard open.
     ''' </summary>
     Private Sub Anamnese_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     ''' <summary>
@@ -468,55 +468,55 @@ Partial Public Class form1
     ''' Clearing an empty clipboard has no further effect.
     ''' </summary>
     Private Sub Anamnese_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDoubleClick
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseEnter
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseHover
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_ParentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ParentChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Validated
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub Anamnese_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        Clipboard.Clear()
+        LimparClipboard()
     End Sub
 
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox2.KeyPress
