@@ -210,10 +210,10 @@ Partial Public Class auricular
                 RadioButton73.Checked = True
             End If
             If ponto = "Frontal" Then
-                RadioButton59.Checked = True
+                RadioButton60.Checked = True
             End If
             If ponto = "Temporal" Then
-                RadioButton60.Checked = True
+                RadioButton61.Checked = True
             End If
             If ponto = "Occipital" Then
                 RadioButton58.Checked = True

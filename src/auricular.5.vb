@@ -183,11 +183,11 @@ Partial Public Class auricular
         End If
 
         If (Me.GetSelectedColumnItemsInListView(pontoauricular, columnIndex.ToString()) = "Frontal") Then
-            RadioButton59.Checked = False
+            RadioButton60.Checked = False
         End If
 
         If (Me.GetSelectedColumnItemsInListView(pontoauricular, columnIndex.ToString()) = "Temporal") Then
-            RadioButton60.Checked = False
+            RadioButton61.Checked = False
         End If
 
         If (Me.GetSelectedColumnItemsInListView(pontoauricular, columnIndex.ToString()) = "Occipital") Then

@@ -293,6 +293,7 @@ Public Class PointTests
     Public Sub AuricularReopensWithSavedPointsMarked()
         Run("DELETE FROM auricula WHERE nome = ?", "PointTests Reabrir")
         Run("INSERT INTO auricula (nome, busca, ponto, radio) VALUES (?, ?, ?, ?)", "PointTests Reabrir", "pt-10b", "Shen men", "8")
+        Run("INSERT INTO auricula (nome, busca, ponto, radio) VALUES (?, ?, ?, ?)", "PointTests Reabrir", "pt-10b", "Frontal", "60")
         Dim form As New Global.FENLALOR.anamneseNew.form1
         form.TextBox1.Text = "PointTests Reabrir"
         form.tud.Text = "pt-10b"
@@ -301,13 +302,13 @@ Public Class PointTests
         Using d As New Dialogs()
             d.OnShown = Sub(f)
                             Dim a = DirectCast(f, auricular)
-                            marked = a.RadioButton8.Checked
+                            marked = a.RadioButton8.Checked AndAlso a.RadioButton60.Checked AndAlso Not a.RadioButton59.Checked
                             listed = Rows(a.pontoauricular)
                         End Sub
             Ui.Raise(form.KryptonButton5, "Click")
         End Using
         Assert.True(marked)
-        Assert.Equal({"Shen men|8"}, listed)
+        Assert.Equal({"Frontal|60", "Shen men|8"}, listed)
     End Sub
 
     ''' <summary>acrescentarponto: a blank point is not added, "Apagar ponto" keeps the treatment's own
