@@ -17,7 +17,7 @@ Public Class diminuiraulas
             Exit Sub
         End If
 
-        If CDbl(TextBox1.Text) >= CDbl(TextBox4.Text) Then
+        If Not IsNumeric(TextBox1.Text) OrElse CDbl(TextBox1.Text) >= CDbl(TextBox4.Text) Then
             MsgBox("Informe a quantidade novamente", MsgBoxStyle.Information, "FENLALOR - Diminuir quantidade de aulas")
             TextBox1.Focus()
             Exit Sub

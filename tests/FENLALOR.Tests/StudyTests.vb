@@ -257,6 +257,7 @@ Public Class StudyTests
             Assert.Equal({"Informe a quantidade novamente"}, ChangeCount(form, "STUDYTEST MATERIA CONTAGEM", 2, False))
             ' pasted text passes the key filter
             Assert.Equal({"Informe a quantidade novamente"}, ChangeCount(form, "STUDYTEST MATERIA CONTAGEM", "3a", True))
+            Assert.Equal({"Informe a quantidade novamente"}, ChangeCount(form, "STUDYTEST MATERIA CONTAGEM", "1a", False))
             PickRow(form.viwPrincipal, "STUDYTEST MATERIA CONTAGEM")
             Using d As New Dialogs()
                 d.OnShown = Sub(f) Ui.Raise(CType(f, aumentaraulas).KryptonButton1, "Click")
