@@ -221,7 +221,7 @@ Partial Class Anam
         Me.Tabe2.Controls.Add(Me.QTabPage23)
         resources.ApplyResources(Me.Tabe2, "Tabe2")
         Me.Tabe2.Name = "Tabe2"
-        Me.Tabe2.PersistGuid = New System.Guid("c2398775-c91f-434c-a39d-65f670496a85")
+        Me.Tabe2.PersistGuid = New System.Guid("c19bf7b6-1396-4bad-ac62-1c64c1707deb")
         Me.Tabe2.TabStripTopConfiguration.FontStyleHot = New Qios.DevSuite.Components.QFontStyle(true, false, false, true)
         Me.Tabe2.TabStripTopConfiguration.SizeBehavior = Qios.DevSuite.Components.QTabStripSizeBehaviors.UseActiveTabWithFixedTabWidth
         Me.Tabe2.ToolTipConfiguration.ShowOnHover = False
@@ -234,7 +234,7 @@ Partial Class Anam
         Me.QTabPage14.Controls.Add(Me.Panel7)
         resources.ApplyResources(Me.QTabPage14, "QTabPage14")
         Me.QTabPage14.Name = "QTabPage14"
-        Me.QTabPage14.PersistGuid = New System.Guid("1e1789d6-5303-4df8-af9c-d8d426321226")
+        Me.QTabPage14.PersistGuid = New System.Guid("99193eeb-bcb3-4452-bdee-dcd3e5b941ef")
         '
         'Panel7
         '

@@ -499,7 +499,7 @@ Partial Class texto
         Me.QMainMenu1.Location = New System.Drawing.Point(79, 305)
         Me.QMainMenu1.MenuItems.AddRange(New Qios.DevSuite.Components.QMenuItem() {Me.QMenuItem1, Me.QMenuItem2, Me.QMenuItem5, Me.QMenuItem3, Me.QMenuItem4, Me.QMenuItem7, Me.QMenuItem8})
         Me.QMainMenu1.Name = "QMainMenu1"
-        Me.QMainMenu1.PersistGuid = New System.Guid("55a4e1ea-0710-4f32-881a-772e58a99eed")
+        Me.QMainMenu1.PersistGuid = New System.Guid("ca189958-ff8b-495f-9ee5-b2951e6aed73")
         Me.QMainMenu1.Size = New System.Drawing.Size(836, 44)
         Me.QMainMenu1.TabIndex = 450
         Me.QMainMenu1.Text = "QMainMenu1"

@@ -544,7 +544,7 @@ Partial Class form1
         Me.Tabe2.LocalFont = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Tabe2.Location = New System.Drawing.Point(3, -3)
         Me.Tabe2.Name = "Tabe2"
-        Me.Tabe2.PersistGuid = New System.Guid("c2398775-c91f-434c-a39d-65f670496a85")
+        Me.Tabe2.PersistGuid = New System.Guid("f4d551d0-c982-40ca-a319-39e565b1f986")
         Me.Tabe2.Size = New System.Drawing.Size(1008, 536)
         Me.Tabe2.TabIndex = 1
         Me.Tabe2.TabStripBottomConfiguration.ButtonConfiguration.TextAlignment = System.Drawing.ContentAlignment.MiddleCenter
@@ -565,7 +565,7 @@ Partial Class form1
         Me.QTabPage14.LocalFont = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold)
         Me.QTabPage14.Location = New System.Drawing.Point(0, 27)
         Me.QTabPage14.Name = "QTabPage14"
-        Me.QTabPage14.PersistGuid = New System.Guid("1e1789d6-5303-4df8-af9c-d8d426321226")
+        Me.QTabPage14.PersistGuid = New System.Guid("f66284f3-16c7-43fe-a332-97f2018b97f3")
         Me.QTabPage14.Size = New System.Drawing.Size(1006, 507)
         Me.QTabPage14.Text = "Informações 1"
         '
