@@ -52,8 +52,8 @@ Partial Public Class Anam
 
         '******LIMPANDO CAMPOS DE GRAFICOS ********
         Try
-            ' Each delete has its own Try with an empty Catch. A failed delete is ignored, and the
-            ' rebuild still runs the other deletes and all the inserts.
+            ' Each delete has its own Try. A failed delete is shown and ends the rebuild, so neither
+            ' the other deletes nor the inserts run.
             Dim cmd As OleDb.OleDbCommand
             ' Only rows tagged ma = 'QI' are deleted. Every insert into diagyang and diagyin below
             ' uses mad = "QI", so this clears exactly what the previous run wrote. If a different
@@ -63,7 +63,9 @@ Partial Public Class Anam
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
 
         oDB.Close()
@@ -76,7 +78,9 @@ Partial Public Class Anam
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
 
         oDB.Close()
@@ -90,7 +94,9 @@ Partial Public Class Anam
             cmd.ExecuteNonQuery()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
         '******FIM LIMPANDO CAMPOS DE GRAFICOS ********
 

@@ -47,8 +47,8 @@ Partial Public Class Anamnese
         Dim SQL As String
 
         ss = "QI"
-        ' Each delete runs in its own Try with an empty Catch. A failed delete is ignored, and the
-        ' inserts below still run on top of whatever rows it left.
+        ' Each delete runs in its own Try. A failed delete is shown and ends the rebuild, so no
+        ' inserts run on top of the rows it left.
         Try
             'diagnostico YANG
             Dim sqlApagar As String = "DELETE * FROM diagyang  " & _
@@ -57,7 +57,9 @@ Partial Public Class Anamnese
             cmd.ExecuteNonQuery()
 
         Catch exception As Exception
-
+            MsgBox(exception.Message)
+            oDB.Close()
+            Exit Sub
         End Try
 
         oDB.Close()
@@ -73,7 +75,9 @@ Partial Public Class Anamnese
             cmd.ExecuteNonQuery()
 
         Catch exception As Exception
-
+            MsgBox(exception.Message)
+            oDB.Close()
+            Exit Sub
         End Try
 
         oDB.Close()
@@ -87,7 +91,9 @@ Partial Public Class Anamnese
             cmd.ExecuteNonQuery()
 
         Catch exception As Exception
-
+            MsgBox(exception.Message)
+            oDB.Close()
+            Exit Sub
         End Try
         '*********************************************************************************************
         'diagnostico   YANG

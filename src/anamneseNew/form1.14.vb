@@ -45,13 +45,15 @@ Partial Public Class form1
 
         Try
 
-            ' A failed delete is swallowed, so the inserts below still run and may sit beside rows
-            ' left from an earlier run.
+            ' A failed delete is shown and ends the rebuild, so no inserts sit beside rows left from
+            ' an earlier run.
             Dim sq As Object = "DELETE * FROM diagyang  WHERE ma = '" & ma & "'"
             Dim cmd As New OleDbCommand(sq, oDB)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
         oDB.Close()
         AbrirBanco()
@@ -61,7 +63,9 @@ Partial Public Class form1
             Dim cmd As New OleDbCommand(sq, oDB)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
         oDB.Close()
         AbrirBanco()
@@ -70,7 +74,9 @@ Partial Public Class form1
             Dim cmd As New OleDbCommand(sq, oDB)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            oDB.Close()
+            Exit Sub
         End Try
         sql = ""
         ma = "QI"
