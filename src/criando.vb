@@ -58,8 +58,12 @@ Public Class criando
         If SaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
             Dim FileName As String
             FileName = SaveFileDialog.FileName
-            ' Always written as RichText, whichever extension or filter is chosen.
-            Ed.SaveFile(FileName, RichTextBoxStreamType.RichText)
+            ' The text-document filter writes plain text. Otherwise the file is written as rich text.
+            If SaveFileDialog.FilterIndex = 2 Then
+                Ed.SaveFile(FileName, RichTextBoxStreamType.PlainText)
+            Else
+                Ed.SaveFile(FileName, RichTextBoxStreamType.RichText)
+            End If
         End If
     End Sub
 
@@ -98,8 +102,11 @@ Public Class criando
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         On Error Resume Next
-        ' Writes RTF to the path in editando with no dialog, and any failure is silently skipped.
+        ' Writes RTF to the path in editando with no dialog, and a failure is shown.
         Ed.SaveFile(editando, RichTextBoxStreamType.RichText)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+        End If
     End Sub
     Private Sub PrintPreviewToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         With PrintPreviewDialog1
@@ -145,8 +152,11 @@ Public Class criando
     End Sub
     Private Sub SaveToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
         On Error Resume Next
-        ' Writes RTF to the path in editando with no dialog, and any failure is silently skipped.
+        ' Writes RTF to the path in editando with no dialog, and a failure is shown.
         Ed.SaveFile(editando, RichTextBoxStreamType.RichText)
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+        End If
     End Sub
 
 

@@ -220,8 +220,13 @@ Public Class criandoED
   Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
     On Error Resume Next
     LimparClipboard()
+    Err.Clear()
     Ed.SaveFile(editando, RichTextBoxStreamType.RichText)
-    MsgBox(editando)
+    If Err.Number <> 0 Then
+      MsgBox(Err.Description)
+    Else
+      MsgBox(editando)
+    End If
   End Sub
 
   Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
