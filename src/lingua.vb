@@ -128,13 +128,13 @@ Public Class lingua
     End Sub
 
     Private Sub QMenuItem2_MenuItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QMenuEventArgs) Handles QMenuItem2.MenuItemActivated
-        ' The floor is 1, normal size, not the control's lower limit. Since the factor moves in
-        ' whole steps from 1, it reaches 1 exactly.
-        If Me.introducao.ZoomFactor <> 1 Then
-            Me.introducao.ZoomFactor -= 1
+        ' The floor is 1, normal size, not the control's lower limit. Each step is clamped at 1, so
+        ' a fractional factor (Ctrl and the mouse wheel) does not step below it.
+        If Me.introducao.ZoomFactor > 1 Then
+            Me.introducao.ZoomFactor = Math.Max(1.0F, Me.introducao.ZoomFactor - 1)
         End If
-        If Me.hipoglossoR.ZoomFactor <> 1 Then
-            Me.hipoglossoR.ZoomFactor -= 1
+        If Me.hipoglossoR.ZoomFactor > 1 Then
+            Me.hipoglossoR.ZoomFactor = Math.Max(1.0F, Me.hipoglossoR.ZoomFactor - 1)
         End If
     End Sub
 

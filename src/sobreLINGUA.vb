@@ -76,10 +76,10 @@ Public Class sobreLINGUA
     End Sub
 
     Private Sub DiminuirZoomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiminuirZoomToolStripMenuItem.Click
-        ' These menu items change zoom in whole steps from 1, so stopping at 1 keeps the factor
-        ' above zero, which RichTextBox would reject.
-        If sinais.ZoomFactor <> 1 Then
-            sinais.ZoomFactor -= 1
+        ' Each step is clamped at 1, so even a fractional factor stays above zero, which
+        ' RichTextBox would reject.
+        If sinais.ZoomFactor > 1 Then
+            sinais.ZoomFactor = Math.Max(1.0F, sinais.ZoomFactor - 1)
         End If
     End Sub
 

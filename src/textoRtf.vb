@@ -171,10 +171,10 @@ Public Class textoRtf
     End Sub
 
     Private Sub ZoomMenos_MenuItemActivated(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QMenuEventArgs) Handles ZoomMenos.MenuItemActivated
-        ' Zoom starts at 1 and only moves in whole steps, so it stays in 1..63 and never drops
-        ' below normal size.
-        If textor.ZoomFactor <> 1 Then
-            textor.ZoomFactor -= 1
+        ' Each step is clamped at 1, so zoom-out never drops below normal size, even from a
+        ' fractional factor.
+        If textor.ZoomFactor > 1 Then
+            textor.ZoomFactor = Math.Max(1.0F, textor.ZoomFactor - 1)
         End If
     End Sub
 
