@@ -392,10 +392,11 @@ Public Class criandoED
     Try
       ' GDI+ substitutes another family when the name is unknown. So the font only counts as
       ' installed when the created font reports the same name, compared without regard to case.
-      Dim testFont As Font = New Font(obj, 8, FontStyle.Regular, GraphicsUnit.Document, 0)
-      If testFont.Name.ToLower = obj.ToLower Then
-        Return True
-      End If
+      Using testFont As Font = New Font(obj, 8, FontStyle.Regular, GraphicsUnit.Document, 0)
+        If testFont.Name.ToLower = obj.ToLower Then
+          Return True
+        End If
+      End Using
     Catch ex As Exception
       Return False
     End Try
