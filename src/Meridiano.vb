@@ -23,7 +23,14 @@ Partial Public Class Meridiano
 
         ' Drops the previous meridian's treatment form, so at most one is embedded at a time. VASO
         ' CONCEPÇÃO and VASO GOVERNADOR add none, so after either of them this panel stays empty.
+        Dim antigos(tratamentos.Controls.Count - 1) As Control
+        tratamentos.Controls.CopyTo(antigos, 0)
         tratamentos.Controls.Clear()
+        For Each antigo As Control In antigos
+            antigo.Dispose()
+        Next
+        ' The pictures shown so far. Each one that the chosen meridian replaces is disposed below.
+        Dim antigas() As Image = {FIGURADERMATOMO.Image, FIGURANERVO.Image, FIGURASUPERFICIAL.Image}
 
         Dim li As ListViewItem
 
@@ -649,6 +656,9 @@ Partial Public Class Meridiano
                 ' at index 26 with VG27.
                 COMBO1.SelectedIndex = 0
         End Select
+        For Each antiga As Image In antigas
+            If antiga IsNot Nothing AndAlso antiga IsNot FIGURADERMATOMO.Image AndAlso antiga IsNot FIGURANERVO.Image AndAlso antiga IsNot FIGURASUPERFICIAL.Image Then antiga.Dispose()
+        Next
 
     End Sub
 
