@@ -1,5 +1,5 @@
 ''' <summary>
-''' J07, J08, J14, J15, J17: start, score, review and delete a patient's evaluation (Paciente, anamneseNew.form1),
+''' Start, score, review and delete a patient's evaluation (Paciente, anamneseNew.form1),
 ''' and the patient's data shown inside it (dadosP).
 ''' </summary>
 Public Class EvaluationTests

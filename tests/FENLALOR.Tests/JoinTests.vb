@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' Issue 10, parts joined to the start: MENU's study texts, the intake saved on "Sair" and read back,
+''' Parts joined to the start: MENU's study texts, the intake saved on "Sair" and read back,
 ''' the auricular points saved on "Sair", a meridian's points, and the intake's "Limpar" and text boxes.
 ''' </summary>
 Public Class JoinTests

@@ -1,4 +1,4 @@
-''' <summary>J01/J02: the login (usuario) and the registration form it leads to when the code is not this machine's.</summary>
+''' <summary>The login (usuario) and the registration form it leads to when the code is not this machine's.</summary>
 Public Class LoginTests
 
     <Fact>

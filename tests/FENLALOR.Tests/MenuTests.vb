@@ -1,10 +1,9 @@
 Imports System.Reflection
 
 ''' <summary>
-''' The jobs of the main windows' own items (issues 7 and 12): agenda (J18), practitioner's profile and
-''' letterhead (J19), bibliography and about (J35), help (J34), Lian Gong (J28), the Flash animations
-''' (J27), the Esc quick panels and exit (J36). MENU and KFE are created here, as the program does
-''' after the activation-code check.
+''' The jobs of the main windows' own items: agenda, practitioner's profile and letterhead, bibliography
+''' and about, help, Lian Gong, the Flash animations, the Esc quick panels and exit. MENU and KFE are
+''' created here, as the program does after the activation-code check.
 ''' </summary>
 Public Class MenuTests
 
@@ -30,7 +29,7 @@ Public Class MenuTests
         Return m
     End Function
 
-    ' ---- J18 appointments ----
+    ' ---- appointments ----
 
     <Fact>
     Public Sub AgendaFromMenuSavesChangesAndRemovesAnAppointment()
@@ -97,7 +96,7 @@ Public Class MenuTests
         Assert.Equal({"Retorno para MARIA MENUTESTS", ""}, texts)
     End Sub
 
-    ' ---- J19 practitioner's profile and letterhead ----
+    ' ---- practitioner's profile and letterhead ----
 
     <Fact>
     Public Sub CadastroPessoalSavesTheProfileAndOpensWithIt()
@@ -170,7 +169,7 @@ Public Class MenuTests
         End Try
     End Sub
 
-    ' ---- J35 bibliography and about ----
+    ' ---- bibliography and about ----
 
     <Fact>
     Public Sub BibliographyAndAboutOpenFromTheMenus()
@@ -194,7 +193,7 @@ Public Class MenuTests
         m.Close()
     End Sub
 
-    ' ---- J34 help ----
+    ' ---- help ----
 
     <Fact>
     Public Sub EachHelpTopicShowsItsOwnText()
@@ -223,7 +222,7 @@ Public Class MenuTests
         Assert.Equal(topics.Values.ToList(), shown)
     End Sub
 
-    ' ---- J28 Lian Gong ----
+    ' ---- Lian Gong ----
 
     ' Under Mono the WebBrowser has no engine and drops the address it is sent to. This engine, put in
     ' its place, keeps each address that the browser hands on (Navigation.Go).
@@ -277,7 +276,7 @@ Public Class MenuTests
                       "09 - Rodar a Cintura com as Mãos nos Rins|\lian\i1-cintura09_esq.gif|\lian\i-cintura09_dir.gif|True"}, seen)
     End Sub
 
-    ' ---- J27 Flash animations ----
+    ' ---- Flash animations ----
 
     <Fact>
     Public Sub AnimationsGetTheirMoviesFromMenuAndButtons()
@@ -305,7 +304,7 @@ Public Class MenuTests
                       Module1.dir & "\materias\TaiChiyang24.SWF"}, movies)
     End Sub
 
-    ' ---- J36 quick panels and exit ----
+    ' ---- quick panels and exit ----
 
     ' A key typed into a control of the form, as Windows Forms hands it on when KeyPreview is set.
     Private Shared Sub TypeInto(child As Control, key As Char)

@@ -1,4 +1,4 @@
-''' <summary>J03-J06: register, search and open, change and delete a patient (Paciente, ProcPaciente).</summary>
+''' <summary>Register, search and open, change and delete a patient (Paciente, ProcPaciente).</summary>
 Public Class PatientTests
 
     ''' <summary>The Paciente window as the main menu opens it (default instance), shown.</summary>

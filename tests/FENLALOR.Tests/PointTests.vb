@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs J09-J12 and J20-J24 (issue 12): point details, measures, main point categories, syndromes,
+''' Point details, measures, main point categories, syndromes,
 ''' tongue texts, constitutional type, auricular points and the treatment point list.
 ''' </summary>
 Public Class PointTests
@@ -35,7 +35,7 @@ Public Class PointTests
     End Function
 
     <Fact>
-    Public Sub J12_PointLinkOpensPontosWithTitlePictureAndText()
+    Public Sub PointLinkOpensPontosWithTitlePictureAndText()
         Dim p = OpenPoint(New tratp().LinkLabel3)
         Assert.Same(Global.FENLALOR.My.MyProject.Forms.Pontos, p)
         Assert.Equal("PONTO: P9 - Taiyuan", p.qualponto.Text)
@@ -51,7 +51,7 @@ Public Class PointTests
         End Using
     End Sub
 
-    ''' <summary>J12 from the intake form: the next point link disposes the pictures the last one put on Pontos.</summary>
+    ''' <summary>From the intake form: the next point link disposes the pictures the last one put on Pontos.</summary>
     <Fact>
     Public Sub PointLinkReleasesThePicturesOfThePointShownBefore()
         Dim form As New Global.FENLALOR.anamneseNew.form1
@@ -68,7 +68,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J21_MeasuresButtonOpensMeasuresAndItsZoomShowsTheChart()
+    Public Sub MeasuresButtonOpensMeasuresAndItsZoomShowsTheChart()
         Dim chart As Image = Nothing
         Dim shown As Image = Nothing
         Dim zooms As New List(Of Form)
@@ -91,7 +91,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J22_ChoosingACategoryEmbedsItsPointTableInVer()
+    Public Sub ChoosingACategoryEmbedsItsPointTableInVer()
         Dim s As New selecao
         s.Show()
         Try
@@ -109,7 +109,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J23_ClickingASyndromeShowsSobresindTitledWithIt()
+    Public Sub ClickingASyndromeShowsSobresindTitledWithIt()
         Dim s As New sindromeS
         s.Show()
         Try
@@ -123,7 +123,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J24_TongueMenuItemOpensLinguaWithBothTexts()
+    Public Sub TongueMenuItemOpensLinguaWithBothTexts()
         Dim m As New MENU
         Dim texts As String() = Nothing
         Using d As New Dialogs()
@@ -138,7 +138,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J09_ConstitutionalTypeReplacesItsPointsAndSavesBiotipo()
+    Public Sub ConstitutionalTypeReplacesItsPointsAndSavesBiotipo()
         Run("DELETE FROM ficha WHERE nome = ?", "PointTests Constitucional")
         Run("INSERT INTO ficha (nome, busca, biotipo) VALUES (?, ?, ?)", "PointTests Constitucional", "pt-09", "I")
         coisona = "PointTests Constitucional"
@@ -166,9 +166,9 @@ Public Class PointTests
         Assert.Equal("II", Db.Rows("SELECT biotipo FROM ficha WHERE nome = ? AND busca = ?", "PointTests Constitucional", "pt-09").Cast(Of DataRow).Single()("biotipo"))
     End Sub
 
-    ''' <summary>J08's pain by region: the abdominal region lists each pain once.</summary>
+    ''' <summary>The intake's pain by region: the abdominal region lists each pain once.</summary>
     <Fact>
-    Public Sub J08_AbdominalRegionListsEachPainOnce()
+    Public Sub AbdominalRegionListsEachPainOnce()
         Dim form As New Global.FENLALOR.anamneseNew.form1
         form.ComboBox1.Text = "Abdominal"
         Dim texts = form.dortodas.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
@@ -177,7 +177,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J10_AuricularSairSavesThePickedPoints()
+    Public Sub AuricularSairSavesThePickedPoints()
         coisona = "PointTests Auricular"
         tudu1 = "pt-10"
         codigu1 = "10"
@@ -193,7 +193,7 @@ Public Class PointTests
     End Sub
 
     <Fact>
-    Public Sub J11_AddedPointEndsInTheTreatmentListWithoutDuplicates()
+    Public Sub AddedPointEndsInTheTreatmentListWithoutDuplicates()
         Dim form As New Global.FENLALOR.anamneseNew.form1
         form.pontostratado.Items.Add("P9").SubItems.AddRange({"Tonificar", "Yuan"})
         Using d As New Dialogs()
@@ -227,7 +227,7 @@ Public Class PointTests
         Assert.Equal(esperado.Text, texto)
     End Sub
 
-    ''' <summary>J11's copy button: the treatment rows go to the treated points and to the clipboard, one
+    ''' <summary>The treatment's copy button: the treatment rows go to the treated points and to the clipboard, one
     ''' tab between each field.</summary>
     <Fact>
     Public Sub CopyingTheTreatmentPutsItsRowsOnTheClipboardWithTabsBetweenFields()
@@ -244,7 +244,7 @@ Public Class PointTests
 
     ' ---- rules and branches the jobs rest on ----
 
-    ''' <summary>Every point link of the meridian tables (J20 -> J12) that opens Pontos shows its own point,
+    ''' <summary>Every point link of the meridian tables that opens Pontos shows its own point,
     ''' and its picture and text files exist (a missing one throws before the window opens).</summary>
     <Fact>
     Public Sub EveryPointLinkOfTheMeridianTablesShowsItsOwnPoint()
@@ -288,7 +288,7 @@ Public Class PointTests
         End Try
     End Sub
 
-    ''' <summary>J10 reopened: saved auricula rows come back into the list and mark their points on the chart.</summary>
+    ''' <summary>The auricular chart reopened: saved auricula rows come back into the list and mark their points on the chart.</summary>
     <Fact>
     Public Sub AuricularReopensWithSavedPointsMarked()
         Run("DELETE FROM auricula WHERE nome = ?", "PointTests Reabrir")

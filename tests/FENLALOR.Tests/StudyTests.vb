@@ -1,4 +1,4 @@
-''' <summary>Study texts, subjects and lessons, the editor and the student manual (jobs J26, J29-J33).</summary>
+''' <summary>Study texts, subjects and lessons, the editor and the student manual.</summary>
 Public Class StudyTests
     Implements IDisposable
 
@@ -76,18 +76,18 @@ Public Class StudyTests
             Assert.Equal("ANATOMIA Resumo", viewer.textor.Text.Trim())
             Assert.Equal("", viewer.faixa.Text)
             ' "Matérias/Textos cadastrados": a click on a registered text fills the form, "Editar" loads its file
-            Run("INSERT INTO aulacriada(materia, observacao, data) VALUES (?, ?, ?)", "STUDYTEST TEXTO J26", "obs", CStr(Date.Now))
-            Dim arquivo = Rows("SELECT arquivo FROM aulacriada WHERE materia = ?", "STUDYTEST TEXTO J26")(0)(0)
-            IO.File.WriteAllText(dir & "/materiacriada/" & arquivo & ".RTF", "{\rtf1 STUDYTEST TEXTO J26\par}")
+            Run("INSERT INTO aulacriada(materia, observacao, data) VALUES (?, ?, ?)", "STUDYTEST TEXTO CADASTRADO", "obs", CStr(Date.Now))
+            Dim arquivo = Rows("SELECT arquivo FROM aulacriada WHERE materia = ?", "STUDYTEST TEXTO CADASTRADO")(0)(0)
+            IO.File.WriteAllText(dir & "/materiacriada/" & arquivo & ".RTF", "{\rtf1 STUDYTEST TEXTO CADASTRADO\par}")
             Using d As New Dialogs()
                 d.OnShown = Sub(f)
-                                PickRow(CType(f, EscolherMateria).viwPrincipal, "STUDYTEST TEXTO J26")
+                                PickRow(CType(f, EscolherMateria).viwPrincipal, "STUDYTEST TEXTO CADASTRADO")
                                 Ui.Raise(CType(f, EscolherMateria).KryptonButton3, "Click")
                             End Sub
                 Ui.Raise(viewer.textoCadastrado, "Click")
                 Assert.IsType(Of EscolherMateria)(d.Forms.Single())
             End Using
-            Assert.Equal("STUDYTEST TEXTO J26", viewer.textor.Text.Trim())
+            Assert.Equal("STUDYTEST TEXTO CADASTRADO", viewer.textor.Text.Trim())
         End Using
     End Sub
 
@@ -98,28 +98,28 @@ Public Class StudyTests
             Dim messages As List(Of String)
             Using d As New Dialogs()
                 Ui.Raise(form.salvar1, "Click")
-                form.TextBox1.Text = "STUDYTEST TEXTO J29"
+                form.TextBox1.Text = "STUDYTEST TEXTO SALVO"
                 form.TextBox3.Text = "observação"
                 Ui.Raise(form.salvar1, "Click")
-                form.TextBox1.Text = "STUDYTEST TEXTO J29"
+                form.TextBox1.Text = "STUDYTEST TEXTO SALVO"
                 form.TextBox3.Text = "outra"
                 Ui.Raise(form.salvar1, "Click")
                 messages = d.Messages()
             End Using
             Assert.Equal({"Preencha todos os campos", "  Texto já existe  "}, messages)
-            Dim made = Rows("SELECT arquivo FROM aulacriada WHERE materia = ?", "STUDYTEST TEXTO J29")
+            Dim made = Rows("SELECT arquivo FROM aulacriada WHERE materia = ?", "STUDYTEST TEXTO SALVO")
             Assert.Equal(1, made.Count)
             Dim file = dir & "\materiacriada\" & made(0)(0) & ".RTF"
             Assert.Equal(IO.File.ReadAllText(Path.Combine(dir, "estudo", "modelo.rtf")), IO.File.ReadAllText(file))
 
-            PickRow(form.viwPrincipal, "STUDYTEST TEXTO J29")
+            PickRow(form.viwPrincipal, "STUDYTEST TEXTO SALVO")
             Dim title As String = Nothing
             Using d As New Dialogs()
                 d.OnShown = Sub(f) title = f.Text
                 Ui.Raise(form.KryptonButton1, "Click")
                 Assert.IsType(Of criandoED)(d.Forms.Single())
             End Using
-            Assert.Equal("FENLALOR Editor - Texto: STUDYTEST TEXTO J29", title)
+            Assert.Equal("FENLALOR Editor - Texto: STUDYTEST TEXTO SALVO", title)
             Assert.Equal(file, editando)
         End Using
     End Sub
@@ -181,24 +181,24 @@ Public Class StudyTests
     Public Sub CreatingASubjectMakesItsLessonsAndLessonsCanBeAddedAndRemoved()
         Using form As New CadastroAula()
             form.Show()
-            Dim arquivo = NewSubject(form, "STUDYTEST MATERIA J30", "T1", 2)
+            Dim arquivo = NewSubject(form, "STUDYTEST MATERIA AULAS", "T1", 2)
             Assert.Equal({1, 2}, LessonNumbers(arquivo))
             Assert.True(IO.File.Exists(Lesson(arquivo, 1)) AndAlso IO.File.Exists(Lesson(arquivo, 2)))
 
             Dim messages As List(Of String)
             Using d As New Dialogs()
-                NewSubject(form, "STUDYTEST MATERIA J30", "T1", 3)
+                NewSubject(form, "STUDYTEST MATERIA AULAS", "T1", 3)
                 messages = d.Messages()
             End Using
             Assert.Equal({"  Matéria já existe para essa Turma  "}, messages)
-            Assert.Equal(1, Rows("SELECT * FROM aulas WHERE materia = ?", "STUDYTEST MATERIA J30").Count)
+            Assert.Equal(1, Rows("SELECT * FROM aulas WHERE materia = ?", "STUDYTEST MATERIA AULAS").Count)
 
-            Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA J30", 4, True))
+            Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA AULAS", 4, True))
             Assert.Equal({1, 2, 3, 4}, LessonNumbers(arquivo))
             Assert.True(IO.File.Exists(Lesson(arquivo, 4)))
             Assert.Equal(4, CInt(Rows("SELECT numerodeaula FROM aulas WHERE arquivo = ?", arquivo)(0)(0)))
 
-            Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA J30", 1, False))
+            Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA AULAS", 1, False))
             Assert.Equal({1}, LessonNumbers(arquivo))
             Assert.False(IO.File.Exists(Lesson(arquivo, 2)) OrElse IO.File.Exists(Lesson(arquivo, 4)))
             Assert.Equal(1, CInt(Rows("SELECT numerodeaula FROM aulas WHERE arquivo = ?", arquivo)(0)(0)))
@@ -210,11 +210,11 @@ Public Class StudyTests
         Dim arquivo As Integer
         Using form As New CadastroAula()
             form.Show()
-            arquivo = NewSubject(form, "STUDYTEST MATERIA J31", "T1", 3)
+            arquivo = NewSubject(form, "STUDYTEST MATERIA PROCURA", "T1", 3)
         End Using
         Using find As New procuraAula()
             find.Show()
-            PickRow(find.viwPrincipal, "STUDYTEST MATERIA J31")
+            PickRow(find.viwPrincipal, "STUDYTEST MATERIA PROCURA")
             Assert.Equal({"1", "2", "3"}, find.aulanumero.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).OrderBy(Function(t) t))
             PickRow(find.aulanumero, "2")
             Dim shown As String = Nothing
@@ -227,7 +227,7 @@ Public Class StudyTests
                             End Sub
                 Ui.Raise(find.Button1, "Click")
             End Using
-            Assert.Equal("STUDYTEST MATERIA J31|T1|2|AULA", shown)
+            Assert.Equal("STUDYTEST MATERIA PROCURA|T1|2|AULA", shown)
             Assert.Equal("PULSOS", Rows("SELECT nomeaula FROM editar WHERE arquivoaula = ?", arquivo & "_2.RTF")(0)(0))
             Assert.Equal("PULSOS", find.aulanumero.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "2").SubItems(1).Text)
         End Using
