@@ -54,7 +54,7 @@ Public Class Agenda
     End Sub
 
     Private Sub Agenda_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If

@@ -60,7 +60,7 @@ Partial Public Class Anam
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Enter (character 13) is marked handled so no line break is inserted. A Backspace
         ' keystroke is then queued to whichever control has focus.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If

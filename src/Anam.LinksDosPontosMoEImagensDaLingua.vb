@@ -280,7 +280,7 @@ Partial Public Class Anam
     ''' the text.
     ''' </summary>
     Private Sub RichTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             ' SendKeys.Send queues a Backspace for whichever control has focus. It is processed
             ' after this handler returns, not inside it.
@@ -482,7 +482,7 @@ Partial Public Class Anam
     ''' Handles Enter the same way as RichTextBox1. Keep the two in step when either changes.
     ''' </summary>
     Private Sub RichTextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If

@@ -291,14 +291,14 @@ Public Class CadastroAula
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         On Error Resume Next
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             ' Marking Enter as handled keeps it from adding a line break in this multiline box.
             ' The text is then upper-cased, and focus moves on through a simulated Tab.
             e.Handled = True
             TextBox1.Text = (TextBox1.Text.ToUpper)
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send("{TAB}")
         End If
@@ -312,7 +312,7 @@ Public Class CadastroAula
             e.Handled = True
         End If
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send("{TAB}")
         End If
@@ -653,7 +653,7 @@ Public Class CadastroAula
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
 
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = vbCr Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send("{TAB}")
         End If

@@ -55,7 +55,7 @@ Partial Public Class Paciente
 
     Private Sub Paciente_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Character 13 is the carriage return produced by the Enter key.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             ' Marking the key handled stops the control from taking the Enter itself, so the only
             ' effect is the Tab sent next.
             e.Handled = True
@@ -68,7 +68,7 @@ Partial Public Class Paciente
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' The text is upper-cased only when the field is left with Enter; leaving it with Tab or
         ' the mouse keeps the typed case.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             Dim s As String
             s = Me.TextBox1.Text
             ' ToUpper follows the current culture, so accented letters such as "ç" become "Ç".
@@ -87,7 +87,7 @@ Partial Public Class Paciente
     ''' This repeats the TextBox1 rule for the second name field: upper-case on Enter, then move on.
     ''' </summary>
     Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             Dim s As String
             s = Me.TextBox7.Text
             TextBox7.Text = s.ToUpper()

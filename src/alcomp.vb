@@ -8,7 +8,7 @@ Public Class alcomp
     End Sub
 
     Private Sub alcomp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
@@ -21,7 +21,7 @@ Public Class alcomp
     Private Sub horaagenda_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles horaagenda.KeyPress
         ' Enter (char 13) is swallowed and replaced by a Tab, so Enter moves focus to the next
         ' field instead of acting on the form.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
