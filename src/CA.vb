@@ -376,7 +376,7 @@ Public Class Ca
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim bperg1 As MsgBoxResult = MsgBox("Limpar a  a logo:", MsgBoxStyle.YesNo, "FENLALOR")
-        If bperg1 = 6 Then
+        If bperg1 = MsgBoxResult.Yes Then
 
 
             Try
@@ -547,8 +547,8 @@ FalhaGravacao:
 
     Private Sub KryptonButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton1.Click
         Dim bperg1 As MsgBoxResult = MsgBox("Limpar a  a logo:", MsgBoxStyle.YesNo, "FENLALOR")
-        ' 6 is the value of MsgBoxResult.Yes, so any other answer leaves the logo unchanged.
-        If bperg1 = 6 Then
+        ' Any other answer leaves the logo unchanged.
+        If bperg1 = MsgBoxResult.Yes Then
 
 
             Try

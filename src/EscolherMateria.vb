@@ -91,7 +91,7 @@ Public Class EscolherMateria
 
         'testa se já existe o usuario no AB
         If fulanu = TextBox1.Text.ToUpper.Trim Then
-            MsgBox("Matéria já existe", 64, "FENLALOR - Cadastro de Aula")
+            MsgBox("Matéria já existe", MsgBoxStyle.Information, "FENLALOR - Cadastro de Aula")
             Return
         End If
 
@@ -236,7 +236,7 @@ Public Class EscolherMateria
 
             'testa se já existe o usuario no AB
             If fulanu = TextBox1.Text.ToUpper.Trim Then
-                MsgBox("  Matéria já existe  ", 64, "FENLALOR - Cadastro de Matéria")
+                MsgBox("  Matéria já existe  ", MsgBoxStyle.Information, "FENLALOR - Cadastro de Matéria")
                 Return
             End If
 
@@ -294,12 +294,12 @@ Public Class EscolherMateria
 
 
             Else
-                MsgBox("Preencha todos os campos", 64, "FENLALOR")
+                MsgBox("Preencha todos os campos", MsgBoxStyle.Information, "FENLALOR")
 
             End If
 
         Else
-            MsgBox("Preencha todos os campos", 64, "FENLALOR")
+            MsgBox("Preencha todos os campos", MsgBoxStyle.Information, "FENLALOR")
 
         End If
 
