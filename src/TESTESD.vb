@@ -167,7 +167,7 @@ Public Class TESTESD
         Dim g As Graphics = Me.CreateGraphics
         ' Draw a filled ellipse
         ' Fill the ellipse body red.
-        Dim greenBrush As New SolidBrush(Color.FromArgb(255, 255, 0, 0))
+        Dim greenBrush As New SolidBrush(Color.Red)
         ' The rectangle below fills the same box that DrawShapes outlines.
         g.FillEllipse(greenBrush, 70, 170, 100, 60)
         ' Draw a filled rectangle
