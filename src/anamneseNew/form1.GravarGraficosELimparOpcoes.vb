@@ -536,7 +536,7 @@ Partial Public Class form1
             ElseIf TypeOf controleFilho Is DataGrid Then
                 ' The grid is unbound by setting DataSource to Nothing. Its rows are not cleared
                 ' one by one.
-                DirectCast(controleFilho, DataGrid).DataSource = CObj(Nothing)
+                DirectCast(controleFilho, DataGrid).DataSource = Nothing
             ElseIf controleFilho.Controls.Count > 0 Then
             End If
         Next controleFilho

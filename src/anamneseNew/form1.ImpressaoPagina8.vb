@@ -4102,14 +4102,14 @@ Partial Public Class form1
                 tamanhoString = e.Graphics.MeasureString("_______________________", lft, e.PageBounds.Width)
                 ' Centers on the full page width, not the margins. Example: a page width of 850
                 ' and a measured width of 150 give x = 350.
-                x = CInt(CSng((e.PageBounds.Width - tamanhoString.Width) / 2))
+                x = CInt((e.PageBounds.Width - tamanhoString.Width) / 2)
 
                 e.Graphics.DrawString("_______________________", lft, Brushes.Black, CSng(x), yPos, New StringFormat)
                 lineCount4 += 1
 
                 yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
                 tamanhoString = e.Graphics.MeasureString("Assinatura do cliente", lft, e.PageBounds.Width)
-                x = CInt(CSng((e.PageBounds.Width - tamanhoString.Width) / 2))
+                x = CInt((e.PageBounds.Width - tamanhoString.Width) / 2)
 
                 e.Graphics.DrawString("Assinatura do cliente", lft, Brushes.Black, CSng(x), yPos, New StringFormat)
                 yPos = topMargin4 + (lineCount4 * lft.GetHeight(e.Graphics))
