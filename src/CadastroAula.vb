@@ -812,7 +812,7 @@ Public Class CadastroAula
             insertsql = insertsql & " UPDATE Aulas "
             insertsql = insertsql & " SET numerodeaula    = ?  "
             insertsql = insertsql & " WHERE arquivo = ?"
-            ExecutarComandoParametros(insertsql, CStr(maisaula), TextBox5.Text)
+            ExecutarComandoParametros(insertsql, maisaula, TextBox5.Text)
 
             Limpar()
             PreencherViwPrincipal()
@@ -957,7 +957,7 @@ Public Class CadastroAula
             insertsql = insertsql & " SET numerodeaula    = ?  "
             insertsql = insertsql & " WHERE arquivo = ?"
             ' The stored count is updated only after every new file and row has been written.
-            ExecutarComandoParametros(insertsql, CStr(maisaula), TextBox5.Text)
+            ExecutarComandoParametros(insertsql, maisaula, TextBox5.Text)
 
             Limpar()
             PreencherViwPrincipal()
