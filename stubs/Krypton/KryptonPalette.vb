@@ -27,7 +27,7 @@ Namespace Global.ComponentFactory.Krypton.Toolkit
         Bottom = 2
         Left = 4
         Right = 8
-        TopBottomLeftRight = 15
+        TopBottomLeftRight = Top Or Bottom Or Left Or Right
     End Enum
 
     Public Enum PaletteMode
