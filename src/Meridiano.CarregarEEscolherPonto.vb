@@ -72,7 +72,7 @@ Partial Public Class Meridiano
     Private Sub COMBO1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles COMBO1.SelectedIndexChanged
         ' Shows the point chosen in the list: its name and, where the point has one, its text
         ' from config (the file is named after the point's code, as in janela_Click).
-        Dim arquivo As String = textoDoPonto(Split(COMBO1.Text, " - ")(0))
+        Dim arquivo As String = arquivoDoPonto(Split(COMBO1.Text, " - ")(0))
         qualponto.Text = "PONTO: " & COMBO1.Text
         If arquivo <> "" Then
             rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)

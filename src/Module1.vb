@@ -201,10 +201,10 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' The text of a point in config, named after its code, found whatever the case of its name
-    ''' (the lists write BP1, the file may be bp1.rtf); "" when the point has none.
+    ''' The path of a point's text file in config, named after its code, found whatever the case of its
+    ''' name (the lists write BP1, the file may be bp1.rtf); "" when the point has none.
     ''' </summary>
-    Public Function textoDoPonto(ByVal codigo As String) As String
+    Public Function arquivoDoPonto(ByVal codigo As String) As String
         For Each arquivo As String In IO.Directory.GetFiles(dir & "\config")
             If String.Compare(IO.Path.GetFileName(arquivo), codigo & ".rtf", True) = 0 Then Return arquivo
         Next
@@ -221,7 +221,7 @@ Module Module1
         Pontos.qualponto.Text = "PONTO: " & mostraponto
         LiberarImagensPontos()
         Pontos.rtbdoc.Clear()
-        Dim arquivo As String = textoDoPonto(mostraponto)
+        Dim arquivo As String = arquivoDoPonto(mostraponto)
         If arquivo <> "" Then Pontos.rtbdoc.LoadFile(arquivo, RichTextBoxStreamType.RichText)
         Pontos.ShowDialog()
     End Sub
