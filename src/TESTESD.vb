@@ -167,12 +167,12 @@ Public Class TESTESD
         Dim g As Graphics = Me.CreateGraphics
         ' Draw a filled ellipse
         ' Fill the ellipse body red.
-        Dim greenBrush As New SolidBrush(Color.Red)
+        Dim redBrush As New SolidBrush(Color.Red)
         ' The rectangle below fills the same box that DrawShapes outlines.
-        g.FillEllipse(greenBrush, 70, 170, 100, 60)
+        g.FillEllipse(redBrush, 70, 170, 100, 60)
         ' Draw a filled rectangle
-        g.FillRectangle(greenBrush, 175, 200, 195, 200)
-        greenBrush.Dispose()
+        g.FillRectangle(redBrush, 175, 200, 195, 200)
+        redBrush.Dispose()
         pen.Dispose()
         g.Dispose()
     End Sub
