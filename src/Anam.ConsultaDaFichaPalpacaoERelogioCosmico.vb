@@ -91,299 +91,299 @@ Partial Class Anam
 
 	End Sub
 	Private Sub calccinco()
-		Dim cinco As Integer = escala.Value.ToString
+		Dim cinco As Integer = escala.Value
 	End Sub
 
 	Private Sub verifica()
 
 		' Each pair of radio buttons sets one variable to "1" or "2". If neither button of a pair
 		' is checked, the variable keeps whatever value it had before.
-		If RadioButton86.Checked.ToString = True Then
+		If RadioButton86.Checked Then
 			xi1 = "1"
 		End If
 
-		If RadioButton87.Checked.ToString = True Then
+		If RadioButton87.Checked Then
 			xi1 = "2"
 		End If
 
-		If RadioButton88.Checked.ToString = True Then
+		If RadioButton88.Checked Then
 			xi2 = "1"
 		End If
 
-		If RadioButton89.Checked.ToString = True Then
+		If RadioButton89.Checked Then
 			xi2 = "2"
 		End If
 
-		If RadioButton90.Checked.ToString = True Then
+		If RadioButton90.Checked Then
 			xi3 = "1"
 		End If
 
-		If RadioButton91.Checked.ToString = True Then
+		If RadioButton91.Checked Then
 			xi3 = "2"
 		End If
 
-		If RadioButton92.Checked.ToString = True Then
+		If RadioButton92.Checked Then
 			xi4 = "1"
 		End If
 
-		If RadioButton93.Checked.ToString = True Then
+		If RadioButton93.Checked Then
 			xi4 = "2"
 		End If
 
-		If RadioButton94.Checked.ToString = True Then
+		If RadioButton94.Checked Then
 			xi5 = "1"
 		End If
 
-		If RadioButton95.Checked.ToString = True Then
+		If RadioButton95.Checked Then
 			xi5 = "2"
 		End If
 
-		If RadioButton96.Checked.ToString = True Then
+		If RadioButton96.Checked Then
 			xi6 = "1"
 		End If
 
-		If RadioButton97.Checked.ToString = True Then
+		If RadioButton97.Checked Then
 			xi6 = "2"
 		End If
 
-		If RadioButton98.Checked.ToString = True Then
+		If RadioButton98.Checked Then
 			xi7 = "1"
 		End If
 
-		If RadioButton99.Checked.ToString = True Then
+		If RadioButton99.Checked Then
 			xi7 = "2"
 		End If
 
-		If RadioButton100.Checked.ToString = True Then
+		If RadioButton100.Checked Then
 			xi8 = "1"
 		End If
 
-		If RadioButton101.Checked.ToString = True Then
+		If RadioButton101.Checked Then
 			xi8 = "2"
 		End If
 
-		If RadioButton102.Checked.ToString = True Then
+		If RadioButton102.Checked Then
 			xi9 = "1"
 		End If
 
-		If RadioButton103.Checked.ToString = True Then
+		If RadioButton103.Checked Then
 			xi9 = "2"
 		End If
 
-		If RadioButton104.Checked.ToString = True Then
+		If RadioButton104.Checked Then
 			xi10 = "1"
 		End If
 
-		If RadioButton105.Checked.ToString = True Then
+		If RadioButton105.Checked Then
 			xi10 = "2"
 		End If
 
-		If RadioButton106.Checked.ToString = True Then
+		If RadioButton106.Checked Then
 			xi11 = "1"
 		End If
 
-		If RadioButton107.Checked.ToString = True Then
+		If RadioButton107.Checked Then
 			xi11 = "2"
 		End If
 
-		If RadioButton108.Checked.ToString = True Then
+		If RadioButton108.Checked Then
 			xi12 = "1"
 		End If
 
-		If RadioButton109.Checked.ToString = True Then
+		If RadioButton109.Checked Then
 			xi12 = "2"
 		End If
 
 		' The shu pairs do not follow control numbering (61 with 63, 62 with 64, 76 with 77 before
 		' 74 with 75). Renaming or renumbering controls must keep these exact pairings.
-		If RadioButton61.Checked.ToString = True Then
+		If RadioButton61.Checked Then
 			shu1 = "1"
 		End If
 
-		If RadioButton63.Checked.ToString = True Then
+		If RadioButton63.Checked Then
 			shu1 = "2"
 		End If
 
-		If RadioButton62.Checked.ToString = True Then
+		If RadioButton62.Checked Then
 			shu2 = "1"
 		End If
 
-		If RadioButton64.Checked.ToString = True Then
+		If RadioButton64.Checked Then
 			shu2 = "2"
 		End If
 
-		If RadioButton65.Checked.ToString = True Then
+		If RadioButton65.Checked Then
 			shu3 = "1"
 		End If
 
-		If RadioButton66.Checked.ToString = True Then
+		If RadioButton66.Checked Then
 			shu3 = "2"
 		End If
 
-		If RadioButton68.Checked.ToString = True Then
+		If RadioButton68.Checked Then
 			shu4 = "1"
 		End If
 
-		If RadioButton69.Checked.ToString = True Then
+		If RadioButton69.Checked Then
 			shu4 = "2"
 		End If
 
-		If RadioButton76.Checked.ToString = True Then
+		If RadioButton76.Checked Then
 			shu5 = "1"
 		End If
 
-		If RadioButton77.Checked.ToString = True Then
+		If RadioButton77.Checked Then
 			shu5 = "2"
 		End If
 
-		If RadioButton74.Checked.ToString = True Then
+		If RadioButton74.Checked Then
 			shu6 = "1"
 		End If
 
-		If RadioButton75.Checked.ToString = True Then
+		If RadioButton75.Checked Then
 			shu6 = "2"
 		End If
 
-		If RadioButton72.Checked.ToString = True Then
+		If RadioButton72.Checked Then
 			shu7 = "1"
 		End If
 
-		If RadioButton73.Checked.ToString = True Then
+		If RadioButton73.Checked Then
 			shu7 = "2"
 		End If
 
-		If RadioButton70.Checked.ToString = True Then
+		If RadioButton70.Checked Then
 			shu8 = "1"
 		End If
 
-		If RadioButton71.Checked.ToString = True Then
+		If RadioButton71.Checked Then
 			shu8 = "2"
 		End If
 
-		If RadioButton84.Checked.ToString = True Then
+		If RadioButton84.Checked Then
 			shu9 = "1"
 		End If
 
-		If RadioButton85.Checked.ToString = True Then
+		If RadioButton85.Checked Then
 			shu9 = "2"
 		End If
 
-		If RadioButton82.Checked.ToString = True Then
+		If RadioButton82.Checked Then
 			shu10 = "1"
 		End If
 
-		If RadioButton83.Checked.ToString = True Then
+		If RadioButton83.Checked Then
 			shu10 = "2"
 		End If
 
-		If RadioButton80.Checked.ToString = True Then
+		If RadioButton80.Checked Then
 			shu11 = "1"
 		End If
 
-		If RadioButton81.Checked.ToString = True Then
+		If RadioButton81.Checked Then
 			shu11 = "2"
 		End If
 
-		If RadioButton78.Checked.ToString = True Then
+		If RadioButton78.Checked Then
 			shu12 = "1"
 		End If
 
-		If RadioButton79.Checked.ToString = True Then
+		If RadioButton79.Checked Then
 			shu12 = "2"
 		End If
 		'ANTERIOR vive
-		If RadioButton128.Checked.ToString = True Then
+		If RadioButton128.Checked Then
 			mo1 = "1"
 		End If
 
-		If RadioButton129.Checked.ToString = True Then
+		If RadioButton129.Checked Then
 			mo1 = "2"
 		End If
 		'anterior sabe cuidar
-		If RadioButton130.Checked.ToString = True Then
+		If RadioButton130.Checked Then
 			mo2 = "1"
 		End If
 
-		If RadioButton131.Checked.ToString = True Then
+		If RadioButton131.Checked Then
 			mo2 = "2"
 		End If
 		'posterior sabe pensar
-		If RadioButton132.Checked.ToString = True Then
+		If RadioButton132.Checked Then
 			mo3 = "1"
 		End If
 
-		If RadioButton133.Checked.ToString = True Then
+		If RadioButton133.Checked Then
 			mo3 = "2"
 		End If
 		'POSTERIOR VIVE
-		If RadioButton152.Checked.ToString = True Then
+		If RadioButton152.Checked Then
 			mo4 = "1"
 		End If
 
-		If RadioButton153.Checked.ToString = True Then
+		If RadioButton153.Checked Then
 			mo4 = "2"
 		End If
 		'POSTERIOR sabe cuidar
-		If RadioButton154.Checked.ToString = True Then
+		If RadioButton154.Checked Then
 			mo5 = "1"
 		End If
 
-		If RadioButton155.Checked.ToString = True Then
+		If RadioButton155.Checked Then
 			mo5 = "2"
 		End If
 		'posterior sabe pensar
-		If RadioButton156.Checked.ToString = True Then
+		If RadioButton156.Checked Then
 			mo6 = "1"
 		End If
 
-		If RadioButton157.Checked.ToString = True Then
+		If RadioButton157.Checked Then
 			mo6 = "2"
 		End If
 
 		'pensamento 
-		If RadioButton158.Checked.ToString = True Then
+		If RadioButton158.Checked Then
 			mo7 = "1"
 		End If
 
-		If RadioButton159.Checked.ToString = True Then
+		If RadioButton159.Checked Then
 			mo7 = "2"
 		End If
-		If RadioButton160.Checked.ToString = True Then
+		If RadioButton160.Checked Then
 			mo8 = "1"
 		End If
 
-		If RadioButton161.Checked.ToString = True Then
+		If RadioButton161.Checked Then
 			mo8 = "2"
 		End If
-		If RadioButton162.Checked.ToString = True Then
+		If RadioButton162.Checked Then
 			mo9 = "1"
 		End If
 
-		If RadioButton163.Checked.ToString = True Then
+		If RadioButton163.Checked Then
 			mo9 = "2"
 		End If
-		If RadioButton164.Checked.ToString = True Then
+		If RadioButton164.Checked Then
 			mo10 = "1"
 		End If
 
-		If RadioButton165.Checked.ToString = True Then
+		If RadioButton165.Checked Then
 			mo10 = "2"
 		End If
 
-		If RadioButton166.Checked.ToString = True Then
+		If RadioButton166.Checked Then
 			mo11 = "1"
 		End If
 
 
-		If RadioButton167.Checked.ToString = True Then
+		If RadioButton167.Checked Then
 			mo11 = "2"
 		End If
 
-		If RadioButton168.Checked.ToString = True Then
+		If RadioButton168.Checked Then
 			mo12 = "1"
 		End If
 
-		If RadioButton169.Checked.ToString = True Then
+		If RadioButton169.Checked Then
 			mo12 = "2"
 		End If
 

@@ -183,7 +183,7 @@ Partial Public Class Anamnese
         Dim muita As Integer
 
 
-        muita = CInt(escala.Value.ToString)
+        muita = escala.Value
 
     End Sub
 
@@ -195,85 +195,85 @@ Partial Public Class Anamnese
     ''' </summary>
     Private Sub verifica()
 
-        If CBool(RadioButton86.Checked.ToString) Then
+        If RadioButton86.Checked Then
             xi1 = "1"
         End If
-        If CBool(RadioButton87.Checked.ToString) Then
+        If RadioButton87.Checked Then
             xi1 = "2"
         End If
 
-        If CBool(RadioButton88.Checked.ToString) Then
+        If RadioButton88.Checked Then
             xi2 = "1"
         End If
-        If CBool(RadioButton89.Checked.ToString) Then
+        If RadioButton89.Checked Then
             xi2 = "2"
         End If
 
 
-        If CBool(RadioButton90.Checked.ToString) Then
+        If RadioButton90.Checked Then
             xi3 = "1"
         End If
-        If CBool(RadioButton91.Checked.ToString) Then
+        If RadioButton91.Checked Then
             xi3 = "2"
         End If
 
 
-        If CBool(RadioButton92.Checked.ToString) Then
+        If RadioButton92.Checked Then
             xi4 = "1"
         End If
-        If CBool(RadioButton93.Checked.ToString) Then
+        If RadioButton93.Checked Then
             xi4 = "2"
         End If
-        If CBool(RadioButton94.Checked.ToString) Then
+        If RadioButton94.Checked Then
             xi5 = "1"
         End If
-        If CBool(RadioButton95.Checked.ToString) Then
+        If RadioButton95.Checked Then
             xi5 = "2"
         End If
-        If CBool(RadioButton96.Checked.ToString) Then
+        If RadioButton96.Checked Then
             xi6 = "1"
         End If
-        If CBool(RadioButton97.Checked.ToString) Then
+        If RadioButton97.Checked Then
             xi6 = "2"
         End If
-        If CBool(RadioButton98.Checked.ToString) Then
+        If RadioButton98.Checked Then
             xi7 = "1"
         End If
-        If CBool(RadioButton99.Checked.ToString) Then
+        If RadioButton99.Checked Then
             xi7 = "2"
         End If
 
 
-        If CBool(RadioButton100.Checked.ToString) Then
+        If RadioButton100.Checked Then
             xi8 = "1"
         End If
-        If CBool(RadioButton101.Checked.ToString) Then
+        If RadioButton101.Checked Then
             xi8 = "2"
         End If
 
-        If CBool(RadioButton102.Checked.ToString) Then
+        If RadioButton102.Checked Then
             xi9 = "1"
         End If
-        If CBool(RadioButton103.Checked.ToString) Then
+        If RadioButton103.Checked Then
             xi9 = "2"
         End If
 
-        If CBool(RadioButton104.Checked.ToString) Then
+        If RadioButton104.Checked Then
             xi10 = "1"
         End If
-        If CBool(RadioButton105.Checked.ToString) Then
+        If RadioButton105.Checked Then
             xi10 = "2"
         End If
-        If CBool(RadioButton106.Checked.ToString) Then
+        If RadioButton106.Checked Then
             xi11 = "1"
         End If
-        If CBool(RadioButton107.Checked.ToString) Then
+        If RadioButton107.Checked Then
             xi11 = "2"
         End If
-        If CBool(RadioButton108.Checked.ToString) Then
+        If RadioButton108.Checked Then
             xi12 = "1"
         End If
-        If CBool(RadioButton109.Checked.ToString) Then
+        If RadioButton109.Checked Then
             xi12 = "2"
         End If
 
@@ -281,86 +281,86 @@ Partial Public Class Anamnese
 
         ' The shu pairs do not follow consecutive button numbers; shu5, for example, uses
         ' RadioButton76 and RadioButton77, so check the pairing before renumbering controls.
-        If CBool(RadioButton61.Checked.ToString) Then
+        If RadioButton61.Checked Then
             shu1 = "1"
         End If
-        If CBool(RadioButton63.Checked.ToString) Then
+        If RadioButton63.Checked Then
             shu1 = "2"
         End If
 
-        If CBool(RadioButton62.Checked.ToString) Then
+        If RadioButton62.Checked Then
             shu2 = "1"
         End If
-        If CBool(RadioButton64.Checked.ToString) Then
+        If RadioButton64.Checked Then
             shu2 = "2"
         End If
 
 
-        If CBool(RadioButton65.Checked.ToString) Then
+        If RadioButton65.Checked Then
             shu3 = "1"
         End If
-        If CBool(RadioButton66.Checked.ToString) Then
+        If RadioButton66.Checked Then
             shu3 = "2"
         End If
 
 
-        If CBool(RadioButton68.Checked.ToString) Then
+        If RadioButton68.Checked Then
             shu4 = "1"
         End If
-        If CBool(RadioButton69.Checked.ToString) Then
+        If RadioButton69.Checked Then
             shu4 = "2"
         End If
-        If CBool(RadioButton76.Checked.ToString) Then
+        If RadioButton76.Checked Then
             shu5 = "1"
         End If
-        If CBool(RadioButton77.Checked.ToString) Then
+        If RadioButton77.Checked Then
             shu5 = "2"
         End If
-        If CBool(RadioButton74.Checked.ToString) Then
+        If RadioButton74.Checked Then
             shu6 = "1"
         End If
-        If CBool(RadioButton75.Checked.ToString) Then
+        If RadioButton75.Checked Then
             shu6 = "2"
         End If
-        If CBool(RadioButton72.Checked.ToString) Then
+        If RadioButton72.Checked Then
             shu7 = "1"
         End If
-        If CBool(RadioButton73.Checked.ToString) Then
+        If RadioButton73.Checked Then
             shu7 = "2"
         End If
 
 
-        If CBool(RadioButton70.Checked.ToString) Then
+        If RadioButton70.Checked Then
             shu8 = "1"
         End If
-        If CBool(RadioButton71.Checked.ToString) Then
+        If RadioButton71.Checked Then
             shu8 = "2"
         End If
 
-        If CBool(RadioButton84.Checked.ToString) Then
+        If RadioButton84.Checked Then
             shu9 = "1"
         End If
-        If CBool(RadioButton85.Checked.ToString) Then
+        If RadioButton85.Checked Then
             shu9 = "2"
         End If
 
-        If CBool(RadioButton82.Checked.ToString) Then
+        If RadioButton82.Checked Then
             shu10 = "1"
         End If
-        If CBool(RadioButton83.Checked.ToString) Then
+        If RadioButton83.Checked Then
             shu10 = "2"
         End If
 
-        If CBool(RadioButton80.Checked.ToString) Then
+        If RadioButton80.Checked Then
             shu11 = "1"
         End If
-        If CBool(RadioButton81.Checked.ToString) Then
+        If RadioButton81.Checked Then
             shu11 = "2"
         End If
-        If CBool(RadioButton78.Checked.ToString) Then
+        If RadioButton78.Checked Then
             shu12 = "1"
         End If
-        If CBool(RadioButton79.Checked.ToString) Then
+        If RadioButton79.Checked Then
             shu12 = "2"
         End If
 
@@ -368,87 +368,87 @@ Partial Public Class Anamnese
 
 
 
-        If CBool(RadioButton128.Checked.ToString) Then
+        If RadioButton128.Checked Then
             mo1 = "1"
         End If
-        If CBool(RadioButton129.Checked.ToString) Then
+        If RadioButton129.Checked Then
             mo1 = "2"
         End If
 
-        If CBool(RadioButton130.Checked.ToString) Then
+        If RadioButton130.Checked Then
             mo2 = "1"
         End If
-        If CBool(RadioButton131.Checked.ToString) Then
+        If RadioButton131.Checked Then
             mo2 = "2"
         End If
 
 
-        If CBool(RadioButton132.Checked.ToString) Then
+        If RadioButton132.Checked Then
             mo3 = "1"
         End If
-        If CBool(RadioButton133.Checked.ToString) Then
+        If RadioButton133.Checked Then
             mo3 = "2"
         End If
 
 
-        If CBool(RadioButton152.Checked.ToString) Then
+        If RadioButton152.Checked Then
             mo4 = "1"
         End If
-        If CBool(RadioButton153.Checked.ToString) Then
+        If RadioButton153.Checked Then
             mo4 = "2"
         End If
 
-        If CBool(RadioButton154.Checked.ToString) Then
+        If RadioButton154.Checked Then
             mo5 = "1"
         End If
-        If CBool(RadioButton155.Checked.ToString) Then
+        If RadioButton155.Checked Then
             mo5 = "2"
         End If
 
-        If CBool(RadioButton156.Checked.ToString) Then
+        If RadioButton156.Checked Then
             mo6 = "1"
         End If
-        If CBool(RadioButton157.Checked.ToString) Then
+        If RadioButton157.Checked Then
             mo6 = "2"
         End If
 
 
-        If CBool(RadioButton158.Checked.ToString) Then
+        If RadioButton158.Checked Then
             mo7 = "1"
         End If
-        If CBool(RadioButton159.Checked.ToString) Then
+        If RadioButton159.Checked Then
             mo7 = "2"
         End If
 
-        If CBool(RadioButton160.Checked.ToString) Then
+        If RadioButton160.Checked Then
             mo8 = "1"
         End If
-        If CBool(RadioButton161.Checked.ToString) Then
+        If RadioButton161.Checked Then
             mo8 = "2"
         End If
 
-        If CBool(RadioButton162.Checked.ToString) Then
+        If RadioButton162.Checked Then
             mo9 = "1"
         End If
-        If CBool(RadioButton163.Checked.ToString) Then
+        If RadioButton163.Checked Then
             mo9 = "2"
         End If
-        If CBool(RadioButton164.Checked.ToString) Then
+        If RadioButton164.Checked Then
             mo10 = "1"
         End If
-        If CBool(RadioButton165.Checked.ToString) Then
+        If RadioButton165.Checked Then
             mo10 = "2"
         End If
-        If CBool(RadioButton166.Checked.ToString) Then
+        If RadioButton166.Checked Then
             mo11 = "1"
         End If
-        If CBool(RadioButton167.Checked.ToString) Then
+        If RadioButton167.Checked Then
             mo11 = "2"
         End If
-        If CBool(RadioButton168.Checked.ToString) Then
+        If RadioButton168.Checked Then
             mo12 = "1"
         End If
-        If CBool(RadioButton169.Checked.ToString) Then
+        If RadioButton169.Checked Then
             mo12 = "2"
         End If
     End Sub
