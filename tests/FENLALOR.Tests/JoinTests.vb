@@ -142,7 +142,7 @@ Public Class JoinTests
             Ui.Raise(f.Button7, "Click")
             Ui.Raise(f.Button51, "Click")
             Assert.Equal({False, False, True, False}, {f.RadioButton32.Checked, f.RadioButton34.Checked, f.RadioButton36.Checked, f.RadioButton128.Checked})
-            Dim tecla As New KeyPressEventArgs(ChrW(13))
+            Dim tecla As New KeyPressEventArgs(ChrW(Keys.Enter))
             Ui.Raise(f.RichTextBox2, "KeyPress", tecla)
             Assert.True(tecla.Handled)
         End Using

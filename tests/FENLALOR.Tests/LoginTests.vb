@@ -17,7 +17,7 @@ Public Class LoginTests
             Ui.Raise(login.TextBox3, "KeyPress", letra)
             Assert.True(letra.Handled)
             login.TextBox3.Text = "1"
-            Ui.Raise(login.TextBox3, "KeyPress", New KeyPressEventArgs(ChrW(13)))
+            Ui.Raise(login.TextBox3, "KeyPress", New KeyPressEventArgs(ChrW(Keys.Enter)))
             Assert.Equal({"Registro"}, d.Forms.Select(Function(f) f.GetType().Name))
         End Using
         Assert.Equal({nomeu1, nomeu2, nomeu3, nomeu4, "TESTE PACIENTE LOGIN USUARIO", "acupunturista"}, visto)
