@@ -6,7 +6,7 @@ Public Class PrintTests
     Private Const Saida As String = "/var/spool/cups-pdf/out"
 
     ''' <summary>The text of the PDFs that cups-pdf writes after the given moment, once one holds the expected text (or after a minute).</summary>
-    Private Shared Function Printed(since As Date, expected As String) As String
+    Friend Shared Function Printed(since As Date, expected As String) As String
         Dim text As String = ""
         For i As Integer = 1 To 120
             text = ""

@@ -127,8 +127,7 @@ Public Class StudyTests
     <Fact>
     Public Sub EditorSavesToItsFilePreviewsAndPrintsToTheDefaultPrinter()
         Dim file = Path.Combine(dir, "estudo", "studytest-editor.rtf")
-        Dim outDir = "/var/spool/cups-pdf/out"
-        Dim before = If(IO.Directory.Exists(outDir), IO.Directory.GetFiles(outDir).Length, 0)
+        Dim since As Date = Date.Now.AddSeconds(-1)
         IO.File.Copy(Path.Combine(dir, "estudo", "modelo.rtf"), file, True)
         Try
             Using ed As New criandoED()
@@ -162,16 +161,7 @@ Public Class StudyTests
                     Assert.Equal(2, d.Forms.Count)
                 End Using
             End Using
-            Dim pdf As String = Nothing
-            For i = 1 To 60
-                Dim files = IO.Directory.GetFiles(outDir, "*.pdf")
-                If files.Length > before Then pdf = files.OrderBy(Function(f) IO.File.GetLastWriteTime(f)).Last() : Exit For
-                Threading.Thread.Sleep(500)
-            Next
-            Assert.NotNull(pdf)
-            Dim text = New Diagnostics.Process With {.StartInfo = New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}}
-            text.Start()
-            Assert.Contains("STUDYTEST EDITOR PAGE", text.StandardOutput.ReadToEnd())
+            Assert.Contains("STUDYTEST EDITOR PAGE", PrintTests.Printed(since, "STUDYTEST EDITOR PAGE"))
         Finally
             IO.File.Delete(file)
         End Try
