@@ -227,6 +227,15 @@ Module Module1
     End Sub
 
     ''' <summary>
+    ''' How the editors read and write a file chosen in their dialogs: the second filter, "Text
+    ''' Documents *.txt", as plain text; every other filter as rich text.
+    ''' </summary>
+    Public Function TipoPeloFiltro(ByVal indiceDoFiltro As Integer) As RichTextBoxStreamType
+        If indiceDoFiltro = 2 Then Return RichTextBoxStreamType.PlainText
+        Return RichTextBoxStreamType.RichText
+    End Function
+
+    ''' <summary>
     ''' Clears the Clipboard, as many form events do. When another process holds the clipboard open,
     ''' Clipboard.Clear throws ExternalException; the clipboard is then left as it is.
     ''' </summary>

@@ -41,12 +41,7 @@ Public Class criando
             ' pointing at the chosen file.
             nomi = FileName
             Me.Text = FileName
-            ' Read as plain text when the text filter was used, otherwise as RichText.
-            If OpenFileDialog.FilterIndex = 2 Then
-                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.PlainText)
-            Else
-                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.RichText)
-            End If
+            Ed.LoadFile(FileName.ToString, TipoPeloFiltro(OpenFileDialog.FilterIndex))
         End If
     End Sub
 
@@ -58,12 +53,7 @@ Public Class criando
         If SaveFileDialog.ShowDialog(Me) = DialogResult.OK Then
             Dim FileName As String
             FileName = SaveFileDialog.FileName
-            ' The text-document filter writes plain text. Otherwise the file is written as rich text.
-            If SaveFileDialog.FilterIndex = 2 Then
-                Ed.SaveFile(FileName, RichTextBoxStreamType.PlainText)
-            Else
-                Ed.SaveFile(FileName, RichTextBoxStreamType.RichText)
-            End If
+            Ed.SaveFile(FileName, TipoPeloFiltro(SaveFileDialog.FilterIndex))
         End If
     End Sub
 
@@ -170,12 +160,7 @@ Public Class criando
             FileName = OpenFileDialog.FileName
             nomi = FileName
             Me.Text = FileName
-            ' Read as plain text when the text filter was used, otherwise as RichText.
-            If OpenFileDialog.FilterIndex = 2 Then
-                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.PlainText)
-            Else
-                Ed.LoadFile(FileName.ToString, RichTextBoxStreamType.RichText)
-            End If
+            Ed.LoadFile(FileName.ToString, TipoPeloFiltro(OpenFileDialog.FilterIndex))
         End If
     End Sub
 

@@ -111,12 +111,7 @@ Public Class criandoED
     SaveRich.Filter = "Rich Text Format *.rtf|*.rtf|Text Documents *.txt|*.txt"
     If SaveRich.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
       Dim sevar = SaveRich.FileName
-      ' The text-document filter writes plain text. Otherwise the file is written as rich text.
-      If SaveRich.FilterIndex = 2 Then
-        Ed.SaveFile(sevar, RichTextBoxStreamType.PlainText)
-      Else
-        Ed.SaveFile(sevar, RichTextBoxStreamType.RichText)
-      End If
+      Ed.SaveFile(sevar, TipoPeloFiltro(SaveRich.FilterIndex))
     End If
   End Sub
 
@@ -237,15 +232,10 @@ Public Class criandoED
     OpenRich.Filter = "Rich Text Format *.rtf|*.rtf|Text Documents *.txt|*.txt"
     If OpenRich.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
       Dim Abrir = OpenRich.FileName
-      ' The title and nomi are set before LoadFile, so they change even if loading fails. The file
-      ' is read as plain text under the text-document filter, otherwise as rich text.
+      ' The title and nomi are set before LoadFile, so they change even if loading fails.
       Me.nomi = Abrir
       Me.Text = Abrir
-      If OpenRich.FilterIndex = 2 Then
-        Ed.LoadFile(Abrir.ToString, RichTextBoxStreamType.PlainText)
-      Else
-        Ed.LoadFile(Abrir.ToString, RichTextBoxStreamType.RichText)
-      End If
+      Ed.LoadFile(Abrir.ToString, TipoPeloFiltro(OpenRich.FilterIndex))
 
     End If
 
