@@ -20,6 +20,16 @@ Public Class CadastroMateria
     Dim numbromateria As Double
 
 
+    ''' <summary>The arquivo of the text registered under this name; "" when there is none.</summary>
+    Private Function ArquivoDoTexto(ByVal materia As String) As String
+        Dim oBusca As New OleDbCommand("select arquivo from aulacriada WHERE materia = ?", oDB)
+        oBusca.Parameters.AddWithValue("@materia", materia)
+        Dim oLido As OleDbDataReader = oBusca.ExecuteReader
+        ArquivoDoTexto = ""
+        If oLido.Read() Then ArquivoDoTexto = oLido("arquivo")
+        oLido.Close()
+    End Function
+
     Private Sub Aluno_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
     End Sub
@@ -179,13 +189,10 @@ Public Class CadastroMateria
             ' salvar1_MenuItemActivated.
             ExecutarComandoParametrizado(oInsert)
 
-            Dim oBusca As New OleDbCommand("select arquivo from aulacriada WHERE materia = ?", oDB)
-            oBusca.Parameters.AddWithValue("@materia", TextBox1.Text.ToUpper)
-            Dim oLido As OleDbDataReader = oBusca.ExecuteReader
-            If oLido.Read() Then
-                File.Copy(dir + "\estudo\modelo.rtf", dir + "\materiacriada\" & oLido("arquivo") & ".RTF")
+            Dim arquivoCriado As String = ArquivoDoTexto(TextBox1.Text.ToUpper)
+            If arquivoCriado <> "" Then
+                File.Copy(dir + "\estudo\modelo.rtf", dir + "\materiacriada\" & arquivoCriado & ".RTF")
             End If
-            oLido.Close()
 
             Limpar()
 
@@ -259,12 +266,7 @@ Public Class CadastroMateria
                 strsqld = "DELETE * FROM aulacriada WHERE materia = ?"
                 objcmd = New OleDbCommand(strsqld, oDB)
                 objcmd.Parameters.AddWithValue("@materia", stmaterial)
-                Dim oBusca As New OleDbCommand("select arquivo from aulacriada WHERE materia = ?", oDB)
-                oBusca.Parameters.AddWithValue("@materia", stmaterial)
-                Dim oLido As OleDbDataReader = oBusca.ExecuteReader
-                Dim arquivoExcluido As String = ""
-                If oLido.Read() Then arquivoExcluido = oLido("arquivo")
-                oLido.Close()
+                Dim arquivoExcluido As String = ArquivoDoTexto(stmaterial)
                 objcmd.ExecuteNonQuery()
                 If arquivoExcluido <> "" Then
                     Dim local As String = dir + "\materiacriada\" & arquivoExcluido & ".RTF"
