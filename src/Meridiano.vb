@@ -23,12 +23,7 @@ Partial Public Class Meridiano
 
         ' Drops the previous meridian's treatment form, so at most one is embedded at a time. VASO
         ' CONCEPÇÃO and VASO GOVERNADOR add none, so after either of them this panel stays empty.
-        Dim antigos(tratamentos.Controls.Count - 1) As Control
-        tratamentos.Controls.CopyTo(antigos, 0)
-        tratamentos.Controls.Clear()
-        For Each antigo As Control In antigos
-            antigo.Dispose()
-        Next
+        EsvaziarPainel(tratamentos)
         ' The pictures shown so far. Each one that the chosen meridian replaces is disposed below.
         Dim antigas() As Image = {FIGURADERMATOMO.Image, FIGURANERVO.Image, FIGURASUPERFICIAL.Image}
 

@@ -235,6 +235,16 @@ Module Module1
         Return RichTextBoxStreamType.RichText
     End Function
 
+    ''' <summary>Empties a panel and disposes the controls taken off it (the forms embedded there).</summary>
+    Public Sub EsvaziarPainel(ByVal painel As Control)
+        Dim antigos(painel.Controls.Count - 1) As Control
+        painel.Controls.CopyTo(antigos, 0)
+        painel.Controls.Clear()
+        For Each antigo As Control In antigos
+            antigo.Dispose()
+        Next
+    End Sub
+
     ''' <summary>
     ''' Clears the Clipboard, as many form events do. When another process holds the clipboard open,
     ''' Clipboard.Clear throws ExternalException; the clipboard is then left as it is.

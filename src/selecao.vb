@@ -16,12 +16,7 @@ Public Class selecao
         Next
 
         ' Empties the panel so only one category table is shown at a time.
-        Dim antigos(ver.Controls.Count - 1) As Control
-        ver.Controls.CopyTo(antigos, 0)
-        ver.Controls.Clear()
-        For Each antigo As Control In antigos
-            antigo.Dispose()
-        Next
+        EsvaziarPainel(ver)
 
         ' Each case must match the list item text from the designer exactly, including accents and
         ' case. Text with no matching case leaves the panel empty.
