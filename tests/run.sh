@@ -9,7 +9,8 @@ export MONO_IOMAP=all LANG=pt_BR.UTF-8
 # Mono's GDI+ can abort the whole process now and then (a font freed twice): then the run is made again, once.
 for try in 1 2; do
   status=0
-  timeout 900 xvfb-run -a mono xunit.console.exe FENLALOR.Tests.dll -noshadow -noappdomain -parallel none -xml results.xml || status=$?
+  # twm makes a window active, so keys sent with SendKeys reach it, as on a desktop.
+  timeout 900 xvfb-run -a bash -c 'twm >/dev/null 2>&1 & sleep 1; exec mono xunit.console.exe FENLALOR.Tests.dll -noshadow -noappdomain -parallel none -xml results.xml' || status=$?
   [ -f results.xml ] && break
   rm -rf abcd1.mdb estudo/*_*.RTF materiacriada/*
 done
