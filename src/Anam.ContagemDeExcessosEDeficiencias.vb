@@ -2083,7 +2083,7 @@ Partial Public Class Anam
         End If
         Rem Azucar manifestaciones fin 
         Rem Azucar efecto inicio
-        If CheckBox25.Checked = True Then
+        If CheckBox30.Checked = True Then
             fmenos = fmenos + 1
         End If
         Rem Azucar efecto Fim

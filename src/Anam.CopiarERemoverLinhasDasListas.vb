@@ -182,15 +182,14 @@ Partial Public Class Anam
 
     End Sub
     ''' <summary>
-    ''' Removes every row except the first and returns how many were removed. The loop bounds are
-    ''' evaluated once while cont is still 0, so later increments of cont do not move the end index.
-    ''' With 5 rows it removes indices 4, 3, 2, 1 and returns 4. With 0 or 1 rows it removes nothing
-    ''' and returns 0.
+    ''' Removes every row and returns how many were removed. The loop bounds are evaluated once
+    ''' while cont is still 0, so later increments of cont do not move the end index. With 5 rows it
+    ''' removes indices 4, 3, 2, 1, 0 and returns 5. With 0 rows it removes nothing and returns 0.
     ''' </summary>
     Public Function acaba(ByVal LB As System.Windows.Forms.ListView) As Integer
         Dim cont As Integer
         ' Going from the last index down keeps the lower indices valid while rows are removed.
-        For index As Integer = LB.Items.Count - 1 To cont + 1 Step -1
+        For index As Integer = LB.Items.Count - 1 To cont Step -1
             LB.Items.RemoveAt(index)
             cont += 1
         Next

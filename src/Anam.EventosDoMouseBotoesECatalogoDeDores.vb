@@ -58,10 +58,9 @@ Partial Public Class Anam
         LimparClipboard()
     End Sub
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Enter (character 13) is marked handled so no line break is inserted. A Backspace
-        ' keystroke is then queued to whichever control has focus.
+        ' Enter (character 13) inserts a line break. A Backspace keystroke is then queued to
+        ' whichever control has focus, which takes it out again.
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
-            e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub

@@ -547,7 +547,7 @@ Partial Public Class Anam
         a5 = a5 + "     vertigem1 =   '" + CheckBox245.Checked.ToString + "',   "
         a5 = a5 + "     vertigem2 =   '" + CheckBox242.Checked.ToString + "',   "
         a5 = a5 + "     vertigem3 =   '" + CheckBox204.Checked.ToString + "',   "
-        a5 = a5 + "     vertigem4 =   '" + CheckBox247.Checked.ToString + "',   "
+        a5 = a5 + "     vertigem4 =   '" + CheckBox243.Checked.ToString + "',   "
         a5 = a5 + "     vertigem5 =   '" + CheckBox244.Checked.ToString + "',   "
         a5 = a5 + "     vertigem6 =   '" + CheckBox251.Checked.ToString + "'   "
         a5 = a5 + " WHERE nome = '" + nomeg + "' AND busca = '" + tud.Text.Replace("'", "''") + "'"

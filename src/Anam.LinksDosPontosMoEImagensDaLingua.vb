@@ -276,12 +276,11 @@ Partial Public Class Anam
     End Sub
 
     ''' <summary>
-    ''' Character 13 is the carriage return that Enter produces. Marking it handled keeps it out of
-    ''' the text.
+    ''' Character 13 is the carriage return that Enter produces. The box takes it in, and the queued
+    ''' Backspace takes the line break out again.
     ''' </summary>
     Private Sub RichTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
-            e.Handled = True
             ' SendKeys.Send queues a Backspace for whichever control has focus. It is processed
             ' after this handler returns, not inside it.
             SendKeys.Send("{BACKSPACE}")
@@ -483,7 +482,6 @@ Partial Public Class Anam
     ''' </summary>
     Private Sub RichTextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar = Convert.ToChar(Keys.Return) Then
-            e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub

@@ -1898,7 +1898,7 @@ Partial Public Class Anamnese
             fmais = fmais + 1
             vbmais = vbmais + 1
         End If
-        If CheckBox25.Checked = True Then
+        If CheckBox30.Checked = True Then
             fmenos = fmenos + 1
         End If
         If CheckBox53.Checked = True Then

@@ -258,14 +258,14 @@ Partial Public Class Anamnese
     ''' </summary>
     Function acaba(ByVal LB As ListView) As Integer
         Dim JJ, ii, vv As Integer
-        ' ii is never assigned, so it is 0 and the loop stops at index 1. Every row except the
-        ' first is removed, last to first, so the remaining indices stay valid. With 0 or 1 rows
-        ' nothing is removed and the result is 0.
-        For JJ = LB.Items.Count - 1 To ii + 1 Step -1
+        ' ii is never assigned, so it is 0 and the loop stops at index 0. Every row is removed,
+        ' last to first, so the remaining indices stay valid. With 0 rows nothing is removed and
+        ' the result is 0.
+        For JJ = LB.Items.Count - 1 To ii Step -1
             LB.Items.RemoveAt(JJ)
             vv += 1
         Next
-        ' For example, 5 rows leave 1 row and return 4.
+        ' For example, 5 rows leave none and return 5.
         acaba = vv
     End Function
 

@@ -72,10 +72,9 @@ Partial Public Class Anamnese
     End Sub
 
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Enter is swallowed, and a Backspace keystroke is queued to whichever window is active
-        ' rather than to this control specifically.
+        ' Enter's line break goes in, and a Backspace keystroke is queued to take it out again. It
+        ' goes to whichever window is active rather than to this control specifically.
         If (e.KeyChar = Convert.ToChar(Keys.Return)) Then
-            e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub

@@ -561,7 +561,7 @@ Partial Public Class Anamnese
         SQL = SQL & "     vertigem1 =   '" & CheckBox245.Checked.ToString & "',   "
         SQL = SQL & "     vertigem2 =   '" & CheckBox242.Checked.ToString & "',   "
         SQL = SQL & "     vertigem3 =   '" & CheckBox204.Checked.ToString & "',   "
-        SQL = SQL & "     vertigem4 =   '" & CheckBox247.Checked.ToString & "',   "
+        SQL = SQL & "     vertigem4 =   '" & CheckBox243.Checked.ToString & "',   "
         SQL = SQL & "     vertigem5 =   '" & CheckBox244.Checked.ToString & "',   "
         ' This is the last SET item of ficha3, so it has no trailing comma. A new column after it
         ' needs one added.

@@ -254,11 +254,9 @@ Partial Public Class Anamnese
         ' Shift+Enter produce in KeyPress. Ctrl+Enter produces character 10, which this test does
         ' not match. Text pasted with line breaks never passes through KeyPress.
         If e.KeyChar = Convert.ToChar(System.Windows.Forms.Keys.Return) Then
-            ' Handled = True stops the RichTextBox from inserting the line break for this
-            ' keystroke.
-            e.Handled = True
-            ' SendKeys.Send only queues the Backspace. It is processed after this handler returns,
-            ' by whichever control then has focus.
+            ' The RichTextBox inserts the line break. SendKeys.Send only queues the Backspace that
+            ' removes it: it is processed after this handler returns, by whichever control then
+            ' has focus.
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub
@@ -462,7 +460,6 @@ Partial Public Class Anamnese
     ''' </summary>
     Private Sub RichTextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox3.KeyPress
         If e.KeyChar = Convert.ToChar(System.Windows.Forms.Keys.Return) Then
-            e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub

@@ -1375,16 +1375,18 @@ Public Class CadastroAula
             turmaPri = TextBox2.Text.ToUpper.Trim
             Valor = TextBox5.Text
             'Teste para verificar se já existe a materia para a mesma classe.
+            fulanu = ""
             Try
                 Dim sqldev3 As OleDbCommand
                 Dim oDataReader3 As OleDbDataReader
 
 
-                ' The first stored row with the entered name and class decides whether the save is
-                ' refused.
-                sqldev3 = New OleDb.OleDbCommand("select * from aulas WHERE materia = ? and turma = ?  ORDER BY materia", oDB)
+                ' The first row of another subject with the entered name and class decides whether
+                ' the save is refused; the subject's own row, by its arquivo, is left out.
+                sqldev3 = New OleDb.OleDbCommand("select * from aulas WHERE materia = ? and turma = ? and arquivo <> ?  ORDER BY materia", oDB)
                 sqldev3.Parameters.AddWithValue("@materia", materiaPri)
                 sqldev3.Parameters.AddWithValue("@turma", turmaPri)
+                sqldev3.Parameters.AddWithValue("@arquivo", Valor)
                 oDataReader3 = sqldev3.ExecuteReader()
 
                 oDataReader3.Read()

@@ -492,8 +492,9 @@ Partial Public Class MENU
         oDB.Close()
         Call AbrirBanco()
 
-        ' If any step fails, the remaining fields stay unfilled and the form still opens. This
-        ' covers an empty table, a DBNull column that cannot become text, or an unreadable date.
+        ' If any step fails, a message says so, the remaining fields stay unfilled and the form
+        ' still opens. This covers an empty table, a DBNull column that cannot become text, or an
+        ' unreadable date.
         Dim oRd As OleDbDataReader = Nothing
         Try
             Dim cmd = New OleDbCommand("select * from USUARIO ", oDB)
@@ -533,7 +534,7 @@ Partial Public Class MENU
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Não foi possível carregar o cadastro completo: " & ex.Message)
         End Try
         If oRd IsNot Nothing Then oRd.Close()
         oDB.Close()

@@ -587,7 +587,7 @@ Partial Public Class Meridiano
                 COMBO1.Items.Add("VB23 - Zhejin")
                 COMBO1.Items.Add("VB24 - Riyue")
                 COMBO1.Items.Add("VB25 - Jingmen")
-                COMBO1.Items.Add("VB26 - Jingmen")
+                COMBO1.Items.Add("VB26 - Daimai")
                 COMBO1.Items.Add("VB27 - Wushu")
                 COMBO1.Items.Add("VB28 - Weidao")
                 COMBO1.Items.Add("VB29 - Juliao")

@@ -59,12 +59,10 @@ Partial Public Class Paciente
         ' Queries match on this normalised form, while the Anamnese form shows the raw text. For
         ' example, " abc " is shown as typed but searched as "ABC".
         nome = TextBox1.Text.ToUpper.Trim
-        ' This runs with no zero padding on day or month. For example, day 1 with month 12 and day
-        ' 11 with month 2 both begin "112" before the year digits, so different days can give the
-        ' same text.
+        ' Day and month have two digits each, as in the key that "Fazer avaliação" writes.
         agora = DateTime.Now
-        dia = DateTime.Now.Day
-        mes = DateTime.Now.Month
+        dia = DateTime.Now.ToString("dd")
+        mes = DateTime.Now.ToString("MM")
         ano = DateTime.Now.Year
         datahoje = Trim(dia) & Trim(mes) & Trim(ano)
 
@@ -100,14 +98,13 @@ Partial Public Class Paciente
             If oDataReader IsNot Nothing Then oDataReader.Close()
             oDataReader = oCommand.ExecuteReader()
             ' The result of Read() is not checked. If no row matches, the first column access
-            ' throws, the empty Catch swallows it, and every control in this block keeps its
-            ' designer value.
+            ' throws, the Catch says so, and every control in this block keeps its designer value.
             oDataReader.Read()
 
 
             ' A null column cannot convert to String or Boolean, so it throws here. The Catch then
             ' skips every assignment after it in this block, so one empty field leaves the rest of
-            ' the ficha section unloaded.
+            ' the ficha section unloaded, with a message.
             aname.RichTextBox1.Text = oDataReader("queixaprincipal")
             aname.dt.Text = oDataReader("data")
             aname.RichTextBox2.Text = oDataReader("historico")
@@ -622,7 +619,7 @@ Partial Public Class Paciente
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("Não foi possível carregar a ficha completa: " & ex.Message)
         End Try
 
         Try

@@ -31,13 +31,13 @@ Partial Public Class Paciente
         xurume = Date.Now
         Dim piti As String 'dia
         Dim ponto As String 'mes
-        piti = Date.Now.Day
-        ponto = Date.Now.Month
+        piti = Date.Now.ToString("dd")
+        ponto = Date.Now.ToString("MM")
         t = Date.Now.Year
 
         Dim put As String
-        ' The day key is day, month and year joined without padding, so 5 March 2024 gives
-        ' "532024".
+        ' The day key is day, month and year joined, day and month in two digits, so 5 March 2024
+        ' gives "05032024".
         put = Trim(piti) & Trim(ponto) & Trim(t)
         codigu1 = codigu.Text
         tudu1 = put

@@ -376,12 +376,12 @@ Partial Public Class Paciente
         Dim NOMAO As String = TextBox1.Text.ToUpper.Trim
         coisona = NOMAO
         Dim h As String = Date.Now
-        Dim ha As String = CStr(Date.Now.Day())
-        Dim hamezinho As String = CStr(Date.Now.Month())
+        Dim ha As String = Date.Now.ToString("dd")
+        Dim hamezinho As String = Date.Now.ToString("MM")
         Dim haanozinho As String = CStr(Date.Now.Year())
-        ' Day, month and year are joined without zero padding, so day 7 and month 9 give "79"
-        ' followed by the four-digit year. This string is the busca key that links one
-        ' assessment's rows across all its tables.
+        ' Day and month have two digits each, so day 7 and month 9 give "0709" followed by the
+        ' four-digit year. This string is the busca key that links one assessment's rows across
+        ' all its tables.
         Dim gerador As String = Trim(ha) & Trim(hamezinho) & Trim(haanozinho)
         ' The patient code and busca key go into the module-level fields codigu1 and tudu1, and
         ' the other fields are copied to t1 through c1, before the assessment form opens.

@@ -5,9 +5,9 @@ Partial Public Class Paciente
 
     ''' <summary>
     ''' Loads the consultation selected in descricao for the patient named in TextBox1 into a new
-    ''' anamneseNew.form1 and shows it modally. Each table is read in its own Try with an empty
-    ''' Catch. A missing row or a bad value only leaves that part of the form unfilled, and the form
-    ''' still opens.
+    ''' anamneseNew.form1 and shows it modally. Each table is read in its own Try; the ficha block's
+    ''' Catch shows a message, the others are empty. A missing row or a bad value only leaves that
+    ''' part of the form unfilled, and the form still opens.
     ''' </summary>
     Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim form As New FENLALOR.anamneseNew.form1
@@ -59,11 +59,11 @@ Partial Public Class Paciente
         ' Assigning Now() to a String formats it with the current culture, so the layout of part5
         ' follows the machine's regional settings.
         part5 = Now()
-        dia = Now().Day
-        mes = Now().Month
+        dia = Now().ToString("dd")
+        mes = Now().ToString("MM")
         ano = Now().Year
-        ' The parts are joined without padding, so the result is ambiguous. Day 1 month 12 and day
-        ' 11 month 2 both give "112" followed by the year. tudu1 below is built the same way.
+        ' Day and month have two digits each, as in the key that "Fazer avaliação" writes. tudu1
+        ' below is built the same way.
         Dim DataPart1 As String = Trim(dia) + Trim(mes) + Trim(ano)
 
         ' An empty value in column "1" disables and greys Button4, and the detail form is not
@@ -103,8 +103,8 @@ Partial Public Class Paciente
                 objCMD.Parameters.AddWithValue("@busca", GetSelectedColumnItemsInListView(descricao, var.ToString))
                 DR1 = objCMD.ExecuteReader
                 ' The result of Read is not checked. With no matching row, the first DR1(...)
-                ' access throws and the empty Catch swallows it. Every control in this block then
-                ' keeps its designer value, and the form still opens.
+                ' access throws and the Catch says so. Every control in this block then keeps its
+                ' designer value, and the form still opens.
                 DR1.Read()
                 ' A DBNull column fails its conversion to String or Boolean and throws, so the
                 ' rest of this Try block is skipped. Controls filled before the failing line keep
@@ -291,7 +291,7 @@ Partial Public Class Paciente
                 If DR1("mens15") = "True" Then form.CheckBox211.Checked = True
 
             Catch ex As Exception
-
+                MessageBox.Show("Não foi possível carregar a ficha completa: " & ex.Message)
             End Try
 
             Try

@@ -707,7 +707,7 @@ Partial Public Class form1
         If CheckBox28.Checked = True Then rmais += 1
         If CheckBox27.Checked = True Then bmais += 1
         If CheckBox26.Checked = True Then fmais += 1 : vbmais += 1
-        If CheckBox25.Checked = True Then fmenos += 1
+        If CheckBox30.Checked = True Then fmenos += 1
         If CheckBox53.Checked = True Then emais += 1
         If CheckBox52.Checked = True Then igmais += 1
         If CheckBox51.Checked = True Then emais += 1 : bpmais += 1

@@ -202,10 +202,10 @@ Partial Public Class form1
         Dim i As Integer
         Dim dela As Integer
         Dim rvalue As Integer
-        ' Usa um ciclo FOR..NEXT que começa com itens e acaba em dela + 1
+        ' Usa um ciclo FOR..NEXT que começa com itens e acaba em dela
         ' para ir descontando 1 unidade, representando a remoção de um índice
         ' nesta função
-        For i = itens To (dela + 1) Step -1
+        For i = itens To dela Step -1
             LB.Items.RemoveAt(i)
             rvalue = rvalue + 1
         Next i

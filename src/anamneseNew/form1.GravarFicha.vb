@@ -558,7 +558,7 @@ Partial Public Class form1
         Consulta &= "     vertigem1 =   '" & CheckBox245.Checked.ToString & "',   "
         Consulta &= "     vertigem2 =   '" & CheckBox242.Checked.ToString & "',   "
         Consulta &= "     vertigem3 =   '" & CheckBox204.Checked.ToString & "',   "
-        Consulta &= "     vertigem4 =   '" & CheckBox247.Checked.ToString & "',   "
+        Consulta &= "     vertigem4 =   '" & CheckBox243.Checked.ToString & "',   "
         Consulta &= "     vertigem5 =   '" & CheckBox244.Checked.ToString & "',   "
         ' Final assignment of ficha3, so it has no comma.
         Consulta &= "     vertigem6 =   '" & CheckBox251.Checked.ToString & "'   "

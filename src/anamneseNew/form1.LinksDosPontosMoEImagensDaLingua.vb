@@ -247,14 +247,12 @@ Partial Public Class form1
 
     Private Sub RichTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox1.KeyPress
         ' Keys.Enter is 13, so Convert.ToChar gives Chr(13), a carriage return. Shift+Enter and
-        ' Ctrl+M also produce Chr(13) and are blocked here too. Text pasted with line breaks
+        ' Ctrl+M also produce Chr(13) and are undone here too. Text pasted with line breaks
         ' raises no KeyPress and is not affected.
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
-            ' Setting Handled in KeyPress stops the character from being passed on to the text
-            ' box.
-            e.Handled = True
-            ' SendKeys queues a Backspace for whichever control has focus. It is processed after
-            ' this handler returns, not right away.
+            ' The text box inserts the line break. SendKeys queues a Backspace for whichever control
+            ' has focus, which removes it. It is processed after this handler returns, not right
+            ' away.
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub
@@ -449,7 +447,6 @@ Partial Public Class form1
     ''' </summary>
     Private Sub RichTextBox3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox3.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
-            e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub
@@ -521,7 +518,6 @@ Partial Public Class form1
 
     Private Sub RichTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles RichTextBox2.KeyPress
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
-            e.Handled = True
             SendKeys.Send("{BACKSPACE}")
         End If
     End Sub

@@ -4,9 +4,9 @@
 ''' </summary>
 Public Class EvaluationTests
 
-    ''' <summary>The busca key of a date: day, month and year joined without padding.</summary>
+    ''' <summary>The busca key of a date: day, month and year joined, day and month in two digits.</summary>
     Private Shared Function Chave(d As Date) As String
-        Return d.Day & d.Month & d.Year
+        Return d.ToString("ddMMyyyy")
     End Function
 
     ''' <summary>The rows of a query as "a|b", from the given columns.</summary>
@@ -40,6 +40,9 @@ Public Class EvaluationTests
         Run("INSERT INTO fichaa(nome, codpac, data, busca) VALUES (?, ?, ?, ?)", nome, CLng(p.codigu.Text), CStr(dia), Chave(dia))
         Run("INSERT INTO tratamento(nome, codpac, data, busca, ponto, acao, tecnica) VALUES (?, ?, ?, ?, ?, ?, ?)",
             nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), ponto, "Sedar", "Acupuntura")
+        ' the intake writes every column of ficha: the fields left empty as empty text, the scale as 0
+        Run("UPDATE ficha SET " & String.Join(", ", Rows("PRAGMA table_info(ficha)").Cast(Of DataRow).Select(
+            Function(c) c("name") & " = COALESCE(" & c("name") & ", " & If(c("type") = "INTEGER", "0", "''") & ")")) & " WHERE busca = ?", Chave(dia))
     End Sub
 
     ''' <summary>"Fazer avaliação": starts today's evaluation; the intake that opens is closed again.</summary>
@@ -149,6 +152,13 @@ Public Class EvaluationTests
             Assert.Empty(Sql("SELECT * FROM todos", {"orgao"}))
             Assert.Empty(Sql("SELECT * FROM diagyang", {"orgao"}))
             Assert.Empty(pontos)
+
+            ' blue-purple sides of the tongue alone: a deficiency of the liver
+            f.CheckBox65.Checked = False
+            f.CheckBox70.Checked = False
+            f.CheckBox30.Checked = True
+            Resultado(f)
+            Assert.Equal({"yin|Fígado"}, Sql("SELECT * FROM todos", {"ma", "orgao"}))
         Finally
             f.Close()
         End Try
@@ -196,7 +206,7 @@ Public Class EvaluationTests
             Visita(p, #6/20/2024#, "enxaqueca", "VB20")
             Assert.Empty(Iniciar(p))
             Assert.Equal(3, Buscas(p).Count)
-            Escolher(p, "352024")
+            Escolher(p, "03052024")
             Dim visto As String = Nothing
             Using d As New Dialogs()
                 d.OnShown = Sub(f)
@@ -207,7 +217,14 @@ Public Class EvaluationTests
                 Ui.Raise(p.Button4, "Click")
                 Assert.Empty(d.Messages())
             End Using
-            Assert.Equal("TESTE AVALIACAO REVER|dor lombar|historico dor lombar|352024|" & #5/3/2024#.ToShortDateString & "|B23 Sedar", visto)
+            Assert.Equal("TESTE AVALIACAO REVER|dor lombar|historico dor lombar|03052024|" & #5/3/2024#.ToShortDateString & "|B23 Sedar", visto)
+
+            ' today's visit, started and closed without saving, holds only its key: the intake says it is incomplete
+            Escolher(p, Chave(Date.Now))
+            Using d As New Dialogs()
+                Ui.Raise(p.Button4, "Click")
+                Assert.StartsWith("Não foi possível carregar a ficha completa: ", Assert.Single(d.Messages()))
+            End Using
         Finally
             p.Close()
         End Try
@@ -220,17 +237,17 @@ Public Class EvaluationTests
             Visita(p, #5/3/2024#, "dor lombar", "B23")
             Visita(p, #6/20/2024#, "enxaqueca", "VB20")
             Assert.Empty(Iniciar(p))
-            Escolher(p, "352024")
+            Escolher(p, "03052024")
             Using d As New Dialogs()
                 Ui.Raise(p.Button5, "Click")
                 Assert.Equal({"    Deseja excluir a avaliação?    "}, d.Messages())
             End Using
             For Each tabela In {"ficha", "fichaa", "tratamento"}
-                Assert.Empty(Sql("SELECT * FROM " & tabela & " WHERE codpac = ? AND busca = ?", {"busca"}, CLng(p.codigu.Text), "352024"))
+                Assert.Empty(Sql("SELECT * FROM " & tabela & " WHERE codpac = ? AND busca = ?", {"busca"}, CLng(p.codigu.Text), "03052024"))
             Next
-            Assert.Single(Sql("SELECT * FROM tratamento WHERE codpac = ? AND busca = ?", {"ponto"}, CLng(p.codigu.Text), "2062024"))
+            Assert.Single(Sql("SELECT * FROM tratamento WHERE codpac = ? AND busca = ?", {"ponto"}, CLng(p.codigu.Text), "20062024"))
             Assert.Equal(2, Sql("SELECT * FROM ficha WHERE codpac = ?", {"busca"}, CLng(p.codigu.Text)).Count)
-            Assert.Equal({"2062024", Chave(Date.Now)}.OrderBy(Function(b) b), Buscas(p).OrderBy(Function(b) b))
+            Assert.Equal({"20062024", Chave(Date.Now)}.OrderBy(Function(b) b), Buscas(p).OrderBy(Function(b) b))
         Finally
             p.Close()
         End Try
@@ -249,7 +266,7 @@ Public Class EvaluationTests
             End Using
             Assert.False(p.Button4.Enabled)
 
-            Escolher(p, "352024")
+            Escolher(p, "03052024")
             Using d As New Dialogs() With {.Answer = DialogResult.No}
                 Ui.Raise(p.Button5, "Click")
                 Assert.Single(d.Messages())

@@ -2,7 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Parts joined to the start: MENU's study texts, the intake saved on "Sair" and read back,
-''' the auricular points saved on "Sair", a meridian's points, and the intake's "Limpar" and text boxes.
+''' the auricular points saved on "Sair", a meridian's points, and the intake's "Limpar" and note boxes.
 ''' </summary>
 Public Class JoinTests
 
@@ -64,18 +64,19 @@ Public Class JoinTests
     Public Sub IntakeIsSavedOnSairAndVerAvaliacaoReadsItBack()
         Dim p = Avaliacao("TESTE JUNCAO FICHA", Sub(f)
                                                        CType(f, anamneseNew.form1).RichTextBox1.Text = "dor de cabeça"
+                                                       CType(f, anamneseNew.form1).CheckBox243.Checked = True     ' vertigo with agitation
                                                        Ui.Raise(CType(f, anamneseNew.form1).CloudStartMenuButton3, "Click")
                                                    End Sub)
         Try
-            Dim hoje = Date.Now.Day & Date.Now.Month & Date.Now.Year
+            Dim hoje = Date.Now.ToString("ddMMyyyy")
             Assert.Equal("DOR DE CABEÇA", Rows("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO FICHA", hoje)(0)(0))
             Dim lida As String = ""
             Using d As New Dialogs()
-                d.OnShown = Sub(f) lida = CType(f, anamneseNew.form1).RichTextBox1.Text
+                d.OnShown = Sub(f) lida = CType(f, anamneseNew.form1).RichTextBox1.Text & "|" & CType(f, anamneseNew.form1).CheckBox243.Checked
                 p.descricao.Items(0).Selected = True
                 Ui.Raise(p.Button4, "Click")
             End Using
-            Assert.Equal("DOR DE CABEÇA", lida)
+            Assert.Equal("DOR DE CABEÇA|True", lida)
         Finally
             p.Close()
         End Try
@@ -84,7 +85,7 @@ Public Class JoinTests
     <Fact>
     Public Sub AuricularSairSavesThePointsThatTheIntakeShowsAgain()
         Avaliacao("TESTE JUNCAO AURICULAR", Nothing).Close()
-        Dim hoje = Date.Now.Day & Date.Now.Month & Date.Now.Year
+        Dim hoje = Date.Now.ToString("ddMMyyyy")
         Dim relidos As New List(Of String)
         ' the intake form as "Fazer avaliação" fills it; its "Acupuntura aurícular" opens the ear chart
         Using f As New anamneseNew.form1()
@@ -128,11 +129,15 @@ Public Class JoinTests
             Ui.Raise(m.janela, "Click")
             esperado.LoadFile(Path.Combine(dir, "config", "bp1.rtf"), RichTextBoxStreamType.RichText)
             Assert.Equal(esperado.Text, m.rtbdoc.Text)
+            ' each point of the gallbladder has its own name
+            m.janela.Items.Cast(Of ListViewItem).First(Function(i) i.Text.StartsWith("-VESÍCULA")).Selected = True
+            Ui.Raise(m.janela, "Click")
+            Assert.Equal({"VB25 - Jingmen", "VB26 - Daimai"}, {m.COMBO1.Items(24), m.COMBO1.Items(25)})
         End Using
     End Sub
 
     <Fact>
-    Public Sub IntakeLimparClearsOnlyItsOwnRowAndTheHistoryBoxRefusesEnter()
+    Public Sub IntakeLimparClearsOnlyItsOwnRowAcabaEmptiesAListAndEnterLeavesTheNotesAsTyped()
         Using f As New anamneseNew.form1()
             f.Show()
             f.RadioButton32.Checked = True
@@ -142,9 +147,33 @@ Public Class JoinTests
             Ui.Raise(f.Button7, "Click")
             Ui.Raise(f.Button51, "Click")
             Assert.Equal({False, False, True, False}, {f.RadioButton32.Checked, f.RadioButton34.Checked, f.RadioButton36.Checked, f.RadioButton128.Checked})
-            Dim tecla As New KeyPressEventArgs(ChrW(Keys.Enter))
-            Ui.Raise(f.RichTextBox2, "KeyPress", tecla)
-            Assert.True(tecla.Handled)
+            ' acaba empties a list, first row included
+            f.sintoma.Items.Add("Tosse")
+            f.sintoma.Items.Add("Febre")
+            Assert.Equal(2, f.acaba(f.sintoma))
+            Assert.Empty(f.sintoma.Items)
+            Assert.Equal({"ab", "ab"}, {Digitar(f.RichTextBox1, "ab{ENTER}"), Digitar(f.RichTextBox2, "ab{ENTER}")})
+        End Using
+        Using a As New Anamnese()
+            a.Show()
+            Assert.Equal("ab", Digitar(a.RichTextBox1, "ab{ENTER}"))
         End Using
     End Sub
+
+    ''' <summary>Types keys into a text box of a shown window, as the keyboard does, and returns its text.</summary>
+    Private Shared Function Digitar(caixa As Control, teclas As String) As String
+        Dim c = caixa
+        While c.Parent IsNot Nothing
+            If TypeOf c Is TabPage Then DirectCast(c.Parent, TabControl).SelectedTab = DirectCast(c, TabPage)
+            c = c.Parent
+        End While
+        caixa.FindForm().Activate()
+        caixa.Focus()
+        SendKeys.SendWait(teclas)
+        For i = 1 To 10
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
+        Return caixa.Text
+    End Function
 End Class

@@ -125,6 +125,15 @@ Public Class MenuTests
             Assert.Equal("Clínica O'Lar", row("ca1"))
             Assert.Equal("Rua das Flores, 1", row("rodap"))
             Assert.Equal("DRA. MENUTESTS|Curitiba|Clínica O'Lar|Rua das Flores, 1", shown(1))
+
+            ' a row with no complement: the fields after it are not read, and the window says so
+            Run("UPDATE usuario SET complemento = NULL")
+            Global.FENLALOR.My.MyProject.Forms.Ca = Nothing
+            Using d As New Dialogs()
+                m.CadastroPessoalToolStripMenuItem.PerformClick()
+                Assert.StartsWith("Não foi possível carregar o cadastro completo: ", Assert.Single(d.Messages()))
+                DisposeForms(d)
+            End Using
         Finally
             m.Close()
             Global.FENLALOR.My.MyProject.Forms.Ca = Nothing

@@ -183,6 +183,15 @@ Public Class StudyTests
             Assert.Equal({"  Matéria já existe para essa Turma  "}, messages)
             Assert.Equal(1, Rows("SELECT * FROM aulas WHERE materia = ?", "STUDYTEST MATERIA AULAS").Count)
 
+            ' "Alterar" with the same name and class saves the new notes of the subject
+            PickRow(form.viwPrincipal, "STUDYTEST MATERIA AULAS")
+            form.TextBox3.Text = "obs alterada"
+            Using d As New Dialogs()
+                Ui.Raise(form.alterar1, "Click")
+                Assert.Empty(d.Messages())
+            End Using
+            Assert.Equal("obs alterada", Rows("SELECT observacao FROM aulas WHERE arquivo = ?", arquivo)(0)(0))
+
             Assert.Empty(ChangeCount(form, "STUDYTEST MATERIA AULAS", 4, True))
             Assert.Equal({1, 2, 3, 4}, LessonNumbers(arquivo))
             Assert.True(IO.File.Exists(Lesson(arquivo, 4)))
