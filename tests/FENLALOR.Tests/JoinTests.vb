@@ -41,6 +41,7 @@ Public Class JoinTests
                 Assert.IsType(Of KryptonFormExamples.form1)(d.Forms(1))
                 ' "anamnese" opens Anam; its Sair saves the record, then closes the window
                 Run("INSERT INTO ficha(nome, busca) VALUES (?, ?)", "TESTE JUNCAO ANAM", "jt-anam")
+                Run("INSERT INTO ficha3(nome, busca) VALUES (?, ?)", "TESTE JUNCAO ANAM", "jt-anam")
                 Dim fechou As Boolean
                 d.OnShown = Sub(f)
                                 Dim a = CType(f, Anam)
@@ -48,6 +49,7 @@ Public Class JoinTests
                                 a.TextBox1.Text = "teste juncao anam"
                                 a.tud.Text = "jt-anam"
                                 a.RichTextBox1.Text = "tosse seca"
+                                a.CheckBox243.Checked = True     ' vertigo with agitation
                                 Ui.Raise(a.CloudStartMenuButton3, "Click")
                                 Assert.True(fechou)
                             End Sub
@@ -55,6 +57,7 @@ Public Class JoinTests
                 Assert.IsType(Of Anam)(d.Forms(2))
             End Using
             Assert.Equal("TOSSE SECA", Rows("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO ANAM", "jt-anam")(0)(0))
+            Assert.Equal("True", Rows("SELECT vertigem4 FROM ficha3 WHERE nome = ? AND busca = ?", "TESTE JUNCAO ANAM", "jt-anam")(0)(0))
             Assert.Equal("Fisiologia Cardiovascular", faixa)
             Assert.Contains("FISIOLOGIA CARDIOVASCULAR", texto.ToUpper())
         End Using
