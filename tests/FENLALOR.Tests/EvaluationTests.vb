@@ -5,7 +5,7 @@
 Public Class EvaluationTests
 
     ''' <summary>The busca key of a date: day, month and year joined, day and month in two digits.</summary>
-    Private Shared Function Chave(d As Date) As String
+    Friend Shared Function Chave(d As Date) As String
         Return d.ToString("ddMMyyyy")
     End Function
 

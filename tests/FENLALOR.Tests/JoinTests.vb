@@ -71,7 +71,7 @@ Public Class JoinTests
                                                        Ui.Raise(CType(f, anamneseNew.form1).CloudStartMenuButton3, "Click")
                                                    End Sub)
         Try
-            Dim hoje = Date.Now.ToString("ddMMyyyy")
+            Dim hoje = EvaluationTests.Chave(Date.Now)
             Assert.Equal("DOR DE CABEÇA", Rows("SELECT queixaprincipal FROM ficha WHERE nome = ? AND busca = ?", "TESTE JUNCAO FICHA", hoje)(0)(0))
             Dim lida As String = ""
             Using d As New Dialogs()
@@ -88,7 +88,7 @@ Public Class JoinTests
     <Fact>
     Public Sub AuricularSairSavesThePointsThatTheIntakeShowsAgain()
         Avaliacao("TESTE JUNCAO AURICULAR", Nothing).Close()
-        Dim hoje = Date.Now.ToString("ddMMyyyy")
+        Dim hoje = EvaluationTests.Chave(Date.Now)
         Dim relidos As New List(Of String)
         ' the intake form as "Fazer avaliação" fills it; its "Acupuntura aurícular" opens the ear chart
         Using f As New anamneseNew.form1()

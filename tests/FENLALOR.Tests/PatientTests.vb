@@ -103,7 +103,7 @@ Public Class PatientTests
             Assert.All(listados, Sub(n) Assert.StartsWith("TESTE PACIENTE LOGIN B", n))
             Assert.Equal({"TESTE PACIENTE LOGIN BUSCA", "Campinas", "Feminino", cod}, {p.TextBox1.Text, p.TextBox8.Text, p.ComboBox1.Text, p.codigu.Text})
             Assert.Equal(#5/6/1980#, p.MaskedTextBox2.Value.Date)
-            Dim hoje = Date.Now.ToString("ddMMyyyy")
+            Dim hoje = EvaluationTests.Chave(Date.Now)
             Assert.Equal({hoje}, p.descricao.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
         Finally
             p.Close()
