@@ -197,7 +197,7 @@ Partial Public Class Anam
     Private Sub LinkLabel26_LinkClicked(ByVal sender As Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         LiberarImagensPontos()
-        Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
+        Pontos.qualponto.Text = "PONTO: VB36 - Waiqiu"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURASUPERFICIAL.Image = System.Drawing.Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.Resources.DERMATOMOVB34ateVB39

@@ -229,7 +229,7 @@ Partial Public Class Anamnese
     Private Sub LinkLabel26_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel26.LinkClicked
         LiberarImagensPontos()
 
-        Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
+        Pontos.qualponto.Text = "PONTO: VB36 - Waiqiu"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(Module1.dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB34ateVB39

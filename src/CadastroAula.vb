@@ -245,11 +245,23 @@ Public Class CadastroAula
                 Dim sql As Object
 
 
-                ' Deletes by subject name, so every aulas row with that name is removed whatever
-                ' its class. This handler touches only aulas.
-                sql = "DELETE * FROM aulas WHERE materia = ?"
+                ' Deletes the selected subject by its arquivo key, so other subjects with the same
+                ' name are untouched, and then its lesson files and editar rows.
+                sql = "DELETE * FROM aulas WHERE arquivo = ?"
                 sqldev = New OleDb.OleDbCommand(sql, oDB)
-                sqldev.Parameters.AddWithValue("@materia", Nome)
+                sqldev.Parameters.AddWithValue("@arquivo", TextBox5.Text)
+                sqldev.ExecuteNonQuery()
+                sqldev = New OleDb.OleDbCommand("select * FROM editar WHERE numeromateria = ?", oDB)
+                sqldev.Parameters.AddWithValue("@numeromateria", TextBox5.Text)
+                Dim aulasDaMateria As OleDbDataReader = sqldev.ExecuteReader()
+                While aulasDaMateria.Read()
+                    If System.IO.File.Exists(dir + "\estudo\" + aulasDaMateria("arquivoaula")) Then
+                        System.IO.File.Delete(dir + "\estudo\" + aulasDaMateria("arquivoaula"))
+                    End If
+                End While
+                aulasDaMateria.Close()
+                sqldev = New OleDb.OleDbCommand("DELETE * FROM editar WHERE numeromateria = ?", oDB)
+                sqldev.Parameters.AddWithValue("@numeromateria", TextBox5.Text)
                 sqldev.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("Erro no Acesso do Banco de Dados", MsgBoxStyle.Information, oie)
@@ -277,13 +289,13 @@ Public Class CadastroAula
         Sql = Sql & " SET turma    = ?,  "
         Sql = Sql & "     observacao = ?, "
         Sql = Sql & "     data = ? "
-        ' Matches by subject name and leaves materia and numerodeaula unchanged. Every row with
-        ' this name gets the new class, notes and date.
-        Sql = Sql & " WHERE materia = ?"
+        ' Matches the selected subject by its arquivo key and leaves materia and numerodeaula
+        ' unchanged.
+        Sql = Sql & " WHERE arquivo = ?"
 
 
-        ' Values bind by position: turma, observacao, data, then the name for the WHERE.
-        ExecutarComandoParametros(Sql, TextBox2.Text.ToUpper, TextBox3.Text, CStr(CDate(criada.Text)), Nome)
+        ' Values bind by position: turma, observacao, data, then arquivo for the WHERE.
+        ExecutarComandoParametros(Sql, TextBox2.Text.ToUpper, TextBox3.Text, CStr(CDate(criada.Text)), TextBox5.Text)
         Limpar()
         PreencherViwPrincipal()
 

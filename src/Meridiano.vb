@@ -597,7 +597,7 @@ Partial Public Class Meridiano
                 COMBO1.Items.Add("VB33 - Xiyangguan")
                 COMBO1.Items.Add("VB34 - Yanglingquan")
                 COMBO1.Items.Add("VB35 - Yangjiao")
-                COMBO1.Items.Add("VB36 - Yangjiao")
+                COMBO1.Items.Add("VB36 - Waiqiu")
                 COMBO1.Items.Add("VB37 - Guangming")
                 COMBO1.Items.Add("VB38 - Yangfu")
                 COMBO1.Items.Add("VB39 - Xuanzhong")

@@ -651,7 +651,7 @@ Partial Public Class Paciente
             aname.CheckBox28.Checked = oDataReader("linguac16")
             aname.CheckBox27.Checked = oDataReader("linguac17")
             aname.CheckBox26.Checked = oDataReader("linguac18")
-            aname.CheckBox25.Checked = oDataReader("linguac19")
+            aname.CheckBox30.Checked = oDataReader("linguac19")
 
             aname.CheckBox53.Checked = oDataReader("linguas1")
             aname.CheckBox52.Checked = oDataReader("linguas2")
@@ -1218,9 +1218,9 @@ Partial Public Class Paciente
             End If
 
             aname.CheckBox253.Checked = oDataReader("fisio23")
-            aname.CheckBox254.Checked = oDataReader("fisio23")
-            aname.CheckBox255.Checked = oDataReader("fisio24")
-            aname.CheckBox256.Checked = oDataReader("fisio25")
+            aname.CheckBox254.Checked = oDataReader("fisio24")
+            aname.CheckBox255.Checked = oDataReader("fisio25")
+            aname.CheckBox256.Checked = oDataReader("fisio26")
 
 
         Catch ex As Exception

@@ -24,6 +24,7 @@ Partial Public Class Paciente
             ' Names are stored upper case, so the lookup and the comparison at 65 use the
             ' upper-cased, trimmed form of the typed name.
             Dim pacnovo As String = TextBox1.Text.ToUpper.Trim
+            fulanu = ""
 
             Try
                 ' Doubling quotes keeps a name inside one SQL literal: D'AVILA is sent as
@@ -36,6 +37,9 @@ Partial Public Class Paciente
                 fulanu = dr("nome")
             Catch ex As Exception
             End Try
+            ' Closing the connection also closes dr, so the insert and the read-back below can run.
+            oDB.Close()
+            AbrirBanco()
 
             If fulanu = TextBox1.Text.ToUpper.Trim Then
                 MsgBox("Cliente já existe  ", MsgBoxStyle.Information, "FENLALOR - Cadastro de clientes")

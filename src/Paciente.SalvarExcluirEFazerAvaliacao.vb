@@ -153,17 +153,21 @@ Partial Public Class Paciente
         If TextBox1.Text <> "" Then
 
             Dim NOMAO As String = TextBox1.Text.ToUpper.Trim
+            fulanu = ""
             Try
                 Dim comando3 As New OleDb.OleDbCommand("select * from Paciente WHERE nome = '" & TextoSql(NOMAO) & "'  ORDER BY nome", oDB)
                 Dim dr3 As OleDb.OleDbDataReader
                 dr3 = comando3.ExecuteReader()
                 ' When no patient has this name, Read returns False, reading the column throws,
-                ' and the empty Catch leaves fulanu with whatever an earlier lookup stored in it.
+                ' and the empty Catch leaves fulanu empty.
                 dr3.Read()
                 fulanu = (dr3("nome"))
 
             Catch ex As Exception
             End Try
+            ' Closing the connection also closes dr3, so the insert and the read-back below can run.
+            oDB.Close()
+            AbrirBanco()
             ' The name is compared after upper-casing and trimming, which matches the form stored
             ' by the insert below.
             If fulanu = TextBox1.Text.ToUpper.Trim Then
@@ -403,6 +407,9 @@ Partial Public Class Paciente
             h = (drz("busca"))
         Catch ex As Exception
         End Try
+        ' Closing the connection also closes drz, so the inserts below can run.
+        oDB.Close()
+        AbrirBanco()
 
         ' h starts as the text of Date.Now and only takes the busca value when the query finds a
         ' row. When no row exists, reading the column throws, the empty Catch swallows it, h never

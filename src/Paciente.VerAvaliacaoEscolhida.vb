@@ -323,7 +323,7 @@ Partial Public Class Paciente
                 form.CheckBox28.Checked = CType(DR1("linguac16"), Boolean)
                 form.CheckBox27.Checked = CType(DR1("linguac17"), Boolean)
                 form.CheckBox26.Checked = CType(DR1("linguac18"), Boolean)
-                form.CheckBox25.Checked = CType(DR1("linguac19"), Boolean)
+                form.CheckBox30.Checked = CType(DR1("linguac19"), Boolean)
 
                 form.CheckBox53.Checked = CType(DR1("linguas1"), Boolean)
                 form.CheckBox52.Checked = CType(DR1("linguas2"), Boolean)
@@ -566,9 +566,9 @@ Partial Public Class Paciente
                 If (DR1("iris18")) = "True" Then form.CheckBox257.Checked = True
 
                 form.CheckBox253.Checked = CType(DR1("fisio23"), Boolean)
-                form.CheckBox254.Checked = CType(DR1("fisio23"), Boolean)
-                form.CheckBox255.Checked = CType(DR1("fisio24"), Boolean)
-                form.CheckBox256.Checked = CType(DR1("fisio25"), Boolean)
+                form.CheckBox254.Checked = CType(DR1("fisio24"), Boolean)
+                form.CheckBox255.Checked = CType(DR1("fisio25"), Boolean)
+                form.CheckBox256.Checked = CType(DR1("fisio26"), Boolean)
 
             Catch ex As Exception
 

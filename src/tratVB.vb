@@ -258,7 +258,7 @@ Public Class tratVB
     ''' </summary>
     Private Sub LinkLabel16_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel16.LinkClicked
         LiberarImagensPontos()
-        Pontos.qualponto.Text = "PONTO: VB36 - Yangjiao"
+        Pontos.qualponto.Text = "PONTO: VB36 - Waiqiu"
         Pontos.qualmeridiano.Text = "Meridiano da Vesícula Biliar - Dan - Shao Yang do Pé"
         Pontos.FIGURASUPERFICIAL.Image = Image.FromFile(dir & "/imagem/atlas_gráfico_de_acupunturaseirin-p212-4.JPG")
         Pontos.FIGURADERMATOMO.Image = My.Resources.DERMATOMOVB34ateVB39

@@ -32,17 +32,20 @@ Public Class EvaluationTests
         Return p
     End Function
 
-    ''' <summary>Writes an earlier visit of the patient (ficha, fichaa, tratamento) as the intake would have left it.</summary>
+    ''' <summary>Writes an earlier visit of the patient (ficha, fichaa, fichab, tratamento) as the intake would have left it.</summary>
     Private Shared Sub Visita(p As Paciente, dia As Date, queixa As String, ponto As String)
         Dim nome = p.TextBox1.Text.ToUpper
         Run("INSERT INTO ficha(nome, codpac, data, busca, queixaprincipal, historico, medicamentos) VALUES (?, ?, ?, ?, ?, ?, ?)",
             nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), queixa, "historico " & queixa, "nenhum")
         Run("INSERT INTO fichaa(nome, codpac, data, busca) VALUES (?, ?, ?, ?)", nome, CLng(p.codigu.Text), CStr(dia), Chave(dia))
+        Run("INSERT INTO fichab(nome, codpac, data, busca) VALUES (?, ?, ?, ?)", nome, CLng(p.codigu.Text), CStr(dia), Chave(dia))
         Run("INSERT INTO tratamento(nome, codpac, data, busca, ponto, acao, tecnica) VALUES (?, ?, ?, ?, ?, ?, ?)",
             nome, CLng(p.codigu.Text), CStr(dia), Chave(dia), ponto, "Sedar", "Acupuntura")
-        ' the intake writes every column of ficha: the fields left empty as empty text, the scale as 0
-        Run("UPDATE ficha SET " & String.Join(", ", Rows("PRAGMA table_info(ficha)").Cast(Of DataRow).Select(
-            Function(c) c("name") & " = COALESCE(" & c("name") & ", " & If(c("type") = "INTEGER", "0", "''") & ")")) & " WHERE busca = ?", Chave(dia))
+        ' the intake writes every column of ficha and fichab: the fields left empty as empty text, the scale as 0
+        For Each tabela In {"ficha", "fichab"}
+            Run("UPDATE " & tabela & " SET " & String.Join(", ", Rows("PRAGMA table_info(" & tabela & ")").Cast(Of DataRow).Select(
+                Function(c) c("name") & " = COALESCE(" & c("name") & ", " & If(c("type") = "INTEGER", "0", "''") & ")")) & " WHERE busca = ?", Chave(dia))
+        Next
     End Sub
 
     ''' <summary>"Fazer avaliação": starts today's evaluation; the intake that opens is closed again.</summary>
@@ -206,18 +209,22 @@ Public Class EvaluationTests
             Visita(p, #6/20/2024#, "enxaqueca", "VB20")
             Assert.Empty(Iniciar(p))
             Assert.Equal(3, Buscas(p).Count)
+            ' ticked that day: purple tongue sides (linguac19), thick eyebrows (fisio24), wrinkles in region 5 (fisio26)
+            Run("UPDATE fichaa SET linguac19 = 'True' WHERE busca = ?", "03052024")
+            Run("UPDATE fichab SET fisio24 = 'True', fisio26 = 'True' WHERE busca = ?", "03052024")
             Escolher(p, "03052024")
             Dim visto As String = Nothing
             Using d As New Dialogs()
                 d.OnShown = Sub(f)
                                 Dim a = DirectCast(f, anamneseNew.form1)
                                 visto = String.Join("|", a.TextBox1.Text, a.RichTextBox1.Text, a.RichTextBox2.Text, a.tud.Text, CDate(a.dt.Text).ToShortDateString,
-                                                    String.Join(",", a.pontostratado.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text)))
+                                                    String.Join(",", a.pontostratado.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text)),
+                                                    String.Join(",", {a.CheckBox25, a.CheckBox30, a.CheckBox253, a.CheckBox254, a.CheckBox255, a.CheckBox256}.Select(Function(c) c.Checked)))
                             End Sub
                 Ui.Raise(p.Button4, "Click")
                 Assert.Empty(d.Messages())
             End Using
-            Assert.Equal("TESTE AVALIACAO REVER|dor lombar|historico dor lombar|03052024|" & #5/3/2024#.ToShortDateString & "|B23 Sedar", visto)
+            Assert.Equal("TESTE AVALIACAO REVER|dor lombar|historico dor lombar|03052024|" & #5/3/2024#.ToShortDateString & "|B23 Sedar|False,True,False,True,False,True", visto)
 
             ' today's visit, started and closed without saving, holds only its key: the intake says it is incomplete
             Escolher(p, Chave(Date.Now))

@@ -135,7 +135,7 @@ Public Class JoinTests
             ' each point of the gallbladder has its own name
             m.janela.Items.Cast(Of ListViewItem).First(Function(i) i.Text.StartsWith("-VESÍCULA")).Selected = True
             Ui.Raise(m.janela, "Click")
-            Assert.Equal({"VB25 - Jingmen", "VB26 - Daimai"}, {m.COMBO1.Items(24), m.COMBO1.Items(25)})
+            Assert.Equal({"VB25 - Jingmen", "VB26 - Daimai", "VB35 - Yangjiao", "VB36 - Waiqiu"}, {m.COMBO1.Items(24), m.COMBO1.Items(25), m.COMBO1.Items(34), m.COMBO1.Items(35)})
         End Using
     End Sub
 

@@ -71,7 +71,7 @@ Public Class PatientTests
             Using d As New Dialogs()
                 Salvar(p, "teste paciente login salvar")
                 Assert.Equal({"Cliente já existe  "}, d.Messages())
-                ' a name found nowhere: reading its row throws, the Catch leaves the last name found, and the new one is saved
+                ' a name found nowhere: reading its row throws, and the new one is saved
                 Salvar(p, "TESTE PACIENTE LOGIN SALVAR OUTRO")
                 Assert.Single(d.Messages())
             End Using
@@ -137,12 +137,19 @@ Public Class PatientTests
         Try
             Assert.All(tabelas, Sub(t) Assert.Equal(1L, Quantos(t, "codpac", cod)))
             Using d As New Dialogs()
+                Salvar(p, "TESTE PACIENTE LOGIN EXCLUIR")
                 Ui.Raise(p.QMenuItem8, "Click")
-                Assert.Equal({"    Deseja excluir o cliente?    "}, d.Messages())
+                Assert.Equal({"Cliente já existe  ", "    Deseja excluir o cliente?    "}, d.Messages())
             End Using
             Assert.Equal(0L, Quantos("paciente", "cod", cod))
             Assert.All(tabelas, Sub(t) Assert.Equal(0L, Quantos(t, "codpac", cod)))
             Assert.Equal({"", ""}, {p.TextBox1.Text, p.codigu.Text})
+            ' once deleted, the name may be registered again
+            Using d As New Dialogs()
+                Salvar(p, "TESTE PACIENTE LOGIN EXCLUIR")
+                Assert.Empty(d.Messages())
+            End Using
+            Assert.Equal(1L, Quantos("paciente", "nome", "TESTE PACIENTE LOGIN EXCLUIR"))
         Finally
             p.Close()
         End Try

@@ -41,6 +41,7 @@ Public Class PointTests
         Assert.Equal("PONTO: P9 - Taiyuan", p.qualponto.Text)
         Assert.NotNull(p.FIGURASUPERFICIAL.Image)
         Assert.Equal("P9", p.rtbdoc.Text.Trim())
+        Assert.Equal("PONTO: VB36 - Waiqiu", OpenPoint(New tratVB().LinkLabel16).qualponto.Text)
         ' a tratB link shows Pontos without waiting; a link of another table still opens it modally
         Global.FENLALOR.My.MyProject.Forms.Pontos = Nothing
         Using d As New Dialogs()

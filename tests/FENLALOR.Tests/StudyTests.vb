@@ -290,6 +290,25 @@ Public Class StudyTests
             Assert.Equal({1, 2}, LessonNumbers(first))
             Assert.Equal({1}, LessonNumbers(second))
             Assert.True(IO.File.Exists(Lesson(second, 1)))
+
+            ' the toolbar's Alterar and Excluir act on the picked subject alone, Excluir with its lessons
+            Dim escolher = Sub()
+                               form.viwPrincipal.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = CStr(second)).Selected = True
+                               Ui.Raise(form.viwPrincipal, "Click")
+                           End Sub
+            escolher()
+            form.TextBox3.Text = "obs T2"
+            Ui.Raise(form.tsbAlterar, "Click")
+            Assert.Equal({"obs", "obs T2"}, Rows("SELECT observacao FROM aulas WHERE arquivo IN (?, ?) ORDER BY arquivo", first, second).Cast(Of DataRow).Select(Function(r) r(0)))
+            escolher()
+            Using d As New Dialogs()
+                Ui.Raise(form.tsbEscluir, "Click")
+                Assert.Single(d.Messages())
+            End Using
+            Assert.Equal(first, CInt(Assert.Single(Rows("SELECT arquivo FROM aulas WHERE materia = ?", "STUDYTEST MATERIA TURMAS"))(0)))
+            Assert.Empty(LessonNumbers(second))
+            Assert.False(IO.File.Exists(Lesson(second, 1)))
+            Assert.Equal({1, 2}, LessonNumbers(first))
         End Using
     End Sub
 
