@@ -235,10 +235,6 @@ Public Class CadastroAula
     End Sub
 
     Private Sub tsbEscluir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEscluir.Click
-        Dim Nome As String
-
-        Nome = Trim(TextBox1.Text.ToUpper)
-
         If MsgBox("Deseja excluir a Matéria? ", MsgBoxStyle.YesNo, oie) = MsgBoxResult.Yes Then
             Try
                 Dim sqldev As OleDbCommand
@@ -278,11 +274,7 @@ Public Class CadastroAula
     Private Sub tsbAlterar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAlterar.Click
         On Error Resume Next
 
-        Dim Nome As String
         Dim Sql As String
-
-
-        Nome = Trim(TextBox1.Text.ToUpper)
 
         Sql = ""
         Sql = Sql & " UPDATE Aulas "
